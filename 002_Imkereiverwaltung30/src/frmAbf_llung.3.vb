@@ -1,0 +1,328 @@
+Imports Microsoft.Office.Interop
+Imports System.Data.OleDb
+Imports System.ComponentModel
+Partial Public Class frmAbfüllung
+    Inherits System.Windows.Forms.Form
+
+#Region "DatenInDataGridView_Auflisten"
+#Region "    FillDGVAbfüllung"
+    ''' <summary>
+    ''' The binding source and grid are re-pointed only when FillTable returns True. Otherwise they
+    ''' keep their previous source.
+    ''' </summary>
+    Public Sub FillDGVAbfüllung(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
+        mTA.ReadOnly = False
+        Dim found As Boolean = mTA.FillTable()
+        If found Then
+            BindingSourceAbfüllung.DataSource = mTA.BindingSource
+            DGVAbfüllung.DataSource = BindingSourceAbfüllung
+        End If
+        ' The label button is enabled only when at least one run is listed.
+        If BindingSourceAbfüllung.Count > 0 Then
+            btnEtiketten.Enabled = True
+            ToolStripStatusLabel1.Text = BindingSourceAbfüllung.Count & " " & GetTerm("abfuellung")
+        Else
+            btnEtiketten.Enabled = False
+            ToolStripStatusLabel1.Text = GetTerm("keineabfuellung")
+        End If
+    End Sub
+#End Region
+#Region "    Grid_einrichten"
+    ''' <summary>
+    ''' Every column name here must exist in the loaded table, or Columns.Item fails. Headers reuse
+    ''' label texts, so Set_Labels_Abfüllung has to run first.
+    ''' </summary>
+    Private Sub Grid_einrichten()
+        With DGVAbfüllung
+            ' sichtbar 
+            .Columns.Item("ID").Visible = False
+
+            ' formatierungen
+            .Columns.Item("Datum").Width = 70
+            .Columns.Item("Datum").HeaderText = lblDatum.Text
+            .Columns.Item("Jahr").Width = 40
+            .Columns.Item("Jahr").HeaderText = lblJahr.Text
+            .Columns.Item("SchleuderCharge").Width = 130
+            .Columns.Item("SchleuderCharge").HeaderText = lblSchleudercharge.Text
+            .Columns.Item("LoosNr").Width = 130
+            .Columns.Item("LoosNr").HeaderText = lblLoos.Text
+            .Columns.Item("NrVon").Width = 80
+            .Columns.Item("NrVon").HeaderText = lblEtikettvon.Text
+            .Columns.Item("NrBis").Width = 80
+            .Columns.Item("NrBis").HeaderText = lblEtikettbis.Text
+            .Columns.Item("Sorte").Width = 150
+            .Columns.Item("Sorte").HeaderText = lblSorte.Text
+            .Columns.Item("Menge").Width = 50
+            .Columns.Item("Menge").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns.Item("Menge").HeaderText = lblAnzahl.Text
+            .Columns.Item("Artikelnummer").Width = 80
+            .Columns.Item("Artikelnummer").HeaderText = GetTerm("artikelnummer")
+            .Columns.Item("ArtikelnummerSorte").Width = 80
+            .Columns.Item("ArtikelnummerSorte").HeaderText = GetTerm("artikelnummer")
+            .Columns.Item("Artikel").Width = 250
+            .Columns.Item("Artikel").HeaderText = lblArtikel.Text
+            .Columns.Item("Kg").Width = 40
+            .Columns.Item("Kg").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns.Item("Kg").HeaderText = lblMengeKg.Text
+            .Columns.Item("Prozent").Width = 50
+            .Columns.Item("Prozent").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns.Item("Prozent").HeaderText = "%"
+            .Columns.Item("Einzelpreis").Visible = False
+            .Columns.Item("Wert").Width = 70
+            .Columns.Item("Wert").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns.Item("Wert").HeaderText = GetTerm("wert")
+            .Columns.Item("Wert").DefaultCellStyle.Format = "c2"
+            .Columns.Item("Name").Width = 80
+            .Columns.Item("Name").HeaderText = lblAbfüller.Text
+            .Columns.Item("Stunden").Width = 35
+            .Columns.Item("Stunden").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns.Item("Stunden").HeaderText = lblArbeitszeit.Text
+        End With
+        ' einstellungen temporärer tabelle laden (Spalten usw.)
+        myDGVSettings.ReadDGVSettings(myDGVSettings.GetBaseDirectory() & "tableAbfüllung.xml")
+    End Sub
+#End Region
+#Region "    Summe_berechnen"
+    ''' <summary>
+    ''' Walks the rows through the binding source itself, so the current position, the bound text
+    ''' fields and the grid selection end on the last row. DBNull values are skipped. An empty list
+    ''' leaves both labels blank.
+    ''' </summary>
+    Private Sub Summe_berechnen()
+        Dim summe As Single = 0
+        Dim summeGlaeser As Integer = 0
+        Dim summeKG As Single = 0
+        ' The labels are cleared first so an empty list shows no stale totals.
+        lblSumme.Text = ""
+        lblSummeGläser.Text = ""
+        Dim AnzahlMessdaten As Integer = BindingSourceAbfüllung.Count
+        If AnzahlMessdaten > 0 Then
+            BindingSourceAbfüllung.MoveFirst()
+            For x As Integer = 1 To AnzahlMessdaten
+                If Not IsDBNull(BindingSourceAbfüllung.Current("Kg")) Then
+                    summeKG = summeKG + CSng(BindingSourceAbfüllung.Current("Kg"))
+                End If
+                If Not IsDBNull(BindingSourceAbfüllung.Current("Menge")) Then
+                    summeGlaeser = summeGlaeser + CInt(BindingSourceAbfüllung.Current("Menge"))
+                End If
+                BindingSourceAbfüllung.MoveNext()
+            Next
+            lblSumme.Text = (Format(summeKG, "##.##")) & " : " & GetTerm("summeinkg")
+            lblSummeGläser.Text = Format(summeGlaeser, "#####") & " : " & GetTerm("gr_honigbehaelter") & " " & GetTerm("abgefuellt")
+        Else
+            Exit Sub
+        End If
+    End Sub
+#End Region
+#Region "    TabControl1_SelectedIndexChanged"
+    ''' <summary>
+    ''' The tab text selects the data. "Alle" must match exactly and loads every run. Any other tab
+    ''' text must be a year, otherwise CShort throws.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        Label1.Text = TabControl1.SelectedTab.Text
+        If TabControl1.SelectedTab.Text = "Alle" Then
+            FillDGVAbfüllung("Abfuellnachweis", "", "", False)
+            ' The totals are computed after the fill so they cover the rows just loaded.
+            Summe_berechnen()
+        Else
+            AktuellesJahrAbfüllung = CShort(TabControl1.SelectedTab.Text)
+            ClickID = CInt(TabControl1.SelectedTab.Text)
+            ' There is no WHERE clause, so every row of Einstellungen receives the selected tab
+            ' index.
+            SQLStr = "UPDATE Einstellungen SET ActiveTabAbfüllung= '" & TabControl1.SelectedIndex & "'"
+            execNQuery(SQLStr)
+            FillDGVAbfüllung("Abfuellnachweis", "Jahr", CStr(AktuellesJahrAbfüllung), True)
+            Summe_berechnen()
+        End If
+    End Sub
+#End Region
+#End Region
+#Region "DatenInTextboxenVornehmen"
+#Region "    Daten_Anbinden_Textfelder_Abfüllung"
+    ''' <summary>
+    ''' Each control is cleared before binding, because a second binding to the same Text property
+    ''' throws. Any failure goes to the central error handler.
+    ''' </summary>
+    Private Sub Daten_Anbinden_Textfelder_Abfüllung()
+        Try
+            txtID.DataBindings.Clear()
+            txtID.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "ID", True))
+            txtDatum.DataBindings.Clear()
+            txtDatum.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Datum", True))
+            txtJahr.DataBindings.Clear()
+            txtJahr.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Jahr", True))
+            txtLoosNr.DataBindings.Clear()
+            txtLoosNr.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "LoosNr", True))
+            txtNrvon.DataBindings.Clear()
+            txtNrvon.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "NrVon", True))
+            txtNrbis.DataBindings.Clear()
+            txtNrbis.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "NrBis", True))
+            txtSorte.DataBindings.Clear()
+            txtSorte.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Sorte", True))
+            txtArtikelBehaelter.DataBindings.Clear()
+            txtArtikelBehaelter.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Artikel", True))
+            txtMenge.DataBindings.Clear()
+            txtMenge.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Menge", True))
+            txtMengeKg.DataBindings.Clear()
+            txtMengeKg.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Kg", True))
+            txtWassergehalt.DataBindings.Clear()
+            txtWassergehalt.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Prozent", True))
+            txtEinzelpreis.DataBindings.Clear()
+            txtEinzelpreis.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Einzelpreis", True))
+            txtAbfüller.DataBindings.Clear()
+            txtAbfüller.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Name", True))
+            txtStunden.DataBindings.Clear()
+            txtStunden.DataBindings.Add(New Binding("Text", BindingSourceAbfüllung, "Stunden", True))
+        Catch ex As Exception
+            Zentrale_Fehlerbehandlung("Daten_Anbinden_Textfelder_Abfüllung", ErrorToString, "")
+        End Try
+    End Sub
+#End Region
+#Region "    Set_Labels_Abfüllung"
+    Private Sub Set_Labels_Abfüllung()
+        lblDatum.Text = GetTerm("datum")
+        lblJahr.Text = GetTerm("jahr")
+        lblLoos.Text = GetTerm("loos")
+        lblEtikettvon.Text = GetTerm("nrvon")
+        lblEtikettbis.Text = GetTerm("nrbis")
+        lblSorte.Text = GetTerm("sorte")
+        lblAnzahl.Text = GetTerm("mengestck")
+        lblArtikel.Text = GetTerm("artikel") & " " & GetTerm("gr_honigbehaelter")
+        lblArtikel2.Text = GetTerm("artikel") & " " & GetTerm("fertigprodukt")
+        lblMengeKg.Text = GetTerm("mengeinkg")
+        lblWassergehalt.Text = GetTerm("wassergehalt")
+        lblAbfüller.Text = GetTerm("anwender")
+        lblWert.Text = GetTerm("wert")
+        lblPreisje.Text = GetTerm("verkaufspreis")
+        lblPreisjeEH.Text = GetTerm("preisje")
+        lblMengeKg.Text = GetTerm("mengeinkg")
+        lblSumme.Text = GetTerm("summeinkg")
+        lblMengeneinheit.Text = GetTerm("mengeneinheit")
+        lblArbeitszeit.Text = GetTerm("arbeitszeit")
+        lblSchleudercharge.Text = GetTerm("charge")
+        ' These copy texts set above, so they must stay after the lines that assign lblMengeKg,
+        ' lblSorte and lblSchleudercharge.
+        lblGewichtCharge.Text = lblMengeKg.Text
+        lblSorteCharge.Text = lblSorte.Text
+        GroupLose.Text = lblSchleudercharge.Text
+    End Sub
+#End Region
+#End Region
+#Region "    Textfelder_leeren"
+    Private Sub Textfelder_leeren()
+        btnEtiketten.Visible = False
+        txtDatum.Text = DateTime.Today
+        txtJahr.Text = DateTime.Today.Year
+        ' Uses the Schleudercharge combo text as it stands before the combo is refilled further
+        ' down. Example: charge "A3" gives "A3 - " followed by the current year.
+        txtLoosNr.Text = txtSchleudercharge.Text & " - " & txtJahr.Text
+        txtNrvon.Text = "0"
+        txtNrbis.Text = "0"
+        txtSorte.Text = ""
+        txtMenge.Text = "0"
+        txtMengeKg.Text = "0"
+        txtWassergehalt.Text = "0"
+        txtAbfüller.Text = ""
+        txtWert.Text = "0"
+        ' NEU must be True before Etiketten_Nummern_Berechnen runs below, because that method does
+        ' nothing otherwise.
+        NEU = True
+        Combo_Einlesen_SchleuderCharge()
+        Control_Neu_Button(False)
+        Control_Save_Button(True)
+        Control_Delete_Button(False)
+        Etiketten_Nummern_Berechnen()
+        Text_Check(Me.Controls, NEU)
+    End Sub
+#End Region
+#Region "    Etiketten_Nummern_Berechnen"
+    ''' <summary>
+    ''' This handler fires on LostFocus, not on every keystroke, so the range is recalculated when
+    ''' the user leaves the Sorte field.
+    ''' </summary>
+    Private Sub txtSorte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSorte.LostFocus
+        Etiketten_Nummern_Berechnen()
+    End Sub
+    ''' <summary>
+    ''' Runs only for a new run (NEU). NrVon becomes the last label's NrBis plus one, and NrBis
+    ''' becomes NrVon plus Menge. Example: last NrBis 120 and Menge 24 give NrVon 121 and NrBis 145.
+    ''' </summary>
+    Private Sub Etiketten_Nummern_Berechnen()
+        If NEU Then
+            Dim nVonn As Integer
+            Dim Mengee As Integer
+            Try
+                Dim irgendwas As DataTable
+                Dim findeMeinGlas As DataSet
+                Dim nVon As Integer
+                Dim Menge As Integer
+                Dim nbis As Integer
+
+                ' CInt throws on an empty or non-numeric txtSorteID, which lands in the Catch
+                ' below, so numbering then starts at 1.
+                SQL = "select * from Etiketten  WHERE SORTEID = " & CInt(txtSorteID.Text) & " Order by ID"
+                Debug.Print(SQL)
+                la = New OleDbDataAdapter(SQL, mCnnStr)
+                mCnn.Open()
+                findeMeinGlas = New DataSet()
+                la.Fill(findeMeinGlas, "Etiketten")
+                mCnn.Close()
+                irgendwas = findeMeinGlas.Tables("Etiketten")
+                BSDIB.DataSource = irgendwas
+                ' The rows are ordered by ID, so the last row is the most recently stored label
+                ' range for this Sorte. With no rows, Current is Nothing, the next line throws,
+                ' and the Catch starts at 1.
+                BSDIB.MoveLast()
+                txtNrvon.Text = BSDIB.Current("Nrbis") + 1
+                If CDbl(txtMenge.Text) > 0 Then
+                    nVon = CInt(txtNrvon.Text)
+                    Menge = CInt(txtMenge.Text)
+                    txtNrbis.Text = (nVon + Menge).ToString
+                Else
+                    txtNrvon.Text = "1"
+                    nVonn = CInt(txtNrvon.Text)
+                    Mengee = CInt(txtMenge.Text)
+                    txtNrbis.Text = (nVonn + Mengee).ToString
+                End If
+            Catch ex As Exception
+                txtNrvon.Text = "1"
+                nVonn = CInt(txtNrvon.Text)
+                Mengee = CInt(txtMenge.Text)
+                txtNrbis.Text = (nVonn + Mengee).ToString
+            End Try
+        End If
+    End Sub
+
+#End Region
+
+#Region "    Fertigartikel_holen"
+
+    ''' <summary>
+    ''' Looks up the display name for the current row's Artikelnummer. No current row, a DBNull
+    ''' number or no match leaves the finished product field unchanged.
+    ''' </summary>
+    Private Sub Fertigartikel_holen()
+        Try
+            Dim lt As DataTable
+            Dim fa As DataSet
+            Dim anum As String = BindingSourceAbfüllung.Current("Artikelnummer")
+            SQL = "select Artikelbezeichnung1,artikelnummer  from Artikel  WHERE Artikelnummer = " & MyString(anum)
+            la = New OleDbDataAdapter(SQL, mCnnStr)
+            mCnn.Open()
+            fa = New DataSet()
+            la.Fill(fa, "Artikel")
+            mCnn.Close()
+            lt = fa.Tables("Artikel")
+            BSAnzeige.DataSource = lt
+            ' Shows only the first matching Artikel row.
+            txtArtikelFertigprodukt.Text = BSAnzeige.Current("Artikelbezeichnung1")
+        Catch ex As Exception
+            Exit Sub
+        End Try
+    End Sub
+
+#End Region
+
+End Class

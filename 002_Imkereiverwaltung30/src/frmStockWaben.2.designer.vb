@@ -1,0 +1,52 @@
+Partial Class frmStockWaben
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupZargen As System.Windows.Forms.GroupBox
+    Friend WithEvents BoxGrossraum As System.Windows.Forms.GroupBox
+    Friend WithEvents radioKlein As System.Windows.Forms.RadioButton
+    Friend WithEvents radioGross As System.Windows.Forms.RadioButton
+    Friend WithEvents txtBreite As System.Windows.Forms.TextBox
+    Friend WithEvents lblZargen As System.Windows.Forms.Label
+    Friend WithEvents PicWabeBlau As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWabeGelb As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWabeGrün As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWabeMagenta As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWabeWeiss As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWabebraun As System.Windows.Forms.PictureBox
+    Friend WithEvents radio12 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtZargenzahl As System.Windows.Forms.NumericUpDown
+    Friend WithEvents radio11 As System.Windows.Forms.RadioButton
+    Friend WithEvents radio10 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelHonig4 As System.Windows.Forms.Panel
+    Friend WithEvents PicHo4_12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo4_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHonig4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelHonig3 As System.Windows.Forms.Panel
+    Friend WithEvents PicHo3_12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo3_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHonig3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelHonig2 As System.Windows.Forms.Panel
+    Friend WithEvents PicHo2_12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_10 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmStockWaben
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PicHo2_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo2_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHonig2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelHonig1 As System.Windows.Forms.Panel
+    Friend WithEvents PicHo1_12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHo1_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHonig1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelBrut As System.Windows.Forms.Panel
+    Friend WithEvents PicBrut12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrut1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBrutzarge As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBoxWabenzahl As System.Windows.Forms.GroupBox
+    Friend WithEvents Strip_Wabenfarben As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Leerwabe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mittelwand As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Brutwabe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Drohnenwabe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pollenwabe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Honigwabe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+End Class

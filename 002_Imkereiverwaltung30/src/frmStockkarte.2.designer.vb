@@ -1,0 +1,73 @@
+Partial Class frmStockkarte
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupKönigin As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBeuten As System.Windows.Forms.GroupBox
+    Friend WithEvents lblKöniginwechsel As System.Windows.Forms.Label
+    Friend WithEvents lblSchwarmabgang As System.Windows.Forms.Label
+    Friend WithEvents lblDurchsicht As System.Windows.Forms.Label
+    Friend WithEvents lblHonigaufsatz As System.Windows.Forms.Label
+    Friend WithEvents lblReinigungsflug As System.Windows.Forms.Label
+    Friend WithEvents lblAusgewintert As System.Windows.Forms.Label
+    Friend WithEvents lblEingewintert As System.Windows.Forms.Label
+    Friend WithEvents lblTrenngitter As System.Windows.Forms.Label
+    Friend WithEvents GroupBeutentyp As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupFutter As System.Windows.Forms.GroupBox
+    Friend WithEvents DGVFutter As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupKrankheit As System.Windows.Forms.GroupBox
+    Friend WithEvents DGVKrankheit As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupStand As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupHonig As System.Windows.Forms.GroupBox
+    Friend WithEvents lblRasse As System.Windows.Forms.Label
+    Friend WithEvents lblErsteEilage As System.Windows.Forms.Label
+    Friend WithEvents lblGeburtsjahr As System.Windows.Forms.Label
+    Friend WithEvents txtZeichennummer As System.Windows.Forms.TextBox
+    Friend WithEvents lblZeichennummer As System.Windows.Forms.Label
+    Friend WithEvents lblZeichenfarbe As System.Windows.Forms.Label
+    Friend WithEvents lblBeutenkennung As System.Windows.Forms.Label
+    Friend WithEvents lblHonigwaben As System.Windows.Forms.Label
+    Friend WithEvents lblBrutwaben As System.Windows.Forms.Label
+    Friend WithEvents lblBeutenfarbe As System.Windows.Forms.Label
+    Friend WithEvents txtBeutenfarbe As System.Windows.Forms.TextBox
+    Friend WithEvents txtWabenmass As System.Windows.Forms.TextBox
+    Friend WithEvents txtBeutentyp As System.Windows.Forms.TextBox
+    Friend WithEvents lblWabenmass As System.Windows.Forms.Label
+    Friend WithEvents lblBeutentyp As System.Windows.Forms.Label
+    Friend WithEvents chkgekört As System.Windows.Forms.CheckBox
+    Friend WithEvents chkNachzuchteignung As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupNotiz As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBoxKö As System.Windows.Forms.PictureBox
+
+    Friend WithEvents DGVHonig As System.Windows.Forms.DataGridView
+    Friend WithEvents BSFutter As System.Windows.Forms.BindingSource
+    Friend WithEvents BSKrankheit As System.Windows.Forms.BindingSource
+    Friend WithEvents BSHonig As System.Windows.Forms.BindingSource
+    Friend WithEvents BSStand As System.Windows.Forms.BindingSource
+    Friend WithEvents txtStandhilfe As System.Windows.Forms.TextBox
+    Friend WithEvents BSStandKomplett As System.Windows.Forms.BindingSource
+    Friend WithEvents txtTyp As System.Windows.Forms.TextBox
+    Friend WithEvents txtJahr As System.Windows.Forms.TextBox
+    Friend WithEvents txtBrutwaben As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtHonigwaben As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblDatum As System.Windows.Forms.Label
+    Friend WithEvents txtStandAnzeige As System.Windows.Forms.ComboBox
+    Friend WithEvents txtStandhilfe2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblZuchtbuchNr As System.Windows.Forms.Label
+    Friend WithEvents txtZuchtbuchNr As System.Windows.Forms.TextBox
+    Friend WithEvents lblBelegstellenNr As System.Windows.Forms.Label
+    Friend WithEvents txtBelegstellenNr As System.Windows.Forms.TextBox
+    Friend WithEvents lblBelegstelle As System.Windows.Forms.Label
+    Friend WithEvents txtBelegstelle As System.Windows.Forms.TextBox
+    Friend WithEvents lblZuechterNr As System.Windows.Forms.Label
+    Friend WithEvents txtZuechterNr As System.Windows.Forms.TextBox
+    Friend WithEvents lblZüchter As System.Windows.Forms.Label
+    Friend WithEvents lblVolkID As System.Windows.Forms.Label
+    Friend WithEvents PicBegattung As System.Windows.Forms.PictureBox
+    Friend WithEvents PicWirtschaft As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAbleger As System.Windows.Forms.PictureBox
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+End Class
