@@ -520,7 +520,8 @@ Handles BSArtikel.PositionChanged
 Handles BSArtikelgruppe.PositionChanged
 
         ' Changing the group reloads its articles. That moves BSArtikel, whose PositionChanged
-        ' recalculates the position.
+        ' recalculates the position. Mono raises it already while the form is built, before any group is loaded.
+        If BSArtikelgruppe.Current Is Nothing Then Exit Sub
         Combo_Einlesen_Artikel()
 
     End Sub

@@ -83,6 +83,8 @@ Partial Public Class frmFahrzeuge
 
     Private Sub BindingSourceFahrzeuge_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSFahrzeuge.PositionChanged
         ' Runs on every row change. The cost list is reloaded for the current vehicle's plate.
+        ' Mono raises it already while the form is built, before any vehicle is loaded.
+        If BSFahrzeuge.Current Is Nothing Then Exit Sub
         lblKennz.Text = BSFahrzeuge.Current("Kennzeichen")
         Get_Fahrzeug_Kosten(MyString(lblKennz.Text))
     End Sub

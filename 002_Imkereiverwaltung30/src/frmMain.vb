@@ -784,7 +784,7 @@ Public Class frmMain
                 ' When isValidHasExpired is True the menu bar is disabled, frmEndeTestZeit is
                 ' shown and the method ends. Otherwise SetExpired is called and the program keeps
                 ' running.
-                If isValidHasExpired() Then
+                If isValidHasExpired(True) Then
                     frmRegistrieren.Hide()
                     frmRegistrieren.Ist_ok("Sperrung!")
                     OutBar1.Enabled = False

@@ -379,9 +379,8 @@ Public Class frmTermine
         NEU = True
     End Sub
     Private Sub MonthCalendar1_DateChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateChanged
-        ' This takes the date part of the culture's date string. For example, "13.02.2016
-        ' 00:00:00" becomes "13.02.2016".
-        txtTermin.Text = Mid(MonthCalendar1.SelectionEnd, 1, 10)
+        ' Sets the picker's date directly; Mono's DateTimePicker parses Text only in its current format.
+        txtTermin.Value = MonthCalendar1.SelectionEnd.Date
     End Sub
     Private Sub Control_Settings()
         '************************************************************************************

@@ -1,7 +1,6 @@
 Partial Public Class frmZuchtserien
     Inherits System.Windows.Forms.Form
 
-    Public Property mTA() As clsDbIO.clsTableAdapter
 
     Private Sub Updaten_Zuchtserie_Erfolg_setzen()
         ' With no rows, Current is Nothing and the ID lookup below would fail.

@@ -193,6 +193,14 @@ Module modVariablen
     Public mykeykey As String
     Public Vorbelegung As Short = 0
     Public KommeVonVariable As Short = 0
+    ''' <summary>
+    ''' Werte von KommeVonVariable, die frmAdresseHolen auswertet.
+    ''' </summary>
+    Public Enum enumFormName As Short
+        frmZuchtBesamungsbuch = 35
+        frmZuchtBesamungsbuchDrohnen = 36
+        frmStandVerpaechter = 83
+    End Enum
 
     ''' <summary>
     ''' Copied from ci once when the module loads; later changes to ci leave it unchanged.

@@ -13,6 +13,7 @@ Namespace My
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
 #Region "Funktion zum automatischen Speichern von My.Settings"
+#If _MyType = "WindowsForms" Then
         Private Shared addedHandler As Boolean
 
         Private Shared addedHandlerLockObject As New Object
@@ -23,10 +24,12 @@ Namespace My
                 My.Settings.Save()
             End If
         End Sub
+#End If
 #End Region
 
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
+#If _MyType = "WindowsForms" Then
                 If Not addedHandler Then
                     SyncLock addedHandlerLockObject
                         If Not addedHandler Then
@@ -35,6 +38,7 @@ Namespace My
                         End If
                     End SyncLock
                 End If
+#End If
                 Return defaultInstance
             End Get
         End Property
@@ -42,4 +46,17 @@ Namespace My
 End Namespace
 
 Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.Imkereiverwaltung3Update.My.MySettings
+            Get
+                Return Global.Imkereiverwaltung3Update.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
