@@ -990,5 +990,13 @@ INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmar
 INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (66,'msgüberweisen','Bitte überweisen Sie den Betrag auf folgendes Konto :','Please transfer the amount to the following account :',NULL,NULL,NULL,NULL,'Bitte überweisen Sie den Betrag auf folgendes Konto :');
 INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (67,'pressSTRG','Drücke  >STRG< und  ziehe mit der Maus auf einen anderen Platz','Pressures> CTRL <and drag the mouse to another place',NULL,NULL,NULL,NULL,'Drücke  >STRG< und  ziehe mit der Maus auf einen anderen Platz');
 INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('testzeitende','Testzeit abgelaufen','Trial period expired','Testzeit abgelaufen');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('landkurz','Länderkürzel','Country code','Länderkürzel');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('emailpw','E-Mail-Passwort','E-mail password','E-Mail-Passwort');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('emailsmtp','SMTP-Server','SMTP server','SMTP-Server');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('steuernr','Steuernummer','Tax number','Steuernummer');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('mwstreduziert','MwSt. ermäßigt','Reduced VAT','MwSt. ermäßigt');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('mwst3','MwSt. 3','VAT 3','MwSt. 3');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('stundensatz','Stundensatz','Hourly rate','Stundensatz');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('bioverband','Bio-Verband','Organic association','Bio-Verband');
 INSERT INTO SprachMessages (Name,German,English,MyLanguage) VALUES ('msgtestzeitabgelaufen','Die Testzeit von 30 Programmstarts ist abgelaufen. Bitte bestelle eine Lizenz oder registriere das Programm mit deinem Freischalt-Key.','The trial period of 30 program starts has ended. Please order a licence or register the program with your activation key.','Die Testzeit von 30 Programmstarts ist abgelaufen. Bitte bestelle eine Lizenz oder registriere das Programm mit deinem Freischalt-Key.');
 COMMIT;

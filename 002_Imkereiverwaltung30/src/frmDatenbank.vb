@@ -133,7 +133,9 @@ Public Class frmDatenbank
 
         If My.Computer.FileSystem.FileExists(MycopyFile) Then
             MyTermCopyFile = Tx & MyShortCopyFile
-            ' Overwrites the live database file in place.
+            ' Overwrites the live database file in place. The shared connection is closed first, so
+            ' the next query opens the restored file.
+            Call CloseMyConnect()
             My.Computer.FileSystem.CopyFile(MycopyFile, MYAppPath, True)
         End If
     End Sub

@@ -80,7 +80,8 @@ Public Class frmDropbox
             ' DeleteValue with True throws when CloudPath is not stored.
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\BelneNex\Imkereiverwaltung 3.0\", True).DeleteValue("CloudPath", True)
         Catch ex As Exception
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\BelneNex\Imkereiverwaltung 3.0\", True).DeleteValue("CloudPath", True)
+            ' OpenSubKey gives Nothing when the key is missing; CreateSubKey opens or creates it.
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\BelneNex\Imkereiverwaltung 3.0\").DeleteValue("CloudPath", False)
 
         End Try
         ToolStripStatusLabel1.Text = GetTerm("datenbank") & "  : " & MYAppPath

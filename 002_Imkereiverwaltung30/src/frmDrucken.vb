@@ -120,7 +120,8 @@ Public Class frmDrucken
         CloseMyConnect()
 
         'Abspeichern der Randeinstellungen (linker und rechter Rand)
-        Save_Margins(ReportViewer.Margin.Left, ReportViewer.Margin.Right, ReportViewer.Margin.Top, ReportViewer.Margin.Bottom)
+        ' The page margins handed to the viewer, not the viewer control's own Margin (padding).
+        Save_Margins(newPageSettings.Margins.Left, newPageSettings.Margins.Right, newPageSettings.Margins.Top, newPageSettings.Margins.Bottom)
 
     End Sub
 End Class

@@ -69,15 +69,20 @@ Public Class frmNeuesJahr
             GJahr = Geschäftsjahr_lesen(GJahr)
             GJBeginn = Geschäftsjahrbeginn_lesen(GJBeginn)
 
-            gjj = frmKasseMain.TabControl1.TabCount
+            ' The main window's year box shows the new year; the cash book only when it is open (the
+            ' double-click then came from there), as touching it otherwise would create a new one.
+            frmMain.JahrTextBox.Text = GJahr
+            If Application.OpenForms.OfType(Of frmKasseMain).Any Then
+                gjj = frmKasseMain.TabControl1.TabCount
 
-            ' The last tab is renamed before a new "Alle" tab is appended, so "Alle" stays last.
-            ' This needs at least one existing tab.
-            frmKasseMain.TabControl1.TabPages(gjj - 1).Text = GJahr
+                ' The last tab is renamed before a new "Alle" tab is appended, so "Alle" stays last.
+                ' This needs at least one existing tab.
+                frmKasseMain.TabControl1.TabPages(gjj - 1).Text = GJahr
 
-            frmKasseMain.TabControl1.TabPages.Add("Alle")
+                frmKasseMain.TabControl1.TabPages.Add("Alle")
 
-            frmKasseMain.JahrTextBox.Text = GJahr
+                frmKasseMain.JahrTextBox.Text = GJahr
+            End If
 
             Me.Close()
             Me.Dispose()

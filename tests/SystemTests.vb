@@ -1,0 +1,258 @@
+Imports System.Reflection
+Imports Imkereiverwaltung_3._0
+
+''' <summary>
+''' Datenbank (Issue 3: Schema, Grunddaten, Übersetzung des Jet-SQL) und System (Issue 10: Sprache,
+''' Meine Daten, Sicherung, Rücksicherung, Werkszustand, Geschäftsjahr, Einstellungen, Druckränder).
+''' </summary>
+Public Class SystemTests
+
+    Private Const Schluessel As String = "HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\"
+
+    Private Shared ReadOnly Property Forms As Imkereiverwaltung_3._0.My.MyProject.MyForms
+        Get
+            Return Imkereiverwaltung_3._0.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Log() As String
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmMain).Assembly.Location), "IMK3ErrorLog.log")
+        Return If(IO.File.Exists(Datei), IO.File.ReadAllText(Datei), "")
+    End Function
+
+    Private Shared Sub Taste(ByVal f As Form, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
+    End Sub
+
+    Private Shared Sub Hauptfenster_zeigen()
+        If Not Forms.frmMain.Visible Then Forms.frmMain.Show()
+        Forms.frmMain.Enabled = True
+    End Sub
+
+    ' ---------- Issue 3: Datenbank ----------
+
+    <Fact>
+    Public Sub Werkszustand_ueber_F2_F6_F9_leert_und_befuellt_die_Datenbank()
+        FrischeDatenbank()
+        modSubModule.execNQuery("INSERT INTO Geschaeftsjahr (ID, Jahr) VALUES ('77', '1999')")
+        Dialoge.Clear()
+        Dim LogVorher As String = Log()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim d As frmDatenbank = Forms.frmDatenbank
+               d.Show()
+               For Each k In {Keys.F2, Keys.F6, Keys.F9}
+                   Taste(d, k)
+               Next
+               Assert.True(d.btnDatenbanklöschen.Visible)
+               Dim l As frmDatenbankLoeschen = Forms.frmDatenbankLoeschen
+               l.Show()
+               l.Auslieferzustand_herstellen()
+               l.Close()
+               d.Close()
+           End Sub)
+        Assert.DoesNotContain(Dialoge, Function(x) x.Contains("Fehler"))
+        Assert.Equal(LogVorher, Log())
+        Assert.Null(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1999"))
+        Assert.Equal(-999999, CInt(Wert("SELECT CountID FROM GetCounter WHERE ID = 1")))
+        ' Dezimalkomma als Text ("6,80") in einer Zahlenspalte.
+        Assert.Equal(6.8, CDbl(Wert("SELECT KostenJe1000 FROM Krankheitsbehandlung WHERE Medikament = 'Ameisensäure 60 %'")))
+        ' Ja/Nein-Spalten kommen als Boolean zurück, und "= True" findet sie.
+        Assert.IsType(Of Boolean)(Wert("SELECT HistorieNeuesVolk FROM Einstellungen"))
+        Assert.Equal(CBool(Wert("SELECT HistorieNeuesVolk FROM Einstellungen")), Wert("SELECT COUNT(*) FROM Einstellungen WHERE HistorieNeuesVolk = True") = 1)
+        Assert.NotNull(Wert("SELECT ID FROM MyAdress WHERE ID = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Adressen_laden_aendert_die_Spalte_behaelt_die_Daten_und_setzt_MaxLength()
+        FrischeDatenbank()
+        modSubModule.execNQuery("ALTER TABLE Adressen ALTER COLUMN [Internet] varchar(40)")
+        modSubModule.execNQuery("INSERT INTO Adressen (ID, Name1, Internet, Kunde) VALUES ('4711', 'Imker', 'www.imker.example', " & CheckState.Checked & ")")
+        Assert.Contains("varchar(40)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Adressen'")))
+        Dim Laenge As Integer
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim a As frmAdressen = Forms.frmAdressen
+               a.Show()
+               Laenge = a.txtInternet.MaxLength
+               a.Close()
+           End Sub)
+        Assert.Contains("varchar(255)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Adressen'")))
+        Assert.Equal("www.imker.example", Wert("SELECT Internet FROM Adressen WHERE ID = 4711"))
+        Assert.Equal(True, Wert("SELECT Kunde FROM Adressen WHERE ID = 4711"))
+        Assert.Equal(255, Laenge)
+    End Sub
+
+    <Fact>
+    Public Sub Start_legt_fehlende_Tabellen_und_Felder_an()
+        FrischeDatenbank()
+        For Each t In {"Standwechsel", "Etiketten", "StandKoordinaten", "StandBestandskontrolle", "StandBestandsBewegungen", "StandVerPaechter"}
+            modSubModule.execNQuery("DROP TABLE " & t)
+        Next
+        modSubModule.execNQuery("ALTER TABLE MyAdress DROP COLUMN MWST3")
+        modSubModule.execNQuery("ALTER TABLE Historie DROP COLUMN Beutenkennung")
+        Assert.False(modSubModule.ColumnsFromMDBTable(modConnect.MYAppPath, "StandVerPaechter"))
+        Dialoge.Clear()
+        Dim LogVorher As String = Log()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Using f As New frmMain
+                   GetType(frmMain).GetMethod("frmMain_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+                   f.Timer1.Stop()
+               End Using
+           End Sub)
+        Assert.Empty(Dialoge)
+        Assert.Equal(LogVorher, Log())
+        For Each t In {"Standwechsel", "Etiketten", "StandKoordinaten", "StandBestandskontrolle", "StandVerPaechter"}
+            Assert.True(modSubModule.ColumnsFromMDBTable(modConnect.MYAppPath, t), t)
+        Next
+        Assert.True(ModuleTabellenexist.dbFieldExists("MyAdress", "MWST3"))
+        Assert.True(ModuleTabellenexist.dbFieldExists("Historie", "Beutenkennung"))
+    End Sub
+
+    ' ---------- Issue 10: System ----------
+
+    <Fact>
+    Public Sub Sprache_wechseln_beschriftet_Hauptmenue_und_spaetere_Formulare()
+        FrischeDatenbank()
+        Try
+            UI(Sub()
+                   Hauptfenster_zeigen()
+                   Assert.Equal("Speichern", Terms.GetTerm("save"))
+                   Dim s As frmSpracheEinstellen = Forms.frmSpracheEinstellen
+                   s.Show()
+                   Dim Sprachen = s.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+                   Assert.Contains("German", Sprachen)
+                   Assert.DoesNotContain("Spanish", Sprachen)   ' die Spalte hat keine Texte
+                   s.ListView1.Items("English").Selected = True
+                   s.TSSave.PerformClick()
+                   Assert.Equal("English", CStr(My.Computer.Registry.GetValue(Schluessel, "Language", "")))
+                   Assert.Equal("Save", Terms.GetTerm("save"))
+                   Assert.Equal(Terms.GetMenuCaption("mnustockkarten"), Forms.frmMain.OutBar1.GroupItems("voelker").MenuItems("stock").Text)
+                   Assert.NotEqual("Stockkarten", Forms.frmMain.OutBar1.GroupItems("voelker").MenuItems("stock").Text)
+                   Dim d As frmDatenbank = Forms.frmDatenbank
+                   d.Show()
+                   Assert.Equal("Save database path", d.TSSave.Text)
+                   d.Close()
+               End Sub)
+        Finally
+            My.Computer.Registry.SetValue(Schluessel, "Language", "German")
+            Terms.strProgLanguage = "German"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Meine_Daten_schreibt_Zeile_1_von_MyAdress()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim f As frmImkerDaten = Forms.frmImkerDaten
+               f.Show()
+               f.Controls.Find("txtName1", True)(0).Text = "Honigmann"
+               f.Controls.Find("txtMWSt", True)(0).Text = "7,5"
+               CType(f.Controls.Find("txtBio", True)(0), CheckBox).Checked = True
+               f.TSSave.PerformClick()
+               f.Close()
+           End Sub)
+        Assert.Equal("Honigmann", Wert("SELECT Name1 FROM MyAdress WHERE ID = 1"))
+        Assert.Equal(7.5, CDbl(Wert("SELECT MWSt FROM MyAdress WHERE ID = 1")))
+        Assert.Equal(True, Wert("SELECT Bio FROM MyAdress WHERE ID = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Sicherung_legt_Datei_mit_Datum_und_Zeit_an_und_Ruecksicherung_holt_die_Daten_zurueck()
+        FrischeDatenbank()
+        Dim Ordner As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        My.Computer.Registry.SetValue(Schluessel, "BackupPath", Ordner)
+        Try
+            UI(Sub()
+                   Hauptfenster_zeigen()
+                   Dim d As frmDatenbank = Forms.frmDatenbank
+                   d.Show()
+                   d.TSSichern.PerformClick()
+                   Dim Datei As String = IO.Directory.GetFiles(Ordner).Single()
+                   ' ImkerDB_<Datum als Text>_<hh.mm.ss>.mdb
+                   Assert.Matches("ImkerDB_" & Today.ToString("dd\.MM\.yyyy") & "_\d\d\.\d\d\.\d\d\.mdb$", Datei)
+                   Assert.Equal(Datei.Replace("/", "\"), d.Label2.Text.Replace("/", "\"))
+                   modSubModule.execNQuery("INSERT INTO Geschaeftsjahr (ID, Jahr) VALUES ('78', '1998')")
+                   Assert.NotNull(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1998"))
+                   ' Der Dateidialog wird geschlossen; die Datei steht schon im Feld.
+                   d.TextBox1.Text = Datei
+                   d.TSZurueck.PerformClick()
+                   d.Close()
+               End Sub)
+            Assert.Null(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1998"))
+            Assert.Equal(Today.Year, CInt(Wert("SELECT MAX(Jahr) FROM Geschaeftsjahr")))
+        Finally
+            My.Computer.Registry.SetValue(Schluessel, "BackupPath", "")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Neues_Jahr_Beginnjahr_und_Zuechtungszaehler()
+        FrischeDatenbank()
+        Dim Jahr As Integer = Today.Year
+        UI(Sub()
+               Hauptfenster_zeigen()
+               ' Beginnjahr: die Liste wird ab 2020 bis heute neu angelegt.
+               Dim b As frmNeuesJahrBeginnjahrAendern = Forms.frmNeuesJahrBeginnjahrAendern
+               b.Show()
+               b.JahrTextBox.Text = "2020"
+               b.btnSave.PerformClick()
+               Assert.Equal(Jahr - 2019, CInt(Wert("SELECT COUNT(*) FROM Geschaeftsjahr")))
+               Assert.Equal(2020, CInt(Wert("SELECT MIN(Jahr) FROM Geschaeftsjahr")))
+               ' Neues Jahr: nur das Folgejahr wird angenommen und erscheint im Jahresfeld des Hauptfensters.
+               Dim n As frmNeuesJahr = Forms.frmNeuesJahr
+               n.Show()
+               Assert.Equal(CStr(Jahr + 1), n.JahrTextBox.Text)
+               n.btnSave.PerformClick()
+               Assert.Equal(CStr(Jahr + 1), Forms.frmMain.JahrTextBox.Text)
+               Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) f.Name = "frmKasseMain")
+               ' Züchtungszähler zurücksetzen.
+               Dim z As frmZuruecksetzen = Forms.frmZuruecksetzen
+               z.Show()
+               GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(z.chkKönigin, {EventArgs.Empty})
+               Assert.True(z.txtKö.Visible)
+               z.txtKö.Text = "17"
+               z.btnReset.PerformClick()
+               z.Close()
+           End Sub)
+        Assert.Equal(Jahr + 1, CInt(Wert("SELECT MAX(Jahr) FROM Geschaeftsjahr")))
+        Assert.Equal(17, CInt(Wert("SELECT KöniginNr FROM GetCounter WHERE ID = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Einstellungen_Wertesystem_Artikelnummer_und_Druckraender()
+        FrischeDatenbank()
+        My.Computer.Registry.SetValue(Schluessel, "MarginLeft", 50)
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim e As frmEinstellungen = Forms.frmEinstellungen
+               e.Show()
+               e.OutBar1.RaiseItemClick("Design", "Allgemein")
+               e.radio5.PerformClick()
+               e.txtArtikelnummer.Text = "5000"
+               e.btnSave.PerformClick()
+               e.Close()
+               Dim w As frmWasIstNeu = Forms.frmWasIstNeu
+               w.Show()
+               w.Close()
+               Modul_Drucken()
+           End Sub)
+        Assert.Equal(5, CInt(Wert("SELECT Wertesystem FROM Einstellungen")))
+        Assert.Equal(5000, CInt(Wert("SELECT Artikelnummer FROM GetCounter")))
+        Assert.True(CInt(Wert("SELECT COUNT(*) FROM Programmänderungen")) > 0)
+        Assert.Equal(50, CInt(My.Computer.Registry.GetValue(Schluessel, "MarginLeft", 0)))
+    End Sub
+
+    ''' <summary>Der Druck wie ihn die Module aufrufen: Tabelle, SQL und Bericht setzen, frmDrucken zeigen, schließen.</summary>
+    Private Shared Sub Modul_Drucken()
+        modVariablen.DruckTabelle = "Adressen"
+        modVariablen.SQL = "SELECT * FROM Adressen"
+        modVariablen.DruckReport = "Report_Adressen.rdlc"
+        Dim d As frmDrucken = Forms.frmDrucken
+        d.Show()
+        d.Close()
+    End Sub
+
+End Class
