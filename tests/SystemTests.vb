@@ -189,6 +189,37 @@ Public Class SystemTests
     End Sub
 
     <Fact>
+    Public Sub Cloudpfad_laesst_das_Programm_auf_der_Datenbank_im_Cloudordner_laufen()
+        FrischeDatenbank()
+        ' So wie frmDropbox ihn anlegt: <Ordner>\Imkereiverwaltung 3.0\ImkerDB.mdb, mit einer Kopie der Datenbank.
+        Dim Ordner As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName(), "Imkereiverwaltung 3.0")).FullName
+        Dim Cloud As String = IO.Path.Combine(Ordner, "ImkerDB.mdb")
+        IO.File.Copy(modConnect.MYAppPath, Cloud)
+        Dim Zaehler = Function(Datei As String)
+                          Dim ds As New DataSet
+                          Dim da As Object = Activator.CreateInstance(GetType(frmMain).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), "SELECT CountID FROM GetCounter", "Data Source=" & Datei)
+                          da.Fill(ds, "t")
+                          Return CInt(ds.Tables("t").Rows(0)(0))
+                      End Function
+        Dim Vorher As Integer = Zaehler(Cloud)
+        My.Computer.Registry.SetValue(Schluessel, "CloudPath", IO.Path.GetDirectoryName(Ordner) & "\Imkereiverwaltung 3.0\ImkerDB.mdb")
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software\BelneNex\Imkereiverwaltung 3.0", True).Flush()
+        Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & GetType(frmMain).Assembly.Location & """") With {.UseShellExecute = False})
+        Try
+            ' Der Start zählt GetCounter hoch (Get_New_CounterID) – in der Datenbank, die er benutzt.
+            For i As Integer = 1 To 60
+                If Zaehler(Cloud) <> Vorher Then Exit For
+                Threading.Thread.Sleep(500)
+            Next
+            Assert.Equal(Vorher + 1, Zaehler(Cloud))
+            Assert.Equal(Vorher, Zaehler(modConnect.MYAppPath))
+        Finally
+            p.Kill()
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\BelneNex\Imkereiverwaltung 3.0", True).DeleteValue("CloudPath", False)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Neues_Jahr_Beginnjahr_und_Zuechtungszaehler()
         FrischeDatenbank()
         Dim Jahr As Integer = Today.Year
