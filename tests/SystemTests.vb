@@ -138,6 +138,7 @@ Public Class SystemTests
         Finally
             My.Computer.Registry.SetValue(Schluessel, "Language", "German")
             Terms.strProgLanguage = "German"
+            UI(Sub() Forms.frmMain.Set_Controls_Main_Menue())
         End Try
     End Sub
 
@@ -247,6 +248,7 @@ Public Class SystemTests
                z.txtKö.Text = "17"
                z.btnReset.PerformClick()
                z.Close()
+               Forms.frmMain.JahrTextBox.Text = CStr(Jahr)   ' wie nach dem Start, den andere Tests prüfen
            End Sub)
         Assert.Equal(Jahr + 1, CInt(Wert("SELECT MAX(Jahr) FROM Geschaeftsjahr")))
         Assert.Equal(17, CInt(Wert("SELECT KöniginNr FROM GetCounter WHERE ID = 1")))
