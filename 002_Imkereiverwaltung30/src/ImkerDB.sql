@@ -134,8 +134,8 @@ INSERT INTO Konten (ID,Konto,Bezeichnung,Belegart) VALUES
 (49, '5500', 'Königinnen-Verkauf', 'E'),
 (50, '5600', 'Sonstige Einnahmen', 'E'),
 (51, '5700', 'Zuschüsse', 'E');
-INSERT INTO Adressen (ID,Vorname,Name1,Veterinär,VITNr) VALUES
-(52, 'Veterinär', 'Veterinär', 1, '1');
+INSERT INTO Adressen (ID,Vorname,Name1,Veterinär,VITNr,Anrede,Titel,Name2,Zusatz,Strasse,Plz,Ort,Land,Telefon,Telefax,TelefonMobil,EMail,Internet,UID,KundenNr,LieferantNr,Bank,Blz,KontoNr,Kontoinhaber,Iban,Bic,Bemerkung,Geburtsdatum,Erstkontakt,Datum,ZüchterNummer,ZuechterKurz,Landesverband,LandesverbandNr) VALUES
+(52, 'Veterinär', 'Veterinär', 1, '1', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '');
 INSERT INTO Stand (StandID,Adresse1,Prämie_je_Volk,VölkerzahlMax,Kurzbez,Veterinär,VetID) VALUES
 (53, 'Heimstand', 0, '1', 'mei', 'Veterinär', '52');
 INSERT INTO Standwerte (ID,StandID,Richtung,WertX,WertY) VALUES

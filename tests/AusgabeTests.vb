@@ -1,0 +1,101 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports Imkereiverwaltung_3._0
+
+''' <summary>Ausgabe an Excel, Word, den Berichtsbetrachter frmDrucken und den Drucker (Issue "Stand-ins ... printing").</summary>
+Public Class AusgabeTests
+
+    ''' <summary>Öffnet ein Formular aus dem Menü des Hauptfensters und führt den Schritt aus, sobald es zu sehen ist.</summary>
+    Private Shared Sub Aus_dem_Menue(ByVal Gruppe As String, ByVal Punkt As String, ByVal Formular As Func(Of Form), ByVal Schritt As Action(Of Form))
+        Dim Fehler As Exception = Nothing
+        UI(Sub()
+               Dim h = Imkereiverwaltung_3._0.My.MyProject.Forms.frmMain
+               If Not h.Visible Then h.Show()
+               h.Enabled = True
+               h.OutBar1.Enabled = True
+               Dim f As Form = Formular()
+               AddHandler f.Shown, Sub()
+                                       Try
+                                           Schritt(f)
+                                       Catch ex As Exception
+                                           Fehler = ex
+                                       End Try
+                                   End Sub
+               h.OutBar1.RaiseItemClick(Gruppe, Punkt)
+               f.Dispose()
+           End Sub)
+        If Fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Fehler).Throw()
+    End Sub
+
+    ''' <summary>Legt eine Adresse an, wie der Benutzer es tut: Neu, Felder, Speichern.</summary>
+    Private Shared Sub Adresse_eingeben(ByVal f As frmAdressen, ByVal Vorname As String, ByVal Name As String, ByVal Kunde As Boolean)
+        f.TSNeu.PerformClick()
+        f.txtVorname.Text = Vorname
+        f.txtName1.Text = Name
+        f.txtOrt.Text = "Celle"
+        f.chkKunde.Checked = Kunde
+        f.TSSave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Adressen_nach_Excel_eine_Zeile_je_Adresse()
+        FrischeDatenbank()
+        Dim Datei As String = modVariablen.MyExcelPath.Replace("\", "/") & "Adressen.xls"
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Datei))
+        IO.File.Delete(Datei)
+        Aus_dem_Menue("verwaltung", "adressen", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmAdressen,
+                      Sub(f As frmAdressen)
+                          Adresse_eingeben(f, "Anna", "Honig", True)
+                          Adresse_eingeben(f, "Bernd", "Wabe", False)
+                          f.TSExcel.PerformClick()
+                      End Sub)
+        Dim Zeilen As String() = IO.File.ReadAllLines(Datei)
+        ' Kopfzeile, dann je Adresse eine Zeile: der Veterinär des ersten Starts und die beiden neuen.
+        Assert.Equal(1 + CInt(Wert("SELECT COUNT(*) FROM Adressen")), Zeilen.Length)
+        Assert.Equal(1 + 3, Zeilen.Length)
+        Assert.StartsWith("Pos.;Anrede;Titel;Vorname;Name;", Zeilen(0))
+        Assert.Contains(Zeilen, Function(z) z Like "#;;;Bernd;Wabe;;;;;Celle;*")
+    End Sub
+
+    <Fact>
+    Public Sub Adressen_drucken_zeigt_die_Adressen_des_Filters()
+        FrischeDatenbank()
+        Dim Bericht As String = "", Namen As New List(Of String)
+        Aus_dem_Menue("verwaltung", "adressen", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmAdressen,
+                      Sub(f As frmAdressen)
+                          Adresse_eingeben(f, "Anna", "Honig", True)
+                          Adresse_eingeben(f, "Bernd", "Wabe", False)
+                          ' Filter "Kunden" aus der Listen-Auswahl, dann Drucken.
+                          f.TSListen.DropDownItems("Click4").PerformClick()
+                          f.TSPrint.PerformClick()
+                          Dim d = Imkereiverwaltung_3._0.My.MyProject.Forms.frmDrucken
+                          Bericht = d.ReportViewer.Controls("Bericht").Text
+                          For Each z As DataGridViewRow In CType(d.ReportViewer.Controls("DataSet1"), DataGridView).Rows
+                              Namen.Add(z.Cells("Name1").Value)
+                          Next
+                          d.Close()
+                      End Sub)
+        Assert.Equal("Imkereiverwaltung_3._0.Report_Adressen.rdlc", Bericht)
+        Assert.Equal({"Honig"}, Namen)
+    End Sub
+
+    ' Die Artikelliste (Verwaltung › Artikel, TSPrint) druckt Drucken_Artikel, den Platzhalter des Issues 8;
+    ' bis dahin zeigt die Liste der Gewinnermittlung den Weg über PrintDocument und Mono's Druckvorschau.
+    <Fact>
+    Public Sub Druckvorschau_der_Gewinnermittlung_zeigt_ihre_Seiten()
+        FrischeDatenbank()
+        Dim Seiten As PreviewPageInfo() = Nothing
+        Aus_dem_Menue("verwaltung", "gundv", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmGewinn_Verlust,
+                      Sub(f As frmGewinn_Verlust)
+                          AddHandler f.PrintPreviewDialog1.Shown, Sub()
+                                                                      Dim Vorschau = f.PrintPreviewDialog1.PrintPreviewControl
+                                                                      Vorschau.Refresh()
+                                                                      Seiten = GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Vorschau)
+                                                                  End Sub
+                          f.TSPrint.PerformClick()
+                      End Sub)
+        ' Seite 1 die Einnahmen, Seite 2 die Ausgaben mit der Übersicht.
+        Assert.Equal(2, Seiten.Length)
+    End Sub
+
+End Class
