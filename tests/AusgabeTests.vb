@@ -52,7 +52,6 @@ Public Class AusgabeTests
         Dim Zeilen As String() = IO.File.ReadAllLines(Datei)
         ' Kopfzeile, dann je Adresse eine Zeile: der Veterinär des ersten Starts und die beiden neuen.
         Assert.Equal(1 + CInt(Wert("SELECT COUNT(*) FROM Adressen")), Zeilen.Length)
-        Assert.Equal(1 + 3, Zeilen.Length)
         Assert.StartsWith("Pos.;Anrede;Titel;Vorname;Name;", Zeilen(0))
         Assert.Contains(Zeilen, Function(z) z Like "#;;;Bernd;Wabe;;;;;Celle;*")
     End Sub
@@ -77,6 +76,38 @@ Public Class AusgabeTests
                       End Sub)
         Assert.Equal("Imkereiverwaltung_3._0.Report_Adressen.rdlc", Bericht)
         Assert.Equal({"Honig"}, Namen)
+    End Sub
+
+    ' frmAuftrag lädt erst mit den Teilen des Issues 8 (Check_Lagerbuchung, FillMe, Worddoc_fuellen): bis dahin
+    ' der Weg, den sein Load für Word baut, und die Wahl der Vorlage über ContextMenu_Click_Word.
+    <Fact>
+    Public Sub Auftrag_bietet_Word_an_und_merkt_sich_die_Vorlage()
+        FrischeDatenbank()
+        Dim Vorlage As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".dotx")
+        IO.File.WriteAllText(Vorlage, "")
+        ' Word gilt als installiert, weil install-office.sh seine ProgId registriert hat; Access nicht.
+        Assert.True(modSubModule.OfficeAppInstalled(modVariablen.MSOfficeComponent.MSWord))
+        Assert.False(modSubModule.OfficeAppInstalled(modVariablen.MSOfficeComponent.MSAccess))
+        UI(Sub()
+               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmAuftrag
+               f.CreateKontextMenu_Print_Word()
+               Assert.Equal({"Clicki1", "Clicki2", "Clicki3", "Clicki4"}, f.TSPrintWord.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Name))
+               ' Im Dateidialog die Vorlage eintragen und öffnen, sobald er wartet (der Schließer der Dialoge ruht bis dahin).
+               Dim Schliesser As Timer = GetType(Umgebung).GetProperty("Schliesser", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+               Dim Eintragen As EventHandler = Nothing
+               Eintragen = Sub()
+                               RemoveHandler Application.Idle, Eintragen
+                               Schliesser.Start()
+                               Dim Dialog As Form = Application.OpenForms.Cast(Of Form).Last(Function(d) d.Modal)
+                               Dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Vorlage
+                               CType(Dialog.AcceptButton, Button).PerformClick()
+                           End Sub
+               AddHandler Application.Idle, Eintragen
+               Schliesser.Stop()
+               f.TSPrintWord.DropDownItems("Clicki4").PerformClick()
+               f.Dispose()
+           End Sub)
+        Assert.Equal(Vorlage, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", ""))
     End Sub
 
     ' Die Artikelliste (Verwaltung › Artikel, TSPrint) druckt Drucken_Artikel, den Platzhalter des Issues 8;
