@@ -72,29 +72,3 @@ Partial Public Class frmStockWaben
         Throw New NotImplementedException("Zargenfarbe_Brutzarge_speichern: Colonies: the colony card and everything it opens work from the main menu")
     End Function
 End Class
-Partial Public Class frmStockkarte
-    Public Function DataGrid_Futter_einrichten(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("DataGrid_Futter_einrichten: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function DataGrid_Honig_einrichten(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("DataGrid_Honig_einrichten: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function Daten_Anzeigen_Stock(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Daten_Anzeigen_Stock: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function Futter_laden(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Futter_laden: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function Group_Notiz_gross(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Group_Notiz_gross: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function Honig_laden(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Honig_laden: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function KöniginFarbeAnzeigen(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("KöniginFarbeAnzeigen: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-    Public Function Neues_Volk_Speichern(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Neues_Volk_Speichern: Colonies: the colony card and everything it opens work from the main menu")
-    End Function
-End Class

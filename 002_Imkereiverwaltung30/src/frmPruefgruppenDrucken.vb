@@ -958,7 +958,7 @@ TSExit.Click
   ''' Draws the whole assessment sheet on a single page; HasMorePages is never set. PrintPage runs
   ''' for the preview and again if Print is called, so both database queries below run each time.
   ''' </summary>
-  Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
+  Friend Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
     ' ----------------------------------------------------------------------------
     ' hier wird der Beurteilungsbogen, welche öfter beim Durchgang der Völker 
     ' ausgedruckt wird, formatiert
