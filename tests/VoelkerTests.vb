@@ -56,4 +56,60 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    ' Neues Volk auf der Karte anlegen; gibt seine VolkID.
+    Private Shared Function Neues_Volk() As Integer
+        Karte_oeffnen()
+        Karte.TSNeu.PerformClick()
+        Return VolkID
+    End Function
+
+    Private Shared Sub SQL_ausfuehren(ByVal SQL As String)
+        modSubModule.execNQuery(SQL)
+    End Sub
+
+    <Fact>
+    Public Sub Beurteilung_summiert_Honig_und_Futter_und_rechnet_die_Pruefwertung()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               Dim J As Integer = GJahr
+               ' Honig: Früh bis 15.6, Sommer bis 15.8, Spät ab 16.8; ein Jahr zu alt zählt nicht.
+               SQL_ausfuehren("INSERT INTO Honig (ID,VolkID,Datum,Jahr,Menge) VALUES (901," & ID & ",'15.06." & J & "'," & J & ",5), (902," & ID & ",'16.06." & J & "'," & J & ",3), (903," & ID & ",'16.08." & (J - 1) & "'," & (J - 1) & ",2), (904," & ID & ",'01.05." & (J - 3) & "'," & (J - 3) & ",9)")
+               SQL_ausfuehren("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest,Flüssig) VALUES (911," & ID & ",'01.09." & J & "'," & J & ",4,1,0), (912," & ID & ",'02.09." & J & "'," & J & ",6,0,1), (913," & ID & ",'01.09." & (J - 2) & "'," & (J - 2) & ",1,1,0)")
+               VolkIDMerk = ID
+               Dim b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockBeurteilung
+               b.Show()
+               Assert.Equal("5", b.txtHonigErtragFrüh.Text)
+               Assert.Equal("3", b.txtHonigErtragSommer.Text)
+               Assert.Equal("2", b.txtHonigErtragSpät1.Text)
+               Assert.Equal("10", b.txtHonigGesamteErnte.Text)
+               Assert.Equal("4", b.txtFutterFest.Text)
+               Assert.Equal("6", b.txtFutterflüssig.Text)
+               Assert.Equal("5", b.txtFutterFestSumme.Text)
+               ' Eine Beurteilung mit überall Note 2 im System 1-4 gibt 50 %; Noten über 4 werden 4.
+               b.TSNeu.PerformClick()
+               For Each t In {b.txtSanftmut, b.txtSchwarmneigung, b.txtVolksstärke, b.txtBelagert, b.txtWabenBrut, b.txtWabensitz, b.txtWabenbau, b.txtWabenstetigkeit, b.txtWirrbau, b.txtVitalitätBienen, b.txtVitalitätBrut, b.txtWinterfestigkeit, b.txtFrühjahrsentwicklung, b.txtFruchtbarkeit, b.txtPolleneintrag, b.txtPropolis, b.txtWachsertrag, b.txtVarroa, b.txtHonigernte}
+                   t.Text = "2"
+               Next
+               b.txtSanftmut.Text = "9"
+               Assert.Equal("4", b.txtSanftmut.Text)
+               b.txtSanftmut.Text = "2"
+               b.TSSave.PerformClick()
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Stockbeurteilung WHERE VolkID = " & ID)))
+               Assert.Equal(50L, CLng(Wert("SELECT Verhalten FROM Stockkarten WHERE VolkID = " & ID)))
+               Assert.Equal(50.0, CDbl(Wert("SELECT Sanftmut FROM PruefErgebnisse WHERE VolkID = " & ID)))
+               ' Wichtung: Sanftmut +100 % zählt doppelt (100 %), nur Sanftmut und Schwarmneigung aktiv: (100 + 50) / 2.
+               b.txtWichtungSanftmut.Text = "100"
+               For Each c In {b.chkvolksstaerke, b.chkwabenbelagert, b.chkwabenBrut, b.chkwabensitz, b.chkwabenbau, b.chkwabenstetigkeit, b.chkwirrbau, b.chkVitalitätBienen, b.chkvitalitaetbrut, b.chkWinter, b.chkFruehjahr, b.chkFruchtbarkeit, b.chkPolleneintrag, b.chkPropolis, b.chkWachs, b.chkvarroa, b.chkHonig}
+                   c.Checked = False
+               Next
+               b.btnSaveWichtung.PerformClick()
+               Assert.Equal(0L, CLng(Wert("SELECT aktiviert FROM PruefWichtungen WHERE ID = 19")))
+               Assert.Equal(75L, CLng(Wert("SELECT Verhalten FROM Stockkarten WHERE VolkID = " & ID)))
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM PruefErgebnisse WHERE VolkID = " & ID)))
+               b.Close()
+               Karte.Close()
+           End Sub)
+    End Sub
+
 End Class

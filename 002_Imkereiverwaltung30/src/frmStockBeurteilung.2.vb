@@ -9,7 +9,7 @@ Imports clsDBTransaction
 Partial Public Class frmStockBeurteilung
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmStockBeurteilung_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmStockBeurteilung_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         myDGVSettings = New clsDGVSettings(DGVUrteil)
 
         Control_Settings()
@@ -68,6 +68,7 @@ Partial Public Class frmStockBeurteilung
         ' on.
         TSWichtung.Checked = True
         Wichtung_ein()
+        Summe_berechnen()
     End Sub
 
 

@@ -83,7 +83,7 @@ Partial Public Class frmStockBeurteilung
 	''' <summary>
 	''' Dim at class level declares a Private field, the same as the declarations around it.
 	''' </summary>
-	Dim myMenu As System.Windows.Forms.ContextMenuStrip
+	Dim myMenu As New System.Windows.Forms.ContextMenuStrip
 	''' <summary>
 	''' These fields come in pairs: each plain name sits beside the same name ending in P. As Single
 	''' they hold about seven significant digits. Adding 0.1 ten times gives 1.0000001, and whole

@@ -73,7 +73,8 @@ Partial Public Class frmStockkarte
     End Sub
 
     Private Sub BSStock_PositionChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If Terms.BSStock.Current Is Nothing Then Exit Sub
+        ' Mono: beim Umschalten der Liste kann die Position noch veraltet sein
+        If Terms.BSStock.Position < 0 OrElse Terms.BSStock.Position >= Terms.BSStock.Count Then Exit Sub
         Daten_Anzeigen_Stock()
     End Sub
 
