@@ -112,4 +112,29 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Waben_malen_und_Zargen_speichern()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               Dim w = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockWaben
+               w.Show()
+               Assert.Equal(5L, CLng(Wert("SELECT COUNT(*) FROM StockkartenZargenwerte WHERE VolkID = " & ID)))
+               ' Farbe Blau, "alle" färbt die ganze Zarge der angeklickten Wabe (Honigraum 2).
+               w.PicWabeBlau.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.PicWabeBlau, {EventArgs.Empty})
+               w.radioAlle.Checked = True
+               w.PicHo2_3.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.PicHo2_3, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+               w.radioGross.Checked = True
+               w.radio8.PerformClick()
+               w.btnSave.PerformClick()
+               Dim Blau As Integer = Drawing.Color.Blue.ToArgb
+               Assert.Equal(CLng(Blau), CLng(Wert("SELECT Wert17 FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 2")))
+               Assert.NotEqual(CLng(Blau), CLng(Wert("SELECT Wert1 FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 3")))
+               Assert.Equal(8L, CLng(Wert("SELECT Wabenzahl FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
+               Assert.True(CBool(Wert("SELECT Grossraum FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
+               w.btnBeenden.PerformClick()
+               Karte.Close()
+           End Sub)
+    End Sub
+
 End Class

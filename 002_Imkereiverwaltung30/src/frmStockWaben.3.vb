@@ -180,7 +180,7 @@ Partial Public Class frmStockWaben
                                                             "',Wert18= '" & Farbe & _
                                                             "',Wert19= '" & Farbe & _
                                                             "',Wert20= '" & Farbe & _
-                                                            "'"
+                                                            "' WHERE VolkID = " & VolkIDMerk
             execNQuery(SQL)
         Next
     End Sub
