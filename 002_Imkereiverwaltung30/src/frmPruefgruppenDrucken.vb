@@ -1341,7 +1341,7 @@ TSExit.Click
   ''' reference is needed. Assembly.LoadFile throws if the file does not exist, and the function
   ''' returns Nothing if Write does not return a Bitmap.
   ''' </summary>
-  Private Function CreateQrCodeDynamic(ByVal content As String, ByVal dllFile As FileInfo) As Bitmap
+  Friend Function CreateQrCodeDynamic(ByVal content As String, ByVal dllFile As FileInfo) As Bitmap
     Dim myAssembly As Assembly = Assembly.LoadFile(dllFile.FullName)
     Dim tBarcodeWriter As Type = myAssembly.GetType("ZXing.BarcodeWriter")
     Dim oBarcodeWriter As Object = myAssembly.[CreateInstance]("ZXing.BarcodeWriter")

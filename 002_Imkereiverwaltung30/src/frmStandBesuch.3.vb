@@ -119,6 +119,7 @@ Partial Public Class frmStandBesuch
         ClickID = txtSTANDID.Text
         StandID = CInt(txtSTANDID.Text)
         KommeVomStand = True
+        frmStandWechselGross.Tag = txtStand.Text
         Dim strForm As New Form
         strForm = frmStandWechselGross
         strForm.ShowDialog()
@@ -267,7 +268,7 @@ Partial Public Class frmStandBesuch
         ' vehicle row. CSng throws if the label text is empty or not a number, for example when
         ' Fahrzeuge has no rows.
         Me.lblkm.DataBindings.Add("Text", Me.BSFahrzeuge, "kmpreis")
-        KmSatz = CSng(Me.lblkm.Text)
+        Single.TryParse(Me.lblkm.Text, KmSatz)
         With Me.ComboFahrzeuge
 
             .DataSource = BSFahrzeuge
@@ -440,7 +441,7 @@ Partial Public Class frmStandBesuch
 
         Call execNQuery(SQL)
         Call Get_StandBesuch(StandID)
-        BSStandbesuch.Current("StandID") = MerkID
+        BSStandbesuch.Position = BSStandbesuch.Find("ID", MerkID)
         NEU = False
         Call Text_Check(Me.Controls, NEU)
 
@@ -516,4 +517,196 @@ Partial Public Class frmStandBesuch
         Tabelle = mydata.Tables("Stocktermine")
         BindingSourceStocktermine.DataSource = Tabelle
     End Sub
+
+#Region "Standbesuch"
+    Private Sub Set_Labels_Standdaten()
+        lblDatum.Text = Terms.GetTerm("datum")
+        lblStand.Text = Terms.GetTerm("stand")
+        lblFahrzeug.Text = Terms.GetTerm("fahrzeug")
+        lblFahrtkosten.Text = Terms.GetTerm("fahrtkosten")
+        lblArbeitskosten.Text = Terms.GetTerm("arbeitskosten")
+        lblGesamtkosten.Text = Terms.GetTerm("gesamtkosten")
+        lblTätigkeit.Text = Terms.GetTerm("taetigkeit")
+        lblHonigsorte.Text = Terms.GetTerm("honigsorte")
+        lblHonigmenge.Text = Terms.GetTerm("menge")
+        lblFuttersorte.Text = Terms.GetTerm("futtersorte")
+        lblFuttermenge.Text = Terms.GetTerm("futtermenge")
+        lblKrankheitsbehandlung.Text = Terms.GetTerm("krankheitsbehandlung")
+        lblSchnittHonig.Text = Terms.GetTerm("durchschnitt")
+        lblSchnittFutter.Text = Terms.GetTerm("durchschnitt")
+        lblSchnittKrank.Text = Terms.GetTerm("durchschnitt")
+    End Sub
+
+    ' Die Völker des Standes (ohne gelöschte) für die Verteilung und die Stocktermine
+    Private Sub Get_Völker()
+        la = New OleDbDataAdapter("select * from Stockkarten WHERE inaktiv = False AND StandID = ? Order by VolkID", mCnnStr)
+        la.SelectCommand.Parameters.AddWithValue("?", StandID)
+        Dim mydata As New DataSet
+        la.Fill(mydata, "Stockkarten")
+        BindingSourceVölker.DataSource = mydata.Tables("Stockkarten")
+        MaxVölker = BindingSourceVölker.Count
+    End Sub
+
+    Private Sub Daten_Anbinden_Textfelder()
+        Dim Binden = Sub(ct As Control, Eigenschaft As String, Quelle As BindingSource, Spalte As String)
+                         ct.DataBindings.Clear()
+                         ct.DataBindings.Add(Eigenschaft, Quelle, Spalte, True)
+                     End Sub
+        Binden(txtDatum, "Text", BSStandbesuch, "Datum")
+        Binden(txtKilometer, "Text", BSStandbesuch, "Kilometer")
+        Binden(txtStunden, "Text", BSStandbesuch, "Stunden")
+        Binden(txtTätigkeit, "Text", BSStandbesuch, "Tätigkeit")
+        Dim Haken() As CheckBox = {chkKrankheitsbehandlung, chkVarroabehandlung, chkDurchsicht, chkReinigungsflug, chkHonigraum, chkTrenngitter, chkHonigerntenchk, chkFütterung, chkSchwarm, chkKönigintauschen}
+        Dim Spalten() As String = {"Krankheitsbehandlung", "Varroabehandlung", "Durchsicht", "Reinigungsflug", "Honigraum", "Trenngitter", "Honigernte", "Fütterung", "Schwarmfang", "Königintauschen"}
+        For n As Integer = 0 To 9
+            Binden(Haken(n), "Checked", BSStandbesuch, Spalten(n))
+        Next
+        Binden(txtHelpVolkID, "Text", BindingSourceVölker, "VolkID")
+        Binden(txtZeichenfarbe, "Text", BindingSourceVölker, "Zeichenfarbe")
+        Binden(txtHelpBeutenkennung, "Text", BindingSourceVölker, "Beutenkennung")
+    End Sub
+
+    ' Zählt die Wirtschaftsvölker (Typ 4) des Standes
+    Private Sub Wirtschaftsvölker_ermitteln()
+        WiVölker = 0
+        For Each Volk As DataRowView In BindingSourceVölker.List
+            If Volk("Typ") = 4 Then WiVölker += 1
+        Next
+    End Sub
+
+    Private Sub Set_Textfelder_leeren()
+        txtDatum.Text = Date.Today
+        txtKilometer.Text = ""
+        txtStunden.Text = ""
+        txtTätigkeit.Text = ""
+        txtHonigmenge.Text = ""
+        txtFuttermenge.Text = ""
+        txtBehandlungsmenge.Text = ""
+        For Each Haken As CheckBox In {chkKrankheitsbehandlung, chkVarroabehandlung, chkDurchsicht, chkReinigungsflug, chkHonigraum, chkTrenngitter, chkHonigerntenchk, chkFütterung, chkSchwarm, chkKönigintauschen}
+            Haken.Checked = False
+        Next
+    End Sub
+
+    ' Fahrtkosten = km x Kilometersatz des Fahrzeugs, Arbeitskosten = Stunden x Stundensatz
+    Private Sub Kosten_berechnen()
+        Dim Kilometer, Stunden As Single
+        Single.TryParse(lblkm.Text, KmSatz)
+        Single.TryParse(txtKilometer.Text, Kilometer)
+        Single.TryParse(txtStunden.Text, Stunden)
+        Fahrtkosten = Kilometer * KmSatz
+        lblFahrtkostenEuro.Text = Format(Fahrtkosten, "0.00")
+        lblArbeitskostenEuro.Text = Format(Stunden * Stundensatz, "0.00")
+        lblGesamtkostenEuro.Text = Format(Fahrtkosten + Stunden * Stundensatz, "0.00")
+    End Sub
+
+    Private Sub txtKilometer_TextChanged(sender As Object, e As EventArgs) Handles txtKilometer.TextChanged, txtStunden.TextChanged, ComboFahrzeuge.SelectedIndexChanged, _
+        chkFutterFlüssig.CheckedChanged, chkFutterfest.CheckedChanged
+        Call Kosten_berechnen()
+        Call Control_Save_Button(True)
+    End Sub
+
+    ' Durchschnitt je Volk: auf alle Völker oder nur auf die Wirtschaftsvölker
+    Private Sub txtHonigmenge_TextChanged(sender As Object, e As EventArgs) Handles txtHonigmenge.TextChanged, txtFuttermenge.TextChanged, txtBehandlungsmenge.TextChanged, _
+        radioAll.Click, radioAllWi.Click
+        Dim Anzahl As Integer = If(radioAllWi.Checked, WiVölker, MaxVölker)
+        For Each Feld In {({txtHonigmenge, txtSchnittHonig}), ({txtFuttermenge, txtSchnittFutter}), ({txtBehandlungsmenge, txtSchnittKrankheit})}
+            Dim Menge As Single
+            Single.TryParse(Feld(0).Text, Menge)
+            Feld(1).Text = If(Anzahl > 0, Format(Menge / Anzahl, "0.00"), "")
+        Next
+        Call Control_Save_Button(True)
+    End Sub
+
+    Private Sub chkHonigerntenchk_CheckedChanged(sender As Object, e As EventArgs) Handles chkHonigerntenchk.CheckedChanged, chkFütterung.CheckedChanged, chkVarroabehandlung.CheckedChanged
+        BoxHonigernte.Enabled = chkHonigerntenchk.Checked
+        BoxFütterung.Enabled = chkFütterung.Checked
+        BoxKrankheitsbehandlung.Enabled = chkVarroabehandlung.Checked
+    End Sub
+
+    Private Sub DGVStandBesuch_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVStandBesuch.CellClick
+        ' Der gewählte Besuch wird bearbeitet, nicht neu angelegt
+        NEU = False
+        Call Control_Delete_Button(True)
+        Call Text_Check(Me.Controls, NEU)
+    End Sub
+
+    Private Sub DGVStandBesuch_SelectionChanged(sender As Object, e As EventArgs) Handles DGVStandBesuch.SelectionChanged
+        Call Control_Delete_Button(DGVStandBesuch.CurrentRow IsNot Nothing)
+        Call Kosten_berechnen()
+    End Sub
+
+    ' Honig, Futter und Behandlung des Besuchs je Volk eintragen (wie frmAppPro, Typ 4 = Wirtschaftsvolk)
+    Private Sub Werte_auf_alle_Standvölker_verteilen()
+        Dim Anzahl As Integer = If(radioAllWi.Checked, WiVölker, MaxVölker)
+        If Anzahl = 0 Then Exit Sub
+        Dim Honig, Futter, Behandlung, Preis, KostenJe1000 As Single
+        Single.TryParse(txtHonigmenge.Text, Honig)
+        Single.TryParse(txtFuttermenge.Text, Futter)
+        Single.TryParse(txtBehandlungsmenge.Text, Behandlung)
+        Single.TryParse(txtFutterPreis.Text, Preis)
+        Single.TryParse(txtKostenJe1000.Text, KostenJe1000)
+        Honig = Math.Round(Honig / Anzahl, 2)
+        Futter = Math.Round(Futter / Anzahl, 2)
+        Behandlung = Math.Round(Behandlung / Anzahl, 2)
+        Dim Jahr As String = Mid(txtDatum.Text, 7, 4)
+        BindingSourceVölker.MoveFirst()
+        For n As Integer = 1 To MaxVölker
+            VolkID = BindingSourceVölker.Current("VolkID")
+            If radioAll.Checked OrElse BindingSourceVölker.Current("Typ") = 4 Then
+                If chkHonigerntenchk.Checked AndAlso chkverteilenHonig.Checked AndAlso Honig > 0 Then
+                    Make_My_New_Id()
+                    Befehl_ausführen("INSERT INTO Honig (ID,SorteID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES (?,?,?,?,?,?,?)", _
+                                     MyNewID, BindingSourceHonigsorten.Current("ID"), VolkID, txtDatum.Text, Jahr, Honig, ComboHonigsorte.Text)
+                End If
+                If chkFütterung.Checked AndAlso chkverteilenFutter.Checked AndAlso Futter > 0 Then
+                    Make_My_New_Id()
+                    Befehl_ausführen("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest,Flüssig,Sorte,Preis) VALUES (?,?,?,?,?,?,?,?,?)", _
+                                     MyNewID, VolkID, txtDatum.Text, Jahr, Futter, chkFutterfest.Checked, chkFutterFlüssig.Checked, ComboFutter.Text, Math.Round(Preis * Futter, 2))
+                End If
+                If chkVarroabehandlung.Checked AndAlso chkverteilenVarroa.Checked AndAlso Behandlung > 0 Then
+                    Make_My_New_Id()
+                    Befehl_ausführen("INSERT INTO StockKrankheiten (ID,VolkID,Anzahl,StandID,Stand,Datum,Jahr,WartezeitTage,Krankheit,Medikament,Behandlung,Menge,Mengeneinheit,KostenAnwendung,Bemerkung,Beutenkennung) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                                     MyNewID, VolkID, Anzahl, StandID, txtStand.Text, txtDatum.Text, Jahr, Val(txtWartezeit.Text), "Varroa", ComboKrankheit.Text, Terms.GetTerm("durchschnitt"), _
+                                     Behandlung, txtMengeneinheit.Text, Math.Round(KostenJe1000 / If(txtMengeneinheit.Text = "ml", 1000, 1) * Behandlung, 2), Me.Text, BindingSourceVölker.Current("Beutenkennung"))
+                End If
+            End If
+            BindingSourceVölker.MoveNext()
+        Next
+    End Sub
+
+    ' Datum des Besuchs in die Stocktermine des Volkes übernehmen, je angehakter Arbeit
+    Private Sub Updaten_Stocktermine()
+        Dim Haken() As CheckBox = {chkReinigungsflug, chkHonigraum, chkTrenngitter, chkDurchsicht, chkSchwarm, chkKönigintauschen}
+        Dim Spalten() As String = {"Reinigungsflug", "Honigaufsatz", "Trenngitteram", "Durchsicht", "Schwarmabgang", "Königinwechsel"}
+        If Not Haken.Any(Function(h) h.Checked) Then Exit Sub
+        If BindingSourceStocktermine.Count = 0 Then
+            Make_My_New_Id()
+            Befehl_ausführen("INSERT INTO Stocktermine (ID,VolkID,Jahr) VALUES (?,?,?)", MyNewID, VolkID, GJahr)
+            Call getStocktermine(VolkID, GJahr)
+        End If
+        For n As Integer = 0 To 5
+            If Haken(n).Checked Then Befehl_ausführen("UPDATE Stocktermine SET " & Spalten(n) & "=? WHERE ID=?", txtDatum.Text, BindingSourceStocktermine.Current("ID"))
+        Next
+    End Sub
+
+    ' OleDb bindet die Parameter nach ihrer Reihenfolge
+    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
+        CloseMyConnect()
+        Using cmd As New OleDbCommand(sqlText, mCnn)
+            For Each wert As Object In werte
+                cmd.Parameters.AddWithValue("?", wert)
+            Next
+            mCnn.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mCnn.Close()
+            End Try
+        End Using
+    End Sub
+
+    Private Sub Hilfe_aufrufen()
+        HTMLHelp_ShowTopic("standbesuch.htm")
+    End Sub
+#End Region
 End Class

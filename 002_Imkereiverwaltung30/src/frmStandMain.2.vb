@@ -1,7 +1,7 @@
 Partial Public Class frmStandMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmStandMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmStandMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         myDGVSettings = New clsDGVSettings(DGVStand)
         Form_in_Form_bringen(Me)
@@ -249,5 +249,270 @@ Partial Public Class frmStandMain
         ToolTip1.SetToolTip(btnAdressen, Toolmsg)
 
     End Sub
+
+    Private Sub Set_Toolbar_Tooltipps()
+        TSNeu.ToolTipText = ToolInfo & Terms.GetTerm("tippNeu") & Chr(10) & " "
+        TSNeu.Text = Terms.GetTerm("Neu")
+        TSSave.ToolTipText = ToolInfo & Terms.GetTerm("tippsave") & Chr(10) & " "
+        TSSave.Text = Terms.GetTerm("save")
+        TSCancel.ToolTipText = ToolInfo & Terms.GetTerm("tippcancel") & Chr(10) & " "
+        TSCancel.Text = Terms.GetTerm("delete")
+        TSPrint.ToolTipText = ToolInfo & Terms.GetTerm("print") & Chr(10) & " "
+        TSPrint.Text = Terms.GetTerm("print")
+        TSFahrzeug.ToolTipText = ToolInfo & Terms.GetMenuCaption("mnustandbesuch") & Chr(10) & " "
+        TSFahrzeug.Text = Terms.GetMenuCaption("mnustandbesuch")
+        TSVisual.ToolTipText = ToolInfo & Terms.GetTerm("visualisierung") & Chr(10) & " "
+        TSVisual.Text = Terms.GetTerm("visuell")
+        TSErnte.ToolTipText = ToolInfo & Terms.GetTerm("honigschleudern") & Chr(10) & " "
+        TSErnte.Text = Terms.GetTerm("honigschleudern")
+        TSStandwechsel.ToolTipText = ToolInfo & Terms.GetTerm("standwechsel") & Chr(10) & " "
+        TSStandwechsel.Text = Terms.GetTerm("standwechsel")
+        TSVoelker.ToolTipText = ToolInfo & Terms.GetMessage("msgneuevölker") & Chr(10) & " "
+        TSVoelker.Text = Terms.GetTerm("neu")
+        TSBestandsbuch.ToolTipText = ToolInfo & Terms.GetMenuCaption("mnubestandsbuch") & Chr(10) & " "
+        TSBestandsbuch.Text = Terms.GetMenuCaption("mnubestandsbuch")
+        TSFirst.ToolTipText = ToolInfo & Terms.GetTerm("tippFirst") & Chr(10) & " "
+        TSFirst.Text = Terms.GetTerm("first")
+        TSBack.ToolTipText = ToolInfo & Terms.GetTerm("tippBack") & Chr(10) & " "
+        TSBack.Text = Terms.GetTerm("Back")
+        TSNext.ToolTipText = ToolInfo & Terms.GetTerm("tippNext") & Chr(10) & " "
+        TSNext.Text = Terms.GetTerm("Next")
+        TSLast.ToolTipText = ToolInfo & Terms.GetTerm("tippLast") & Chr(10) & " "
+        TSLast.Text = Terms.GetTerm("Last")
+        TSHelp.ToolTipText = ToolInfo & Terms.GetTerm("tipphelp") & Chr(10) & " "
+        TSHelp.Text = Terms.GetTerm("help")
+        TSExit.ToolTipText = ToolInfo & Terms.GetTerm("tippExit") & Chr(10) & " "
+        TSExit.Text = Terms.GetTerm("exit")
+    End Sub
+
+    Private Sub Control_Delete_Button(ByVal modi As Boolean)
+        TSCancel.Enabled = modi
+    End Sub
+
+    Private Sub Control_Save_Button(ByVal modi As Boolean)
+        TSSave.Enabled = modi
+    End Sub
+
+    Private Sub Hilfe_aufrufen()
+        HTMLHelp_ShowTopic("standverwaltung.htm")
+    End Sub
+
+    Private Sub frmStandMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Wie in den anderen Formularen: eine offene Prüfung der gebundenen Felder verhindert das Schließen nicht
+        e.Cancel = False
+    End Sub
+
+    Private Sub frmStandMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        If e.KeyCode = Keys.F1 Then Hilfe_aufrufen()
+    End Sub
+
+#Region "Stand neu, speichern, löschen"
+    Private Sub Neuer_Stand()
+        ' Leere Zeile anhängen, die Felder zeigen sie an; gespeichert wird erst mit TSSave
+        NEU = True
+        BSStand.AddNew()
+        Call Set_Textfelder_Stand_leeren()
+        Call Control_Save_Button(True)
+        Call Text_Check(Controls, NEU)
+        txtAdresse1.Focus()
+    End Sub
+
+    Private Sub Speichern_Neue_Standdaten()
+        Dim Prämie As Decimal
+        Decimal.TryParse(txtPrämiejeVolk.Text, Globalization.NumberStyles.Currency, Nothing, Prämie)
+        Dim Werte() As Object = {Val(txtNummer.Text), txtAdresse1.Text, txtAdresse2.Text, txtStrasse.Text, txtPlz.Text, txtOrt.Text, _
+            txtBemerkungStand.Text, txtBeschreibung.Text, txtTracht.Text, txtEntfernung.Text, txtDatum.Text, txtBildpfad.Text, _
+            txtVetID.Text, txtVeterinär.Text, txtKurzbez.Text, txtAnfahrt.Text, txtGelände.Text, txtWasserentfernung.Text, _
+            txtBaumbestand.Text, txtBlumenbestand.Text, txtPollenversorgung.Text, txtNektarversorgung.Text, Prämie, _
+            txtVölkerzahlMax.Text, chkAnfPKW.Checked, chkBelegstelle.Checked, chkBiog.Checked, chkWander.Checked, _
+            Val(txtInspektorID.Text), txtInspektor.Text}
+        Dim Spalten As String = "Nummer,Adresse1,Adresse2,Strasse,Plz,Ort,Bemerkung,Beschreibung,Tracht,Entfernungkm,Anlagedatum,Bild," & _
+            "VetID,Veterinär,Kurzbez,Anfahrt,Gelände,Wasserentfernung,Baumbestand,Blumenbestand,Pollenversorgung,Nektarversorgung," & _
+            "Prämie_je_Volk,VölkerzahlMax,PKW,Belegstelle,BioGeeignet,Wanderstand,BieneninspektorID,Bieneninspektor"
+        If NEU Then
+            Make_My_New_Id()
+            StandID = MyNewID
+            Befehl_ausführen("INSERT INTO Stand (StandID," & Spalten & ") VALUES (?" & Replace(Space(Werte.Length), " ", ",?") & ")", _
+                             {CObj(StandID)}.Concat(Werte).ToArray())
+            ' Vier Grundwerte der Himmelsrichtungen je Stand (wie Grundwerte_Stand)
+            Dim X() As Integer = {10, 30, 60, 30}
+            Dim Y() As Integer = {190, 140, 190, 240}
+            For z As Integer = 0 To 3
+                Make_My_New_Id()
+                Befehl_ausführen("INSERT INTO Standwerte(ID,StandID,Richtung,WertX,WertY) VALUES (?,?,?,?,?)", MyNewID, StandID, z + 1, X(z), Y(z))
+            Next
+        Else
+            StandID = BSStand.Current("StandID")
+            Befehl_ausführen("UPDATE Stand SET " & Replace(Spalten, ",", "=?,") & "=? WHERE StandID=?", Werte.Concat({CObj(StandID)}).ToArray())
+        End If
+        NEU = False
+        Call Get_Stand_Daten()
+        BSStand.Position = BSStand.Find("StandID", StandID)
+        ChangeStand = False
+        Call Control_Save_Button(False)
+        Call Text_Check(Controls, NEU)
+    End Sub
+
+    Private Sub Position_Stand_löschen()
+        If BSStand.Current Is Nothing Then Exit Sub
+        StandID = BSStand.Current("StandID")
+        msgTopp = Terms.GetMessage("msgpositioncancel")
+        msg = Terms.GetTerm("datensatzloeschen") & Chr(10) & Chr(10) & txtAdresse1.Text & Chr(10) & txtOrt.Text
+        If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        For Each Tabelle As String In {"Stand", "StandPflanzen", "StandKoordinaten", "StandVerPaechter", "Standwerte"}
+            Befehl_ausführen("DELETE FROM " & Tabelle & " WHERE StandID=?", StandID)
+        Next
+        Call Get_Stand_Daten()
+        Call Control_Delete_Button(False)
+    End Sub
+
+    ' OleDb bindet die Parameter nach ihrer Reihenfolge
+    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
+        CloseMyConnect()
+        Using cmd As New OleDb.OleDbCommand(sqlText, mCnn)
+            For Each wert As Object In werte
+                cmd.Parameters.AddWithValue("?", wert)
+            Next
+            mCnn.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mCnn.Close()
+            End Try
+        End Using
+    End Sub
+#End Region
+
+#Region "Formulare aufrufen"
+    ' Setzt die globale StandID des aktuellen Standes für das aufgerufene Formular
+    Private Sub Stand_Formular_öffnen(ByVal frm As Form)
+        If BSStand.Current Is Nothing Then Exit Sub
+        Cursor = Cursors.WaitCursor
+        StandID = BSStand.Current("StandID")
+        ClickID = StandID
+        frm.ShowDialog()
+        Cursor = Cursors.Default
+        Call Get_Völker()
+        Call Buttons_für_Völker_erstellen()
+    End Sub
+
+    Private Sub StandBesuch_aktieren()
+        Stand_Formular_öffnen(frmStandBesuch)
+    End Sub
+
+    Private Sub Visualisierung_aktieren()
+        Stand_Formular_öffnen(frmStandVisualisierung)
+    End Sub
+
+    Private Sub Schleuderung_aktieren()
+        CloseMyConnect()
+        Stand_Formular_öffnen(frmSchleuderung)
+    End Sub
+
+    Private Sub StandWechselGross_aktieren()
+        ' frmStandWechselGross wählt den Herkunftsstand über Tag vor
+        KommeVomStand = True
+        frmStandWechselGross.Tag = txtAdresse1.Text
+        Stand_Formular_öffnen(frmStandWechselGross)
+    End Sub
+
+    Private Sub VölkerErstellen_aktieren()
+        KommeVomStand = True
+        Stand_Formular_öffnen(frmVölkerErstellen)
+    End Sub
+
+    Private Sub Bestandsbuch_aktieren()
+        Stand_Formular_öffnen(frmBestandsbuch)
+    End Sub
+
+    Private Sub Bestandskontrolle_aktieren()
+        Stand_Formular_öffnen(frmBestandskontrolle)
+    End Sub
+#End Region
+
+#Region "Drucken"
+    Private Sub Drucken_Standliste()
+        ' Stände mit Koordinaten, z.B. für das Veterinäramt
+        Liste_drucken(GetTerm("printlist") & " " & GetTerm("bienenstand"), Tabelle_lesen( _
+            "SELECT Stand.Nummer, Stand.Adresse1, Stand.Strasse, Stand.Plz, Stand.Ort, StandKoordinaten.Breitengrad, StandKoordinaten.Längengrad, StandKoordinaten.Fluradresse " & _
+            "FROM Stand LEFT JOIN StandKoordinaten ON Stand.StandID = StandKoordinaten.StandID ORDER BY Stand.Nummer"))
+    End Sub
+
+    Private Sub Drucken_Völkerliste()
+        Liste_drucken(GetTerm("printlist") & " " & GetTerm("bienenvölker") & " - " & txtAdresse1.Text, Tabelle_lesen( _
+            "SELECT VolkID, Beutenkennung, Zeichennummer, Rasse, Beutentyp FROM Stockkarten WHERE inaktiv = False AND StandID = ? ORDER BY VolkID", BSStand.Current("StandID")))
+    End Sub
+
+    Private Sub Drucken_Honigliste()
+        Dim dt As DataTable = Tabelle_lesen("SELECT Honig.Datum, Stockkarten.Beutenkennung, Honig.Trachtsorte, Honig.Menge FROM Honig INNER JOIN Stockkarten ON Honig.VolkID = Stockkarten.VolkID " & _
+            "WHERE Stockkarten.StandID = ? AND Honig.Jahr = ? ORDER BY Honig.Datum", BSStand.Current("StandID"), GJahr)
+        HonigmengeGesamt = 0
+        For Each Zeile As DataRow In dt.Rows
+            HonigmengeGesamt += Zeile("Menge")
+        Next
+        dt.Rows.Add(Nothing, GetTerm("summe"), Nothing, HonigmengeGesamt)
+        Liste_drucken(GetTerm("printlist") & " " & GetTerm("honigernte") & " " & GJahr & " - " & txtAdresse1.Text, dt)
+    End Sub
+
+    Private Sub Drucken_QR_Liste()
+        ' Je Volk eine Zeile; mit zxing.dll (ZXing_da) zusätzlich der QR-Code der Beutenkennung
+        Call ZXing_da()
+        Liste_drucken(GetTerm("printlist") & " -QR-Codes - " & txtAdresse1.Text, Tabelle_lesen( _
+            "SELECT VolkID, Beutenkennung FROM Stockkarten WHERE inaktiv = False AND StandID = ? ORDER BY VolkID", BSStand.Current("StandID")), True)
+    End Sub
+
+    Private Function Tabelle_lesen(ByVal sqlText As String, ByVal ParamArray werte() As Object) As DataTable
+        la = New OleDb.OleDbDataAdapter(sqlText, mCnnStr)
+        For Each wert As Object In werte
+            la.SelectCommand.Parameters.AddWithValue("?", wert)
+        Next
+        Dim ds As New DataSet
+        la.Fill(ds, "Liste")
+        Return ds.Tables("Liste")
+    End Function
+
+    ' Schreibt die Liste in tbAusgabe (eine Zeile je Datensatz, Spalten mit Tab) und zeigt die Druckvorschau
+    Private Sub Liste_drucken(ByVal Titel As String, ByVal dt As DataTable, Optional ByVal QR As Boolean = False)
+        MyStringBuilder = New System.Text.StringBuilder(Titel & vbTab & vbTab & Date.Today & vbLf & vbLf)
+        MyStringBuilder.Append(String.Join(vbTab, dt.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & vbLf)
+        For Each Zeile As DataRow In dt.Rows
+            MyStringBuilder.Append(String.Join(vbTab, Zeile.ItemArray.Select(Function(w) w.ToString)) & vbLf)
+        Next
+        tbAusgabe.Text = MyStringBuilder.ToString
+        PicQR.Tag = QR
+        mZeilenzähler = 0
+        PrintPreviewDialog.Document = PrintDocument
+        PrintPreviewDialog.ShowDialog()
+    End Sub
+
+    Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
+        Dim Schrift As New Font("Arial", 10)
+        Dim Tabs As New StringFormat
+        Tabs.SetTabStops(0, {110})
+        Dim y As Single = e.MarginBounds.Top
+        Dim zxing As New IO.FileInfo(sDownloadDirectory & qrixi)
+        Do While mZeilenzähler < tbAusgabe.Lines.Length AndAlso y < e.MarginBounds.Bottom
+            Dim Zeile As String = tbAusgabe.Lines(mZeilenzähler)
+            zeilenhöhe = Schrift.GetHeight(e.Graphics)
+            ' QR-Liste: ab der Spaltenzeile je Volk das Bild des Codes vor den Text
+            If CBool(PicQR.Tag) AndAlso mZeilenzähler > 2 AndAlso Zeile > "" AndAlso zxing.Exists Then
+                PicQR.Image = frmPruefgruppenDrucken.CreateQrCodeDynamic(Zeile.Split(vbTab)(1), zxing)
+                e.Graphics.DrawImage(PicQR.Image, e.MarginBounds.Left, y, 80, 80)
+                e.Graphics.DrawString(Zeile, Schrift, Brushes.Black, e.MarginBounds.Left + 90, y + 30, Tabs)
+                zeilenhöhe = 90
+            Else
+                e.Graphics.DrawString(Zeile, Schrift, Brushes.Black, e.MarginBounds.Left, y, Tabs)
+            End If
+            y += zeilenhöhe
+            mZeilenzähler += 1
+        Loop
+        e.HasMorePages = mZeilenzähler < tbAusgabe.Lines.Length
+    End Sub
+
+    Private Sub PrintDocument_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument.EndPrint
+        ' Vorschau und anschließender Druck beginnen wieder bei der ersten Zeile
+        mZeilenzähler = 0
+    End Sub
+#End Region
 
 End Class

@@ -560,4 +560,181 @@ Partial Public Class frmStandMain
 
 #End Region
 
+#Region "Stand Daten"
+    Private Sub Get_Stand_Daten_DGV()
+        Call Get_Stand_Daten()
+        DGVStand.DataSource = BSStand
+        With DGVStand
+            For Each Spalte As DataGridViewColumn In .Columns
+                Spalte.Visible = False
+            Next
+            .Columns("Nummer").Visible = True
+            .Columns("Nummer").HeaderText = lblNummer.Text
+            .Columns("Nummer").Width = 50
+            .Columns("Adresse1").Visible = True
+            .Columns("Adresse1").HeaderText = lblAdresse1.Text
+            .Columns("Adresse1").Width = 200
+            .Columns("Adresse2").Visible = True
+            .Columns("Adresse2").HeaderText = lblAdresse2.Text
+            .Columns("Strasse").Visible = True
+            .Columns("Strasse").HeaderText = lblStrasse.Text
+            .Columns("Plz").Visible = True
+            .Columns("Plz").HeaderText = lblPlz.Text
+            .Columns("Ort").Visible = True
+            .Columns("Ort").HeaderText = lblOrt.Text
+            .Columns("Kurzbez").Visible = True
+            .Columns("Kurzbez").HeaderText = lblKurzbez.Text
+            .Columns("Tracht").Visible = True
+            .Columns("Tracht").HeaderText = lblTracht.Text
+        End With
+    End Sub
+
+    ' Liest die Stände neu ein, die Position bleibt erhalten
+    Private Sub Get_Stand_Daten()
+        Dim Position As Integer = BSStand.Position
+        la = New OleDb.OleDbDataAdapter("select * from Stand", mCnnStr)
+        Dim ds As New DataSet
+        la.Fill(ds, "Stand")
+        BSStand.DataSource = ds.Tables("Stand")
+        BSStand.Position = Position
+    End Sub
+
+    Private Sub Daten_Anbinden_Textfelder()
+        Dim Binden = Sub(ct As Control, Eigenschaft As String, Quelle As BindingSource, Spalte As String)
+                         ct.DataBindings.Clear()
+                         ct.DataBindings.Add(Eigenschaft, Quelle, Spalte, True)
+                     End Sub
+        Binden(txtStandID, "Text", BSStand, "StandID")
+        Binden(txtNummer, "Text", BSStand, "Nummer")
+        Binden(txtAdresse1, "Text", BSStand, "Adresse1")
+        Binden(txtAdresse2, "Text", BSStand, "Adresse2")
+        Binden(txtStrasse, "Text", BSStand, "Strasse")
+        Binden(txtPlz, "Text", BSStand, "Plz")
+        Binden(txtOrt, "Text", BSStand, "Ort")
+        Binden(txtBemerkungStand, "Text", BSStand, "Bemerkung")
+        Binden(txtBeschreibung, "Text", BSStand, "Beschreibung")
+        Binden(txtTracht, "Text", BSStand, "Tracht")
+        Binden(txtEntfernung, "Text", BSStand, "Entfernungkm")
+        Binden(txtDatum, "Text", BSStand, "Anlagedatum")
+        Binden(txtVetID, "Text", BSStand, "VetID")
+        Binden(txtVeterinär, "Text", BSStand, "Veterinär")
+        Binden(txtKurzbez, "Text", BSStand, "Kurzbez")
+        Binden(txtAnfahrt, "Text", BSStand, "Anfahrt")
+        Binden(txtGelände, "Text", BSStand, "Gelände")
+        Binden(txtWasserentfernung, "Text", BSStand, "Wasserentfernung")
+        Binden(txtBaumbestand, "Text", BSStand, "Baumbestand")
+        Binden(txtBlumenbestand, "Text", BSStand, "Blumenbestand")
+        Binden(txtPollenversorgung, "Text", BSStand, "Pollenversorgung")
+        Binden(txtNektarversorgung, "Text", BSStand, "Nektarversorgung")
+        ' Die Prämie wird als Währung angezeigt (DGVStand_SelectionChanged) und nur beim Speichern gelesen
+        txtPrämiejeVolk.DataBindings.Clear()
+        txtPrämiejeVolk.DataBindings.Add("Text", BSStand, "Prämie_je_Volk", True, DataSourceUpdateMode.Never)
+        Binden(txtVölkerzahlMax, "Text", BSStand, "VölkerzahlMax")
+        Binden(chkAnfPKW, "Checked", BSStand, "PKW")
+        Binden(chkBelegstelle, "Checked", BSStand, "Belegstelle")
+        Binden(chkBiog, "Checked", BSStand, "BioGeeignet")
+        Binden(chkWander, "Checked", BSStand, "Wanderstand")
+        Binden(txtInspektor, "Text", BSStand, "Bieneninspektor")
+        Binden(txtInspektorID, "Text", BSStand, "BieneninspektorID")
+        Dim Q() As String = {"QAnfahrt", "QGelände", "QWasserentfernung", "QBaumbestand", "QBlumenbestand", "QPollenversorgung", "QNektarversorgung", "QPrämie", "QVölkerzahl"}
+        For n As Integer = 0 To 8
+            Binden(Q_Felder()(n), "Value", BSStand, Q(n))
+        Next
+        Binden(txtQ10, "Text", BSStand, "QInsgesamt")
+        Binden(txtHelpVolkID, "Text", BindingSourceVölker, "VolkID")
+        Binden(txtHelpBeutenkennung, "Text", BindingSourceVölker, "Beutenkennung")
+        Binden(txtZeichennummer, "Text", BindingSourceVölker, "Zeichennummer")
+        Call Smileys_zuordnen()
+    End Sub
+
+    Private Sub BSStand_PositionChanged(sender As Object, e As EventArgs) Handles BSStand.PositionChanged
+        ' Mono meldet PositionChanged schon in InitializeComponent und beim Neuladen mit alter Position,
+        ' ohne gültigen Datensatz; ebenso eine neue leere Zeile
+        If BSStand.Position < 0 OrElse BSStand.Position >= BSStand.Count Then Exit Sub
+        If BSStand.Current Is Nothing OrElse IsDBNull(BSStand.Current("StandID")) Then Exit Sub
+        Call Get_Völker()
+        Call Buttons_für_Völker_erstellen()
+    End Sub
+#End Region
+
+#Region "Qualität"
+    Private Function Q_Felder() As NumericUpDown()
+        Return {txtQ1, txtQ2, txtQ3, txtQ4, txtQ5, txtQ6, txtQ7, txtQ8, txtQ9}
+    End Function
+
+    ' Jeder Wert 0..3 zeigt sein Smiley; txtQ10 erhält die Summe, PICQInsgesamt das Smiley des Mittelwerts
+    Private Sub Smileys_zuordnen()
+        Dim Bilder() As PictureBox = {PicQAnfahrt, PicQGelände, PicQWasser, PicQBaum, PicQBlumen, PicQPollen, PicQNektar, PicQPrämie, PicQVölker}
+        Dim Summe As Integer = 0
+        For n As Integer = 0 To 8
+            Bilder(n).Image = frmImage.Smiley.Images(CInt(Q_Felder()(n).Value))
+            Summe += Q_Felder()(n).Value
+        Next
+        txtQ10.Text = CStr(Summe)
+        PICQInsgesamt.Image = frmImage.Smiley.Images(CInt(Math.Round(Summe / 9)))
+    End Sub
+
+    Private Sub txtQ1_Click(sender As Object, e As EventArgs) Handles txtQ1.Click, txtQ2.Click, txtQ3.Click, txtQ4.Click, txtQ5.Click, txtQ6.Click, txtQ7.Click, txtQ8.Click, txtQ9.Click, _
+        txtQ1.ValueChanged, txtQ2.ValueChanged, txtQ3.ValueChanged, txtQ4.ValueChanged, txtQ5.ValueChanged, txtQ6.ValueChanged, txtQ7.ValueChanged, txtQ8.ValueChanged, txtQ9.ValueChanged
+        Call Smileys_zuordnen()
+        ' Nur eine Eingabe (nicht das Blättern) gibt das Speichern frei
+        If sender.ContainsFocus Then btnSave.Enabled = True
+    End Sub
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        StandID = BSStand.Current("StandID")
+        Befehl_ausführen("UPDATE Stand SET QAnfahrt=?, QGelände=?, QWasserentfernung=?, QBaumbestand=?, QBlumenbestand=?, QPollenversorgung=?, QNektarversorgung=?, QPrämie=?, QVölkerzahl=?, QInsgesamt=? WHERE StandID=?", _
+                         Q_Felder().Select(Function(q) CObj(CInt(q.Value))).Concat({CObj(Val(txtQ10.Text)), StandID}).ToArray())
+        Call Get_Stand_Daten()
+        btnSave.Enabled = False
+    End Sub
+
+    Private Sub btnWichtung_Click(sender As Object, e As EventArgs) Handles btnWichtung.Click
+        ' Anteil der Summe an der höchsten möglichen Summe (9 x 3)
+        MessageBox.Show(lblAnfahrt.Text & " ... " & lblVölkerzahlMax.Text & ": " & txtQ10.Text & " / 27 = " & Format(Val(txtQ10.Text) / 27, "0 %"), _
+                        Terms.GetTerm("Wichtungsfaktor"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+#End Region
+
+    Private Sub btnPflanzen_Click(sender As Object, e As EventArgs) Handles btnPflanzen.Click
+        Call Pflanzen_Anzeigen()
+    End Sub
+
+    Private Sub btnNeu_Click(sender As Object, e As EventArgs) Handles btnNeu.Click
+        frmBlühzeiten.ShowDialog()
+        Call Combo_Einlesen_Pflanzensorten()
+    End Sub
+
+    Private Sub btnBild_Click(sender As Object, e As EventArgs) Handles btnBild.Click
+        Call Bild_Einfügen()
+    End Sub
+
+    Private Sub Updaten_Bildpfad_einfügen()
+        StandID = BSStand.Current("StandID")
+        Befehl_ausführen("UPDATE Stand SET Bild=? WHERE StandID=?", txtBildpfad.Text, StandID)
+        Call Get_Stand_Daten()
+    End Sub
+
+    Private Sub btnAdressen_Click(sender As Object, e As EventArgs) Handles btnAdressen.Click
+        StandID = BSStand.Current("StandID")
+        frmStandVerpaechter.ShowDialog()
+    End Sub
+
+    Private Sub btnMaps_MouseEnter(sender As Object, e As EventArgs) Handles btnMaps.MouseEnter
+        ' Koordinaten des Standes als Tooltip, wie beim Verpächter
+        Toolmsg = ""
+        Try
+            la = New OleDb.OleDbDataAdapter("select * from StandKoordinaten WHERE StandID=?", mCnnStr)
+            la.SelectCommand.Parameters.AddWithValue("@StandID", BSStand.Current("StandID"))
+            Dim ds As New DataSet
+            la.Fill(ds, "StandKoordinaten")
+            BSKoordinate.DataSource = ds.Tables("StandKoordinaten")
+            Toolmsg = CStr(BSKoordinate.Current("Breitengrad")) & Chr(10) & CStr(BSKoordinate.Current("Längengrad")) & Chr(10) & _
+                      CStr(BSKoordinate.Current("Meereshoehe")) & Chr(10) & CStr(BSKoordinate.Current("Fluradresse"))
+        Catch ex As Exception
+            Toolmsg = Toolmsg & " ?"
+        End Try
+        ToolTip1.SetToolTip(btnMaps, Toolmsg)
+    End Sub
+
 End Class

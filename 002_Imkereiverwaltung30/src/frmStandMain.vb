@@ -97,7 +97,7 @@ Partial Public Class frmStandMain
     ''' </summary>
     Private Zeichenfarbe As Byte
 
-    Private mButtonList As List(Of Button)
+    Private mButtonList As New List(Of Button)
 
     'PPDialog
     Private WithEvents mPrintDocument As Printing.PrintDocument
@@ -160,7 +160,7 @@ Partial Public Class frmStandMain
     ''' The context menu is held in a field so that it stays alive for as long as the form, after
     ''' the method that builds it returns.
     ''' </summary>
-    Private myMenu As ContextMenuStrip
+    Private myMenu As New ContextMenuStrip
 
 
 #End Region

@@ -232,6 +232,11 @@ Public Class frmStandWechselGross
             BSVölker.MoveNext()
         Next
     End Sub
+    Private Sub Control_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Ausgangspunkt und Cursor für das Verschieben merken (gelesen in MouseMove und MouseUp)
+        mPos = e.Location
+        mOldCursor = CType(sender, Control).Cursor
+    End Sub
     Private Sub Control_MouseUp(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.MouseEventArgs)
 

@@ -595,6 +595,20 @@ Public Class frmWettereingabe
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Mondphase(DateTimePicker1.Value.ToOADate)
+        ' Tierkreis und Element folgen ebenfalls dem Wettertag
+        Sternzeichen_zurücksetzen()
+        Sternzeichen_setzen_nach_Tierkreisname()
+    End Sub
+
+    ' Sternzeichen (Stand der Sonne) des Wettertages: das letzte Zeichen, dessen Beginn (MMTT) erreicht ist
+    Private Sub TierkreisZeichen_suchen()
+        Dim Beginn() As Integer = {121, 220, 321, 421, 521, 622, 723, 824, 924, 1024, 1123, 1222}
+        Dim Namen() As String = {"Wassermann", "Fische", "Widder", "Stier", "Zwillinge", "Krebs", "Löwe", "Jungfrau", "Waage", "Skorpion", "Schütze", "Steinbock"}
+        Dim Tag As Integer = DateTimePicker1.Value.Month * 100 + DateTimePicker1.Value.Day
+        Tierkreisname = "Steinbock"
+        For n As Integer = 0 To 11
+            If Tag >= Beginn(n) Then Tierkreisname = Namen(n)
+        Next
     End Sub
     ''' <summary>
     ''' dtpValue is the day count of an OLE Automation date.
