@@ -494,6 +494,8 @@ Public Class frmMain
             .MenuItems.Add("zuchtserien", GetMenuCaption("mnuzuchtserien"), frmImage.MenueSymbols.Images("Organi48.gif"))
             .MenuItems.Add("zuchtbuch", GetMenuCaption("mnuzuchtbuch"), frmImage.MenueSymbols.Images(42))
             .MenuItems.Add("belegstellen", GetMenuCaption("mnubelegstelle"), frmImage.MenueSymbols.Images(59))
+            .MenuItems.Add("zuchtvölker", GetMenuCaption("mnuzuchtvoelker"), frmImage.MenueSymbols.Images(42))
+            .MenuItems.Add("pedigrees", GetMenuCaption("mnustammbaum"), frmImage.MenueSymbols.Images(42))
             .MenuItems.Add("exit", GetMenuCaption("mnuexit"), frmImage.MenueSymbols.Images(4))
         End With
 

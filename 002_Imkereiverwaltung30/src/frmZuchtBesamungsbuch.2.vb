@@ -309,4 +309,180 @@ Partial Public Class frmZuchtBesamungsbuch
 
     End Sub
 
+#Region "Eingabe und Speichern"
+    Private Sub TabsEinlesen()
+        For i As Integer = GJBeginn To GJahr
+            TabControl1.TabPages.Add(i.ToString)
+        Next
+        TabControl1.TabPages.RemoveAt(0)
+        AktivTabulatorZuchtBesamung = CShort(BindingSourceEinstellungen.Current("ActiveTabZuchtBesamung"))
+        If AktivTabulatorZuchtBesamung >= TabControl1.TabPages.Count Then AktivTabulatorZuchtBesamung = TabControl1.TabPages.Count - 1
+        TabControl1.SelectedIndex = AktivTabulatorZuchtBesamung
+        FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If myDGVSettings Is Nothing OrElse TabControl1.SelectedTab Is Nothing Then Exit Sub
+        execNQuery("UPDATE Einstellungen SET ActiveTabZuchtBesamung= '" & TabControl1.SelectedIndex & "'")
+        FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
+    End Sub
+
+    Private Sub Daten_Anbinden_Textfelder_Zucht()
+        ' Nur Anzeige: gespeichert wird über Neue_Besamung_anlegen
+        Dim Paare(,) As Object = {{txtKöZü1, "KöZü1"}, {txtKöZü2, "KöZü2"}, {txtKöZü3, "KöZü3"}, {txtRasseLinie, "RasseLinie"},
+            {txtZuchtbuchNr, "zuchtbuchnr"}, {txtSchluepftag, "Schluepftag"}, {txtDroZü1, "DroZü1"}, {txtDroZü2, "DroZü2"},
+            {txtDroZü3, "DroZü3"}, {txtDroRasseLinie, "DroRasseLinie"}, {txtDroZuchtbuchNr, "Drozuchtbuchnr"}, {txtKörschein, "Körschein"},
+            {txtBesamung1, "Besamung1"}, {txtBesMenge1, "BesMenge1"}, {txtBesamung2, "Besamung2"}, {txtBesMenge2, "BesMenge2"},
+            {txtCo2, "Co2"}, {txtEiablage, "Eiablage"}, {txtBemerkung, "Bemerkung"}, {txtKasten, "lfdNummer"}, {txtJahr, "Jahr"}}
+        For n As Integer = 0 To Paare.GetUpperBound(0)
+            CType(Paare(n, 0), Control).DataBindings.Clear()
+            CType(Paare(n, 0), Control).DataBindings.Add("Text", BSBesamung, Paare(n, 1), True, DataSourceUpdateMode.Never)
+        Next
+    End Sub
+
+    Private Sub Neue_Eingabe()
+        For Each t As TextBox In {txtKöZü1, txtKöZü2, txtKöZü3, txtRasseLinie, txtZuchtbuchNr, txtSchluepftag, txtDroZü1, txtDroZü2,
+                txtDroZü3, txtDroRasseLinie, txtDroZuchtbuchNr, txtKörschein, txtBesamung1, txtBesMenge1, txtBesamung2, txtBesMenge2,
+                txtCo2, txtEiablage, txtBemerkung, txtKasten}
+            t.Text = ""
+        Next
+        txtJahr.Text = TabControl1.SelectedTab.Text
+        ' Königin aus dem Zuchtbuch vorbelegen
+        If frmZuchtbuch.BSAnpaarung.Current IsNot Nothing Then Königin_einlesen()
+        NEU = True
+    End Sub
+
+    Private Sub Grid_einrichten()
+        With DGVZuchtBesamung
+            If .Columns.Count = 0 Then Exit Sub
+            .Columns("ID").Visible = False
+            .Columns("Jahr").HeaderText = lblJahr.Text
+            .Columns("lfdNummer").HeaderText = Terms.GetTerm("nr")
+            .Columns("zuchtbuchnr").HeaderText = Terms.GetTerm("zuchtbuchnummer")
+            .Columns("KöZü1").HeaderText = Terms.GetTerm("zuechter")
+            .Columns("RasseLinie").HeaderText = Terms.GetTerm("rasse") & " / " & Terms.GetTerm("zslinie")
+            .Columns("Schluepftag").HeaderText = Terms.GetTerm("schlupf")
+            .Columns("DroZü1").HeaderText = Terms.GetTerm("drohnen")
+            .Columns("Körschein").HeaderText = Terms.GetTerm("körung")
+            .Columns("Besamung1").HeaderText = Terms.GetTerm("besamung") & " 1"
+            .Columns("Besamung2").HeaderText = Terms.GetTerm("besamung") & " 2"
+            .Columns("Eiablage").HeaderText = Terms.GetTerm("eilage")
+            .Columns("Bemerkung").HeaderText = Terms.GetTerm("bemerkung")
+        End With
+    End Sub
+
+    Private Sub Neue_Besamung_anlegen()
+        Dim Werte() As Object = {CInt(Val(txtJahr.Text)), txtZuchtbuchNr.Text, txtKöZü1.Text, txtKöZü2.Text, txtKöZü3.Text, txtRasseLinie.Text,
+            txtSchluepftag.Text, txtDroZü1.Text, txtDroZü2.Text, txtDroZü3.Text, txtDroRasseLinie.Text, txtDroZuchtbuchNr.Text,
+            txtKörschein.Text, txtBesamung1.Text, txtBesMenge1.Text, txtBesamung2.Text, txtBesMenge2.Text, txtCo2.Text, txtEiablage.Text, txtBemerkung.Text}
+        Const Spalten As String = "Jahr, zuchtbuchnr, KöZü1, KöZü2, KöZü3, RasseLinie, Schluepftag, DroZü1, DroZü2, DroZü3, DroRasseLinie, " &
+            "Drozuchtbuchnr, Körschein, Besamung1, BesMenge1, Besamung2, BesMenge2, Co2, Eiablage, Bemerkung"
+        If NEU Then
+            Get_BesamungCounter()
+            Besamungsnummer = CStr(BesamungCounter)
+            Befehl_mit_Werten("INSERT INTO ZuchtBesamungsbuch (lfdNummer, " & Spalten & ") VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
+                New Object() {Besamungsnummer}.Concat(Werte).ToArray())
+        Else
+            If BSBesamung.Current Is Nothing Then Exit Sub
+            Befehl_mit_Werten("UPDATE ZuchtBesamungsbuch SET " & Spalten.Replace(",", " = ?,") & " = ? WHERE ID = ?",
+                Werte.Concat(New Object() {BSBesamung.Current("ID")}).ToArray())
+        End If
+        ' die Königin im Zuchtbuch ist nun instrumentell besamt
+        If txtZuchtbuchNr.Text > "" Then Befehl_mit_Werten("UPDATE Zuchtbuch SET Paartyp = 1, Besamt = ? WHERE ZuchtbuchNr = ?", txtBesamung1.Text, txtZuchtbuchNr.Text)
+        NEU = False
+        FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
+        BSBesamung.MoveLast()
+    End Sub
+
+    Private Sub Besamung_löschen()
+        If BSBesamung.Current Is Nothing Then Exit Sub
+        Dim msg As String = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BSBesamung.Current("lfdNummer") & " : " & BSBesamung.Current("zuchtbuchnr")
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            Befehl_mit_Werten("DELETE FROM ZuchtBesamungsbuch WHERE ID = ?", BSBesamung.Current("ID"))
+            FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
+        End If
+    End Sub
+
+    Private Sub Drucken_Besamungsbuch()
+        With PrintPreviewDialog
+            .Document = PrintDocument1
+            .Document.DefaultPageSettings.Landscape = True
+            BSBesamung.MoveFirst()
+            If .ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
+        End With
+    End Sub
+
+    Private Sub Besamungsstelle_ändern()
+        Befehl_mit_Werten("UPDATE ZuchtBesamungsstelle SET Besastelle1 = ?, Besastelle2 = ?, Besastelle3 = ?, Besastelle4 = ? WHERE ID = ?",
+            txtBesastelle1.Text, txtBesastelle2.Text, txtBesastelle3.Text, txtBesastelle4.Text, BSBesamungsstelle.Current("ID"))
+    End Sub
+
+    Private Sub SetMaxLength_Textfelder()
+        Dim Tabelle As DataTable = mCnn.GetSchema("Columns", New String() {Nothing, Nothing, "ZuchtBesamungsbuch"})
+        For Each t As Control In {txtKöZü1, txtKöZü2, txtKöZü3, txtRasseLinie, txtZuchtbuchNr, txtSchluepftag, txtDroZü1, txtDroZü2,
+                txtDroZü3, txtDroRasseLinie, txtDroZuchtbuchNr, txtKörschein, txtBesamung1, txtBesMenge1, txtBesamung2, txtBesMenge2,
+                txtCo2, txtEiablage, txtBemerkung}
+            Dim Spalte As String = t.DataBindings("Text").BindingMemberInfo.BindingField
+            For Each r As DataRow In Tabelle.Rows
+                If String.Compare(r("COLUMN_NAME"), Spalte, True) = 0 AndAlso Not IsDBNull(r("CHARACTER_MAXIMUM_LENGTH")) Then CType(t, TextBox).MaxLength = r("CHARACTER_MAXIMUM_LENGTH")
+            Next
+        Next
+    End Sub
+
+    Private Sub Set_Labels_Adressen()
+        GroupKoenigin.Text = Terms.GetTerm("königin")
+        GroupDrohnen.Text = Terms.GetTerm("drohnen")
+        GroupBesamung.Text = Terms.GetTerm("besamung")
+        lblNr.Text = Terms.GetTerm("nr")
+        lblKöZüchter.Text = Terms.GetTerm("zuechter")
+        lblDroZüchter.Text = Terms.GetTerm("zuechter")
+        lblKöRasseLinie.Text = Terms.GetTerm("rasse") & " / " & Terms.GetTerm("zslinie")
+        lblDroRasseLinie.Text = lblKöRasseLinie.Text
+        lblSchluepftag.Text = Terms.GetTerm("schlupf")
+        lblZuchtbuchKö.Text = Terms.GetTerm("zuchtbuchnummer")
+        lblZuchtbuchDro.Text = Terms.GetTerm("zuchtbuchnummer")
+        lblKörschein.Text = Terms.GetTerm("körung")
+        lblBesMenge1.Text = Terms.GetTerm("menge") & " 1"
+        lblBesMenge2.Text = Terms.GetTerm("menge") & " 2"
+        lblEiablageseit.Text = Terms.GetTerm("eilage")
+        lblJahr.Text = Terms.GetTerm("jahr")
+        lblDatum.Text = Terms.GetTerm("datum")
+    End Sub
+
+    Private Sub btnZuechterholen1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnZuechterholen1.Click
+        KommeVonVariable = enumFormName.frmZuchtBesamungsbuch
+        frmAdresseHolen.ShowDialog()
+    End Sub
+
+    Private Sub btnZuechterholen2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnZuechterholen2.Click
+        KommeVonVariable = enumFormName.frmZuchtBesamungsbuchDrohnen
+        frmAdresseHolen.ShowDialog()
+    End Sub
+
+    Private Sub btnAdressen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdressen.Click
+        frmAdressen.ShowDialog()
+    End Sub
+
+    Private Sub BSBesamung_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSBesamung.PositionChanged
+        ' Mono: feuert schon in InitializeComponent (EndInit) und beim Wechsel der DataSource ohne gültiges Current
+        Try
+            lblNeueNr.Text = BSBesamung.Current("lfdNummer") & ""
+            NEU = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Befehl_mit_Werten(ByVal sqlText As String, ByVal ParamArray werte() As Object)
+        Using cmd As New OleDbCommand(sqlText, mCnn)
+            For Each wert As Object In werte
+                cmd.Parameters.AddWithValue("?", wert)
+            Next
+            If mCnn.State = ConnectionState.Open Then mCnn.Close()
+            mCnn.Open()
+            cmd.ExecuteNonQuery()
+            mCnn.Close()
+        End Using
+    End Sub
+#End Region
+
 End Class

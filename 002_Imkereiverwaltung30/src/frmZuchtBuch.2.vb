@@ -5,7 +5,7 @@ Partial Public Class frmZuchtbuch
     Inherits System.Windows.Forms.Form
 
     Private Sub frmZuchtBuch_Load(ByVal sender As Object,
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles MyBase.Load
 
         Form_in_Form_bringen(Me)
         Me.Text = GetMenuCaption("mnuzuchtbetriebsbuch")

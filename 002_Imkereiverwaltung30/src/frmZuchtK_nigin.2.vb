@@ -140,7 +140,7 @@ Partial Public Class frmZuchtKönigin
     End Sub
 
 
-    Private Sub txtZeichennummer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZeichennummer.TextChanged
+    Private Sub txtZeichennummer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZeichennummer.TextChanged, txtZeichennummer.MouseLeave
         lblKö.Text = txtZeichennummer.Text
         ' Val yields 0 for text that does not start with a number. "12" shows the number on the
         ' queen picture, while "", "0" or "x" hide it.

@@ -180,4 +180,188 @@ Partial Public Class frmZuchtKönigin
         End Try
     End Sub
 
+#Region "Speichern, Einweiseln, Farben"
+    Private Sub Updaten_Stockkarte_hier()
+        VolkID = BSKoenigin.Current("VolkID")
+        Using cmd As New OleDb.OleDbCommand("UPDATE Stockkarten SET Rasse = ?, Schlupftag = ?, Zeichenfarbe = ?, Zeichennummer = ?, ErsteEilage = ?, " &
+            "ZuchtbuchNr = ?, Zuechter = ?, Zuechternr = ?, Zuechterkurz = ?, ZuechterLV = ?, ZuechterLVNR = ?, Belegstelle = ?, BelegstellenNr = ?, " &
+            "BelegstelleKurz = ?, BelegstelleID = ?, AbstammungMutter = ?, AbstammungDrohn = ?, AbstammungB = ?, LV2A = ?, Z2A = ?, NR2A = ?, J2A = ?, " &
+            "LV4A = ?, Z4A = ?, NR4A = ?, J4A = ?, Paarung = ?, Nachzuchteignung = ?, gekört = ?, Zuchtvolk = ?, Drohnenvolk = ?, Prüfvolk = ? WHERE VolkID = ?", mCnn)
+            For Each Wert As Object In New Object() {txtRasse.Text, txtSchlupftag.Text, CInt(Val(txtZeichenFarbe.Text)), txtZeichennummer.Text,
+                    txtErsteEilage.Text, txtZuchtbuchNr.Text, txtZüchtername.Text, txtZüchterNr.Text, txtZüchterKurz.Text, txtLandesverband.Text,
+                    txtLandesverbandNr.Text, txtBelegstelle.Text, txtBelegstellenNr.Text, txtBelegKurz.Text, CInt(Val(txtBelegstellenID.Text)),
+                    txtAbStammungMutter.Text, txtAbStammungDrohn.Text, txtBuckiPedigree.Text, txtLV2ATextBox.Text, txtZ2ATextBox.Text,
+                    txtNR2ATextBox.Text, txtJ2ATextBox.Text, txtLV4ATextBox.Text, txtZ4ATextBox.Text, txtNR4ATextBox.Text, txtJ4ATextBox.Text,
+                    CInt(Val(txtPaarung.Text)), chkNachzuchteignung.Checked, chkgekört.Checked, chkZuchtvolk.Checked, chkDrohnenvolk.Checked,
+                    chkPrüfvolk.Checked, VolkID}
+                cmd.Parameters.AddWithValue("?", Wert)
+            Next
+            mCnn.Open()
+            cmd.ExecuteNonQuery()
+            mCnn.Close()
+        End Using
+        If BindingSourceEinstellungen.Current("HistorieÄnderungKönigin") = True Then
+            Call Historien_Eintrag(VolkID, Today, Today.Year, "1", "= " & GetTerm("königin") & " " & txtZuchtbuchNr.Text)
+        End If
+        NEU = False
+    End Sub
+
+    Private Sub Box_Vater_aktivieren()
+        GroupVater.Visible = True
+        txtLV4ATextBox.Visible = True
+        txtZ4ATextBox.Visible = True
+        txtNR4ATextBox.Visible = True
+        txtJ4ATextBox.Visible = True
+    End Sub
+
+    Private Sub Box_Vater_De_aktivieren()
+        GroupVater.Visible = False
+        txtLV4ATextBox.Visible = False
+        txtZ4ATextBox.Visible = False
+        txtNR4ATextBox.Visible = False
+        txtJ4ATextBox.Visible = False
+    End Sub
+
+    Private Sub Box_Vater_löschen()
+        txtLV4ATextBox.Text = ""
+        txtZ4ATextBox.Text = ""
+        txtNR4ATextBox.Text = ""
+        txtJ4ATextBox.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Eine neue Königin: die Beurteilungen der alten können gelöscht werden.
+    ''' </summary>
+    Private Sub Beurteilung_löschen_abfragen()
+        If MessageBox.Show(GetTerm("datensatzloeschen") & vbLf & vbLf & GetTerm("beurteilung"), GetTerm("achtung"),
+                MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            Using cmd As New OleDb.OleDbCommand("DELETE FROM Stockbeurteilung WHERE VolkID = ?", mCnn)
+                cmd.Parameters.AddWithValue("?", BSKoenigin.Current("VolkID"))
+                mCnn.Open()
+                cmd.ExecuteNonQuery()
+                mCnn.Close()
+            End Using
+        End If
+    End Sub
+
+    Private Sub KöniginFarbeAnzeigen(ByVal ImageNummer As Integer)
+        lblKö.Visible = Val(txtZeichennummer.Text) > 0
+        If ImageNummer < 0 Or ImageNummer > 5 Then ImageNummer = 0
+        PictureBoxKö.Image = frmImage.Königinnen_PNG.Images(ImageNummer)
+        lblKö.BackColor = {Color.Peru, Color.Blue, Color.White, Color.Yellow, Color.Red, Color.Lime}(ImageNummer)
+        lblKö.ForeColor = If(ImageNummer = 1 Or ImageNummer = 4, Color.White, Color.Black)
+        If ImageNummer = 0 Then lblKö.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Die Bilder des Stammbaums zeigen ihre Zuchtbuchnummer als ToolTip.
+    ''' </summary>
+    Private Sub Tooltipps_einlesen()
+        ToolTip1.SetToolTip(Pic1b, txtZuchtbuchNr.Text)
+        For Each Paar As Control() In Stammbaum_Paare()
+            ToolTip1.SetToolTip(Paar(0), Paar(1).Text)
+        Next
+    End Sub
+
+    Private Sub Tooltipps_löschen()
+        ToolTip1.SetToolTip(Pic1b, "")
+        For Each Paar As Control() In Stammbaum_Paare()
+            ToolTip1.SetToolTip(Paar(0), "")
+        Next
+    End Sub
+
+    Private Function Stammbaum_Paare() As Control()()
+        Return {New Control() {Pic2a, lblZB2a}, New Control() {Pic2b, lblZB2b}, New Control() {Pic3a, lblZB3a}, New Control() {Pic4a, lblZB4a},
+            New Control() {Pic4b, lblZB4b}, New Control() {Pic6a, lblZB6a}, New Control() {Pic7a, lblZB7a}, New Control() {Pic12a, lblZB12a}}
+    End Function
+
+    Private Sub FillDGVZucht(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
+        mTA.ReadOnly = True
+        If mTA.FillTable Then
+            BSZuchtbuch.DataSource = mTA.BindingSource
+            DGVKöAuswahl.DataSource = BSZuchtbuch
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Doppelklick: die Königin aus dem Zuchtbuch wird in diesem Volk eingeweiselt.
+    ''' </summary>
+    Private Sub DGVKöAuswahl_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DGVKöAuswahl.CellDoubleClick
+        If BSZuchtbuch.Current Is Nothing Then Exit Sub
+        Dim r As DataRowView = BSZuchtbuch.Current
+        Call Felder_Koenigin_leeren()
+        txtZuchtbuchNr.Text = r("ZuchtbuchNr") & ""
+        txtRasse.Text = r("Rasse") & ""
+        txtSchlupftag.Text = r("Schlupf") & ""
+        txtZeichenFarbe.Text = r("Zeichenfarbe") & ""
+        txtZeichennummer.Text = r("Zeichen") & ""
+        txtZüchtername.Text = r("Zuechter") & ""
+        txtZüchterKurz.Text = r("ZuechterKurz") & ""
+        txtZüchterNr.Text = r("Z1A") & ""
+        txtLandesverband.Text = r("Landesverband") & ""
+        txtLandesverbandNr.Text = r("LV1A") & ""
+        txtBelegstelle.Text = r("Belegstelle") & ""
+        txtBelegstellenNr.Text = r("BelegstellenNr") & ""
+        txtBelegKurz.Text = r("BelegstelleKurz") & ""
+        txtBelegstellenID.Text = r("BelegstelleID") & ""
+        txtLV2ATextBox.Text = r("LV2A") & "" : txtZ2ATextBox.Text = r("Z2A") & "" : txtNR2ATextBox.Text = r("Nr2A") & "" : txtJ2ATextBox.Text = r("J2A") & ""
+        txtLV4ATextBox.Text = r("LV4A") & "" : txtZ4ATextBox.Text = r("Z4A") & "" : txtNR4ATextBox.Text = r("Nr4A") & "" : txtJ4ATextBox.Text = r("J4A") & ""
+        txtPaarung.Text = r("Paartyp") & ""
+        Call KöniginFarbeAnzeigen(Val(txtZeichenFarbe.Text))
+        Call Paarungstyp_anzeigen()
+        Call Updaten_Stockkarte_hier()
+        ' die Königin ist nun in diesem Volk
+        Using cmd As New OleDb.OleDbCommand("UPDATE Zuchtbuch SET VolkID = ? WHERE ID = ?", mCnn)
+            cmd.Parameters.AddWithValue("?", VolkID)
+            cmd.Parameters.AddWithValue("?", r("ID"))
+            mCnn.Open()
+            cmd.ExecuteNonQuery()
+            mCnn.Close()
+        End Using
+        GroupKöAuswahl.Visible = False
+        Call Box_Mutter_aktivieren()
+        Call Box_Vater_aktivieren()
+        Call Fremde_Eingabe_aktivieren(False)
+        Call Stammbaum_aufbauen()
+    End Sub
+
+    Private Sub btnFarbe_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNeutral.Click, btnblau.Click, btnweiss.Click, btngelb.Click, btnrot.Click, btngrün.Click
+        Dim Farbe As Integer = Array.IndexOf({"btnNeutral", "btnblau", "btnweiss", "btngelb", "btnrot", "btngrün"}, sender.Name)
+        txtZeichenFarbe.Text = Farbe
+        Call KöniginFarbeAnzeigen(Farbe)
+    End Sub
+
+    Private Sub btnFarbe_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles btnblau.MouseHover, btnweiss.MouseHover, btngelb.MouseHover, btnrot.MouseHover, btngrün.MouseHover
+        ' Jahresfarbe: Endziffer des Schlupfjahres
+        Dim Farbe As Integer = Array.IndexOf({"btnblau", "btnweiss", "btngelb", "btnrot", "btngrün"}, sender.Name)
+        ToolTip1.SetToolTip(sender, GetTerm("jahr") & " ..." & Farbe & " / ..." & (Farbe + 5))
+    End Sub
+
+    Private Sub btnZuechter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnZuechter.Click, btnZuechterMutter.Click, btnZuechterVater.Click
+        ' frmZuechterKurz schreibt je nach Aufrufer in Königin (25), Mutter (28) oder Vater (30)
+        KommeVonVariable = If(sender Is btnZuechter, 25, If(sender Is btnZuechterMutter, 28, 30))
+        frmZuechterKurz.ShowDialog()
+    End Sub
+
+    Private Sub btnVerband_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVerband.Click, btnVerbandMutter.Click, btnVerbandVater.Click
+        KommeVonVariable = If(sender Is btnVerband, 25, If(sender Is btnVerbandMutter, 28, 30))
+        frmZuchtLandesverbaende.ShowDialog()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        Call Hilfe_aufrufen()
+    End Sub
+
+    Private Sub chkVolkstyp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles chkZuchtvolk.Click, chkPrüfvolk.Click, chkDrohnenvolk.Click, chkNachzuchteignung.Click, chkgekört.Click
+        Call Updaten_Volkstyp_Änderung(sender.Text)
+    End Sub
+
+    Private Sub txtPedigree_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtAbStammungDrohn.TextChanged, txtAbStammungMutter.TextChanged, txtBelegstelle.TextChanged, txtRasse.TextChanged, txtZüchterKurz.TextChanged
+        ' das Buckfast-Pedigree folgt den Feldern, aus denen es gebildet wird (wie in Load)
+        If BSKoenigin.Current Is Nothing Then Exit Sub
+        txtBuckiPedigree.Text = MyZuchtbuchnummerB(txtRasse.Text, txtZüchterKurz.Text, Beutenkennung, Jahr, txtAbStammungMutter.Text, txtBelegstelle.Text, txtAbStammungDrohn.Text)
+    End Sub
+#End Region
+
 End Class

@@ -196,7 +196,7 @@ Partial Public Class frmZuchtbuch
 
     End Sub
 
-    Private Sub DGVZA_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVZA.CellClick
+    Private Sub DGVZA_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVZA.CellClick, DGVZA.CellContentClick
         Control_Cancel_Button(True)
         Control_Neu_Button(True)
     End Sub
@@ -408,7 +408,7 @@ Partial Public Class frmZuchtbuch
 
 #End Region
 
-    Private Sub BSAnpaarung_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BSAnpaarung_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAnpaarung.PositionChanged
         Me.ToolStripStatusLabel1.Text = CStr(BSAnpaarung.Count) & " " & GetTerm("datensätze")
 
     End Sub
@@ -458,5 +458,69 @@ Partial Public Class frmZuchtbuch
 
     End Sub
 
+
+    Private Sub Hilfe_aufrufen()
+        ' F1-Taste: HilfeThema aufrufen
+        HTMLHelp_ShowTopic("zuchtbuch.htm")
+    End Sub
+
+    Private Sub frmZuchtbuch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then Hilfe_aufrufen()
+    End Sub
+
+    Private Sub FillMe(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
+        mTA.ReadOnly = False
+        If mTA.FillTable Then BindingSourceMyAdress.DataSource = mTA.BindingSource
+    End Sub
+
+    ' Seite 1: Königin, Serie, Rasse, Belegstelle; Seite 2: Abstammung und Verbleib
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Zuchtbuch_Seite_drucken(e, New String() {"ZuchtbuchNr", "Zuchtserie", "Rasse", "Linie", "Schlupf", "Zeichen", "Belegstelle", "Besamt", "Paartyp"})
+    End Sub
+
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        Zuchtbuch_Seite_drucken(e, New String() {"ZuchtbuchNr", "LV1A", "Z1A", "NR1A", "J1A", "LV2A", "Z2A", "Nr2A", "J2A", "LV4A", "Z4A", "Nr4A", "J4A", "Verbleib", "Bemerkung"})
+    End Sub
+
+    Private Sub Zuchtbuch_Seite_drucken(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Spalten() As String)
+        Dim g As Graphics = e.Graphics
+        Dim Höhe As Single = 20
+        Dim Breite As Single = (e.PageBounds.Width - 100) / Spalten.Length
+        mNumRowsToPrint = BSAnpaarung.Count
+        mPageCounter += 1
+        g.DrawString(GetMenuCaption("mnuzuchtbuch") & "  " & TabControl1.SelectedTab.Text, Fonti14, Brushes.Black, 50, Höhe)
+        g.DrawString(GetTerm("datum") & " : " & CStr(Date.Today) & "   Page : " & mPageCounter, Fonti10, Brushes.Black, e.PageBounds.Width - 300, Höhe)
+        Höhe += 30
+        If BindingSourceMyAdress.Count > 0 Then
+            g.DrawString(BindingSourceMyAdress.Current("Vorname") & " " & BindingSourceMyAdress.Current("Name1") & "  " & BindingSourceMyAdress.Current("Strasse") & "  " & BindingSourceMyAdress.Current("Plz") & " " & BindingSourceMyAdress.Current("Ort"), Fonti10Fett, Brushes.Black, 50, Höhe)
+        End If
+        Höhe += 30
+        For i = 0 To Spalten.Length - 1
+            g.DrawString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett, Brushes.Black, 50 + i * Breite, Höhe)
+        Next
+        g.DrawString(New String("_", 218), FontiMini, Brushes.Black, 50, Höhe + 10)
+        ' 30 Zeilen je Seite, die Position der BindingSource läuft über die Seiten weiter
+        For y As Integer = 1 To 30
+            If mZeilenzähler >= mNumRowsToPrint Then
+                e.HasMorePages = False
+                Exit Sub
+            End If
+            Höhe += 20
+            For i = 0 To Spalten.Length - 1
+                g.DrawString(CStr(If(IsDBNull(BSAnpaarung.Current(Spalten(i))), "", BSAnpaarung.Current(Spalten(i)))), FontiSehrKlein, Brushes.Black, 50 + i * Breite, Höhe)
+            Next
+            mZeilenzähler += 1
+            BSAnpaarung.MoveNext()
+        Next
+        e.HasMorePages = mZeilenzähler < mNumRowsToPrint
+    End Sub
+
+    Private Sub PrintDocument_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.EndPrint, PrintDocument2.EndPrint
+        mPageCounter = 0
+        von = 0
+        mZeilenzähler = 0
+        BSAnpaarung.MoveFirst()
+    End Sub
 
 End Class

@@ -90,5 +90,5 @@ Partial Public Class frmZuchtbuch
     Private von As Integer
     Private i As Short
     Private mTitle As String
-    Private myMenu As System.Windows.Forms.ContextMenuStrip
+    Private myMenu As New System.Windows.Forms.ContextMenuStrip
 End Class

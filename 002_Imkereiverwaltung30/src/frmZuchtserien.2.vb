@@ -347,7 +347,7 @@ Partial Public Class frmZuchtserien
                 .Columns("J4A").Visible = False
                 .Columns("NR4A").Visible = False
 
-                .Columns("serie").HeaderText = Terms.GetTerm("zuchtserie")
+                .Columns("Serie").HeaderText = Terms.GetTerm("zuchtserie")
                 .Columns("Rasse").HeaderText = Terms.GetTerm("rasse")
                 .Columns("Jahr").HeaderText = Terms.GetTerm("jahr")
                 .Columns("RasseKurz").HeaderText = Terms.GetTerm("kurz")
@@ -502,5 +502,228 @@ Partial Public Class frmZuchtserien
         End If
 
     End Sub
+
+#Region "Laden und Toolbar"
+    Private Sub frmZuchtserien_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = GetMenuCaption("mnuzuchtserien")
+        myDGVSettings = New clsDGVSettings(DGVZuchtserien)
+        GetEinstellungen("Einstellungen", "", "", False)
+        ' Auswahllisten: Rassen, Mütter aus dem Zuchtbuch, Belegstellen, meine Züchterdaten
+        FillRassen("ZuchtRassen", "", "", False)
+        FillDGVZuchtkönigin("Zuchtbuch", "", "", False)
+        FillDGVBelegstelle("ZuchtBelegstelle", "", "", False)
+        FillDGV("MyAdress", "", "", False)
+        Combo_füllen(txtRasse, BindingSourceRassen, "Rasse")
+        Combo_füllen(txtMutter, BindingSourceKoenigin, "ZuchtbuchNr")
+        Combo_füllen(txtBelegstelle, BSBelegstelle, "Name")
+        If BSMyAdress.Count > 0 Then
+            txtZuechter.Text = BSMyAdress.Current("Vorname") & " " & BSMyAdress.Current("Name1")
+            txtZuechterNr.Text = BSMyAdress.Current("ZüchterNummer") & ""
+            txtZuechterKurz.Text = BSMyAdress.Current("Züchterkurz") & ""
+            txtLandesverband.Text = BSMyAdress.Current("Landesverband") & ""
+            txtLandesverbandNr.Text = BSMyAdress.Current("LandesverbandNr") & ""
+        End If
+        Textfelder_anbinden()
+        TabsEinlesen()
+        CreateKontextMenu_Print()
+        Control_Save_Button(False)
+        ' zuletzt gewählte Mutter vorschlagen
+        If BindingSourceZucht.Count = 0 Then txtMutter.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Mutter", "") & ""
+    End Sub
+
+    Private Sub Combo_füllen(ByVal Combo As ComboBox, ByVal BS As BindingSource, ByVal Spalte As String)
+        Combo.Items.Clear()
+        For Each r As DataRowView In BS
+            If Not IsDBNull(r(Spalte)) Then Combo.Items.Add(r(Spalte))
+        Next
+    End Sub
+
+    Private Sub Textfelder_anbinden()
+        ' Nur Anzeige: gespeichert wird über SQL (Neu_anlegen, Erfolg setzen)
+        Dim Paare(,) As Object = {{txtSerie, "Serie"}, {txtJahr, "Jahr"}, {txtMenge, "Menge"}, {txtErfolgsmenge, "Erfolgsmenge"},
+            {txtBemerkung, "Bemerkung"}, {txtLinie, "Linie"}, {txtGF, "GF"}, {txtDatum, "Datum"}, {txtRasse, "Rasse"},
+            {txtBelegstelle, "Belegstelle"}, {txtMutter, "AbstammungMutter"}, {txtLV2ATextBox, "LV2A"}, {txtZ2ATextBox, "Z2A"},
+            {txtNR2ATextBox, "NR2A"}, {txtJ2ATextBox, "J2A"}, {txtLV4ATextBox, "LV4A"}, {txtZ4ATextBox, "Z4A"},
+            {txtNR4ATextBox, "NR4A"}, {txtJ4ATextBox, "J4A"}}
+        For n As Integer = 0 To Paare.GetUpperBound(0)
+            CType(Paare(n, 0), Control).DataBindings.Add("Text", BindingSourceZucht, Paare(n, 1), True, DataSourceUpdateMode.Never)
+        Next
+    End Sub
+
+    Private Sub TabsEinlesen()
+        For i As Integer = GJBeginn To GJahr
+            TabControl1.TabPages.Add(i.ToString)
+        Next
+        TabControl1.TabPages.Add("Alle")
+        TabControl1.TabPages.RemoveAt(0)
+        ' das laufende Jahr ist aktiv
+        TabControl1.SelectedIndex = TabControl1.TabPages.Count - 2
+        TabControl1_SelectedIndexChanged(TabControl1, EventArgs.Empty)
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is Nothing OrElse myDGVSettings Is Nothing Then Exit Sub
+        If TabControl1.SelectedTab.Text = "Alle" Then
+            FillDGVZuchtserie("Zuchtserien", "", "", False)
+        Else
+            AktuellesJahrZucht = CShort(TabControl1.SelectedTab.Text)
+            ClickID = AktuellesJahrZucht
+            FillDGVZuchtserie("Zuchtserien", "Jahr", MyString(ClickID), True)
+        End If
+    End Sub
+
+    Private Sub TSNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSNeu.Click, TSSave.Click, TSCancel.Click,
+        TSParameter.Click, TSUebergeben.Click, TSZuchtbuch.Click, TSVerwenden.Click, TSFirst.Click, TSBack.Click, TSNext.Click,
+        TSLast.Click, TSEinstellung.Click, TSHelp.Click, TSExit.Click
+        Select Case sender.name
+            Case "TSNeu"
+                ' die Eingaben bleiben als Vorlage stehen, Datum im Kalender wählen
+                NEU = True
+                txtSerie.Text = ""
+                txtErfolgsmenge.Text = "0"
+                chkerledigt.Checked = False
+                Control_Save_Button(True)
+            Case "TSSave"
+                If NEU Then Zuchtserie_Neu_anlegen()
+                Control_Save_Button(False)
+                TabControl1_SelectedIndexChanged(TabControl1, EventArgs.Empty)
+                BindingSourceZucht.MoveLast()
+            Case "TSCancel"
+                If BindingSourceZucht.Count > 0 Then Zuchtserie_löschen()
+            Case "TSParameter"
+                frmZuchtParameter.ShowDialog()
+                If txtBeginntag.MaskCompleted Then Datum_setzen()
+            Case "TSUebergeben"
+                Zuchtserie_übergeben()
+            Case "TSZuchtbuch"
+                frmZuchtbuch.ShowDialog()
+            Case "TSVerwenden"
+                Zuchtserie_verwenden()
+            Case "TSFirst"
+                BindingSourceZucht.MoveFirst()
+            Case "TSBack"
+                BindingSourceZucht.MovePrevious()
+            Case "TSNext"
+                BindingSourceZucht.MoveNext()
+            Case "TSLast"
+                BindingSourceZucht.MoveLast()
+            Case "TSEinstellung"
+                frmEinstellungen.ShowDialog()
+            Case "TSHelp"
+                Hilfe_aufrufen()
+            Case "TSExit"
+                Me.Close()
+        End Select
+    End Sub
+
+    Private Sub DGVZuchtserien_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVZuchtserien.Click, DGVZuchtserien.SelectionChanged
+        If BindingSourceZucht.Current Is Nothing Then Exit Sub
+        NEU = False
+        Control_Save_Button(False)
+        chkerledigt.Checked = BindingSourceZucht.Current("übergeben") & "" > ""
+    End Sub
+
+    Private Sub CreateKontextMenu_Print()
+        TSPrint.DropDownItems.Add(New ToolStripMenuItem(GetTerm("zuchtserie"), Nothing, Sub() Drucken_Zuchtserie(1)))
+        TSPrint.DropDownItems.Add(New ToolStripMenuItem(GetTerm("printlist") & " " & Me.Text, Nothing, Sub() Drucken_Zuchtserie(2)))
+    End Sub
+
+    Private Sub Control_Save_Button(ByVal modi As Boolean)
+        TSSave.Enabled = modi
+    End Sub
+
+    ''' <summary>
+    ''' Startdatum plus vorzeichenbehaftete Tage ("-1", "+12") als Datumstext.
+    ''' </summary>
+    Public Function NextDay(ByVal Start As Date, ByVal Tage As String) As String
+        Return CStr(Start.AddDays(CInt(Val(Tage))))
+    End Function
+
+    Private Sub txtMutter_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMutter.SelectedIndexChanged
+        ' die Mutter (1A der Mutter) wird 2A der Serie
+        Dim Pos As Integer = BindingSourceKoenigin.Find("ZuchtbuchNr", txtMutter.Text)
+        If Pos < 0 Then Exit Sub
+        Dim r As DataRowView = BindingSourceKoenigin(Pos)
+        txtZuchtbuchMutter.Text = r("ZuchtbuchNr") & ""
+        txtLV2ATextBox.Text = r("LV1A") & ""
+        txtZ2ATextBox.Text = r("Z1A") & ""
+        txtNR2ATextBox.Text = r("NR1A") & ""
+        txtJ2ATextBox.Text = r("J1A") & ""
+        If Not IsDBNull(r("Rasse")) Then txtRasse.Text = r("Rasse")
+    End Sub
+
+    Private Sub Zuchtserie_Neu_anlegen()
+        Dim Jahr As Short = CDate(txtUmlarven.Text).Year
+        Get_New_Zuchtserie_Counter()
+        txtSerie.Text = "ZS-" & Jahr & "-" & ZuchtserieCounter
+        Befehl_mit_Werten("INSERT INTO Zuchtserien (Jahr, Serie, Menge, Erfolgsmenge, ErfolgProzent, Linie, GF, Rasse, AbstammungMutter, " &
+            "Pflegevolk, Umlarvdatum, Kontrolle, umhängen, käfigen6, käfigen12, Schlupf, Völkchen, Belegstelle, VonBelegstelle, " &
+            "LV1A, Z1A, LV2A, Z2A, J2A, NR2A, LV4A, Z4A, J4A, NR4A, Bemerkung, Datum) VALUES (?,?,?,0,0,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
+            Jahr, txtSerie.Text, CInt(Val(txtMenge.Text)), txtLinie.Text, CInt(Val(txtGF.Text)), txtRasse.Text, txtMutter.Text,
+            txtPflegevolk.Text, txtUmlarven.Text, txtAnnahmekontrolle.Text, txtUmhängen.Text, txtKäfigen6.Text, txtKäfigen12.Text,
+            txtSchlupf.Text, txtVölkchen.Text, txtBelegstelle.Text, txtVonBelegstelle.Text, txtLandesverbandNr.Text, txtZuechterNr.Text,
+            txtLV2ATextBox.Text, txtZ2ATextBox.Text, txtJ2ATextBox.Text, txtNR2ATextBox.Text, txtLV4ATextBox.Text, txtZ4ATextBox.Text,
+            txtJ4ATextBox.Text, txtNR4ATextBox.Text, txtBemerkung.Text, CStr(Date.Today))
+        NEU = False
+    End Sub
+
+    ''' <summary>
+    ''' Übergabe: für jede erfolgreiche Königin der Serie ein Zuchtbuch-Eintrag (1A = ich, 2A = Mutter).
+    ''' </summary>
+    Private Sub Zuchtserie_übergeben()
+        If BindingSourceZucht.Count = 0 Then Exit Sub
+        Dim Z As DataRowView = BindingSourceZucht.Current
+        If Z("übergeben") & "" > "" Or Val(Z("Erfolgsmenge") & "") = 0 Then
+            MessageBox.Show(Terms.GetMessage("msgZuchtbucheintrag1"), Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        Dim Jahr As String = Z("Jahr") & ""
+        Dim Farbe As Short = ImageNo(CShort(Jahr))
+        For n As Integer = 1 To CInt(Z("Erfolgsmenge"))
+            Get_Neue_KöniginNr()
+            Befehl_mit_Werten("INSERT INTO Zuchtbuch (ZuchtbuchNr, Zuchtserie, ZuchtserieMenge, Rasse, Linie, GF, LV1A, Z1A, NR1A, J1A, " &
+                "LV2A, Z2A, Nr2A, J2A, LV4A, Z4A, Nr4A, J4A, Landesverband, Zuechter, ZuechterKurz, Belegstelle, Schlupf, Paartyp, Zeichenfarbe, VolkID) " &
+                "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,?,0)",
+                MyZuchtbuchnummer(txtLandesverbandNr.Text, txtZuechterNr.Text, CStr(KöniginNr), Jahr, False), Z("Serie") & "", CInt(Z("Erfolgsmenge")),
+                Z("Rasse") & "", Z("Linie") & "", Z("GF"), txtLandesverbandNr.Text, txtZuechterNr.Text, CStr(KöniginNr), Jahr,
+                Z("LV2A") & "", Z("Z2A") & "", Z("NR2A") & "", Z("J2A") & "", Z("LV4A") & "", Z("Z4A") & "", Z("NR4A") & "", Z("J4A") & "",
+                txtLandesverband.Text, txtZuechter.Text, txtZuechterKurz.Text, Z("Belegstelle") & "", Z("Schlupf") & "", Farbe)
+        Next
+        Befehl_mit_Werten("UPDATE Zuchtserien SET übergeben = ? WHERE ID = ?", CStr(Date.Today), Z("ID"))
+        chkerledigt.Checked = True
+        TabControl1_SelectedIndexChanged(TabControl1, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Verwendung der ganzen Serie über frmZuchtVerwendung, die ihre Daten aus frmZuchtbuch liest.
+    ''' </summary>
+    Private Sub Zuchtserie_verwenden()
+        If BindingSourceZucht.Count = 0 Then Exit Sub
+        frmZuchtbuch.Daten_für_Grid_holen("Alle")
+        Dim Pos As Integer = frmZuchtbuch.BSAnpaarung.Find("Zuchtserie", BindingSourceZucht.Current("Serie"))
+        If Pos < 0 Then
+            MessageBox.Show(Terms.GetMessage("msgZuchtbucheintrag2"), Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        frmZuchtbuch.BSAnpaarung.Position = Pos
+        frmZuchtbuch.Tag = frmZuchtbuch.BSAnpaarung.Current("ID")
+        KommeVonZuchtSerien = True
+        KommeVonZuchtbuch = False
+        frmZuchtVerwendung.Tag = BindingSourceZucht.Current("Erfolgsmenge")
+        frmZuchtVerwendung.ShowDialog()
+    End Sub
+
+    Private Sub Befehl_mit_Werten(ByVal sqlText As String, ByVal ParamArray werte() As Object)
+        Using cmd As New OleDb.OleDbCommand(sqlText, mCnn)
+            For Each wert As Object In werte
+                cmd.Parameters.AddWithValue("?", wert)
+            Next
+            If mCnn.State = ConnectionState.Open Then mCnn.Close()
+            mCnn.Open()
+            cmd.ExecuteNonQuery()
+            mCnn.Close()
+        End Using
+    End Sub
+#End Region
 
 End Class
