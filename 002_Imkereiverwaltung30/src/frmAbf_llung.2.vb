@@ -8,7 +8,7 @@ Imports Imkereiverwaltung_3._0.Sprachumschaltung.Language
 Partial Public Class frmAbfüllung
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmAbfüllung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAbfüllung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim first As Int16
         ' The finished-product table is created here when it is missing, before any combo or grid
         ' reads it.

@@ -325,4 +325,201 @@ Partial Public Class frmAbfüllung
 
 #End Region
 
+#Region "Einlesen, Speichern, Löschen, Listen"
+    Private Sub GetMe(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        mTA = clsDbIO.GetTableAdapter(Terms.mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
+        mTA.ReadOnly = False
+        If mTA.FillTable() Then BSMyAdress.DataSource = mTA.BindingSource
+    End Sub
+
+    Private Function Tabelle(ByVal Befehl As String, ByVal ParamArray Werte() As Object) As DataTable
+        Dim cmd As New OleDbCommand(Befehl, New OleDbConnection(mCnnStr))
+        For Each w In Werte : cmd.Parameters.AddWithValue("?", w) : Next
+        Dim ds As New DataSet
+        Call New OleDbDataAdapter(cmd).Fill(ds, "T")
+        Return ds.Tables("T")
+    End Function
+
+    Private Sub Buchen(ByVal Befehl As String, ByVal ParamArray Werte() As Object)
+        Dim c As New OleDbConnection(mCnnStr), cmd As New OleDbCommand(Befehl, c)
+        For Each w In Werte : cmd.Parameters.AddWithValue("?", w) : Next
+        c.Open()
+        cmd.ExecuteNonQuery()
+        c.Close()
+    End Sub
+
+    ' Artikel einer Gruppe (0 Behälter, 1 Sorten, 3 Fertigprodukte) in eine Combo; die Textfelder folgen der Auswahl
+    Private Sub Combo_Artikel(ByVal Gruppe As String, ByVal BS As BindingSource, ByVal Combo As ComboBox, ByVal ParamArray Felder() As Object)
+        BS.DataSource = Tabelle("select * from Artikel WHERE Artikelgruppe=? Order by Artikelnummer", Gruppe)
+        Combo.DataSource = BS
+        Combo.DisplayMember = "Artikelbezeichnung1"
+        Combo.ValueMember = "Artikelbezeichnung1"
+        For i = 0 To Felder.Length - 1 Step 2
+            Felder(i).DataBindings.Clear()
+            Felder(i).DataBindings.Add(New Binding("Text", BS, Felder(i + 1), True))
+        Next
+    End Sub
+
+    Private Sub Combo_Einlesen_Honigsorte()
+        Combo_Artikel("1", BindingSourceSorte, txtSorte, txtSorteID, "ID", txtArtikelNummerSorte, "Artikelnummer")
+    End Sub
+
+    Private Sub Combo_Einlesen_Artikel_Behaelter()
+        Combo_Artikel("0", BindingSourceArtikel, txtArtikelBehaelter, txtArtikelnummer2Behaelter, "Artikelnummer", txtVerkaufspreishilfe, "Verkaufspreis", txtMengenhilfe, "MengeJeEH")
+    End Sub
+
+    Private Sub Combo_Einlesen_Artikel_Fertigprodukt()
+        Combo_Artikel("3", BSArtikel_Fertigprodukt, txtArtikelFertigprodukt, txtArtikelNummerFertig, "Artikelnummer", txtVerkaufspreishilfe2, "Verkaufspreis", txtMengenhilfe2, "MengeJeEH")
+    End Sub
+
+    ' Die Chargen aus Schleuderung; Kg, Sorte und ID der gewählten Charge in die Hilfsfelder
+    Private Sub Combo_Einlesen_SchleuderCharge()
+        BindingSourceSchleuderCharge.DataSource = Tabelle("select * from Schleuderung Order by ID")
+        txtSchleudercharge.DataSource = BindingSourceSchleuderCharge
+        txtSchleudercharge.DisplayMember = "Charge"
+        For Each f In New Control() {txtSchleuderID, txtSchleuderKg, txtSchleudersorte}
+            f.DataBindings.Clear()
+        Next
+        txtSchleuderID.DataBindings.Add("Text", BindingSourceSchleuderCharge, "ID")
+        txtSchleuderKg.DataBindings.Add("Text", BindingSourceSchleuderCharge, "Kg")
+        txtSchleudersorte.DataBindings.Add("Text", BindingSourceSchleuderCharge, "Sorte")
+    End Sub
+
+    ' Menge (Stück) x Inhalt je Glas des Fertigprodukts (Gramm oder Kg) = Kg; Menge x Preis = Wert
+    Private Sub Abfüllung_rechnen(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMenge.TextChanged, txtMengenhilfe.TextChanged, txtMengenhilfe2.TextChanged
+        If Not NEU Or BSArtikel_Fertigprodukt.Current Is Nothing Then Exit Sub
+        Dim Inhalt As Single = Val(Replace(txtMengenhilfe2.Text, ",", "."))
+        If LCase(Mid(BSArtikel_Fertigprodukt.Current("Mengeneinheit").ToString, 1, 1)) = "g" Then Inhalt /= 1000
+        txtMengeKg.Text = Val(txtMenge.Text) * Inhalt
+        txtWert.Text = Val(txtMenge.Text) * Val(Replace(txtEinzelpreis.Text, ",", "."))
+        Etiketten_Nummern_Berechnen()
+    End Sub
+
+    Private Sub txtVerkaufspreishilfe2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVerkaufspreishilfe2.TextChanged
+        If Not NEU Then Exit Sub
+        txtEinzelpreis.Text = txtVerkaufspreishilfe2.Text
+        Abfüllung_rechnen(sender, e)
+    End Sub
+
+    ' Rest der Charge: Schleudermenge - alle Abfüllungen der Charge - diese Abfüllung
+    Private Sub Charge_Rest(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSchleuderKg.TextChanged, txtMengeKg.TextChanged
+        Dim Abgefuellt As Object = Tabelle("select SUM(Kg) from Abfuellnachweis WHERE SchleuderCharge=?", txtSchleudercharge.Text).Rows(0)(0)
+        Dim Rest As Single = Val(Replace(txtSchleuderKg.Text, ",", ".")) - Val(Abgefuellt.ToString) - If(NEU, Val(Replace(txtMengeKg.Text, ",", ".")), 0)
+        txtChargeTotal.Text = Rest
+        chkabgefüllt.Checked = Rest <= 0
+    End Sub
+
+    ' Die Sorte der Charge vorwählen
+    Private Sub txtSchleudersorte_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSchleudersorte.TextChanged
+        If NEU And BindingSourceSorte.Count > 0 Then BindingSourceSorte.Position = BindingSourceSorte.Find("Artikelbezeichnung1", txtSchleudersorte.Text)
+    End Sub
+
+    Private Sub txtSchleudercharge_Focus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSchleudercharge.GotFocus, txtSchleudercharge.LostFocus
+        If NEU Then txtLoosNr.Text = txtSchleudercharge.Text & " - " & txtJahr.Text
+    End Sub
+
+    ' Das Fertigprodukt bringt aus den Vorgaben Sorte und Behälter mit
+    Private Sub txtArtikelFertigprodukt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtArtikelFertigprodukt.TextChanged
+        If Not NEU Or BSArtikel_Fertigprodukt.Current Is Nothing Then Exit Sub
+        BSVorgabe.DataSource = Tabelle("select * from ArtikelVorgabenFertigprodukte WHERE ArtikelNrFertig=?", BSArtikel_Fertigprodukt.Current("Artikelnummer").ToString)
+        If BSVorgabe.Count = 0 Then Exit Sub
+        BindingSourceSorte.Position = BindingSourceSorte.Find("Artikelnummer", BSVorgabe.Current("ArtikelNrSorte"))
+        BindingSourceArtikel.Position = BindingSourceArtikel.Find("Artikelnummer", BSVorgabe.Current("ArtikelNrBehaelter"))
+    End Sub
+
+    Private Sub BindingSourceAbfüllung_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSourceAbfüllung.PositionChanged, DGVAbfüllung.CellClick, DGVAbfüllung.SelectionChanged
+        ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
+        If BindingSourceAbfüllung.Current Is Nothing Or NEU Then Exit Sub
+        Fertigartikel_holen()
+        Control_Delete_Button(True)
+    End Sub
+
+    Private Sub btnEtiketten_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEtiketten.Click
+        Etiketten_aufrufen()
+    End Sub
+
+    ' Neue Abfüllung: Nachweis, Lager (Honig und Behälter ab, Fertigprodukt zu) und Etiketten-Abgang; sonst nur die Angaben ändern
+    Private Sub Neue_Abfüllung_speichern()
+        Dim Menge As Integer = Val(txtMenge.Text)
+        Dim Kg As Single = Val(Replace(txtMengeKg.Text, ",", "."))
+        If Not NEU Then
+            If BindingSourceAbfüllung.Current Is Nothing Then Exit Sub
+            Buchen("UPDATE Abfuellnachweis SET Datum=?, LoosNr=?, Prozent=?, Name=?, Stunden=? WHERE ID=?", txtDatum.Text, txtLoosNr.Text, _
+                   Val(Replace(txtWassergehalt.Text, ",", ".")), txtAbfüller.Text, Val(Replace(txtStunden.Text, ",", ".")), BindingSourceAbfüllung.Current("ID"))
+        Else
+            If BindingSourceSchleuderCharge.Current Is Nothing Or BSArtikel_Fertigprodukt.Current Is Nothing Or BindingSourceArtikel.Current Is Nothing Or Menge <= 0 Then
+                MessageBox.Show(lblSchleudercharge.Text & ", " & lblArtikel.Text & ", " & lblArtikel2.Text & ", " & lblAnzahl.Text & " ?", GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+            Make_My_New_Id()
+            AbfuellID = MyNewID
+            Dim Jahr As Integer = CDate(txtDatum.Text).Year
+            Buchen("INSERT INTO Abfuellnachweis (ID,Datum,Jahr,SchleuderCharge,LoosNr,NrVon,NrBis,Sorte,Menge,Artikelnummer,ArtikelnummerSorte,Artikel,Kg,Prozent,Einzelpreis,Wert,Name,Stunden) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                   AbfuellID, txtDatum.Text, Jahr, txtSchleudercharge.Text, txtLoosNr.Text, Val(txtNrvon.Text), Val(txtNrbis.Text), txtSorte.Text, Menge, txtArtikelNummerFertig.Text, _
+                   txtArtikelNummerSorte.Text, txtArtikelBehaelter.Text, Kg, Val(Replace(txtWassergehalt.Text, ",", ".")), Val(Replace(txtEinzelpreis.Text, ",", ".")), _
+                   Val(Replace(txtWert.Text, ",", ".")), txtAbfüller.Text, Val(Replace(txtStunden.Text, ",", ".")))
+            Dim Buchtext As String = Mid(GetTerm("abfuellung") & " " & txtLoosNr.Text & " #" & AbfuellID, 1, 50)
+            Lager_buchen("1", txtArtikelNummerSorte.Text, txtSorte.Text, Buchtext, 0, Kg)
+            Lager_buchen("0", txtArtikelnummer2Behaelter.Text, txtArtikelBehaelter.Text, Buchtext, 0, Menge)
+            Lager_buchen("3", txtArtikelNummerFertig.Text, txtArtikelFertigprodukt.Text, Buchtext, Menge, 0)
+            Make_My_New_Id()
+            Buchen("INSERT INTO Etiketten (ID,Datum,Jahr,SorteID,Sorte,MengeZu,MengeAb,AbfuellID,NrVon,NrBis,LosNr,Charge,Name,Bemerkung) VALUES (?,?,?,?,?,0,?,?,?,?,?,?,?,?)", _
+                   MyNewID, txtDatum.Text, Jahr, Val(txtSorteID.Text), txtSorte.Text, Menge, AbfuellID, Val(txtNrvon.Text), Val(txtNrbis.Text), txtLoosNr.Text, txtSchleudercharge.Text, txtAbfüller.Text, GetTerm("abfuellung"))
+        End If
+        NEU = False
+        TabControl1_SelectedIndexChanged(Nothing, Nothing)
+        BindingSourceAbfüllung.Position = BindingSourceAbfüllung.Find("ID", AbfuellID)
+        Control_Neu_Button(True)
+        Control_Save_Button(True)
+        Text_Check(Me.Controls, NEU)
+    End Sub
+
+    Private Sub Lager_buchen(ByVal Gruppe As String, ByVal Nummer As String, ByVal Bezeichnung As String, ByVal Buchtext As String, ByVal Zugang As Single, ByVal Abgang As Single)
+        Make_My_New_Id()
+        Buchen("INSERT INTO Lager (ID,Artikelgruppe,Artikelnummer,Bezeichnung,Buchtext,Zugang,Abgang,Datum) VALUES (?,?,?,?,?,?,?,?)", MyNewID, Gruppe, Nummer, Bezeichnung, Buchtext, Zugang, Abgang, txtDatum.Text)
+    End Sub
+
+    ' Löscht die Abfüllung mit ihren Lager- und Etikettenbuchungen
+    Private Sub Abfüllung_löschen()
+        If BindingSourceAbfüllung.Current Is Nothing Then Exit Sub
+        Dim r As DataRowView = BindingSourceAbfüllung.Current
+        msg = GetTerm("datensatzloeschen") & vbLf & vbLf & r("Datum") & "  " & r("LoosNr") & vbLf & r("Menge") & " x " & r("Artikel") & "  " & r("Sorte")
+        If MessageBox.Show(msg, GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Buchen("DELETE FROM Abfuellnachweis WHERE ID=?", r("ID"))
+        Buchen("DELETE FROM Etiketten WHERE AbfuellID=?", r("ID"))
+        Buchen("DELETE FROM Lager WHERE Buchtext=?", Mid(GetTerm("abfuellung") & " " & r("LoosNr") & " #" & r("ID"), 1, 50))
+        TabControl1_SelectedIndexChanged(Nothing, Nothing)
+    End Sub
+
+    ' Liste 1: die Abfüllungen des Tabs; Liste 2: Summen je Sorte und Fertigprodukt. Ausgabe nach Excel (MyExcelPath)
+    Private Sub Drucken_Abfüllungen(ByVal Liste As Short)
+        Dim dt As DataTable
+        If Liste = 1 Then
+            dt = CType(BindingSourceAbfüllung.DataSource, BindingSource).DataSource
+            dt = dt.DefaultView.ToTable(False, "Datum", "SchleuderCharge", "LoosNr", "NrVon", "NrBis", "Sorte", "Menge", "Artikel", "Kg", "Prozent", "Wert", "Name", "Stunden")
+        Else
+            dt = Tabelle("select Sorte, Artikelnummer, SUM(Menge) AS Menge, SUM(Kg) AS Kg, SUM(Wert) AS Wert from Abfuellnachweis" & _
+                         If(Label1.Text = "Alle", "", " WHERE Jahr=" & Val(Label1.Text)) & " GROUP BY Sorte, Artikelnummer Order by Sorte")
+        End If
+        Dim datei As String = MyExcelPath & "Abfuellung" & Liste & ".xls"
+        My.Computer.FileSystem.CreateDirectory(MyExcelPath)
+        xlApp = CreateObject("Excel.Application")
+        xlBook = xlApp.Workbooks.Add()
+        xlSheet = xlBook.Worksheets(1)
+        xlSheet.Cells(1, 1) = GetTerm("abfuellung") & " " & Label1.Text & " - " & GetTerm("printlist") & "-" & Liste
+        For c = 0 To dt.Columns.Count - 1
+            xlSheet.Cells(2, c + 1) = dt.Columns(c).ColumnName
+            For z = 0 To dt.Rows.Count - 1
+                xlSheet.Cells(z + 3, c + 1) = dt.Rows(z)(c).ToString
+            Next
+        Next
+        xlSheet.SaveAs(datei)
+        xlSheet.Application.Visible = True
+    End Sub
+
+    Private Sub Hilfe_aufrufen()
+        HTMLHelp_ShowTopic("abfuellung.htm")
+    End Sub
+#End Region
+
 End Class

@@ -94,5 +94,5 @@ Partial Public Class frmAbfüllung
 
     Dim tabbi As Short
 
-    Dim myMenu As ContextMenuStrip
+    Dim myMenu As New ContextMenuStrip
 End Class

@@ -535,4 +535,241 @@ Partial Public Class frmArtikel
         Call Text_Check(Me.Controls, NEU)
     End Sub
 
+#Region "Speichern, Löschen, Lager"
+    ' Holt das Konto für die Kassenbuchung (Einnahmekonten wie in frmAuftrag)
+    Private Sub Combobox_Konten_laden()
+        la = New OleDbDataAdapter("Select * FROM Konten WHERE Belegart = 'E'", mCnnStr)
+        Dim daten As New DataSet
+        la.Fill(daten, "Konten")
+        BSKonten.DataSource = daten.Tables("Konten")
+        ComboBoxKonto.DataSource = BSKonten
+        ComboBoxKonto.DisplayMember = "Bezeichnung"
+        ComboBoxKonto.ValueMember = "Bezeichnung"
+        txtKonto.DataBindings.Clear()
+        txtKonto.DataBindings.Add("text", BSKonten, "Konto")
+        txtBelegart.DataBindings.Clear()
+        txtBelegart.DataBindings.Add("text", BSKonten, "Belegart")
+    End Sub
+
+    ' Lagerbestand = Summe Zugang - Summe Abgang der angezeigten Buchungen
+    Private Sub Summe_berechnen_Lagerbestand(ByVal Neu As Boolean)
+        Dim zu, ab As Single
+        For Each r As DataRowView In BindingSourceLager.List
+            zu += Val(r("Zugang").ToString)
+            ab += Val(r("Abgang").ToString)
+        Next
+        Lagermenge = zu - ab
+        lblSummeZu.Text = "+ " & zu
+        lblSummeAb.Text = "- " & ab
+        txtLagermenge.Text = Lagermenge
+    End Sub
+
+    ' Betrag aus einem Textfeld, auch mit Währungszeichen ("3,50 €"); leer = 0
+    Private Function Betrag(ByVal t As String) As Decimal
+        t = Trim(Replace(t, Währungssymbol, ""))
+        If t = "" Then Return 0
+        Return CDec(t)
+    End Function
+
+    Private Sub Artikel_speichern()
+        If Trim(txtArtikelnummer.Text) = "" Then
+            MessageBox.Show(Terms.GetTerm("artikelnummer") & " ?", Terms.GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Dim Nummer As String = Trim(txtArtikelnummer.Text)
+        If NEU Then
+            Make_My_New_Id()
+            SQL = "INSERT INTO Artikel (Artikelnummer,Artikelgruppe,Artikelbezeichnung1,Artikelbezeichnung2,Artikelbeschreibung,MengeJePreis,Preiseinheit,MengeJeEH,Mengeneinheit,Herstellkosten,Einkaufspreis,Verkaufspreis,Anlagedatum,fest,flüssig,ID) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+        Else
+            SQL = "UPDATE Artikel SET Artikelnummer=?,Artikelgruppe=?,Artikelbezeichnung1=?,Artikelbezeichnung2=?,Artikelbeschreibung=?,MengeJePreis=?,Preiseinheit=?,MengeJeEH=?,Mengeneinheit=?,Herstellkosten=?,Einkaufspreis=?,Verkaufspreis=?,Anlagedatum=?,fest=?,flüssig=? WHERE ID=?"
+        End If
+        Dim cmd As New OleDbCommand(SQL, conn)
+        With cmd.Parameters
+            .AddWithValue("?", Nummer)
+            .AddWithValue("?", CStr(TabControl1.SelectedIndex))
+            .AddWithValue("?", txtArtikelbezeichnung1.Text)
+            .AddWithValue("?", txtArtikelbezeichnung2.Text)
+            .AddWithValue("?", txtArtikelbeschreibung.Text)
+            .AddWithValue("?", Betrag(txtMengeJePreis.Text))
+            .AddWithValue("?", txtPreiseinheit.Text)
+            .AddWithValue("?", txtMengeJeEh.Text)
+            .AddWithValue("?", txtMengeneinheit.Text)
+            .AddWithValue("?", Betrag(txtHerstellkosten.Text))
+            .AddWithValue("?", Betrag(txtEinkaufspreis.Text))
+            .AddWithValue("?", Betrag(txtVerkaufspreis.Text))
+            .AddWithValue("?", txtDatum.Text)
+            .AddWithValue("?", chkfest.Checked)
+            .AddWithValue("?", chkfluessig.Checked)
+            .AddWithValue("?", If(NEU, MyNewID, BindingSourceArtikel.Current("ID")))
+        End With
+        conn.Open()
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        NEU = False
+        FillDGVArtikel("Artikel", "Artikelgruppe", MyString(CStr(TabControl1.SelectedIndex)), True)
+        BindingSourceArtikel.Position = BindingSourceArtikel.Find("Artikelnummer", Nummer)
+        Text_Check(Me.Controls, NEU)
+    End Sub
+
+    Private Sub Artikel_löschen()
+        If BindingSourceArtikel.Current Is Nothing Then Exit Sub
+        msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceArtikel.Current("Artikelnummer") & "  " & BindingSourceArtikel.Current("Artikelbezeichnung1")
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Dim cmd As New OleDbCommand("DELETE FROM Artikel WHERE ID=?", conn)
+        cmd.Parameters.AddWithValue("?", BindingSourceArtikel.Current("ID"))
+        conn.Open()
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        FillDGVArtikel("Artikel", "Artikelgruppe", MyString(CStr(TabControl1.SelectedIndex)), True)
+    End Sub
+
+    ' Bucht Zugang oder Abgang des aktuellen Artikels; mit Häkchen geht der Abgang zum Verkaufspreis in die Kasse
+    Private Sub Lagerbuchung_speichern()
+        If BindingSourceArtikel.Current Is Nothing Then Exit Sub
+        Dim zu As Single = Val(Replace(txtLagerMengeZugang.Text, ",", "."))
+        Dim ab As Single = Val(Replace(txtLagerMengeAbgang.Text, ",", "."))
+        If zu = 0 And ab = 0 Then Exit Sub
+        Make_My_New_Id()
+        Dim cmd As New OleDbCommand("INSERT INTO Lager (ID,Artikelgruppe,Artikelnummer,Bezeichnung,Buchtext,Zugang,Abgang,Datum) VALUES (?,?,?,?,?,?,?,?)", conn)
+        With cmd.Parameters
+            .AddWithValue("?", MyNewID)
+            .AddWithValue("?", CStr(TabControl1.SelectedIndex))
+            .AddWithValue("?", BindingSourceArtikel.Current("Artikelnummer"))
+            .AddWithValue("?", BindingSourceArtikel.Current("Artikelbezeichnung1"))
+            .AddWithValue("?", txtLagerText.Text)
+            .AddWithValue("?", zu)
+            .AddWithValue("?", ab)
+            .AddWithValue("?", txtLagerDatum.Text)
+        End With
+        conn.Open()
+        cmd.ExecuteNonQuery()
+        conn.Close()
+
+        If chkkassenbuchung.Visible And chkkassenbuchung.Checked And ab > 0 Then
+            Make_My_New_Id()
+            cmd = New OleDbCommand("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (?,?,?,?,?,?,?,?,0,0)", conn)
+            With cmd.Parameters
+                .AddWithValue("?", MyNewID)
+                .AddWithValue("?", CDate(txtLagerDatum.Text).Year)
+                .AddWithValue("?", txtLagerDatum.Text)
+                .AddWithValue("?", txtKonto.Text)
+                .AddWithValue("?", ComboBoxKonto.Text)
+                .AddWithValue("?", Mid(ab & " x " & BindingSourceArtikel.Current("Artikelbezeichnung1"), 1, 50))
+                .AddWithValue("?", BindingSourceArtikel.Current("Artikelnummer"))
+                .AddWithValue("?", ab * Val(BindingSourceArtikel.Current("Verkaufspreis").ToString))
+            End With
+            conn.Open()
+            cmd.ExecuteNonQuery()
+            conn.Close()
+        End If
+        FillDGVLager("Lager", "Artikelnummer", MyString(BindingSourceArtikel.Current("Artikelnummer")), True)
+        Summe_berechnen_Lagerbestand(False)
+    End Sub
+
+    Private Sub Lagerbuchung_löschen()
+        If BindingSourceLager.Current Is Nothing Or DGVLager.DataSource Is Nothing Then Exit Sub
+        msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceLager.Current("Buchtext") & vbLf & _
+            " + " & BindingSourceLager.Current("Zugang") & vbLf & " - " & BindingSourceLager.Current("Abgang") & vbLf & BindingSourceLager.Current("Datum")
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Dim cmd As New OleDbCommand("DELETE FROM Lager WHERE ID=?", conn)
+        cmd.Parameters.AddWithValue("?", BindingSourceLager.Current("ID"))
+        conn.Open()
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        FillDGVLager("Lager", "Artikelnummer", MyString(BindingSourceArtikel.Current("Artikelnummer")), True)
+        Summe_berechnen_Lagerbestand(False)
+    End Sub
+
+    ' Beim Wechsel des Artikels die Lagerbuchungen dieses Artikels zeigen
+    Private Sub BindingSourceArtikel_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSourceArtikel.PositionChanged, DGVArtikel.CellClick
+        ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
+        If BindingSourceArtikel.Current Is Nothing Or myDGVSettingsL Is Nothing Then Exit Sub
+        FillDGVLager("Lager", "Artikelnummer", MyString(BindingSourceArtikel.Current("Artikelnummer").ToString), True)
+        Summe_berechnen_Lagerbestand(False)
+        Waehrung_formatieren_fuer_die_Anzeige()
+    End Sub
+#End Region
+
+#Region "Drucken"
+    Private DruckZeile As Integer
+
+    Private Sub Drucken_Artikel()
+        DruckZeile = 0
+        PrintDocument1.DocumentName = Terms.GetMenuCaption("mnuartikel")
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    ' Artikelliste der aktuellen Gruppe: Nummer, Bezeichnung, Einheit, Verkaufspreis, Lagermenge
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim f As New Font("Arial", 10), fb As New Font("Arial", 12, FontStyle.Bold)
+        Dim x As Single = e.MarginBounds.Left, y As Single = e.MarginBounds.Top
+        Dim Spalten() As Single = {0, 100, 380, 480, 580}
+        e.Graphics.DrawString(Terms.GetMenuCaption("mnuartikel") & " - " & TabControl1.SelectedTab.Text & "   " & Date.Today, fb, Brushes.Black, x, y)
+        y += 30
+        Dim Kopf() As String = {lblArtikelnummer.Text, lblArtikelbezeichnung1.Text, lblMengeneinheit.Text, lblVerkaufspreis.Text, lblLagermenge.Text}
+        For i = 0 To 4 : e.Graphics.DrawString(Kopf(i), f, Brushes.Black, x + Spalten(i), y) : Next
+        y += 25
+        Dim Liste As IList = BindingSourceArtikel.List
+        Do While DruckZeile < Liste.Count And y < e.MarginBounds.Bottom
+            Dim r As DataRowView = Liste(DruckZeile)
+            Dim Zeile() As String = {r("Artikelnummer").ToString, r("Artikelbezeichnung1").ToString, r("Mengeneinheit").ToString, _
+                Format(Val(r("Verkaufspreis").ToString), "c"), Lagerbestand(r("Artikelnummer").ToString)}
+            For i = 0 To 4 : e.Graphics.DrawString(Zeile(i), f, Brushes.Black, x + Spalten(i), y) : Next
+            y += 20
+            DruckZeile += 1
+        Loop
+        e.HasMorePages = DruckZeile < Liste.Count
+        If Not e.HasMorePages Then DruckZeile = 0
+    End Sub
+
+    Private Function Lagerbestand(ByVal Nummer As String) As String
+        Dim cmd As New OleDbCommand("SELECT SUM(Zugang) - SUM(Abgang) AS Bestand FROM Lager WHERE Artikelnummer=?", conn)
+        cmd.Parameters.AddWithValue("?", Nummer)
+        Dim ds As New DataSet
+        Call New OleDbDataAdapter(cmd).Fill(ds, "Lager")
+        Lagerbestand = ds.Tables("Lager").Rows(0)("Bestand").ToString
+    End Function
+#End Region
+
+#Region "Ereignisse"
+    Private Sub Hilfe_aufrufen()
+        HTMLHelp_ShowTopic("artikel.htm")
+    End Sub
+
+    Private Sub frmArtikel_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then Hilfe_aufrufen()
+    End Sub
+
+    Private Sub frmArtikel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableArtikel.xml")
+        CloseMyConnect()
+    End Sub
+
+    ' fest und flüssig schließen sich aus
+    Private Sub chkfest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkfest.Click
+        If chkfest.Checked Then chkfluessig.Checked = False
+    End Sub
+
+    Private Sub chkfluessig_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkfluessig.Click
+        If chkfluessig.Checked Then chkfest.Checked = False
+    End Sub
+
+    ' Die Kontoangaben gibt es nur mit Kassenbuchung; die Wahl gilt auch für frmAuftrag
+    Private Sub chkkassenbuchung_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkkassenbuchung.CheckedChanged
+        boxKontoangaben.Visible = chkkassenbuchung.Checked And chkkassenbuchung.Visible
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", chkkassenbuchung.Checked)
+    End Sub
+
+    ' Ohne Konto keine Kassenbuchung
+    Private Sub txtKonto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKonto.TextChanged
+        chkkassenbuchung.Enabled = txtKonto.Text <> ""
+    End Sub
+
+    ' Zum Bearbeiten den Preis ohne Währungszeichen zeigen
+    Private Sub txtPreis_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEinkaufspreis.GotFocus, txtHerstellkosten.GotFocus, txtVerkaufspreis.GotFocus
+        sender.Text = Trim(Replace(sender.Text, Währungssymbol, ""))
+    End Sub
+#End Region
+
 End Class

@@ -15,7 +15,7 @@ Partial Public Class frmAuftrag
         Dim ZielID As Integer = BSAuftragsPosititionen.Current("ID")
 
         ' Val returns 0 for empty or non-numeric text, so any such ClickID counts as no selection.
-        If Val(CStr(ClickID)) = 0 Then
+        If Val(CStr(ZielID)) = 0 Then
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If

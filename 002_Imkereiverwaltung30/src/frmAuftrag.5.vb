@@ -150,6 +150,7 @@ Partial Public Class frmAuftrag
     Private Sub Aufträge_anzeigen_nach_Tab()
         Dim Aktiver_xTab As Int16
         Aktiver_xTab = TabControl1.SelectedIndex
+        Laedt = True
         If Aktiver_xTab = 0 Then
             FillDGV("Auftrag", "erledigt", "False", True)
         End If
@@ -162,6 +163,8 @@ Partial Public Class frmAuftrag
         Erledigt_Status_pruefen()
         DruckModus = Aktiver_xTab
         BSAuftrag.Position = BSAuftrag.Find("Auftragsnummer", MyAuftrag)
+        Laedt = False
+        Auftrag_gewechselt(Nothing, Nothing)
 
         If BSAuftragsPosititionen.Count > 0 Then
             TSSaveP.Enabled = True

@@ -1,3 +1,4 @@
+Imports Microsoft.Office.Interop
 Partial Public Class frmAuftrag
     Inherits System.Windows.Forms.Form
 
@@ -292,4 +293,266 @@ Partial Public Class frmAuftrag
         CloseMyConnect()
         Dispose()
     End Sub
+#Region "Auftrag wählen, Status, Logo"
+    ' Während die Auftragsliste neu geladen wird, nicht den Auftrag wechseln
+    Private Laedt As Boolean
+
+    Private Sub FillMe(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        mTA = clsDbIO.GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
+        mTA.ReadOnly = False
+        If mTA.FillTable() Then
+            BindingSourceMyAdress.DataSource = mTA.BindingSource
+        End If
+        ' Die MwSt-Sätze aus den eigenen Daten, sofern dort eingetragen
+        If BindingSourceMyAdress.Current Is Nothing Then Exit Sub
+        If Val(BindingSourceMyAdress.Current("MWSt").ToString) > 0 Then MwstSatzA = BindingSourceMyAdress.Current("MWSt")
+        If Val(BindingSourceMyAdress.Current("MWStReduziert").ToString) > 0 Then MwstSatzR = BindingSourceMyAdress.Current("MWStReduziert")
+        If Val(BindingSourceMyAdress.Current("MWST3").ToString) > 0 Then MwstSatzR3 = BindingSourceMyAdress.Current("MWST3")
+    End Sub
+
+    ' Der gewählte Auftrag: seine Nummer merken und seine Positionen zeigen
+    Private Sub Auftrag_gewechselt(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAuftrag.PositionChanged, DGVAuftrag.CellClick
+        ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
+        If Laedt Or BSAuftrag.Current Is Nothing Or myDGVSettingsPos Is Nothing Then Exit Sub
+        MyAuftrag = BSAuftrag.Current("Auftragsnummer").ToString
+        FillDGVAuftragsPosititionen("AuftragsPosition", "Auftragsnummer", MyString(MyAuftrag), True)
+        Erledigt_Status_pruefen()
+    End Sub
+
+    Private Sub BSAuftragsPosititionen_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAuftragsPosititionen.PositionChanged
+        If BSAuftragsPosititionen.Current Is Nothing Then Exit Sub
+        ClickAID = BSAuftragsPosititionen.Current("ID")
+    End Sub
+
+    Private Sub btnAdresseSuchen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdresseSuchen.Click
+        KommeVonVariable = 0
+        frmAdresseHolen.ShowDialog()
+    End Sub
+
+    Private Sub Check_Lagerbuchung()
+        chkLagerbuchung.Checked = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Auftrag\Lagerbuchung", "False"))
+    End Sub
+
+    Private Sub chkKontoBuchung_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKontoBuchung.Click
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", chkKontoBuchung.Checked)
+        Check_Kontobuchung()
+    End Sub
+
+    ' Ohne Konto keine Kassenbuchung
+    Private Sub txtKonto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKonto.TextChanged
+        chkKontoBuchung.Enabled = txtKonto.Text <> ""
+    End Sub
+
+    ' Erledigt setzt den Status; mit den Buchungsoptionen gehen die Positionen aus dem Lager und die Endsumme in die Kasse
+    Private Sub Updaten_Auftragsstatus(ByVal Status As String)
+        If BSAuftrag.Current Is Nothing Then Exit Sub
+        Dim AuftragsID As Integer = BSAuftrag.Current("ID")
+        If Not chkerledigt.Checked Then Status = "U"
+        Dim cmd As New OleDb.OleDbCommand("UPDATE Auftrag SET Status=?, erledigt=? WHERE ID=?", conn)
+        cmd.Parameters.AddWithValue("?", Status)
+        cmd.Parameters.AddWithValue("?", chkerledigt.Checked)
+        cmd.Parameters.AddWithValue("?", AuftragsID)
+        conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
+        If Not chkerledigt.Checked Then Exit Sub
+
+        If chkLagerbuchung.Checked Then
+            For Each r As DataRowView In BSAuftragsPosititionen.List
+                ' Artikelnummer der Position ist "Artikelgruppe|Artikelnummer"
+                Dim Teile() As String = Split(r("Artikelnummer").ToString & "|", "|")
+                Make_My_New_Id()
+                cmd = New OleDb.OleDbCommand("INSERT INTO Lager (ID,Artikelgruppe,Artikelnummer,Bezeichnung,Buchtext,Zugang,Abgang,Datum) VALUES (?,?,?,?,?,0,?,?)", conn)
+                For Each Wert In New Object() {MyNewID, Teile(0), Teile(1), r("Bezeichnung"), Terms.GetTerm("auftrag") & " " & MyAuftrag, r("Menge"), CStr(Date.Today)}
+                    cmd.Parameters.AddWithValue("?", Wert)
+                Next
+                conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
+            Next
+        End If
+        If chkKontoBuchung.Checked And txtKonto.Text <> "" Then
+            Make_My_New_Id()
+            cmd = New OleDb.OleDbCommand("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (?,?,?,?,?,?,?,?,0,?)", conn)
+            For Each Wert In New Object() {MyNewID, Date.Today.Year, CStr(Date.Today), txtKonto.Text, ComboBoxKonto.Text, _
+                    Mid(Terms.GetTerm("auftrag") & " " & MyAuftrag & " " & BSAuftrag.Current("Name"), 1, 50), MyAuftrag, BSAuftrag.Current("Endsumme"), BSAuftrag.Current("MWSt")}
+                cmd.Parameters.AddWithValue("?", Wert)
+            Next
+            conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
+        End If
+    End Sub
+
+    Private Sub Bild_Einfügen()
+        Dim OFD As New OpenFileDialog
+        OFD.Filter = "Bilder (*.jpg,*.jpeg,*.gif,*.bmp,*.png)|*.jpg;*.jpeg;*.gif;*.bmp;*.png"
+        OFD.RestoreDirectory = True
+        If OFD.ShowDialog <> DialogResult.OK Then Exit Sub
+        txtBildpfad.Text = OFD.FileName
+        PictureBox1.Image = Image.FromFile(OFD.FileName)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Auftrag\LogoPath", OFD.FileName)
+    End Sub
+
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseDown
+        Bild_Einfügen()
+    End Sub
+#End Region
+
+#Region "Drucken Auftrag und Liste"
+    ' Druckt den aktuellen Auftrag als Auftragsbestätigung, Lieferschein oder Rechnung und hakt ihn als gedruckt ab
+    Private Sub Drucken_Auftrag(ByVal Status As String)
+        If BSAuftrag.Current Is Nothing Then Exit Sub
+        mZeilenzähler = 0 : mPageCounter = 0
+        mTitle = Me.Text
+        PrintPreviewDialog1.Document = PrintDocument
+        PrintPreviewDialog1.ShowDialog()
+        Dim Spalte As String = If(Status = "Lieferschein", "LS", If(Status = "Rechnung", "Rg", "AB"))
+        Dim cmd As New OleDb.OleDbCommand("UPDATE Auftrag SET " & Spalte & "=?, DatumDruck=? WHERE ID=?", conn)
+        cmd.Parameters.AddWithValue("?", True)
+        cmd.Parameters.AddWithValue("?", CStr(Date.Today))
+        cmd.Parameters.AddWithValue("?", BSAuftrag.Current("ID"))
+        conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
+        Aufträge_anzeigen_nach_Tab()
+    End Sub
+
+    Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
+        Dim g As Graphics = e.Graphics
+        Dim f As New Font("Arial", 10), fk As New Font("Arial", 8), fb As New Font("Arial", 14, FontStyle.Bold)
+        Dim links As Single = e.MarginBounds.Left, rechts As Single = e.MarginBounds.Right, y As Single = e.MarginBounds.Top
+        Dim A As Object = BSAuftrag.Current, M As Object = BindingSourceMyAdress.Current, T As Object = BindingSourceTexte.Current
+        Dim Preise As Boolean = AuftragsStatus <> "Lieferschein"
+        mPageCounter += 1
+        sf.Alignment = StringAlignment.Far
+
+        If PrintKopfZeile And M IsNot Nothing Then
+            g.DrawString(Trim(M("Vorname") & " " & M("Name1")) & " - " & M("Strasse") & " - " & M("Plz") & " " & M("Ort"), fk, Brushes.Black, links, y)
+        End If
+        If PictureBox1.Image IsNot Nothing Then g.DrawImage(PictureBox1.Image, rechts - 150, y, 150, 75)
+        y += 60
+        For Each Zeile In New String() {Trim(A("Vorname") & " " & A("Name")), If(PrintName2, A("Name2").ToString, ""), If(PrintZusatz, A("Zusatz").ToString, ""), _
+                A("Strasse").ToString, Trim(A("Plz") & " " & A("Ort")), A("Land").ToString}
+            If Zeile <> "" Then g.DrawString(Zeile, f, Brushes.Black, links, y) : y += 17
+        Next
+        y += 30
+        g.DrawString(PrintHead & " " & A("Auftragsnummer"), fb, Brushes.Black, links, y)
+        g.DrawString(lblDatum.Text & ": " & A("Datum"), f, Brushes.Black, rechts, y, sf)
+        y += 30
+        For Each Zeile In New String() {If(PrintKunu, lblKundenNr.Text & ": " & A("KundenNr").ToString, ""), If(PrintLinu, lblLieferantnr.Text & ": " & A("LieferantNr").ToString, ""), _
+                If(PrintBestnu, lblBestellNr.Text & ": " & A("BestellNr").ToString, ""), If(PrintLiefdat, lblDatumLieferung.Text & ": " & A("DatumLieferung").ToString, ""), _
+                If(PrintTextTop And T IsNot Nothing, T("TextTop").ToString, "")}
+            If Zeile <> "" Then g.DrawString(Zeile, f, Brushes.Black, links, y) : y += 17
+        Next
+        y += 15
+        ' Positionen: Pos, Menge, Artikel, Einzelpreis, Gesamtpreis
+        g.DrawString(lblPos.Text, f, Brushes.Black, links, y)
+        g.DrawString(lblPosMenge.Text, f, Brushes.Black, links + 40, y)
+        g.DrawString(lblPosArtikel.Text, f, Brushes.Black, links + 100, y)
+        If Preise Then g.DrawString(lblPosEinzelpreis.Text, f, Brushes.Black, rechts - 100, y, sf) : g.DrawString(lblPosGesamtpreis.Text, f, Brushes.Black, rechts, y, sf)
+        y += 18
+        g.DrawLine(Pens.Black, links, y, rechts, y)
+        y += 4
+        Dim Liste As IList = BSAuftragsPosititionen.List
+        Do While mZeilenzähler < Liste.Count And y < e.MarginBounds.Bottom - 150
+            Dim P As DataRowView = Liste(mZeilenzähler)
+            g.DrawString(P("Posi").ToString, f, Brushes.Black, links, y)
+            g.DrawString(P("Menge").ToString, f, Brushes.Black, links + 40, y)
+            g.DrawString(P("Bezeichnung").ToString, f, Brushes.Black, links + 100, y)
+            If Preise Then g.DrawString(Format(P("Einzelpreis"), "c"), f, Brushes.Black, rechts - 100, y, sf) : g.DrawString(Format(P("Gesamtpreis"), "c"), f, Brushes.Black, rechts, y, sf)
+            y += 17
+            mZeilenzähler += 1
+        Loop
+        e.HasMorePages = mZeilenzähler < Liste.Count
+        If Not e.HasMorePages Then
+            g.DrawLine(Pens.Black, links, y, rechts, y)
+            y += 6
+            If Preise Then
+                For Each Zeile In New String() {lblSumme.Text & ": " & Format(A("Summe"), "c"), lblMWST.Text & ": " & Format(A("MWSt"), "c"), lblEndsumme.Text & ": " & Format(A("Endsumme"), "c")}
+                    g.DrawString(Zeile, f, Brushes.Black, rechts, y, sf) : y += 17
+                Next
+            End If
+            y += 15
+            If T IsNot Nothing Then
+                For Each Zeile In New String() {If(PrintTextMWST, T("TextMWSt").ToString, ""), If(PrintTextKleinunternehmer, chkKleinunternehmer.Text, ""), _
+                        If(PrintTextLieferung, T("TextLieferung").ToString, ""), If(PrintTextRabatt, T("TextRabatt").ToString, ""), If(PrintTextSkonto, T("TextSkonto").ToString, ""), _
+                        If(PrintTextWerbung, T("TextWerbung").ToString, ""), If(PrintTextBottom, T("TextBottom").ToString, "")}
+                    If Zeile <> "" Then g.DrawString(Zeile, f, Brushes.Black, New RectangleF(links, y, rechts - links, 40)) : y += 20
+                Next
+            End If
+            mZeilenzähler = 0
+        End If
+        If PrintFussZeile And M IsNot Nothing Then
+            g.DrawString(M("Bank") & "  IBAN " & M("IBAN") & "  BIC " & M("Bic") & "  " & M("UID") & "   - " & mPageCounter & " -", fk, Brushes.Black, links, e.MarginBounds.Bottom)
+        End If
+        If Not e.HasMorePages Then mPageCounter = 0
+    End Sub
+
+    ' Liste der Aufträge des Tabs: 0 unerledigt, 1 erledigt, 2 alle
+    Private Sub Drucken_AuftragsListen(ByVal Modus As Short)
+        mZeilenzähler = 0
+        DruckModus = Modus
+        PrintPreviewDialog2.Document = PrintDocumentOrders
+        PrintPreviewDialog2.ShowDialog()
+    End Sub
+
+    Private Sub PrintDocumentOrders_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentOrders.PrintPage
+        Dim g As Graphics = e.Graphics, f As New Font("Arial", 10), fb As New Font("Arial", 12, FontStyle.Bold)
+        Dim links As Single = e.MarginBounds.Left, rechts As Single = e.MarginBounds.Right, y As Single = e.MarginBounds.Top
+        Dim Spalten() As Single = {0, 80, 170, 400}
+        sf.Alignment = StringAlignment.Far
+        g.DrawString(Terms.GetMenuCaption("mnuAufträge") & " - " & TabControl1.TabPages(DruckModus).Text & "   " & Date.Today, fb, Brushes.Black, links, y)
+        y += 30
+        Dim Kopf() As String = {Terms.GetTerm("auftrag"), lblDatum.Text, lblName1.Text, lblOrt.Text}
+        For i = 0 To 3 : g.DrawString(Kopf(i), f, Brushes.Black, links + Spalten(i), y) : Next
+        g.DrawString(lblEndsumme.Text, f, Brushes.Black, rechts, y, sf)
+        y += 20
+        Dim Liste As IList = BSAuftrag.List
+        Do While mZeilenzähler < Liste.Count And y < e.MarginBounds.Bottom - 20
+            Dim A As DataRowView = Liste(mZeilenzähler)
+            Dim Zeile() As String = {A("Auftragsnummer").ToString, A("Datum").ToString, Trim(A("Vorname") & " " & A("Name")), A("Ort").ToString}
+            For i = 0 To 3 : g.DrawString(Zeile(i), f, Brushes.Black, links + Spalten(i), y) : Next
+            g.DrawString(Format(A("Endsumme"), "c"), f, Brushes.Black, rechts, y, sf)
+            y += 17
+            mZeilenzähler += 1
+        Loop
+        e.HasMorePages = mZeilenzähler < Liste.Count
+        If e.HasMorePages Then Exit Sub
+        Dim Gesamt As Single = 0
+        For Each A As DataRowView In Liste : Gesamt += Val(A("Endsumme").ToString) : Next
+        g.DrawLine(Pens.Black, links, y, rechts, y)
+        g.DrawString(Liste.Count & "   " & Format(Gesamt, "c"), f, Brushes.Black, rechts, y + 4, sf)
+        mZeilenzähler = 0
+    End Sub
+
+    ' Der Auftrag als Word-Dokument aus der gewählten Vorlage (Textmarken), gespeichert im Ausgabeordner
+    Private Sub Worddoc_fuellen(ByVal Titel As String)
+        If BSAuftrag.Current Is Nothing Then Exit Sub
+        Dim A As Object = BSAuftrag.Current, M As Object = BindingSourceMyAdress.Current
+        Dim Vorlage As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", "")
+        Dim WordApp As Word.Application = CreateObject("Word.Application")
+        Dim Doc As Word.Document = If(Vorlage > "", WordApp.Documents.Add(Vorlage), WordApp.Documents.Add())
+        Dim Marken As New Dictionary(Of String, String) From {
+            {"Absender", If(M Is Nothing, "", Trim(M("Vorname") & " " & M("Name1")) & ", " & M("Strasse") & ", " & M("Plz") & " " & M("Ort"))},
+            {"Name", Trim(A("Vorname") & " " & A("Name"))}, {"Name2", A("Name2").ToString}, {"Zusatz", A("Zusatz").ToString},
+            {"Strasse", A("Strasse").ToString}, {"PlzOrt", Trim(A("Plz") & " " & A("Ort"))}, {"Land", A("Land").ToString},
+            {"Titel", Titel}, {"Auftragsnummer", A("Auftragsnummer").ToString}, {"Datum", A("Datum").ToString},
+            {"KundenNr", A("KundenNr").ToString}, {"BestellNr", A("BestellNr").ToString}, {"Positionen", ""},
+            {"Summe", Format(A("Summe"), "c")}, {"MWSt", Format(A("MWSt"), "c")}, {"Endsumme", Format(A("Endsumme"), "c")}}
+        For Each Marke In Marken
+            If Doc.Bookmarks.Exists(Marke.Key) Then Doc.Bookmarks(Marke.Key).Range.Text = Marke.Value
+        Next
+        If Doc.Bookmarks.Exists("Positionen") Then
+            Dim Liste As IList = BSAuftragsPosititionen.List
+            Dim Tabelle As Word.Table = Doc.Tables.Add(Doc.Bookmarks("Positionen").Range, Liste.Count + 1, 5)
+            Dim Kopf() As String = {lblPos.Text, lblPosMenge.Text, lblPosArtikel.Text, lblPosEinzelpreis.Text, lblPosGesamtpreis.Text}
+            For c = 1 To 5 : Tabelle.Cell(1, c).Range.Text = Kopf(c - 1) : Next
+            For r = 1 To Liste.Count
+                Dim P As DataRowView = Liste(r - 1)
+                Dim Zeile() As String = {P("Posi").ToString, P("Menge").ToString, P("Bezeichnung").ToString, Format(P("Einzelpreis"), "c"), Format(P("Gesamtpreis"), "c")}
+                For c = 1 To 5 : Tabelle.Cell(r + 1, c).Range.Text = Zeile(c - 1) : Next
+            Next
+        End If
+        My.Computer.FileSystem.CreateDirectory(MyExcelPath)
+        Dim Datei As String = MyExcelPath & Titel & " " & A("Auftragsnummer") & ".docx"
+        Doc.SaveAs(Datei)
+        Doc.Close()
+        WordApp.Quit()
+        MessageBox.Show(Datei, Titel, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+#End Region
+
 End Class
