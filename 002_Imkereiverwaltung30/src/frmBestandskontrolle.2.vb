@@ -139,7 +139,7 @@ Partial Public Class frmBestandskontrolle
         TSAbSave.Enabled = False
     End Sub
 
-    Private Sub TSZuCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSZuCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSZuCancel.Click
         Try
             msgTopp = Terms.GetMessage("msgpositioncancel")
             msg = Terms.GetMessage("msgposistionwaehlen")
@@ -160,7 +160,7 @@ Partial Public Class frmBestandskontrolle
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub TSAbCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSAbCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSAbCancel.Click
         Try
             msgTopp = Terms.GetMessage("msgpositioncancel")
             msg = Terms.GetMessage("msgposistionwaehlen")
@@ -182,7 +182,7 @@ Partial Public Class frmBestandskontrolle
         End Try
     End Sub
 
-    Private Sub TSZuNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSZuNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSZuNeu.Click
         NEUBewegungZu = True
         txtAnzahl_Zugang.Text = ""
         txtAnzahl_Zugang.BackColor = Color.Azure
@@ -198,7 +198,7 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Zugang.ForeColor = Color.Black
         TSZuSave.Enabled = True
     End Sub
-    Private Sub TSZuSave_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSZuSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSZuSave.Click
         Speichern_Stand_Bewegung_Zugang()
         txtAnzahl_Zugang.BackColor = Color.LightGoldenrodYellow
         txtAnzahl_Zugang.ForeColor = Color.Black
@@ -210,7 +210,7 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Zugang.ForeColor = Color.Black
     End Sub
 
-    Private Sub TSAbNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSAbNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSAbNeu.Click
         NEUBewegungAb = True
         txtAnzahl_Abgang.Text = ""
         txtAnzahl_Abgang.BackColor = Color.Azure
@@ -229,7 +229,7 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Abgang.ForeColor = Color.Black
         TSAbSave.Enabled = True
     End Sub
-    Private Sub TSAbSave_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSAbSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSAbSave.Click
         Speichern_Stand_Bewegung_Abgang()
         txtAnzahl_Abgang.BackColor = Color.LightGoldenrodYellow
         txtAnzahl_Abgang.ForeColor = Color.Black
@@ -243,27 +243,27 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Abgang.ForeColor = Color.Black
     End Sub
 
-    Private Sub TSZuUp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSZuUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSZuUp.Click, TSAbUp.Click
         'Bewegung updaten
 
         Get_Jahreswerte_Bewegung(TabControl1.SelectedTab.Text, StandID)
         frmBestandskontrolleBewegungen.DGVStandBewegung.DataSource = BSJahrBewegung
         With frmBestandskontrolleBewegungen.DGVStandBewegung
             .Columns("ID").Visible = False
-            .Columns("STANDID").Visible = False
+            .Columns("StandID").Visible = False
             .Columns("Jahr").Width = 60
             .Columns("Datum").Width = 85
             .Columns("Anzahl").Width = 25
             .Columns("Zugang").Width = 200
             .Columns("Herkunft").Width = 200
             .Columns("Ziel").Width = 200
-            .Columns("Zielstand").Width = 200
+            .Columns("ZielStand").Width = 200
             .Columns("Beutentyp").Width = 100
             .Columns("Ursache").Visible = False
         End With
         frmBestandskontrolleBewegungen.ShowDialog()
     End Sub
-    Private Sub DGVBewegungZu_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVBewegungZu_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBewegungZu.CellClick
         NEUBewegungZu = False
         TSZuSave.Enabled = True
         TSZuCancel.Enabled = True
@@ -278,7 +278,7 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Zugang.DataBindings.Clear()
         txtGrund_Zugang.DataBindings.Add(New Binding("Text", BSJahrBewegungZu, "Grund", True))
     End Sub
-    Private Sub DGVBewegungAb_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVBewegungAb_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBewegungAb.CellClick
         NEUBewegungAb = False
         TSAbSave.Enabled = True
         TSAbCancel.Enabled = True
@@ -296,12 +296,12 @@ Partial Public Class frmBestandskontrolle
         txtGrund_Abgang.DataBindings.Add(New Binding("Text", BSJahrBewegungAb, "Grund", True))
     End Sub
 
-    Private Sub DGVBewegungZu_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVBewegungZu_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBewegungZu.CellDoubleClick
         frmBestandskontrolleBewegungen.DGVStandBewegung.DataSource = BSJahrBewegungZu
         With frmBestandskontrolleBewegungen.DGVStandBewegung
             .Columns("ID").Visible = False
-            .Columns("STANDID").Visible = False
-            .Columns("jahr").Width = 60
+            .Columns("StandID").Visible = False
+            .Columns("Jahr").Width = 60
             .Columns("Datum").Width = 85
             .Columns("Anzahl").Width = 25
             .Columns("Zugang").Width = 200
@@ -311,16 +311,16 @@ Partial Public Class frmBestandskontrolle
         End With
         frmBestandskontrolleBewegungen.ShowDialog()
     End Sub
-    Private Sub DGVBewegung_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVBewegung_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBewegungAb.CellDoubleClick
         frmBestandskontrolleBewegungen.DGVStandBewegung.DataSource = BSJahrBewegungAb
         With frmBestandskontrolleBewegungen.DGVStandBewegung
             .Columns("ID").Visible = False
-            .Columns("STANDID").Visible = False
-            .Columns("jahr").Width = 60
+            .Columns("StandID").Visible = False
+            .Columns("Jahr").Width = 60
             .Columns("Datum").Width = 85
             .Columns("Anzahl").Width = 25
-            .Columns("ziel").Width = 200
-            .Columns("Zielstand").Width = 200
+            .Columns("Ziel").Width = 200
+            .Columns("ZielStand").Width = 200
             .Columns("Beutentyp").Width = 100
             .Columns("Ursache").Visible = False
         End With
@@ -340,28 +340,28 @@ Partial Public Class frmBestandskontrolle
     End Sub
 #Region "Radio Buttons"
 
-    Private Sub radioNeu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioNeu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioNeu.CheckedChanged
         txtHerkunft_Zugang.Text = radioNeu.Text
     End Sub
-    Private Sub radioKauf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioKauf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioKauf.CheckedChanged
         txtHerkunft_Zugang.Text = radioKauf.Text
     End Sub
-    Private Sub radioSchwarm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioSchwarm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioSchwarm.CheckedChanged
         txtHerkunft_Zugang.Text = radioSchwarm.Text
     End Sub
-    Private Sub radioVerkauf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioVerkauf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioVerkauf.CheckedChanged
         txtGrund_Abgang.Text = radioVerkauf.Text
     End Sub
-    Private Sub radioVerlust_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioVerlust_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioVerlust.CheckedChanged
         txtGrund_Abgang.Text = radioVerlust.Text
     End Sub
-    Private Sub radioKrankheit_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioKrankheit_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioKrankheit.CheckedChanged
         txtGrund_Abgang.Text = radioKrankheit.Text
     End Sub
-    Private Sub radioWanderung_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioWanderung_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioWanderung.CheckedChanged
         txtGrund_Abgang.Text = radioWanderung.Text
     End Sub
-    Private Sub radioStandwechsel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub radioStandwechsel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioStandwechsel.CheckedChanged
         txtGrund_Abgang.Text = radioStandwechsel.Text
     End Sub
 #End Region

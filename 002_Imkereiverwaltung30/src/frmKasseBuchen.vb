@@ -167,6 +167,7 @@ Public Class frmkasseBuchen
 
             Case "TSKonten"
                 frmKasseKonten.ShowDialog()
+                Get_Konten("Konten", "", "", Nothing)
 
             Case "TSHelp"
                 Hilfe_aufrufen()
@@ -677,7 +678,8 @@ Public Class frmkasseBuchen
     ''' </summary>
     Private Sub txtEinnahmebetrag_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtEinnahmebetrag.TextChanged
         Try
-            If txtEinnahmebetrag.Text > "" Then
+            ' The "0" that saving and edit mode write into the other amount field leaves the VAT as it is.
+            If txtEinnahmebetrag.Text > "" And txtEinnahmebetrag.Text <> "0" Then
                 MWSTwert = MehrwertSt(txtEinnahmebetrag.Text, MwstSatzA)
                 txtMWSt.Text = CType(MWSTwert, Decimal).ToString("c")
             End If
@@ -690,7 +692,8 @@ Public Class frmkasseBuchen
 
     Private Sub txtAusgabebetrag_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtAusgabebetrag.TextChanged
         Try
-            If txtAusgabebetrag.Text > "" Then
+            ' The "0" that saving and edit mode write into the other amount field leaves the VAT as it is.
+            If txtAusgabebetrag.Text > "" And txtAusgabebetrag.Text <> "0" Then
                 MWSTwert = MehrwertSt(txtAusgabebetrag.Text, MwstSatzA)
                 txtMWSt.Text = CType(MWSTwert, Decimal).ToString("c")
             End If

@@ -57,7 +57,7 @@ Public Class frmKasseKonten
     ''' </summary>
     Private Sub TSNeu_Click(sender As Object, e As EventArgs) _
         Handles TSExit.Click, TSHelp.Click, TSPrint.Click, TSCancel.Click, TSSave.Click, _
-        TSChange.Click, TSNeu.Click
+        TSChange.Click, TSNeu.Click, btnSave.Click
 
         Select Case sender.name
 
@@ -65,7 +65,7 @@ Public Class frmKasseKonten
                 Call Neue_Eingabe()
             Case "TSChange"
                 Call Position_ändern()
-            Case "TSSave"
+            Case "TSSave", "btnSave"
                 Call Speichern_Kontenposition()
             Case "TSCancel"
                 Call Position_löschen()
@@ -257,7 +257,7 @@ Public Class frmKasseKonten
                     "('" & MyNewID & "', '" & Hochkomma(txtKonto.Text) & "', '" & Hochkomma(txtBezeichnung.Text) & "', '" & Hochkomma(txtArt.Text) & "')"
 
                 Call execNQuery(SQL)
-                ' Only reformats the grid columns; rows are not reread from the database here.
+                GetKonten("Konten", "", "", False)
                 Call Daten_Anzeigen()
                 Control_Change_Button(False)
 
@@ -311,6 +311,7 @@ Public Class frmKasseKonten
 
         Call execNQuery(SQL)
 
+        GetKonten("Konten", "", "", False)
         Call Daten_Anzeigen()
         Control_Change_Button(False)
         NEU = False
