@@ -466,6 +466,8 @@ Partial Public Class frmAppPro
         Dim myWebRequest1 As New WebRequest_BeginGetResponse()
 
         ' Start the Asynchronous 'BeginGetResponse' method of the 'WebRequest' object.
+        ' Reset before each request, or only the first request waits.
+        allDone.Reset()
         Dim result As IAsyncResult = DirectCast(request.BeginGetResponse(AddressOf RespCallback, myRequestState), IAsyncResult)
 
         'setup a timeout so it doesn't wait forever
@@ -538,7 +540,7 @@ Partial Public Class frmAppPro
                     & Artikelnummer + "', '" _
                     & Bezeichnung + "', '" _
                     & Year + "', '" _
-                    & Menge & "', '" _
+                    & Kg & "', '" _
                     & "0" + "', '" _
                     & "App" + "', '" _
                     & "0" + "')"

@@ -229,9 +229,75 @@ Partial Public Class frmAppPro
         Dim myRequestState As New RequestState()
         myRequestState.request = request
         Dim requestor As New WebRequest_BeginGetResponse()
+        ' Reset before each request, or only the first request waits.
+        allDone.Reset()
         Dim asyncResult As IAsyncResult = CType(request.BeginGetResponse(New AsyncCallback(AddressOf RespCallback), myRequestState), IAsyncResult)
         Threading.ThreadPool.RegisterWaitForSingleObject(asyncResult.AsyncWaitHandle, New Threading.WaitOrTimerCallback(AddressOf TimeoutCallback), request, 5000, True)
         allDone.WaitOne()
+    End Sub
+
+    ''' <summary>
+    ''' Marks each hive from the app that has no local colony card as new (Status = "Neu") and counts
+    ''' them; TSNeu then offers to create them, TSCancel to delete the hives in the app.
+    ''' </summary>
+    Private Sub Zeilenstatus_erfassen()
+        MengeNeueVolker = 0
+        msgNeueVoelker = ""
+        For i As Integer = 0 To BSVolk.Count - 1
+            BSVolk.Position = i
+            Stock_laden_fuer_VolkID(BSVolk.Current("volkid"))
+            HiveStatus = BSVolk.Current("Status")
+            If BSVOLKID.Count = 0 Then
+                HiveStatus = GetTerm("Neu")
+                MengeNeueVolker += 1
+                msgNeueVoelker &= BSVolk.Current("Stand") & " - " & BSVolk.Current("Beutenkennung") & vbLf
+            End If
+            BSVolk.Current("Status") = HiveStatus
+        Next
+        MengeLoschVoelker = BSVolk.Count
+        msgLoeschVoelker = GetTerm("tippCancel") & " App: " & MengeLoschVoelker & " " & GetTerm("bienenvölker") & vbLf & GetMessage("msgbestaetigen")
+        TSNeu.Visible = MengeNeueVolker > 0
+        TSCancel.Visible = MengeLoschVoelker > 0
+        STTS1.Text = MengeLoschVoelker & " " & GetTerm("bienenvölker") & ", " & MengeNeueVolker & " " & GetTerm("Neu")
+    End Sub
+
+    ''' <summary>
+    ''' Creates a colony card for each hive marked new and gives the row the new VolkID, so that btnSave
+    ''' takes its data over into that card.
+    ''' </summary>
+    Private Sub Voelker_Neu_anlegen()
+        If MengeNeueVolker = 0 Then Exit Sub
+        msg = GetTerm("bienenvolk") & " " & GetTerm("Neu") & ":" & vbLf & msgNeueVoelker & vbLf & GetMessage("msgbestaetigen")
+        If MessageBox.Show(msg, GetTerm("achtung"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        For i As Integer = 0 To BSVolk.Count - 1
+            BSVolk.Position = i
+            If BSVolk.Current("Status") = GetTerm("Neu") Then
+                Neues_Volk_Anlegen(CInt(Val(BSVolk.Current("standid"))), BSVolk.Current("Stand"), BSVolk.Current("Rasse"), CShort(Val(BSVolk.Current("Beutentyp"))), BSVolk.Current("Beutenkennung"), False, "App")
+                BSVolk.Current("volkid") = VolkIDMerk
+            End If
+        Next
+        Zeilenstatus_erfassen()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes all hives of this key in the app after confirmation and reloads the list.
+    ''' </summary>
+    Private Sub Voelker_loeschen()
+        If MessageBox.Show(msgLoeschVoelker, GetTerm("achtung"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Delete_All_Hives_at_MySQL()
+        Voelkerdaten_einlesen()
+    End Sub
+
+    ''' <summary>
+    ''' Takes the chosen data (varroa, feed, honey) of every hive with a colony card over into the card.
+    ''' The position is set each time, as the worker moves on only when it finds the apiary.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        For i As Integer = 0 To BSVolk.Count - 1
+            BSVolk.Position = i
+            If BSVolk.Current("Status") <> GetTerm("Neu") Then Updaten_Stockkarte_in_der_Imkereiverwaltung(BSVolk.Current("volkid"))
+        Next
+        GroupVoelkerAbfrage.Visible = False
     End Sub
 
 End Class

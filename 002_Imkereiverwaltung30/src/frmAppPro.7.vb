@@ -436,6 +436,8 @@ Partial Public Class frmAppPro
 
             Dim webrequest1 As WebRequest_BeginGetResponse = New WebRequest_BeginGetResponse
 
+            ' Reset before each request, or only the first request waits.
+            allDone.Reset()
             Dim result As IAsyncResult =
             DirectCast(WebReqNew.BeginGetResponse(New AsyncCallback(AddressOf RespCallback), reqState), _
                        IAsyncResult)

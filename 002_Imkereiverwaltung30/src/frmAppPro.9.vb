@@ -43,6 +43,8 @@ Partial Public Class frmAppPro
 
         Dim wroStatus As WebRequest_BeginGetResponse = New WebRequest_BeginGetResponse()
 
+        ' Reset before each request, or only the first request waits.
+        allDone.Reset()
         Dim result As IAsyncResult =
             CType(wRequest.BeginGetResponse(
                 AddressOf RespCallback, rs), IAsyncResult)
@@ -119,8 +121,6 @@ Partial Public Class frmAppPro
 
                 End If
 
-                Console.WriteLine("Press any key to continue..........")
-                Console.ReadLine()
 
                 responseStream.Close()
 

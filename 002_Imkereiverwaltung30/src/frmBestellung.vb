@@ -362,7 +362,7 @@ Public Class frmBestellung
         lblBasismodul.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         System.Diagnostics.Process.Start("http://www.beispiel.example/joomla/index.php/de/preise-d")
 
     End Sub

@@ -278,7 +278,7 @@ Partial Public Class frmBestellung1
         ' The label text is converted to Integer here, outside the Try. Text that is not a number
         ' throws, and a fractional price is rounded before the Select. This runs even after
         ' Und_Retour_Meldung has closed the form.
-        a = frmBestellung.lblEndpreis.Text
+        a = Val(frmBestellung.lblEndpreis.Text)
         URL = "http://www.belnenex.example/partner/umleitungen/partner_"
         ' Only the listed prices open a page, built as the base plus the price plus ".php". For
         ' example, 49 becomes "...partner_49.php". Any other price opens nothing.
@@ -426,7 +426,7 @@ Partial Public Class frmBestellung1
 
         ' This reads the price from the other form before InitializeComponent. That form's label
         ' must already hold numeric text, or the conversion to Single throws.
-        Preis = frmBestellung.lblEndpreis.Text
+        Preis = Val(frmBestellung.lblEndpreis.Text)
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 

@@ -947,8 +947,6 @@ Public Class frmMain
                     stringContent = myRequestState.requestData.ToString()
                     Console.WriteLine(stringContent)
                 End If
-                Console.WriteLine("Press any key to continue..........")
-                Console.ReadLine()
                 responseStream.Close()
             End If
         Catch Ex As WebException
