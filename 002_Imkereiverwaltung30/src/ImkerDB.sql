@@ -1001,5 +1001,8 @@ INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('mwstreduzie
 INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('mwst3','MwSt. 3','VAT 3','MwSt. 3');
 INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('stundensatz','Stundensatz','Hourly rate','Stundensatz');
 INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('bioverband','Bio-Verband','Organic association','Bio-Verband');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('meineversion','Meine Version','My edition','Meine Version');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('neuelizenz','Neue Lizenz','New licence','Neue Lizenz');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('upgrade','Upgrade meiner Version','Upgrade my edition','Upgrade meiner Version');
 INSERT INTO SprachMessages (Name,German,English,MyLanguage) VALUES ('msgtestzeitabgelaufen','Die Testzeit von 30 Programmstarts ist abgelaufen. Bitte bestelle eine Lizenz oder registriere das Programm mit deinem Freischalt-Key.','The trial period of 30 program starts has ended. Please order a licence or register the program with your activation key.','Die Testzeit von 30 Programmstarts ist abgelaufen. Bitte bestelle eine Lizenz oder registriere das Programm mit deinem Freischalt-Key.');
 COMMIT;
