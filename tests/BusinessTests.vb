@@ -104,4 +104,142 @@ Public Class BusinessTests
            End Sub)
     End Sub
 
+    Private Shared Function Druck() As String
+        Return F.frmDrucken.ReportViewer.LocalReport.ReportEmbeddedResource.Replace("Imkereiverwaltung_3._0.", "") & ":" & F.frmDrucken.BindingSource.Count
+    End Function
+
+    <Fact>
+    Public Sub Kontenplan_neues_Konto_ueber_btnSave_und_Liste_drucken()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim ko = F.frmKasseKonten
+               ko.Show()
+               ko.TSNeu.PerformClick()
+               ko.txtKonto.Text = "5800"
+               ko.txtBezeichnung.Text = "Pollenverkauf"
+               ko.txtArt.Text = "E"
+               ko.btnSave.PerformClick()
+               Assert.Equal("5800E", Wert("SELECT Konto || Belegart FROM Konten WHERE Bezeichnung = 'Pollenverkauf'"))
+               Assert.Equal(28, ko.BindingSourceKonten.Count)
+               ko.TSPrint.PerformClick()
+               Assert.Equal("Report_Konten.rdlc:28", Druck())
+               F.frmDrucken.Close()
+               ko.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Inventar_anlegen_drucken_nach_Excel_und_Abschreibung_linear_und_degressiv()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               F.frmMain.OutBar1.RaiseItemClick("verwaltung", "inventar")
+               Dim inv = F.frmInventar
+               inv.TSNeu.PerformClick()
+               inv.txtKennung.Text = "Schleuder"
+               inv.txtBezeichnung.Text = "Honigschleuder"
+               inv.txtKaufpreis.Text = "1000"
+               inv.TSSave.PerformClick()
+               Assert.Equal("Schleuder|1000.0|" & Today.ToString("dd.MM.yyyy"), Wert("SELECT Kennung || '|' || Kaufpreis || '|' || Kaufdatum FROM Inventar"))
+               Assert.EndsWith(1000D.ToString("c"), inv.ToolStripStatusLabel1.Text)
+               inv.TSPrint.PerformClick()
+               Assert.Equal("Report_Inventar.rdlc:1", Druck())
+               F.frmDrucken.Close()
+               IO.Directory.CreateDirectory(modVariablen.MyExcelPath)
+               inv.TSExcel.PerformClick()
+               Assert.Contains("1;Schleuder;Honigschleuder;", IO.File.ReadAllText(modVariablen.MyExcelPath.Replace("\", "/") & "Inventar.xls"))
+
+               ' AfA (TSAfa gibt es nur in der Vollversion; Abschreibung öffnet frmInventarAfa zur aktuellen Zeile).
+               Dim afa = F.frmInventarAfa
+               afa.Show()
+               afa.radioLinear.Checked = True
+               Assert.True(afa.radioLinear.Checked)
+               afa.txtNutzung.Text = "4"
+               afa.TSNeu.PerformClick()
+               ' Die erste Zeile trägt den Kaufpreis, jedes Folgejahr ein Viertel davon.
+               Assert.Equal("0:1000 250:750 250:500 250:250 250:0", Wert("SELECT group_concat(CAST(Afa AS INT) || ':' || CAST(Restbuchwert AS INT), ' ') FROM (SELECT * FROM InventarAfa ORDER BY Jahr)"))
+               afa.radioDegressiv.Checked = True
+               afa.txtNutzung.Text = "3"
+               afa.TSNeu.PerformClick()
+               afa.TSSave.PerformClick()
+               ' Degressiv: 30 % vom jeweiligen Restbuchwert.
+               Assert.Equal("0:1000 300:700 210:490 147:343", Wert("SELECT group_concat(CAST(Afa AS INT) || ':' || CAST(Restbuchwert AS INT), ' ') FROM (SELECT * FROM InventarAfa ORDER BY Jahr)"))
+               Assert.Equal("1|0|1|30", Wert("SELECT CAST(Afa AS INT) || '|' || AfaLinear || '|' || Afadegressiv || '|' || CAST(AfaProz AS INT) FROM Inventar"))
+               afa.Close()
+               inv.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Gewinnermittlung_Wirtschaftsjahr_Juli_bis_Juni_und_Kalenderjahr()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim J As Integer = Today.Year - 1
+               For Each z In {"1|15.03." & J & "|100|0", "2|15.08." & J & "|200|0", "3|15.02." & (J + 1) & "|0|50", "4|15.09." & (J + 1) & "|0|70"}
+                   Dim t = z.Split("|"c)
+                   modSubModule.execNQuery("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (" & t(0) & "," & Mid(t(1), 7) & ",'" & t(1) & "','5000','Honigverkauf','x','-'," & t(2) & "," & t(3) & ",0)")
+               Next
+               Dim g = F.frmGewinn_Verlust
+               g.Show()
+               ' Der vorletzte Tab (Vorjahr) ist gewählt, das Wirtschaftsjahr geht vom 01.07. bis 30.06.
+               Assert.Equal({J.ToString, 200D.ToString("c"), 50D.ToString("c"), 150D.ToString("c")}, {g.TabControl1.SelectedTab.Text, g.lblEinnahme.Text, g.lblAusgabe.Text, g.lblSumme.Text})
+               Assert.Equal(2, CInt(Wert("SELECT COUNT(*) FROM Gewinnermittlung")))
+               g.radioKalender.PerformClick()
+               Assert.Equal({300D.ToString("c"), 0D.ToString("c"), 300D.ToString("c")}, {g.lblEinnahme.Text, g.lblAusgabe.Text, g.lblSumme.Text})
+               Assert.Contains("01.01." & J & "-31.12." & J, g.lblGewinnermittlung.Text)
+               g.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fahrzeug_mit_Kosten_schreibt_den_Kilometerpreis()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim fz = F.frmFahrzeuge
+               fz.Show()
+               fz.TSNeu.PerformClick()
+               fz.txtKennzeichen.Text = "B-BI 1"
+               fz.txtBeginnKilometer.Text = "10000"
+               fz.TSSave.PerformClick()
+               Assert.Equal("B-BI 1", fz.lblKennz.Text)
+               fz.TSKosten.PerformClick()
+               fz.txtKmStand.Text = "11000"
+               fz.txtLiter.Text = "50"
+               fz.txtKKraftstoffe.Text = "100"
+               fz.txtKSteuern.Text = "50"
+               fz.TSSaveK.PerformClick()
+               ' (100 + 50) € auf 1000 km
+               Assert.Equal("B-BI 1|11000.0|100.0|50.0", Wert("SELECT Kennzeichen || '|' || kmStand || '|' || Kraftstoffe || '|' || Steuern FROM Fahrzeugkosten"))
+               Assert.Equal(0.15D.ToString("c"), fz.lblSchnitt.Text)
+               Assert.Equal(0.15, CDbl(Wert("SELECT kmpreis FROM Fahrzeuge")), 3)
+               fz.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bestandsbuch_Behandlung_eintragen_und_beide_Listen_drucken()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim bb = F.frmBestandsbuch
+               bb.Show()
+               Assert.Equal({Today.Year.ToString, "Heimstand", "Varroa"}, {bb.TabControl1.SelectedTab.Text, bb.txtStand.Text, bb.txtKrankheit.Text})
+               bb.TSNeu.PerformClick()
+               bb.txtMenge.Text = "2"
+               bb.TSSave.PerformClick()
+               Assert.Equal("Heimstand|53|" & Today.Year & "|Varroa|2.0", Wert("SELECT Stand || '|' || StandID || '|' || Jahr || '|' || Krankheit || '|' || Menge FROM StockKrankheiten"))
+               Assert.Equal(1, bb.DGVBestandsbuch.RowCount)
+               bb.TSPrint.PerformClick()
+               Assert.Equal("Report_BestandsbuchNeu.rdlc:1", Druck())
+               F.frmDrucken.Close()
+               bb.TSPrint2.PerformClick()
+               Assert.Equal("Report_BestandsbuchNEU2.rdlc:1", Druck())
+               F.frmDrucken.Close()
+               bb.Close()
+           End Sub)
+    End Sub
+
 End Class

@@ -238,8 +238,8 @@ Public Class frmBestandsbuch
 
         With DGVBestandsbuch
             .Columns("ID").Visible = False
-            ' Column lookup by name ignores case, so "VOLKID" finds VolkID.
-            .Columns("VOLKID").Visible = False
+            ' Written as the column is named: on Mono the lookup by name is case-sensitive.
+            .Columns("VolkID").Visible = False
             .Columns("StandID").Visible = False
             .Columns("Jahr").Visible = False
 

@@ -248,6 +248,7 @@ Partial Public Class frmBestandskontrolle
 
         Get_Jahreswerte_Bewegung(TabControl1.SelectedTab.Text, StandID)
         frmBestandskontrolleBewegungen.DGVStandBewegung.DataSource = BSJahrBewegung
+        ' Column names as in the table: Mono looks grid columns up by name case-sensitively.
         With frmBestandskontrolleBewegungen.DGVStandBewegung
             .Columns("ID").Visible = False
             .Columns("StandID").Visible = False

@@ -185,19 +185,20 @@ Partial Public Class frmFahrzeuge
     'Alle Fahrzeuge anzeigen
     Private Sub Fahrzeuge_anzeigen()
         DGVFahrzeuge.DataSource = BSFahrzeuge
+        ' Column names as in the table: Mono looks grid columns up by name case-sensitively.
         With DGVFahrzeuge
             .Columns("ID").Visible = False
-            .Columns("halter").HeaderText = lblHalter.Text
-            .Columns("hersteller").HeaderText = lblHersteller.Text
-            .Columns("hubraum").HeaderText = lblHubraum.Text
-            .Columns("kw").HeaderText = lblKw.Text
-            .Columns("typ").HeaderText = lblTyp.Text
-            .Columns("kennzeichen").HeaderText = lblKosten.Text
-            .Columns("kaufpreis").HeaderText = lblKaufpreis.Text
-            .Columns("kaufdatum").HeaderText = lblKaufdatum.Text
-            .Columns("erstzulassung").HeaderText = lblErstzulassung.Text
-            .Columns("tüv").HeaderText = lblTÜV.Text
-            .Columns("beginnkilometer").HeaderText = lblBeginnKilometer.Text
+            .Columns("Halter").HeaderText = lblHalter.Text
+            .Columns("Hersteller").HeaderText = lblHersteller.Text
+            .Columns("Hubraum").HeaderText = lblHubraum.Text
+            .Columns("Kw").HeaderText = lblKw.Text
+            .Columns("Typ").HeaderText = lblTyp.Text
+            .Columns("Kennzeichen").HeaderText = lblKosten.Text
+            .Columns("Kaufpreis").HeaderText = lblKaufpreis.Text
+            .Columns("Kaufdatum").HeaderText = lblKaufdatum.Text
+            .Columns("Erstzulassung").HeaderText = lblErstzulassung.Text
+            .Columns("TÜV").HeaderText = lblTÜV.Text
+            .Columns("BeginnKilometer").HeaderText = lblBeginnKilometer.Text
             .Columns("kmpreis").Width = 70
             .Columns("kmpreis").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             .Columns("kmpreis").HeaderText = lblkm_preis.Text

@@ -83,8 +83,9 @@ Partial Public Class frmFahrzeuge
 
     Private Sub BindingSourceFahrzeuge_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSFahrzeuge.PositionChanged
         ' Runs on every row change. The cost list is reloaded for the current vehicle's plate.
-        ' Mono raises it already while the form is built, before any vehicle is loaded.
-        If BSFahrzeuge.Current Is Nothing Then Exit Sub
+        ' Mono raises it already while the form is built, before any vehicle is loaded, and again
+        ' with Position -1 when the first vehicle's table replaces an empty one (Current throws then).
+        If BSFahrzeuge.Position < 0 OrElse BSFahrzeuge.Current Is Nothing Then Exit Sub
         lblKennz.Text = BSFahrzeuge.Current("Kennzeichen")
         Get_Fahrzeug_Kosten(MyString(lblKennz.Text))
     End Sub

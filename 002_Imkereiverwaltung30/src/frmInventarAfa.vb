@@ -349,10 +349,11 @@ Partial Public Class frmInventarAfa
 
 
     ''' <summary>
-    ''' CheckedChanged fires on unchecking as well, so any change of method resets the fields to
-    ''' these defaults: ten years, 10 % and one tenth of the price per year.
+    ''' Choosing a method resets the fields to these defaults: ten years, 10 % and one tenth of the
+    ''' price per year.
     ''' </summary>
     Private Sub radioLinear_CheckedChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioLinear.CheckedChanged
+        If Not Me.radioLinear.Checked Then Exit Sub
         Me.radioDegressiv.Checked = False
         Me.txtBeginn.Text = Date.Today.Year
         Me.txtNutzung.Text = "10"
@@ -363,6 +364,7 @@ Partial Public Class frmInventarAfa
     End Sub
 
     Private Sub radioDegressiv_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioDegressiv.CheckedChanged
+        If Not Me.radioDegressiv.Checked Then Exit Sub
         Me.radioLinear.Checked = False
         Me.txtBeginn.Text = Date.Today.Year
         Me.txtNutzung.Text = "10"
@@ -372,6 +374,9 @@ Partial Public Class frmInventarAfa
     End Sub
 
     Private Sub radioKeine_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioKeine.CheckedChanged
+        ' Each radio's CheckedChanged also fires when choosing another one unchecks it; only the
+        ' newly checked radio acts (else the unchecked one would clear the choice just made).
+        If Not Me.radioKeine.Checked Then Exit Sub
         Me.radioLinear.Checked = False
         Me.radioDegressiv.Checked = False
     End Sub

@@ -118,6 +118,8 @@ Public Class frmKasseKonten
     Private Sub Control_Save_Button(modi As Boolean)
 
         TSSave.Enabled = modi
+        ' btnSave (shown in the taller input view) follows TSSave; txtArt_TextChanged only ever disabled it.
+        btnSave.Enabled = modi
 
     End Sub
 
