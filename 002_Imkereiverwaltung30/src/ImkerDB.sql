@@ -83,7 +83,7 @@ INSERT INTO Geschaeftsjahr (ID,Jahr) VALUES
 (5, 2022),
 (6, 2021);
 INSERT INTO Einstellungen (ID,Wert,AktiveKontoBuchung,AktiveBelegBuchung,ActiveTabKasse,ActiveTabSchleuderung,ActiveTabAbfüllung,ActiveTabBestandsbuch,ActiveTabArtikel,ActiveTabHistorie,ActiveTabWetterJahr,ActiveTabWetterMonat,ActiveTabZuchtJahr,ActiveTabZuchtBesamung,ActiveTabBluehzeiten,Farbe1,Farbe2,Farbe3,Wertesystem,CheckWert,HistorieNeuesVolk,HistorieÄnderungKönigin,HistorieÄnderungBeute,HistorieStandwechsel,HistorieFuttergabe,HistorieHonigernte,HistorieKrankheitsbehandlung,HistorieSchwarmabgang,HistorieÄnderungBeurteilung,HistorieSchleuderung,HistorieHonigabfüllung,HistorieStandbesuch,Wabendarstellung,Rasse,Wert1,Wert2,Wert3,Wert4,Wert5) VALUES
-(1, 5, '5', '5', 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 4, 5, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 'MELLIFERA', 1, 1, 1, 1, 1);
+(1, 5, 'Honigverkauf', 'E', 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 4, 5, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 'MELLIFERA', 1, 1, 1, 1, 1);
 INSERT INTO MyAdress (ID,Anrede,Titel,Vorname,Name1,Name2,Zusatz,Strasse,Plz,Ort,Land,Telefon,Fax,TelefonMobil,EMail,Internet,UID,Bank,Blz,KontoNr,Kontoinhaber,IBAN,Bic,Bemerkung,Geburtsdatum,MWSt,Stundensatz,ZüchterNummer,Landesverband,LandesverbandNr,Züchter,Bio,BioVerband,ImkerNummer) VALUES
 (1, '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '0', '0', '0', '0', ' ', '0', '0', '', '', 19, 0, '0', '0', '0', 0, 0, '', '0');
 INSERT INTO Krankheiten (ID,Krankheit,meldepflichtig) VALUES
