@@ -53,6 +53,9 @@ Partial Public Class frmBestandskontrolle
         txtHöhe.DataBindings.Add(New Binding("Text", BSKoordinate, "Meereshoehe", True))
         txtFlur.DataBindings.Add(New Binding("Text", BSKoordinate, "Fluradresse", True))
 
+        DataGrid_einrichten(DGVBewegungZu, 25, 25)
+        DataGrid_einrichten(DGVBewegungAb, 25, 25)
+
         For i = GJBeginn To GJahr
             TabControl1.TabPages.Add(i.ToString)
         Next
