@@ -16,6 +16,10 @@ Public Module Umgebung
 
     ''' <summary>Führt den Schritt auf dem UI-Thread aus und gibt seine Ausnahme weiter.</summary>
     Public Sub UI(ByVal Schritt As Action)
+        If Thread.CurrentThread Is UIThread Then
+            Schritt()
+            Return
+        End If
         If UIThread Is Nothing Then
             UIThread = New Thread(Sub()
                                       For Each a In Auftraege.GetConsumingEnumerable()
@@ -58,6 +62,12 @@ Public Module Umgebung
 
     ''' <summary>Frische Datenbank aus ImkerDB.sql, wie sie das Programm beim ersten Start anlegt.</summary>
     Public Sub FrischeDatenbank()
+        ' Wie nach einem neuen Start ist außer dem Hauptfenster kein Formular mehr offen.
+        UI(Sub()
+               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                   If Not TypeOf f Is frmMain Then f.Close()
+               Next
+           End Sub)
         modConnect.CloseMyConnect()
         IO.File.Delete(modConnect.MYAppPath)
         modConnect.Datenbank_anbinden()
