@@ -64,23 +64,33 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub Adressen_laden_aendert_die_Spalte_behaelt_die_Daten_und_setzt_MaxLength()
+    Public Sub Adressen_und_Etiketten_laden_aendern_die_Spalte_und_behalten_die_Daten()
         FrischeDatenbank()
         modSubModule.execNQuery("ALTER TABLE Adressen ALTER COLUMN [Internet] varchar(40)")
+        modSubModule.execNQuery("ALTER TABLE Etiketten ALTER COLUMN [Sorte] varchar(20)")
         modSubModule.execNQuery("INSERT INTO Adressen (ID, Name1, Internet, Kunde) VALUES ('4711', 'Imker', 'www.imker.example', " & CheckState.Checked & ")")
+        modSubModule.execNQuery("INSERT INTO Etiketten (ID, Sorte, MengeZu) VALUES ('4712', 'Waldhonig', '12')")
         Assert.Contains("varchar(40)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Adressen'")))
-        Dim Laenge As Integer
+        Dim Laenge, Gefunden As Integer
         UI(Sub()
                Hauptfenster_zeigen()
                Dim a As frmAdressen = Forms.frmAdressen
                a.Show()
                Laenge = a.txtInternet.MaxLength
                a.Close()
+               Dim et As frmEtiketten = Forms.frmEtiketten
+               et.Show()
+               ' "?" mit dem Namen "@Sorte", nach Position gebunden; Text vergleicht ohne Groß-/Kleinschreibung.
+               et.Etiketten_holen("WALDHONIG")
+               Gefunden = et.BSEtikettenSelektiert.Count
+               et.Close()
            End Sub)
         Assert.Contains("varchar(255)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Adressen'")))
+        Assert.Contains("Varchar(50)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Etiketten'")))
         Assert.Equal("www.imker.example", Wert("SELECT Internet FROM Adressen WHERE ID = 4711"))
         Assert.Equal(True, Wert("SELECT Kunde FROM Adressen WHERE ID = 4711"))
         Assert.Equal(255, Laenge)
+        Assert.Equal(1, Gefunden)
     End Sub
 
     <Fact>

@@ -901,7 +901,9 @@ Public Class frmMain
 
       
         ' Closes the remaining forms after the main form has finished its own closing work.
-        Application.Exit()
+        ' Mono: Application.Exit raises FormClosing again; only call it when this close did not
+        ' come from there, else it recurses without end.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
 
