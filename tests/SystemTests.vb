@@ -68,7 +68,7 @@ Public Class SystemTests
         FrischeDatenbank()
         modSubModule.execNQuery("ALTER TABLE Adressen ALTER COLUMN [Internet] varchar(40)")
         modSubModule.execNQuery("ALTER TABLE Etiketten ALTER COLUMN [Sorte] varchar(20)")
-        modSubModule.execNQuery("INSERT INTO Adressen (ID, Name1, Internet, Kunde) VALUES ('4711', 'Imker', 'www.imker.example', " & CheckState.Checked & ")")
+        modSubModule.execNQuery("INSERT INTO Adressen (ID, Name1, Internet, Kunde, Lieferant) VALUES ('4711', 'Imker', 'www.imker.example', " & CheckState.Checked & ", -1)")
         modSubModule.execNQuery("INSERT INTO Etiketten (ID, Sorte, MengeZu) VALUES ('4712', 'Waldhonig', '12')")
         Assert.Contains("varchar(40)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Adressen'")))
         Dim Laenge, Gefunden As Integer
@@ -89,6 +89,7 @@ Public Class SystemTests
         Assert.Contains("Varchar(50)", CStr(Wert("SELECT sql FROM sqlite_master WHERE name = 'Etiketten'")))
         Assert.Equal("www.imker.example", Wert("SELECT Internet FROM Adressen WHERE ID = 4711"))
         Assert.Equal(True, Wert("SELECT Kunde FROM Adressen WHERE ID = 4711"))
+        Assert.Equal(4711, CInt(Wert("SELECT ID FROM Adressen WHERE Lieferant = True AND Kunde = True")))
         Assert.Equal(255, Laenge)
         Assert.Equal(1, Gefunden)
     End Sub
@@ -265,7 +266,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub Einstellungen_Wertesystem_Artikelnummer_und_Druckraender()
+    Public Sub Einstellungen_Wertesystem_Artikelnummer_Darstellung_und_Druckraender()
         FrischeDatenbank()
         My.Computer.Registry.SetValue(Schluessel, "MarginLeft", 50)
         UI(Sub()
@@ -276,6 +277,9 @@ Public Class SystemTests
                e.radio5.PerformClick()
                e.txtArtikelnummer.Text = "5000"
                e.btnSave.PerformClick()
+               e.radioBuckfast.PerformClick()
+               Assert.False(CBool(My.Computer.Registry.GetValue(Schluessel, "Darstellung", "True")))
+               e.radioNormal.PerformClick()
                e.Close()
                Dim w As frmWasIstNeu = Forms.frmWasIstNeu
                w.Show()
