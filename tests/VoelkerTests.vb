@@ -137,4 +137,57 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    ' Beantwortet die nächste Ja/Nein-Frage mit Ja, bevor der Schließer der Umgebung sie schließt.
+    Private Shared Sub Ja_sagen()
+        Dim Haupt As Form = Imkereiverwaltung_3._0.My.MyProject.Forms.frmMain
+        Dim Suche = Function() As Boolean
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            ' Mono: die erste Taste der Ja/Nein-Box ist "Yes"
+                            Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
+                            If f.Modal AndAlso Ja IsNot Nothing Then Ja.PerformClick() : Return True
+                        Next
+                        Return False
+                    End Function
+        Dim t As New Threading.Thread(Sub()
+                                          For i = 1 To 100
+                                              Threading.Thread.Sleep(10)
+                                              If CBool(Haupt.Invoke(Suche)) Then Exit For
+                                          Next
+                                      End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Private Shared Sub Zeile_waehlen(ByVal DGV As DataGridView, ByVal ID As Integer)
+        Dim Zeile = DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("VolkID").Value) = ID)
+        DGV.CurrentCell = Zeile.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Voelkerliste_vereinigt_zwei_Voelker_mit_ihren_Daten()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim A = Neues_Volk()
+               Karte.TSNeu.PerformClick()
+               Dim B As Integer = VolkID
+               SQL_ausfuehren("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest) VALUES (921," & B & ",'01.09.2024',2024,2,1)")
+               Dim l = Imkereiverwaltung_3._0.My.MyProject.Forms.frmVoelkerliste
+               l.Show()
+               ' Filter "alle" schaltet das Vereinigen frei.
+               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.PicAlle, {EventArgs.Empty})
+               l.TSVereinen.PerformClick()
+               Zeile_waehlen(l.DGV, A)
+               l.btnBasis.PerformClick()
+               Zeile_waehlen(l.DGV, B)
+               l.btnUebernahme.PerformClick()
+               Ja_sagen()
+               l.btnVereinigenmit.PerformClick()
+               Assert.Null(Wert("SELECT VolkID FROM Stockkarten WHERE VolkID = " & B))
+               Assert.Equal(CLng(A), CLng(Wert("SELECT VolkID FROM Futter WHERE ID = 921")))
+               Assert.Equal(0, l.DGV.Rows.Cast(Of DataGridViewRow).Count(Function(r) CInt(r.Cells("VolkID").Value) = B))
+               l.Close()
+               Karte.Close()
+           End Sub)
+    End Sub
+
 End Class

@@ -354,6 +354,9 @@ Partial Public Class frmStockkarte
         ' instead.
         frm = frmVoelkerliste
         frm.ShowDialog()
+        ' gewähltes Volk anzeigen; Vereinigen und Reaktivieren ändern die Liste
+        Stock_laden(VolkID)
+        Daten_Anzeigen_Stock()
         Me.Cursor = Cursors.Default
 
     End Sub

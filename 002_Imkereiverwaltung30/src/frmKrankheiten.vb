@@ -366,6 +366,7 @@ Public Class frmKrankheiten
                 msgTopp = Terms.GetTerm("achtung")
                 MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 txtMedikament.Focus()
+                Exit Sub
             End If
 
             If txtMenge.Text = "" Then txtMenge.Text = "1"

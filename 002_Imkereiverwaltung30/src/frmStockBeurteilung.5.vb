@@ -288,7 +288,7 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
     Private Sub btnFutter_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles btnFutter.MouseMove, btnHonig.MouseMove, btnKrankheiten.MouseMove
-        ToolStripStatusLabel1.Text = GetTerm(If(sender Is btnFutter, "futtergaben", If(sender Is btnHonig, "honigernte", "krankheiten")))
+        ToolStripStatusLabel1.Text = GetTerm(If(sender Is btnFutter, "futtergaben", If(sender Is btnHonig, "honigernte", "krankheit")))
     End Sub
 
     ' angekreuzte Krankheiten stehen als Text unter "Sonstige Krankheiten" und gehen in die Bemerkung

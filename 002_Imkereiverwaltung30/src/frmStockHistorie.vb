@@ -58,6 +58,8 @@ Public Class frmStockHistorie
                 SendKeys.Send("{Down}")
             Case "TSLast"
                 mCm.Position = BSHistorie.Count
+            Case "TSHelp"
+                Hilfe_aufrufen()
             Case "TSExit"
                 Me.Close()
                 Me.Dispose()

@@ -185,16 +185,16 @@ Partial Public Class frmStockkarte
 #Region " Toolbar "
     Private Sub Menues_erstellen()
         For Typ = 0 To 8
-            Dim Eintrag As ToolStripItem = TSPrint.DropDownItems.Add(GetTerm(Choose(Typ + 1, "alle", "ewk", "Mehrwabenkästchen", "Ableger", "Wirtschaftsvolk", "zuchtvolk", "prüfvolk", "drohnenvolk", "zeichenfarbe")))
+            Dim Eintrag As ToolStripItem = TSPrint.DropDownItems.Add(GetTerm(Choose(Typ + 1, "alle", "ewk", "Mehrwabenkästchen", "Ableger", "Wirtschaftsvolk", "zuchtvolk", "pruefvolk", "drohnenvolk", "zeichenfarbe")))
             Eintrag.Tag = Typ
             AddHandler Eintrag.Click, Sub(s, ev) Stock_Drucken_Typ(s.Tag)
         Next
         TSPrint.DropDownItems.Add(New ToolStripSeparator)
-        TSPrint.DropDownItems.Add(GetTerm("stockkarte"), Nothing, Sub() Stockkarte_drucken())
+        TSPrint.DropDownItems.Add(GetMenuCaption("mnustockkarten"), Nothing, Sub() Stockkarte_drucken())
         TSPrint.DropDownItems.Add(GetTerm("notiz"), Nothing, Sub() Drucken_Vorschau(PrintZusatzseite))
         TSPrint.DropDownItems.Add(GetTerm("beurteilung"), Nothing, Sub() Drucken_Beurteilungsbogen())
         TSHistorie.DropDownItems.Add(GetTerm("historie"), Nothing, Sub() frmStockHistorie.ShowDialog())
-        TSHistorie.DropDownItems.Add(GetMenuCaption("mnuhistorie"), Nothing, Sub() frmHistorienverwaltung.ShowDialog())
+        TSHistorie.DropDownItems.Add(GetTerm("historie") & " - " & GetMenuCaption("mnueinstellung"), Nothing, Sub() frmHistorienverwaltung.ShowDialog())
     End Sub
 
     Private Sub TSNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSNeu.Click, TSSave.Click, TSCancel.Click,
@@ -260,7 +260,7 @@ Partial Public Class frmStockkarte
     Private Sub Volk_Deaktivieren(ByVal Fragen As Boolean)
         If VolkID = 0 Then Exit Sub
         msgTopp = GetMessage("msgbestaetigen")
-        msg = GetTerm("inaktiv") & ": " & txtBeutenkennung.Text & " ?"
+        msg = chkInaktiv.Text & ": " & txtBeutenkennung.Text & " ?"
         If Fragen AndAlso MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         ExecParameter("UPDATE Stockkarten SET inaktiv = ? WHERE VolkID = ?", True, VolkID)
         Dim pos As Integer = Math.Max(Terms.BSStock.Position - 1, 0)

@@ -498,6 +498,7 @@ Public Class frmVoelkerliste
 
             ' msg, the confirmation text, is stored as the history entry of the kept colony.
             Historien_Eintrag(VolkIDMerk, Date.Today, Date.Today.Year, "1", msg)
+            Stock_laden1(SQLStr)
 
         Else
             Exit Sub
