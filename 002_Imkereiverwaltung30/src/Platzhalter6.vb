@@ -15,9 +15,6 @@ Partial Public Class frmStandBesuch
     Public Function Set_Textfelder_leeren(ParamArray a() As Object) As Object
         Throw New NotImplementedException("Set_Textfelder_leeren: Apiaries, appointments, weather and bee year work from the main menu")
     End Function
-    Public Function Updaten_Stocktermine(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Updaten_Stocktermine: Apiaries, appointments, weather and bee year work from the main menu")
-    End Function
     Public Function Werte_auf_alle_Standvölker_verteilen(ParamArray a() As Object) As Object
         Throw New NotImplementedException("Werte_auf_alle_Standvölker_verteilen: Apiaries, appointments, weather and bee year work from the main menu")
     End Function
@@ -49,9 +46,6 @@ Partial Public Class frmStandMain
     End Function
     Public Function Drucken_Standliste(ParamArray a() As Object) As Object
         Throw New NotImplementedException("Drucken_Standliste: Apiaries, appointments, weather and bee year work from the main menu")
-    End Function
-    Public Function Drucken_Völkerliste(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("Drucken_Völkerliste: Apiaries, appointments, weather and bee year work from the main menu")
     End Function
     Public Function Get_Stand_Daten(ParamArray a() As Object) As Object
         Throw New NotImplementedException("Get_Stand_Daten: Apiaries, appointments, weather and bee year work from the main menu")
@@ -91,9 +85,6 @@ Partial Public Class frmStandMain
     End Function
     Public Function Visualisierung_aktieren(ParamArray a() As Object) As Object
         Throw New NotImplementedException("Visualisierung_aktieren: Apiaries, appointments, weather and bee year work from the main menu")
-    End Function
-    Public Function VölkerErstellen_aktieren(ParamArray a() As Object) As Object
-        Throw New NotImplementedException("VölkerErstellen_aktieren: Apiaries, appointments, weather and bee year work from the main menu")
     End Function
 End Class
 Partial Public Class frmStandWechselGross
