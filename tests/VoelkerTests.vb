@@ -190,4 +190,51 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Karte_Koenigin_Standwechsel_Futter_Honig_Varroa_Arbeitszeit()
+        FrischeDatenbank()
+        SQL_ausfuehren("INSERT INTO Stand (StandID,Adresse1) VALUES (54,'Waldstand')")
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               Dim k = Karte
+               k.btnblau.PerformClick()
+               Assert.Equal(1L, CLng(Wert("SELECT Zeichenfarbe FROM Stockkarten WHERE VolkID = " & ID)))
+               k.txtStandAnzeige.SelectedValue = 54
+               Assert.True(k.btnÜbernehmen.Visible)
+               k.btnÜbernehmen.PerformClick()
+               Assert.Equal("Waldstand", Wert("SELECT Stand FROM Stockkarten WHERE VolkID = " & ID))
+               Assert.Equal(54L, CLng(Wert("SELECT StandID FROM Stockkarten WHERE VolkID = " & ID)))
+               ' Futter und Honig aus ihren Formularen erscheinen in den Tabellen der Karte.
+               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockFutter
+               f.Show()
+               f.TSNeu.PerformClick()
+               f.txtSorte.Text = "Zuckerteig"
+               f.txtMenge.Text = "3"
+               f.TSSave.PerformClick()
+               f.Close()
+               Assert.Equal(1, k.DGVFutter.Rows.Count)
+               Dim h = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockHonig
+               h.Show()
+               h.TSNeu.PerformClick()
+               h.txtMenge.Text = "12"
+               h.txtTrachtSorte.Text = "Rapshonig"
+               h.TSSave.PerformClick()
+               h.Close()
+               Assert.Equal(1, k.DGVHonig.Rows.Count)
+               Assert.Equal(12.0, CDbl(Wert("SELECT Menge FROM Honig WHERE VolkID = " & ID)))
+               ' Varroa-Behandlung des Jahres: Ja-Bild statt Nein-Bild.
+               Assert.True(k.PicNein.Visible)
+               SQL_ausfuehren("INSERT INTO StockKrankheiten (ID,VolkID,Datum,Jahr,Krankheit,Medikament) VALUES (931," & ID & ",'01.08." & GJahr & "'," & GJahr & ",'Varroose','Ameisensäure')")
+               k.Daten_Anzeigen_Stock()
+               Assert.True(k.PicJa.Visible)
+               Assert.Contains("Ameisensäure", k.ToolTip3.GetToolTip(k.btnVarroa))
+               ' Arbeitszeit geht als Eintrag in die Historie.
+               k.txtArbeitszeit.Text = "1,5"
+               k.txtTätigkeit.Text = "Schröpfen"
+               k.btnArbeitszeitSave.PerformClick()
+               Assert.Equal("1,5", Wert("SELECT Menge FROM Historie WHERE VolkID = " & ID & " AND Ereignis LIKE '%Schröpfen'"))
+               k.Close()
+           End Sub)
+    End Sub
+
 End Class

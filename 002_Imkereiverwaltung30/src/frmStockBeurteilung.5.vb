@@ -207,6 +207,10 @@ Partial Public Class frmStockBeurteilung
         Next
     End Sub
 
+    Private Sub TSVorbelegung_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSVorbelegung.Click
+        TSVorbelegung.ShowDropDown()
+    End Sub
+
     Private Sub lblWertungSystem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblWertungSystem.Click
         ' wechselt zwischen den Wertesystemen 1-5 und 1-6
         Wertung = If(Wertung = 6, 5, 6)

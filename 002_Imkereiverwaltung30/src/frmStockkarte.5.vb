@@ -97,6 +97,7 @@ Partial Public Class frmStockkarte
         Futter_laden() : DataGrid_Futter_einrichten()
         Honig_laden() : DataGrid_Honig_einrichten()
         Krankheit_laden()
+        Varroa_anzeigen()
         btnÜbernehmen.Visible = False
         ToolStripStatusLabel1.Text = CStr(Terms.BSStock.Position + 1) & " / " & CStr(Terms.BSStock.Count) & "  " & GetTerm("bienenvölker")
         NEU = False
@@ -343,6 +344,7 @@ Partial Public Class frmStockkarte
 #Region " Futter, Honig, Krankheit "
     Public Sub Futter_laden()
         BSFutter.DataSource = Tabelle_holen("select ID, VolkID, Datum, Jahr, Menge, Sorte, Preis, Fest, Flüssig from Futter WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVFutter.DataSource = Nothing ' Mono: die Tabelle zeigt neue Zeilen nur nach neuer Bindung
         DGVFutter.DataSource = BSFutter
     End Sub
 
@@ -364,6 +366,7 @@ Partial Public Class frmStockkarte
 
     Public Sub Honig_laden()
         BSHonig.DataSource = Tabelle_holen("select ID, SorteID, VolkID, Datum, Jahr, Menge, Trachtsorte from Honig WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVHonig.DataSource = Nothing 
         DGVHonig.DataSource = BSHonig
     End Sub
 
@@ -382,10 +385,20 @@ Partial Public Class frmStockkarte
 
     Public Sub Krankheit_laden()
         BSKrankheit.DataSource = Tabelle_holen("select ID, VolkID, Datum, Krankheit, Medikament, Behandlung, Menge, Mengeneinheit, WartezeitTage from StockKrankheiten WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVKrankheit.DataSource = Nothing 
         DGVKrankheit.DataSource = BSKrankheit
         DGVKrankheit.Columns("ID").Visible = False
         DGVKrankheit.Columns("VolkID").Visible = False
         myDGVSettingsKrankheit.ReadDGVSettings(myDGVSettingsKrankheit.GetBaseDirectory & "tableStockKrankheit.xml")
+    End Sub
+
+    ' Varroa-Behandlungen des Geschäftsjahres: Ja/Nein-Bild und die Liste im Tooltip von btnVarroa
+    Private Sub Varroa_anzeigen()
+        BSVarroaAnz.DataSource = Tabelle_holen("select Datum, Medikament, Behandlung from StockKrankheiten WHERE VolkID = " & CInt(VolkID) & " AND Jahr = " & CInt(GJahr) & " AND Krankheit LIKE '%varro%' ORDER BY ID")
+        PicJa.Visible = BSVarroaAnz.Count > 0
+        PicNein.Visible = BSVarroaAnz.Count = 0
+        Dim Zeilen = CType(BSVarroaAnz.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(z) z("Datum") & "  " & z("Medikament") & "  " & z("Behandlung"))
+        ToolTip3.SetToolTip(btnVarroa, GJahr & ": " & If(Zeilen.Any, vbLf & String.Join(vbLf, Zeilen), "-"))
     End Sub
 
     Private Sub btnFutterNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFutterNeu.Click, NeuToolStripMenuItem.Click, DGVFutter.MouseClick
