@@ -204,6 +204,17 @@ Public Class VoelkerTests
                k.btnÜbernehmen.PerformClick()
                Assert.Equal("Waldstand", Wert("SELECT Stand FROM Stockkarten WHERE VolkID = " & ID))
                Assert.Equal(54L, CLng(Wert("SELECT StandID FROM Stockkarten WHERE VolkID = " & ID)))
+               ' Voreinstellungen übernehmen; Zuchtvolk nach Ja.
+               Dim S = Imkereiverwaltung_3._0.My.MySettings.Default
+               S.Vorbelegung_Rasse = "Buckfast"
+               S.Vorbelegung_Brutwaben = "9"
+               S.Save()
+               k.btnVorbelegungSetzen.PerformClick()
+               Assert.Equal("Buckfast", Wert("SELECT Rasse FROM Stockkarten WHERE VolkID = " & ID))
+               Assert.Equal(9L, CLng(Wert("SELECT Brutwaben FROM Stockkarten WHERE VolkID = " & ID)))
+               Ja_sagen()
+               k.btnZuchtvolk.PerformClick()
+               Assert.True(CBool(Wert("SELECT Zuchtvolk FROM Stockkarten WHERE VolkID = " & ID)))
                ' Futter und Honig aus ihren Formularen erscheinen in den Tabellen der Karte.
                Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockFutter
                f.Show()

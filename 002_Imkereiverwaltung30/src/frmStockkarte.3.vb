@@ -99,6 +99,7 @@ Partial Public Class frmStockkarte
         myDGVSettingsHonig.WriteDGVSettings(myDGVSettingsHonig.GetBaseDirectory & "tableStockHonig.xml")
         KommeVomStandBesuch = False
         KommeVonVisualisierung = False
+        RemoveHandler Terms.BSStock.PositionChanged, AddressOf BSStock_PositionChanged
         Dispose()
         CloseMyConnect()
     End Sub

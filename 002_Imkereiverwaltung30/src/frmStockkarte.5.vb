@@ -288,10 +288,6 @@ Partial Public Class frmStockkarte
             mCnn.Close()
         End Try
     End Sub
-
-    Private Sub frmStockkarte_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        RemoveHandler Terms.BSStock.PositionChanged, AddressOf BSStock_PositionChanged
-    End Sub
 #End Region
 
 #Region " Stand, Königin, Beutentyp "

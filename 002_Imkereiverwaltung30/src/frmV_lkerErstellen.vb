@@ -151,7 +151,7 @@ Public Class frmVölkerErstellen
             msg = Terms.GetTerm("fuerdenstand") & " " & StandName & " " & CStr(Anzahl) & _
             " " & Terms.GetTerm("voelkerangelegt")
             msgTopp = Terms.GetTerm("achtung")
-            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show(ex.Message, Terms.GetMessage("msgerrorsave"), MessageBoxButtons.OK)
         End Try
