@@ -248,4 +248,27 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Standbesuch_schreibt_Stocktermine_neu_oder_aendert_sie()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim b As New frmStandBesuch
+               Dim Updaten = Sub() GetType(frmStandBesuch).GetMethod("Updaten_Stocktermine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, Nothing)
+               VolkID = 77
+               b.txtDatum.Text = "03.04." & GJahr
+               b.chkDurchsicht.Checked = True
+               b.getStocktermine(VolkID, GJahr)
+               Updaten()
+               b.chkDurchsicht.Checked = False
+               b.chkHonigraum.Checked = True
+               b.txtDatum.Text = "04.05." & GJahr
+               b.getStocktermine(VolkID, GJahr)
+               Updaten()
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Stocktermine WHERE VolkID = 77")))
+               Assert.Equal("03.04." & GJahr, Wert("SELECT Durchsicht FROM Stocktermine WHERE VolkID = 77"))
+               Assert.Equal("04.05." & GJahr, Wert("SELECT Honigaufsatz FROM Stocktermine WHERE VolkID = 77"))
+               b.Dispose()
+           End Sub)
+    End Sub
+
 End Class

@@ -100,6 +100,7 @@ Partial Public Class frmStockBeurteilung
         lblDatum.Text = GetTerm("datum")
         lblBemerkung.Text = GetTerm("bemerkung")
         Noten_festlegen()
+        txtKöniginZellen.Visible = False
     End Sub
 
     Private Sub Control_Neu_Button(ByVal modi As Boolean)
@@ -139,6 +140,7 @@ Partial Public Class frmStockBeurteilung
         txtFutterVorrat2.Text = Zeile("Futtervorrat").ToString
         txtKöniginZellen.Text = Zeile("KöZellen").ToString
         chkKöZellen.Checked = Val(Zeile("KöZellen") & "") > 0
+        txtKöniginZellen.Visible = chkKöZellen.Checked
         chkKögesehen.Checked = Val(Zeile("Königingesehen") & "") <> 0
         chkStifte.Checked = Val(Zeile("Stiftegesehen") & "") <> 0
     End Sub
@@ -212,8 +214,8 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
     Private Sub lblWertungSystem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblWertungSystem.Click
-        ' wechselt zwischen den Wertesystemen 1-5 und 1-6
-        Wertung = If(Wertung = 6, 5, 6)
+        ' wechselt reihum zwischen den Wertesystemen 1-4, 1-5 und 1-6 (die Noten der Vorbelegung)
+        Wertung = If(Wertung >= 6, 4, Wertung + 1)
         ExecParameter("UPDATE Einstellungen SET Wertesystem = ? WHERE ID = 1", Wertung)
         lblWertungSystem.Text = "System  : " & Wertung
         TSVorbelegung.DropDownItems.Clear()
