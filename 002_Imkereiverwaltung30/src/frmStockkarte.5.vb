@@ -28,7 +28,7 @@ Partial Public Class frmStockkarte
         Menues_erstellen()
 
         ' Vom Stand oder aus der Visualisierung kommt die gewählte VolkID mit
-        If Not KommeVomStand Then VolkIDMerk = 0
+        If Not (KommeVomStand Or KommeVonVisualisierung) Then VolkIDMerk = 0
         Stock_laden(VolkIDMerk)
         KommeVomStand = False
         Felder_anbinden()
@@ -397,21 +397,28 @@ Partial Public Class frmStockkarte
         ToolTip3.SetToolTip(btnVarroa, GJahr & ": " & If(Zeilen.Any, vbLf & String.Join(vbLf, Zeilen), "-"))
     End Sub
 
+    ' Knopf oder Menü; in der Tabelle nur ein Linksklick auf eine Zeile (nicht auf den Kopf zum Sortieren)
+    Private Function Auswahl_oder_Knopf(ByVal sender As Object, ByVal e As EventArgs) As Boolean
+        If Not TypeOf e Is MouseEventArgs Then Return True
+        Dim m As MouseEventArgs = e
+        Return m.Button = MouseButtons.Left AndAlso sender.HitTest(m.X, m.Y).RowIndex >= 0
+    End Function
+
     Private Sub btnFutterNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFutterNeu.Click, NeuToolStripMenuItem.Click, DGVFutter.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         frmStockFutter.Tag = If(sender Is DGVFutter AndAlso BSFutter.Current IsNot Nothing, BSFutter.Current("ID"), 0)
         frmStockFutter.ShowDialog()
     End Sub
 
     Private Sub btnHonigNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHonigNeu.Click, ToolStripMenuItemHonigNeu.Click, DGVHonig.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         frmStockHonig.Tag = If(sender Is DGVHonig AndAlso BSHonig.Current IsNot Nothing, BSHonig.Current("ID"), 0)
         frmStockHonig.ShowDialog()
     End Sub
 
     ' Behandlungen erfasst das Bestandsbuch; es öffnet mit diesem Volk
     Private Sub btnKrankheitNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKrankheitNeu.Click, ToolStripMenuItemKrankheitNeu.Click, DGVKrankheit.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         Dim f As frmBestandsbuch = frmBestandsbuch
         Dim Kennung As String = txtBeutenkennung.Text
         AddHandler f.Shown, Sub() f.ComboVolk.Text = Kennung
