@@ -137,4 +137,138 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    ' Beantwortet die nächste Ja/Nein-Frage mit Ja, bevor der Schließer der Umgebung sie schließt.
+    Private Shared Sub Ja_sagen()
+        Dim Haupt As Form = Imkereiverwaltung_3._0.My.MyProject.Forms.frmMain
+        Dim Suche = Function() As Boolean
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            ' Mono: die erste Taste der Ja/Nein-Box ist "Yes"
+                            Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
+                            If f.Modal AndAlso Ja IsNot Nothing Then Ja.PerformClick() : Return True
+                        Next
+                        Return False
+                    End Function
+        Dim t As New Threading.Thread(Sub()
+                                          For i = 1 To 100
+                                              Threading.Thread.Sleep(10)
+                                              If CBool(Haupt.Invoke(Suche)) Then Exit For
+                                          Next
+                                      End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Private Shared Sub Zeile_waehlen(ByVal DGV As DataGridView, ByVal ID As Integer)
+        Dim Zeile = DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("VolkID").Value) = ID)
+        DGV.CurrentCell = Zeile.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Voelkerliste_vereinigt_zwei_Voelker_mit_ihren_Daten()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim A = Neues_Volk()
+               Karte.TSNeu.PerformClick()
+               Dim B As Integer = VolkID
+               SQL_ausfuehren("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest) VALUES (921," & B & ",'01.09.2024',2024,2,1)")
+               Dim l = Imkereiverwaltung_3._0.My.MyProject.Forms.frmVoelkerliste
+               l.Show()
+               ' Filter "alle" schaltet das Vereinigen frei.
+               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.PicAlle, {EventArgs.Empty})
+               l.TSVereinen.PerformClick()
+               Zeile_waehlen(l.DGV, A)
+               l.btnBasis.PerformClick()
+               Zeile_waehlen(l.DGV, B)
+               l.btnUebernahme.PerformClick()
+               Ja_sagen()
+               l.btnVereinigenmit.PerformClick()
+               Assert.Null(Wert("SELECT VolkID FROM Stockkarten WHERE VolkID = " & B))
+               Assert.Equal(CLng(A), CLng(Wert("SELECT VolkID FROM Futter WHERE ID = 921")))
+               Assert.Equal(0, l.DGV.Rows.Cast(Of DataGridViewRow).Count(Function(r) CInt(r.Cells("VolkID").Value) = B))
+               l.Close()
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Karte_Koenigin_Standwechsel_Futter_Honig_Varroa_Arbeitszeit()
+        FrischeDatenbank()
+        SQL_ausfuehren("INSERT INTO Stand (StandID,Adresse1) VALUES (54,'Waldstand')")
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               Dim k = Karte
+               k.btnblau.PerformClick()
+               Assert.Equal(1L, CLng(Wert("SELECT Zeichenfarbe FROM Stockkarten WHERE VolkID = " & ID)))
+               k.txtStandAnzeige.SelectedValue = 54
+               Assert.True(k.btnÜbernehmen.Visible)
+               k.btnÜbernehmen.PerformClick()
+               Assert.Equal("Waldstand", Wert("SELECT Stand FROM Stockkarten WHERE VolkID = " & ID))
+               Assert.Equal(54L, CLng(Wert("SELECT StandID FROM Stockkarten WHERE VolkID = " & ID)))
+               ' Voreinstellungen übernehmen; Zuchtvolk nach Ja.
+               Dim S = Imkereiverwaltung_3._0.My.MySettings.Default
+               S.Vorbelegung_Rasse = "Buckfast"
+               S.Vorbelegung_Brutwaben = "9"
+               S.Save()
+               k.btnVorbelegungSetzen.PerformClick()
+               Assert.Equal("Buckfast", Wert("SELECT Rasse FROM Stockkarten WHERE VolkID = " & ID))
+               Assert.Equal(9L, CLng(Wert("SELECT Brutwaben FROM Stockkarten WHERE VolkID = " & ID)))
+               Ja_sagen()
+               k.btnZuchtvolk.PerformClick()
+               Assert.True(CBool(Wert("SELECT Zuchtvolk FROM Stockkarten WHERE VolkID = " & ID)))
+               ' Futter und Honig aus ihren Formularen erscheinen in den Tabellen der Karte.
+               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockFutter
+               f.Show()
+               f.TSNeu.PerformClick()
+               f.txtSorte.Text = "Zuckerteig"
+               f.txtMenge.Text = "3"
+               f.TSSave.PerformClick()
+               f.Close()
+               Assert.Equal(1, k.DGVFutter.Rows.Count)
+               Dim h = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockHonig
+               h.Show()
+               h.TSNeu.PerformClick()
+               h.txtMenge.Text = "12"
+               h.txtTrachtSorte.Text = "Rapshonig"
+               h.TSSave.PerformClick()
+               h.Close()
+               Assert.Equal(1, k.DGVHonig.Rows.Count)
+               Assert.Equal(12.0, CDbl(Wert("SELECT Menge FROM Honig WHERE VolkID = " & ID)))
+               ' Varroa-Behandlung des Jahres: Ja-Bild statt Nein-Bild.
+               Assert.True(k.PicNein.Visible)
+               SQL_ausfuehren("INSERT INTO StockKrankheiten (ID,VolkID,Datum,Jahr,Krankheit,Medikament) VALUES (931," & ID & ",'01.08." & GJahr & "'," & GJahr & ",'Varroose','Ameisensäure')")
+               k.Daten_Anzeigen_Stock()
+               Assert.True(k.PicJa.Visible)
+               Assert.Contains("Ameisensäure", k.ToolTip3.GetToolTip(k.btnVarroa))
+               ' Arbeitszeit geht als Eintrag in die Historie.
+               k.txtArbeitszeit.Text = "1,5"
+               k.txtTätigkeit.Text = "Schröpfen"
+               k.btnArbeitszeitSave.PerformClick()
+               Assert.Equal("1,5", Wert("SELECT Menge FROM Historie WHERE VolkID = " & ID & " AND Ereignis LIKE '%Schröpfen'"))
+               k.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Standbesuch_schreibt_Stocktermine_neu_oder_aendert_sie()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim b As New frmStandBesuch
+               Dim Updaten = Sub() GetType(frmStandBesuch).GetMethod("Updaten_Stocktermine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, Nothing)
+               VolkID = 77
+               b.txtDatum.Text = "03.04." & GJahr
+               b.chkDurchsicht.Checked = True
+               b.getStocktermine(VolkID, GJahr)
+               Updaten()
+               b.chkDurchsicht.Checked = False
+               b.chkHonigraum.Checked = True
+               b.txtDatum.Text = "04.05." & GJahr
+               b.getStocktermine(VolkID, GJahr)
+               Updaten()
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Stocktermine WHERE VolkID = 77")))
+               Assert.Equal("03.04." & GJahr, Wert("SELECT Durchsicht FROM Stocktermine WHERE VolkID = 77"))
+               Assert.Equal("04.05." & GJahr, Wert("SELECT Honigaufsatz FROM Stocktermine WHERE VolkID = 77"))
+               b.Dispose()
+           End Sub)
+    End Sub
+
 End Class

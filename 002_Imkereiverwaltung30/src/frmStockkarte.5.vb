@@ -28,7 +28,7 @@ Partial Public Class frmStockkarte
         Menues_erstellen()
 
         ' Vom Stand oder aus der Visualisierung kommt die gewählte VolkID mit
-        If Not KommeVomStand Then VolkIDMerk = 0
+        If Not (KommeVomStand Or KommeVonVisualisierung) Then VolkIDMerk = 0
         Stock_laden(VolkIDMerk)
         KommeVomStand = False
         Felder_anbinden()
@@ -97,6 +97,7 @@ Partial Public Class frmStockkarte
         Futter_laden() : DataGrid_Futter_einrichten()
         Honig_laden() : DataGrid_Honig_einrichten()
         Krankheit_laden()
+        Varroa_anzeigen()
         btnÜbernehmen.Visible = False
         ToolStripStatusLabel1.Text = CStr(Terms.BSStock.Position + 1) & " / " & CStr(Terms.BSStock.Count) & "  " & GetTerm("bienenvölker")
         NEU = False
@@ -185,16 +186,16 @@ Partial Public Class frmStockkarte
 #Region " Toolbar "
     Private Sub Menues_erstellen()
         For Typ = 0 To 8
-            Dim Eintrag As ToolStripItem = TSPrint.DropDownItems.Add(GetTerm(Choose(Typ + 1, "alle", "ewk", "Mehrwabenkästchen", "Ableger", "Wirtschaftsvolk", "zuchtvolk", "prüfvolk", "drohnenvolk", "zeichenfarbe")))
+            Dim Eintrag As ToolStripItem = TSPrint.DropDownItems.Add(GetTerm(Choose(Typ + 1, "alle", "ewk", "Mehrwabenkästchen", "Ableger", "Wirtschaftsvolk", "zuchtvolk", "pruefvolk", "drohnenvolk", "zeichenfarbe")))
             Eintrag.Tag = Typ
             AddHandler Eintrag.Click, Sub(s, ev) Stock_Drucken_Typ(s.Tag)
         Next
         TSPrint.DropDownItems.Add(New ToolStripSeparator)
-        TSPrint.DropDownItems.Add(GetTerm("stockkarte"), Nothing, Sub() Stockkarte_drucken())
+        TSPrint.DropDownItems.Add(GetMenuCaption("mnustockkarten"), Nothing, Sub() Stockkarte_drucken())
         TSPrint.DropDownItems.Add(GetTerm("notiz"), Nothing, Sub() Drucken_Vorschau(PrintZusatzseite))
         TSPrint.DropDownItems.Add(GetTerm("beurteilung"), Nothing, Sub() Drucken_Beurteilungsbogen())
         TSHistorie.DropDownItems.Add(GetTerm("historie"), Nothing, Sub() frmStockHistorie.ShowDialog())
-        TSHistorie.DropDownItems.Add(GetMenuCaption("mnuhistorie"), Nothing, Sub() frmHistorienverwaltung.ShowDialog())
+        TSHistorie.DropDownItems.Add(GetTerm("historie") & " - " & GetMenuCaption("mnueinstellung"), Nothing, Sub() frmHistorienverwaltung.ShowDialog())
     End Sub
 
     Private Sub TSNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSNeu.Click, TSSave.Click, TSCancel.Click,
@@ -260,7 +261,7 @@ Partial Public Class frmStockkarte
     Private Sub Volk_Deaktivieren(ByVal Fragen As Boolean)
         If VolkID = 0 Then Exit Sub
         msgTopp = GetMessage("msgbestaetigen")
-        msg = GetTerm("inaktiv") & ": " & txtBeutenkennung.Text & " ?"
+        msg = chkInaktiv.Text & ": " & txtBeutenkennung.Text & " ?"
         If Fragen AndAlso MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         ExecParameter("UPDATE Stockkarten SET inaktiv = ? WHERE VolkID = ?", True, VolkID)
         Dim pos As Integer = Math.Max(Terms.BSStock.Position - 1, 0)
@@ -286,10 +287,6 @@ Partial Public Class frmStockkarte
         Finally
             mCnn.Close()
         End Try
-    End Sub
-
-    Private Sub frmStockkarte_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        RemoveHandler Terms.BSStock.PositionChanged, AddressOf BSStock_PositionChanged
     End Sub
 #End Region
 
@@ -343,6 +340,7 @@ Partial Public Class frmStockkarte
 #Region " Futter, Honig, Krankheit "
     Public Sub Futter_laden()
         BSFutter.DataSource = Tabelle_holen("select ID, VolkID, Datum, Jahr, Menge, Sorte, Preis, Fest, Flüssig from Futter WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVFutter.DataSource = Nothing ' Mono: die Tabelle zeigt neue Zeilen nur nach neuer Bindung
         DGVFutter.DataSource = BSFutter
     End Sub
 
@@ -364,6 +362,7 @@ Partial Public Class frmStockkarte
 
     Public Sub Honig_laden()
         BSHonig.DataSource = Tabelle_holen("select ID, SorteID, VolkID, Datum, Jahr, Menge, Trachtsorte from Honig WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVHonig.DataSource = Nothing 
         DGVHonig.DataSource = BSHonig
     End Sub
 
@@ -382,27 +381,44 @@ Partial Public Class frmStockkarte
 
     Public Sub Krankheit_laden()
         BSKrankheit.DataSource = Tabelle_holen("select ID, VolkID, Datum, Krankheit, Medikament, Behandlung, Menge, Mengeneinheit, WartezeitTage from StockKrankheiten WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
+        DGVKrankheit.DataSource = Nothing 
         DGVKrankheit.DataSource = BSKrankheit
         DGVKrankheit.Columns("ID").Visible = False
         DGVKrankheit.Columns("VolkID").Visible = False
         myDGVSettingsKrankheit.ReadDGVSettings(myDGVSettingsKrankheit.GetBaseDirectory & "tableStockKrankheit.xml")
     End Sub
 
+    ' Varroa-Behandlungen des Geschäftsjahres: Ja/Nein-Bild und die Liste im Tooltip von btnVarroa
+    Private Sub Varroa_anzeigen()
+        BSVarroaAnz.DataSource = Tabelle_holen("select Datum, Medikament, Behandlung from StockKrankheiten WHERE VolkID = " & CInt(VolkID) & " AND Jahr = " & CInt(GJahr) & " AND Krankheit LIKE '%varro%' ORDER BY ID")
+        PicJa.Visible = BSVarroaAnz.Count > 0
+        PicNein.Visible = BSVarroaAnz.Count = 0
+        Dim Zeilen = CType(BSVarroaAnz.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(z) z("Datum") & "  " & z("Medikament") & "  " & z("Behandlung"))
+        ToolTip3.SetToolTip(btnVarroa, GJahr & ": " & If(Zeilen.Any, vbLf & String.Join(vbLf, Zeilen), "-"))
+    End Sub
+
+    ' Knopf oder Menü; in der Tabelle nur ein Linksklick auf eine Zeile (nicht auf den Kopf zum Sortieren)
+    Private Function Auswahl_oder_Knopf(ByVal sender As Object, ByVal e As EventArgs) As Boolean
+        If Not TypeOf e Is MouseEventArgs Then Return True
+        Dim m As MouseEventArgs = e
+        Return m.Button = MouseButtons.Left AndAlso sender.HitTest(m.X, m.Y).RowIndex >= 0
+    End Function
+
     Private Sub btnFutterNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFutterNeu.Click, NeuToolStripMenuItem.Click, DGVFutter.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         frmStockFutter.Tag = If(sender Is DGVFutter AndAlso BSFutter.Current IsNot Nothing, BSFutter.Current("ID"), 0)
         frmStockFutter.ShowDialog()
     End Sub
 
     Private Sub btnHonigNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHonigNeu.Click, ToolStripMenuItemHonigNeu.Click, DGVHonig.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         frmStockHonig.Tag = If(sender Is DGVHonig AndAlso BSHonig.Current IsNot Nothing, BSHonig.Current("ID"), 0)
         frmStockHonig.ShowDialog()
     End Sub
 
     ' Behandlungen erfasst das Bestandsbuch; es öffnet mit diesem Volk
     Private Sub btnKrankheitNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKrankheitNeu.Click, ToolStripMenuItemKrankheitNeu.Click, DGVKrankheit.MouseClick
-        If VolkID = 0 Or (TypeOf e Is MouseEventArgs AndAlso DirectCast(e, MouseEventArgs).Button <> MouseButtons.Left) Then Exit Sub
+        If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         Dim f As frmBestandsbuch = frmBestandsbuch
         Dim Kennung As String = txtBeutenkennung.Text
         AddHandler f.Shown, Sub() f.ComboVolk.Text = Kennung
