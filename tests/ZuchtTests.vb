@@ -37,11 +37,15 @@ Public Class ZuchtTests
                z.txtErfolgsmenge.Text = "8"
                z.btnSave.PerformClick()
                z.TSUebergeben.PerformClick()
+               z.TSParameter.PerformClick()
                z.Close()
            End Sub)
         Assert.Equal("80", Wert("SELECT ErfolgProzent FROM Zuchtserien").ToString)
         Assert.Equal(8L, CLng(Wert("SELECT COUNT(*) FROM Zuchtbuch WHERE Zuchtserie = 'ZS-" & Jahr & "-1'")))
         Assert.Equal(Today.ToString("dd.MM.yyyy"), Wert("SELECT übergeben FROM Zuchtserien"))
+        Assert.Contains(Dialoge, Function(d) d.StartsWith("Zuchtparameter"))
+        ' jede übergebene Königin: Mutter als 2A, Jahresfarbe aus ImageNo
+        Assert.Matches("^\d\d-\d{3}-\d{5}-" & Jahr & "$", Wert("SELECT ZuchtbuchNr FROM Zuchtbuch ORDER BY ID"))
     End Sub
 
     <Fact>
@@ -67,6 +71,91 @@ Public Class ZuchtTests
                b.Close()
            End Sub)
         Assert.Contains(Dialoge, Function(d) d.StartsWith("Position löschen"))
+    End Sub
+
+    ''' <summary>Tochter 2026 (Mutter 2025, deren Mutter 2020) im Zuchtbuch.</summary>
+    Private Shared Sub Drei_Generationen()
+        modSubModule.execNQuery("INSERT INTO Zuchtbuch (ZuchtbuchNr, Zuchtserie, ZuchtserieMenge, LV1A, Z1A, NR1A, J1A, LV2A, Z2A, Nr2A, J2A, Paartyp, Zeichenfarbe, VolkID) VALUES " &
+            "('01-012-00003-2026', 'ZS-2026-1', 1, '1', '12', '3', '2026', '1', '12', '2', '2025', 0, 1, 0), " &
+            "('01-012-00002-2025', 'ZS-2025-1', 1, '1', '12', '2', '2025', '1', '12', '1', '2020', 5, 5, 0), " &
+            "('01-012-00001-2020', 'ZS-2020-1', 1, '1', '12', '1', '2020', '', '', '', '', 5, 1, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub Zuchtbuch_zeigen_drucken_exportieren_und_Stammbaum()
+        Dim Datei As String = modVariablen.MyExcelPath & "Zuchtbuch_2026.txt"
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               Dim b = F.frmZuchtbuch
+               b.Show()
+               b.TabControl1.SelectedTab = b.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2026")
+               Assert.Equal(1, b.BSAnpaarung.Count)
+               ' Druck: Vorschau (geschlossen), dann beide Seiten in eine Vorschau-Steuerung
+               b.TSPrint.DropDownItems("Clicki1").PerformClick()
+               For Each d In {b.PrintDocument1, b.PrintDocument2}
+                   d.PrintController = New Drawing.Printing.PreviewPrintController
+                   d.Print()
+                   Assert.Single(CType(d.PrintController, Drawing.Printing.PreviewPrintController).GetPreviewPageInfo())
+               Next
+               b.TSPrint.DropDownItems("Clicki2").PerformClick()
+               F.frmZuchtExport.TSText.PerformClick()
+               F.frmZuchtExport.Close()
+               ' Stammbaum der Tochter: Mutter 2a, Großmutter 3a
+               Dim s = F.frmZuchtStammbaumZwerg
+               s.Show()
+               Dim Nummer = Function(p As String) s.Controls.OfType(Of Label).First(Function(l) l.Text.StartsWith(p & ":")).Text
+               Assert.Equal("2a: 01-012-00002-2025", Nummer("2a"))
+               Assert.Equal("3a: 01-012-00001-2020", Nummer("3a"))
+               s.Close()
+               b.Close()
+           End Sub)
+        Dim Zeilen = IO.File.ReadAllLines(Datei)
+        Assert.Equal(2, Zeilen.Length)
+        Assert.StartsWith("0" & vbTab & "01-012-00003-2026", Zeilen(1))
+    End Sub
+
+    <Fact>
+    Public Sub Koenigin_aus_dem_Zuchtbuch_einweiseln_und_Verband_uebernehmen()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               Dim t As New DataSet
+               Dim da As Object = Activator.CreateInstance(GetType(frmMain).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), "select * from Stockkarten", modConnect.mCnnStr)
+               da.Fill(t, "s")
+               Terms.BSStock.DataSource = t.Tables("s")
+               Dim k = F.frmZuchtKönigin
+               k.Show()
+               k.btneinweiseln.PerformClick()
+               Assert.Equal(3, k.BSZuchtbuch.Count)
+               k.BSZuchtbuch.Position = 0
+               GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k.DGVKöAuswahl, {New DataGridViewCellEventArgs(0, 0)})
+               Assert.Equal("01-012-00002-2025", k.lblZB2a.Text)
+               ' Landesverband für die Mutter
+               Dim v = F.frmZuchtLandesverbaende
+               v.Show()
+               v.TSNeu.PerformClick()
+               v.txtLandesverband.Text = "Testverband"
+               v.txtLandesverbandNr.Text = "77"
+               v.TSSave.PerformClick()
+               v.BSVerbaende.Position = v.BSVerbaende.Find("LandesverbandNr", "77")
+               KommeVonVariable = 28
+               GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(v.DGVVerbaende, {New DataGridViewCellEventArgs(0, 0)})
+               v.TSUebernehmen.PerformClick()
+               Assert.Equal("77", k.txtLV2ATextBox.Text)
+               k.Close()
+           End Sub)
+        Assert.Equal("01-012-00003-2026", Wert("SELECT ZuchtbuchNr FROM Stockkarten WHERE VolkID = 1"))
+        Assert.Equal(1L, CLng(Wert("SELECT VolkID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")))
+        Assert.Equal("Testverband", Wert("SELECT Landesverband FROM ZuchtLandesverbaende WHERE LandesverbandNr = '77'"))
+    End Sub
+
+    <Fact>
+    Public Sub Zuchtbuchnummer_und_Jahresfarbe()
+        Assert.Equal("01-012-00007-2026", modSubModule.MyZuchtbuchnummer("1", "12", "7", "2026", False))
+        Assert.Equal("12-999-12345-2025-B", modSubModule.MyZuchtbuchnummer("12", "999", "12345", "2025", True))
+        ' blau 0/5, weiß 1/6, gelb 2/7, rot 3/8, grün 4/9
+        Assert.Equal({1S, 2S, 3S, 4S, 5S, 1S}, {1990S, 1991S, 1992S, 2018S - 5S, 2019S, 2020S}.Select(Function(j) modSubModule.ImageNo(j)).ToArray())
     End Sub
 
 End Class

@@ -347,8 +347,8 @@ Partial Public Class frmZuchtBesamungsbuch
             t.Text = ""
         Next
         txtJahr.Text = TabControl1.SelectedTab.Text
-        ' Königin aus dem Zuchtbuch vorbelegen
-        If frmZuchtbuch.BSAnpaarung.Current IsNot Nothing Then Königin_einlesen()
+        ' Königin aus dem Zuchtbuch vorbelegen, wenn das Besamungsbuch von dort kommt
+        If (KommeVonZuchtbuch Or KommeVonVariable = 34) AndAlso frmZuchtbuch.BSAnpaarung.Current IsNot Nothing Then Königin_einlesen()
         NEU = True
     End Sub
 

@@ -331,7 +331,7 @@ Partial Public Class frmZuchtbuch
             .Columns("BelegstelleID").Visible = False
             .Columns("BesamungsID").Visible = False
             .Columns("RasseKurz").Visible = False
-            .Columns("ZuchtSerieMenge").Visible = False
+            .Columns("ZuchtserieMenge").Visible = False
             .Columns("Sanftmut").Visible = False
             .Columns("Wabensitz").Visible = False
             .Columns("Schwarmtrieb").Visible = False
@@ -357,8 +357,8 @@ Partial Public Class frmZuchtbuch
             .Columns("AbstammungNeu").Visible = False
             ' The column keeps its data name AbstammungB; only the visible header is translated.
             .Columns("AbstammungB").HeaderText = GetTerm("abstammnungm")
-            .Columns("rasse").HeaderText = GetTerm("rasse")
-            .Columns("rasse").ToolTipText = GetTerm("rasse")
+            .Columns("Rasse").HeaderText = GetTerm("rasse")
+            .Columns("Rasse").ToolTipText = GetTerm("rasse")
 
             .Columns("Belegstelle").HeaderText = GetTerm("belegstelle")
             .Columns("Belegstelle").ToolTipText = GetTerm("belegstelle")
@@ -381,17 +381,17 @@ Partial Public Class frmZuchtbuch
             .Columns("ZuchtbuchNr").HeaderText = GetTerm(
                 "zuchtbuchnummer")
 
-            .Columns("ZuchtSerie").Width = 80
-            .Columns("ZuchtSerie").HeaderText = GetTerm("zuchtserie")
-            .Columns("ZuchtSerie").ToolTipText = GetTerm("zuchtserie")
+            .Columns("Zuchtserie").Width = 80
+            .Columns("Zuchtserie").HeaderText = GetTerm("zuchtserie")
+            .Columns("Zuchtserie").ToolTipText = GetTerm("zuchtserie")
 
             .Columns("GF").Width = 50
             .Columns("GF").ToolTipText = GetTerm("zsgf")
             .Columns("GF").HeaderText = GetTerm("zsgf")
 
-            .Columns("LINIE").Width = 50
-            .Columns("LINIE").ToolTipText = GetTerm("zslinie")
-            .Columns("LINIE").HeaderText = GetTerm("zslinie")
+            .Columns("Linie").Width = 50
+            .Columns("Linie").ToolTipText = GetTerm("zslinie")
+            .Columns("Linie").HeaderText = GetTerm("zslinie")
 
             .Columns("NR1A").Width = 50
             .Columns("NR1A").HeaderText = GetTerm("nr")

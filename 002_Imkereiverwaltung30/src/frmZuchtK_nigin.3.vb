@@ -305,8 +305,8 @@ Partial Public Class frmZuchtKönigin
         txtBelegstellenNr.Text = r("BelegstellenNr") & ""
         txtBelegKurz.Text = r("BelegstelleKurz") & ""
         txtBelegstellenID.Text = r("BelegstelleID") & ""
-        txtLV2ATextBox.Text = r("LV2A") & "" : txtZ2ATextBox.Text = r("Z2A") & "" : txtNR2ATextBox.Text = r("Nr2A") & "" : txtJ2ATextBox.Text = r("J2A") & ""
-        txtLV4ATextBox.Text = r("LV4A") & "" : txtZ4ATextBox.Text = r("Z4A") & "" : txtNR4ATextBox.Text = r("Nr4A") & "" : txtJ4ATextBox.Text = r("J4A") & ""
+        txtLV2ATextBox.Text = r("LV2A") & "" : txtZ2ATextBox.Text = r("Z2A") & "" : txtNR2ATextBox.Text = r("NR2A") & "" : txtJ2ATextBox.Text = r("J2A") & ""
+        txtLV4ATextBox.Text = r("LV4A") & "" : txtZ4ATextBox.Text = r("Z4A") & "" : txtNR4ATextBox.Text = r("NR4A") & "" : txtJ4ATextBox.Text = r("J4A") & ""
         txtPaarung.Text = r("Paartyp") & ""
         Call KöniginFarbeAnzeigen(Val(txtZeichenFarbe.Text))
         Call Paarungstyp_anzeigen()

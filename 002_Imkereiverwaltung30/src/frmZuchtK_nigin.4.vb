@@ -25,7 +25,7 @@ Partial Public Class frmZuchtKönigin
     ''' binding source's data, so every Current read below sees only the most recent lookup, and the
     ''' order of lookups decides which ancestor each label gets.
     ''' </summary>
-    Private Sub Stammbaum_aufbauen()
+    Friend Sub Stammbaum_aufbauen()
 
         Dim Bildnummer As Short
         Dim Z1B As String = "0"

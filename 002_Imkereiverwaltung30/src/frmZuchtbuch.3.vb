@@ -480,7 +480,7 @@ Partial Public Class frmZuchtbuch
     End Sub
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
-        Zuchtbuch_Seite_drucken(e, New String() {"ZuchtbuchNr", "LV1A", "Z1A", "NR1A", "J1A", "LV2A", "Z2A", "Nr2A", "J2A", "LV4A", "Z4A", "Nr4A", "J4A", "Verbleib", "Bemerkung"})
+        Zuchtbuch_Seite_drucken(e, New String() {"ZuchtbuchNr", "LV1A", "Z1A", "NR1A", "J1A", "LV2A", "Z2A", "NR2A", "J2A", "LV4A", "Z4A", "NR4A", "J4A", "Verbleib", "Bemerkung"})
     End Sub
 
     Private Sub Zuchtbuch_Seite_drucken(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Spalten() As String)
