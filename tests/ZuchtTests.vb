@@ -158,4 +158,20 @@ Public Class ZuchtTests
         Assert.Equal({1S, 2S, 3S, 4S, 5S, 1S}, {1990S, 1991S, 1992S, 2018S - 5S, 2019S, 2020S}.Select(Function(j) modSubModule.ImageNo(j)).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Pruefgruppe_aendern_speichert_die_Gruppe()
+        UI(Sub()
+               Start()
+               Dim p = F.frmZuchtPruefgruppen
+               p.Show()
+               GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.DGVPruef, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+               Assert.Equal("Test-1", p.txtPruefName.Text)
+               p.txtPruefName.Text = "Gruppe A"
+               p.TSSave.PerformClick()
+               Assert.Equal(1, p.BSPruef.Count)
+               p.Close()
+           End Sub)
+        Assert.Equal("Gruppe A", Wert("SELECT Pruefgruppe FROM Pruefgruppen WHERE ID = 1"))
+    End Sub
+
 End Class

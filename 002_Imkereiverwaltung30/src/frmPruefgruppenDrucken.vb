@@ -66,7 +66,7 @@ Public Class frmPruefgruppenDrucken
     TSPrint.Enabled = False
     Call Set_Toolbar_Tooltipps()
     ' Drucken nach Excel nur möglich, wenn Excel installiert ist (.net office-dll's sind im Verzeichnis "office" zu finden)
-    If OfficeAppInstalled(MSOfficeComponent.MSWord) Then
+    If OfficeAppInstalled(MSOfficeComponent.MSExcel) Then
       TSPrintExcel.Visible = True
       TSTrenner2.Visible = True
     Else

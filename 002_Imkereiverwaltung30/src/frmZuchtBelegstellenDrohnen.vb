@@ -58,7 +58,7 @@ Public Class frmZuchtBelegstellenDrohnen
             Case "TSSave"
                 Drohnen_speichern()
             Case "TSCancel"
-                Exit Sub
+                Drohnen_löschen()
             Case "TSZuechter"
                 If BuckiModus = True Then
                     KommeVonVariable = 18
@@ -514,6 +514,22 @@ Public Class frmZuchtBelegstellenDrohnen
     ''' The parameters hide the same-named outer values, so the query uses the year and station
     ''' passed in by the caller.
     ''' </summary>
+    ''' <summary>
+    ''' Löscht den gewählten Drohnen-Eintrag dieser Belegstelle nach Rückfrage.
+    ''' </summary>
+    Private Sub Drohnen_löschen()
+        If BindingSourceDrohnen.Current Is Nothing Then Exit Sub
+        If MessageBox.Show(Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & Terms.GetTerm("drohnen") & " " & BindingSourceDrohnen.Current("Jahr"),
+                Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        Using cmd As New OleDbCommand("DELETE FROM Zuchtdrohnen WHERE ID = ?", Terms.mCnn)
+            cmd.Parameters.AddWithValue("?", BindingSourceDrohnen.Current("ID"))
+            Terms.mCnn.Open()
+            cmd.ExecuteNonQuery()
+            Terms.mCnn.Close()
+        End Using
+        Drohnen_laden(AktuellesJahrDrohnen, BelegstelleID)
+    End Sub
+
     Private Sub Drohnen_laden(ByVal AktuellesJahrDrohnen As Integer, ByVal BelegstelleID As Integer)
         Dim DSNeu As DataSet = New DataSet
         Dim DT As DataTable

@@ -6,6 +6,7 @@ Public Class frmZuchtPruefgruppen
     Private NEU As Boolean = True
 
     Private Sub frmZuchtPruefgruppen_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        myDGVSettings = New clsDGVSettings(DGVPruef)
         Call Pruefgruppen_holen()
         Call Form_in_Form_bringen(Me)
         Call DataGrid_einrichten(DGVPruef, 25, 25)
@@ -155,8 +156,22 @@ Public Class frmZuchtPruefgruppen
     End Sub
 
     Private Sub Pruefgruppe_speichern_ändern()
+        ' speichert die geänderte Gruppe der aktuellen Zeile
+        Using cmd As New OleDb.OleDbCommand("UPDATE Pruefgruppen SET Pruefgruppe = ?, Beschreibung = ? WHERE ID = ?", mCnn)
+            cmd.Parameters.AddWithValue("?", txtPruefName.Text)
+            cmd.Parameters.AddWithValue("?", txtBemerkung.Text & "")
+            cmd.Parameters.AddWithValue("?", BSPruef.Current("ID"))
+            mCnn.Open()
+            cmd.ExecuteNonQuery()
+            mCnn.Close()
+        End Using
+        Call Pruefgruppen_holen() ' neu laden
         NEU = False
         Call Text_Check(Me.Controls, NEU)
+    End Sub
+
+    Private Sub TSHelp_Click(sender As System.Object, e As System.EventArgs) Handles TSHelp.Click
+        HTMLHelp_ShowTopic("zuchtpruefgruppen.htm")
     End Sub
 
     Private Sub TSCancel_Click(sender As System.Object, e As System.EventArgs) Handles TSCancel.Click
@@ -191,6 +206,7 @@ Public Class frmZuchtPruefgruppen
 
     Private Sub frmZuchtPruefgruppen_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = False
+        myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tablePruefgruppe.xml")
     End Sub
 
 End Class

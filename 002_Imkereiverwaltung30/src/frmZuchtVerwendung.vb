@@ -343,8 +343,8 @@ Public Class frmZuchtVerwendung
         ' Set before the modal dialog opens so that frmZuchtBesamungsbuch can tell where it was
         ' called from.
         KommeVonVariable = 34
-        frmZuchtBesamungsbuch.ShowDialog()
         frmZuchtBesamungsbuch.Tag = Zuchtserie
+        frmZuchtBesamungsbuch.ShowDialog()
 
     End Sub
     ' Button:: Standbegattet
