@@ -44,6 +44,8 @@ Public Class frmZuchtBelegstellenDrohnen
         Set_Labels()
         Set_Toolbar_Tooltipps()
         Control_Neu_Button(True)
+        ' Löschen (Drohnen_löschen) ist im Designer ausgeblendet
+        TSCancel.Visible = True
     End Sub
     ''' <summary>
     ''' One handler serves all toolbar buttons and dispatches on the button's Name. Renaming a

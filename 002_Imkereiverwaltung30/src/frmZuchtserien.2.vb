@@ -526,6 +526,7 @@ Partial Public Class frmZuchtserien
         Textfelder_anbinden()
         TabsEinlesen()
         CreateKontextMenu_Print()
+        Set_Labels()
         Control_Save_Button(False)
         ' zuletzt gewählte Mutter vorschlagen
         If BindingSourceZucht.Count = 0 Then txtMutter.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Mutter", "") & ""
@@ -626,6 +627,18 @@ Partial Public Class frmZuchtserien
     Private Sub CreateKontextMenu_Print()
         TSPrint.DropDownItems.Add(New ToolStripMenuItem(GetTerm("zuchtserie"), Nothing, Sub() Drucken_Zuchtserie(1)))
         TSPrint.DropDownItems.Add(New ToolStripMenuItem(GetTerm("printlist") & " " & Me.Text, Nothing, Sub() Drucken_Zuchtserie(2)))
+    End Sub
+
+    Private Sub Set_Labels()
+        lblZuechter.Text = GetTerm("zuechter")
+        lblZüchterNr.Text = GetTerm("zuechternummer")
+        lblZüchterKurz.Text = GetTerm("kurzbez")
+        lblLandesverband.Text = GetTerm("landesverbandk")
+        lblLandesverbandNr.Text = GetTerm("landesverbandno")
+        TSNeu.Text = GetTerm("Neu") : TSSave.Text = GetTerm("save") : TSCancel.Text = GetTerm("delete") : TSPrint.Text = GetTerm("print")
+        TSParameter.Text = GetMenuCaption("mnuzuchtparameter") : TSUebergeben.Text = GetTerm("uebergeben") : TSZuchtbuch.Text = GetTerm("zuchtbuch")
+        TSVerwenden.Text = GetTerm("verwendung") : TSFirst.Text = GetTerm("first") : TSBack.Text = GetTerm("Back") : TSNext.Text = GetTerm("Next")
+        TSLast.Text = GetTerm("Last") : TSEinstellung.Text = GetTerm("optionen") : TSHelp.Text = GetTerm("help") : TSExit.Text = GetTerm("exit")
     End Sub
 
     Private Sub Control_Save_Button(ByVal modi As Boolean)
