@@ -37,13 +37,21 @@ Public Class ZuchtTests
                z.txtErfolgsmenge.Text = "8"
                z.btnSave.PerformClick()
                z.TSUebergeben.PerformClick()
+               z.TSVerwenden.PerformClick()
                z.TSParameter.PerformClick()
+               ' Druck: Terminplan (Vorschau) und Serienliste (frmDrucken)
+               z.TSPrint.DropDownItems(0).PerformClick()
+               z.TSPrint.DropDownItems(1).PerformClick()
+               Assert.Equal("Zuchtserien", modVariablen.DruckTabelle)
+               Assert.True(F.frmDrucken.Visible)
+               F.frmDrucken.Close()
                z.Close()
            End Sub)
         Assert.Equal("80", Wert("SELECT ErfolgProzent FROM Zuchtserien").ToString)
         Assert.Equal(8L, CLng(Wert("SELECT COUNT(*) FROM Zuchtbuch WHERE Zuchtserie = 'ZS-" & Jahr & "-1'")))
         Assert.Equal(Today.ToString("dd.MM.yyyy"), Wert("SELECT übergeben FROM Zuchtserien"))
         Assert.Contains(Dialoge, Function(d) d.StartsWith("Zuchtparameter"))
+        Assert.Contains(Dialoge, Function(d) d.StartsWith("8 "))
         ' jede übergebene Königin: Mutter als 2A, Jahresfarbe aus ImageNo
         Assert.Matches("^\d\d-\d{3}-\d{5}-" & Jahr & "$", Wert("SELECT ZuchtbuchNr FROM Zuchtbuch ORDER BY ID"))
     End Sub
@@ -62,6 +70,10 @@ Public Class ZuchtTests
                b.TSSave.PerformClick()
                Assert.Equal(1, b.BSBesamung.Count)
                Assert.Equal(Wert("SELECT BesamungNr FROM GetCounter").ToString, b.txtKasten.Text)
+               b.TSPrint.PerformClick()
+               b.PrintDocument1.PrintController = New Drawing.Printing.PreviewPrintController
+               b.PrintDocument1.Print()
+               Assert.NotEmpty(CType(b.PrintDocument1.PrintController, Drawing.Printing.PreviewPrintController).GetPreviewPageInfo())
                ' der Drohnen-Züchter kommt aus frmAdresseHolen
                Dim n As Integer = Dialoge.Count
                b.btnZuechterholen2.PerformClick()
@@ -100,6 +112,7 @@ Public Class ZuchtTests
                Next
                b.TSPrint.DropDownItems("Clicki2").PerformClick()
                F.frmZuchtExport.TSText.PerformClick()
+               F.frmZuchtExport.TSExcel.PerformClick()
                F.frmZuchtExport.Close()
                ' Stammbaum der Tochter: Mutter 2a, Großmutter 3a
                Dim s = F.frmZuchtStammbaumZwerg
@@ -113,6 +126,7 @@ Public Class ZuchtTests
         Dim Zeilen = IO.File.ReadAllLines(Datei)
         Assert.Equal(2, Zeilen.Length)
         Assert.StartsWith("0" & vbTab & "01-012-00003-2026", Zeilen(1))
+        Assert.Contains(";01-012-00003-2026;", IO.File.ReadAllText(IO.Path.ChangeExtension(Datei, ".xls")))
     End Sub
 
     <Fact>
