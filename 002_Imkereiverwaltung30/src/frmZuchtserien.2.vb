@@ -583,7 +583,7 @@ Partial Public Class frmZuchtserien
                 txtSerie.Text = ""
                 txtErfolgsmenge.Text = "0"
                 chkerledigt.Checked = False
-                Control_Save_Button(True)
+                Control_Save_Button(txtUmlarven.MaskCompleted)
             Case "TSSave"
                 If NEU Then Zuchtserie_Neu_anlegen()
                 Control_Save_Button(False)
