@@ -17,19 +17,21 @@ Public Class StaendeTests
     Private Shared Sub Menue(ByVal Gruppe As String, ByVal Punkt As String)
         If Not F.frmMain.Visible Then F.frmMain.Show()
         F.frmMain.Enabled = True
-        F.frmMain.OutBar1.RaiseItemClick(Gruppe, Punkt)
+        If Gruppe IsNot Nothing Then F.frmMain.OutBar1.RaiseItemClick(Gruppe, Punkt)
     End Sub
 
     <Fact>
     Public Sub Menue_oeffnet_die_Formulare_des_Bereichs()
         FrischeDatenbank()
         UI(Sub()
+               Menue(Nothing, Nothing)
                Dialoge.Clear()
                Menue("voelker", "stand")
                Menue("voelker", "termine")
                Menue("voelker", "wetter")
                Menue("voelker", "bienenjahr")
-               For Each Titel In {"Bienenstände: ", "Termine: ", "Wetter: ", "Mein Bienenjahr: "}
+               Menue("extra", "blühkalender")
+               For Each Titel In {"Bienenstände: ", "Termine: ", "Wetter: ", "Mein Bienenjahr: ", "Blühkalender: "}
                    Assert.Contains(Dialoge, Function(d) d.StartsWith(Titel))
                Next
                ' Die Knöpfe der Völker des Heimstands
@@ -41,6 +43,7 @@ Public Class StaendeTests
     Public Sub Stand_anlegen_aendern_bewerten()
         FrischeDatenbank()
         UI(Sub()
+               Menue(Nothing, Nothing)
                Dim s = F.frmStandMain
                s.Show()
                Assert.Equal(1, s.BSStand.Count)
@@ -71,6 +74,7 @@ Public Class StaendeTests
         modSubModule.execNQuery("UPDATE MyAdress SET Stundensatz=20")
         modSubModule.execNQuery("INSERT INTO Stockkarten (StockID,VolkID,StandID,Typ,Beutenkennung,inaktiv) VALUES (9,9,53,1,'Ableger',0)")
         UI(Sub()
+               Menue(Nothing, Nothing)
                F.frmStandMain.Show()
                Dim b = F.frmStandBesuch
                b.Show()
@@ -101,6 +105,125 @@ Public Class StaendeTests
                Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM Standbesuch")))
                b.Close()
                F.frmStandMain.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Stand_oeffnet_seine_Formulare_und_druckt_die_Listen()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               Dim s = F.frmStandMain
+               s.Show()
+               Dialoge.Clear()
+               For Each Knopf In {s.TSFahrzeug, s.TSVisual, s.TSStandwechsel, s.TSVoelker, s.TSBestandsbuch}
+                   Knopf.PerformClick()
+               Next
+               s.btnAmtsmeldung.PerformClick()
+               s.btnAdressen.PerformClick()
+               s.btnMaps.PerformClick()
+               For Each Titel In {"Standbesuch: ", "Völker grafisch anzeigen: ", "Standwechsel für viele Völker: ", "frmBestandsbuch: "}
+                   Assert.Contains(Dialoge, Function(d) d.StartsWith(Titel))
+               Next
+               Assert.Equal(8, Dialoge.Select(Function(d) d.Split(":"c)(0)).Distinct().Count())
+               ' Die Druckliste der Völker des Standes in der Vorschau
+               s.TSPrint.DropDownItems("Click2").PerformClick()
+               Assert.Contains("x" & vbTab, s.tbAusgabe.Text)
+               s.TSPrint.DropDownItems("Click1").PerformClick()
+               Assert.Contains("Heimstand", s.tbAusgabe.Text)
+               s.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Lageplan_speichert_die_verschobenen_Voelker()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               StandID = 53
+               Dim v = F.frmStandVisualisierung
+               v.Show()
+               Dim Knopf = v.PanelStand.Controls("Volk")
+               Assert.Contains("x", Knopf.Text)
+               Assert.Equal(5, v.PanelStand.Controls.Count)
+               Knopf.Location = New Drawing.Point(200, 120)
+               v.TSSave.PerformClick()
+               Assert.Equal(200L, CLng(Wert("SELECT WertX FROM Stockkarten WHERE VolkID=1")))
+               v.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Arbeitsplan_mit_Standardaufgaben_erzeugt_Termine()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               F.frmTermine.Show()
+               F.frmTermine.TSArbeitsplan.PerformClick()
+               F.frmTermine.Close()
+               Assert.Equal(23L, CLng(Wert("SELECT COUNT(*) FROM Arbeitsplan")))
+               Dim a = F.frmTerminArbeitsplan
+               a.Show()
+               a.TSNeu.PerformClick()
+               a.txtTätigkeit.Text = "Varroa zählen"
+               a.txtStartdatum.Text = "01.08.2026"
+               a.txtEnddatum.Text = "29.08.2026"
+               a.txtWiederholung.Text = "7"
+               a.TSSave.PerformClick()
+               a.TSTermine.PerformClick()
+               Assert.Equal(24L, CLng(Wert("SELECT COUNT(*) FROM Arbeitsplan")))
+               Assert.Equal(5L, CLng(Wert("SELECT COUNT(*) FROM Termine WHERE Tätigkeit='Varroa zählen'")))
+               Assert.Equal("29.08.2026", Wert("SELECT MAX(Termin) FROM Termine WHERE Tätigkeit='Varroa zählen'"))
+               a.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bluehkalender_Pflanze_und_Bluehmonate()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               Dim b = F.frmBlühzeiten
+               b.Show()
+               b.TSNeu.PerformClick()
+               b.txtPflanze.Text = "Raps"
+               b.txtBlühmonate.Text = "4-5"
+               b.numPollen.Value = 3
+               b.TSSave.PerformClick()
+               Assert.Equal("4-5", Wert("SELECT Blühmonate FROM Pflanzen WHERE Pflanze='Raps'"))
+               Assert.True(b.Blüht("4-5", 5))
+               Assert.False(b.Blüht("4-5", 6))
+               Assert.True(b.Blüht("11-2", 1))
+               Assert.True(b.Blüht("3,7", 7))
+               Assert.False(b.Blüht("", 7))
+               b.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Wettertag_mit_Sternzeichen_Element_und_Mondphase()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               ' Die Eingabe meldet den neuen Tag an das Wetterbuch (frmWetter TSNeu öffnet sie)
+               F.frmWetter.Show()
+               Dim w = F.frmWettereingabe
+               w.Show()
+               For Each Fall In {({"15.05.2024", "Stier"}), ({"20.01.2024", "Steinbock"}), ({"21.01.2024", "Wassermann"}), ({"31.12.2024", "Steinbock"}), ({"23.08.2024", "Löwe"})}
+                   w.DateTimePicker1.Value = CDate(Fall(0))
+                   Assert.Equal(Fall(1), w.txtSternkreiszeichen.Text)
+               Next
+               ' Neumond 11.01.2024, Vollmond 25.01.2024
+               w.DateTimePicker1.Value = #1/11/2024#
+               Assert.Equal("30", w.txtMondphase.Text)
+               w.DateTimePicker1.Value = #1/25/2024#
+               Assert.Equal("14", w.txtMondphase.Text)
+               Assert.Equal("Wassermann", w.txtSternkreiszeichen.Text)
+               w.TSNeu.PerformClick()
+               w.TSSave.PerformClick()
+               Assert.Equal("7", Wert("SELECT Sternzeichen FROM Wetter WHERE Datum='25.01.2024'").ToString)
+               w.Close()
+               F.frmWetter.Close()
            End Sub)
     End Sub
 

@@ -922,6 +922,9 @@ INSERT INTO SprachBegriffe (ID,Name,German,English,Spanish,French,Italian,Danmar
 INSERT INTO SprachBegriffe (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (593,'zumpreis','zum Preis von','at the price of',NULL,NULL,NULL,NULL,'zum Preis von');
 INSERT INTO SprachBegriffe (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (594,'zuruecksetzen','Zurücksetzen','Reset',NULL,NULL,NULL,NULL,'Zurücksetzen');
 INSERT INTO SprachBegriffe (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (595,'Zusatz','Zusatz','Addition',NULL,NULL,NULL,NULL,'Zusatz');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('wiederholung','Wiederholung (Tage)','Repeat (days)','Wiederholung (Tage)');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('latname','Lateinischer Name','Latin name','Lateinischer Name');
+INSERT INTO SprachBegriffe (Name,German,English,MyLanguage) VALUES ('blühmonate','Blühmonate (z.B. 3-5)','Flowering months (e.g. 3-5)','Blühmonate (z.B. 3-5)');
 INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (1,'adresseeinlesen','Adresse aus den Adressen übernehmen','Take address from the address list',NULL,NULL,NULL,NULL,'Adresse aus den Adressen übernehmen');
 INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (2,'fehler','Fehler beim Kopieren der Datenbank !','Error while copying the database !',NULL,NULL,NULL,NULL,'Fehler beim Kopieren der Datenbank !');
 INSERT INTO SprachMessages (ID,Name,German,English,Spanish,French,Italian,Danmark,MyLanguage) VALUES (3,'mgfehlendedaten','Bitte einen Betrag eingeben !','Please enter an amount !',NULL,NULL,NULL,NULL,'Bitte einen Betrag eingeben !');

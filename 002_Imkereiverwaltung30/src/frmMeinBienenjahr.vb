@@ -293,11 +293,11 @@ Public Class frmMeinBienenjahr
     Private Sub Set_Labels()
         Try
             lblDatum.Text = GetTerm("datum")
-            DGVHistorie.Columns("datum").HeaderText = lblDatum.Text
+            DGVHistorie.Columns("Datum").HeaderText = lblDatum.Text
             lblMenge.Text = GetTerm("Menge")
             DGVHistorie.Columns("Menge").HeaderText = lblMenge.Text
             lblAktion.Text = GetTerm("ereignis")
-            DGVHistorie.Columns("ereignis").HeaderText = lblAktion.Text
+            DGVHistorie.Columns("Ereignis").HeaderText = lblAktion.Text
             DGVHistorie.Columns("ID").Visible = False
             DGVHistorie.Columns("VolkID").Visible = False
             DGVHistorie.Columns("Jahr").Visible = False

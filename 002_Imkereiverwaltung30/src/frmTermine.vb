@@ -249,7 +249,7 @@ Public Class frmTermine
         With DGVTermine
 
             .Columns("ID").Visible = False
-            .Columns("VOLKID").Visible = False
+            .Columns("VolkID").Visible = False
 
             .Columns("erledigt").Width = 50
             .Columns("erledigt").HeaderText = chkerledigt.Text

@@ -279,10 +279,10 @@ Public Class frmWetter
             .Columns("Mondphase").HeaderText = var_Mondphasen
 
             .Columns("Temperatur").HeaderText = var_TemperaturVon
-            .Columns("Temperaturbis").HeaderText = var_TemperaturBis
+            .Columns("TemperaturBis").HeaderText = var_TemperaturBis
             .Columns("Niederschlag").HeaderText = var_Niederschlag
-            .Columns("hygrometer").HeaderText = var_Hygrometer
-            .Columns("barometer").HeaderText = var_Barometer
+            .Columns("Hygrometer").HeaderText = var_Hygrometer
+            .Columns("Barometer").HeaderText = var_Barometer
 
             .RowTemplate.Height = 48
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect

@@ -595,7 +595,8 @@ Public Class frmWettereingabe
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Mondphase(DateTimePicker1.Value.ToOADate)
-        ' Tierkreis und Element folgen ebenfalls dem Wettertag
+        ' Tierkreis und Element folgen ebenfalls dem Wettertag (nicht schon in InitializeComponent, vor den Bildern)
+        If Sternzeichen32.Images.Count = 0 Then Exit Sub
         Sternzeichen_zurücksetzen()
         Sternzeichen_setzen_nach_Tierkreisname()
     End Sub
