@@ -482,6 +482,8 @@ Partial Public Class frmStandMain
         PicQR.Tag = QR
         mZeilenzähler = 0
         PrintPreviewDialog.Document = PrintDocument
+        PrintPreviewDialog.WindowState = FormWindowState.Maximized
+        PrintPreviewDialog.PrintPreviewControl.Zoom = 1
         PrintPreviewDialog.ShowDialog()
     End Sub
 

@@ -177,7 +177,8 @@ Public Class frmStandVerpaechter
     Private Sub StandVerpaechter_Update()
         ClickID = Me.BSPacht.Current("ID")
         StandID = frmStandMain.BSStand.Current("StandID")
-        Dim AdressID As Integer = 0
+        ' frmAdresseHolen trägt die ID der gewählten Adresse in txtAdressID ein
+        Dim AdressID As Integer = Val(txtAdressID.Text)
 
         Const Leer As String = "?"
 

@@ -65,6 +65,7 @@ Partial Class frmStandVisualisierung
         'PanelStand
         '
         Me.PanelStand.Location = New System.Drawing.Point(5, 45)
+        Me.PanelStand.AutoScroll = True
         Me.PanelStand.Size = New System.Drawing.Size(880, 520)
         Me.PanelStand.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PanelStand.BackColor = System.Drawing.Color.Honeydew

@@ -43,7 +43,8 @@ Public Class frmStandVisualisierung
             Dim Marke As New Label
             Marke.Tag = Richtung("ID")
             Marke.Name = "Richtung"
-            Marke.Text = Mid("NOSW", CInt(Richtung("Richtung")), 1)
+            ' Richtung 1 links, 2 oben, 3 rechts, 4 unten (Grundwerte eines neuen Standes)
+            Marke.Text = Mid("WNOS", CInt(Richtung("Richtung")), 1)
             Marke.Font = New Font(Font.FontFamily, 16, FontStyle.Bold)
             Marke.AutoSize = True
             Marke.Location = New Point(Richtung("WertX"), Richtung("WertY"))
@@ -74,9 +75,9 @@ Public Class frmStandVisualisierung
     Private Sub Control_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button <> MouseButtons.Left Then Exit Sub
         Dim ctrl As Control = sender
-        ' Innerhalb der Fläche bleiben
-        ctrl.Left = Math.Max(0, Math.Min(PanelStand.ClientSize.Width - ctrl.Width, ctrl.Left + e.X - mPos.X))
-        ctrl.Top = Math.Max(0, Math.Min(PanelStand.ClientSize.Height - ctrl.Height, ctrl.Top + e.Y - mPos.Y))
+        ' Innerhalb der (rollbaren) Fläche bleiben
+        ctrl.Left = Math.Max(0, Math.Min(PanelStand.DisplayRectangle.Width - ctrl.Width, ctrl.Left + e.X - mPos.X))
+        ctrl.Top = Math.Max(0, Math.Min(PanelStand.DisplayRectangle.Height - ctrl.Height, ctrl.Top + e.Y - mPos.Y))
         Verschoben = True
         TSSave.Enabled = True
     End Sub
@@ -92,11 +93,13 @@ Public Class frmStandVisualisierung
 
     ' Lage der Völker und der Himmelsrichtungen speichern
     Private Sub Lage_speichern()
+        ' Lage in der Fläche, unabhängig davon, wie weit sie gerollt ist
+        Dim Rollen As Point = PanelStand.AutoScrollPosition
         For Each ctrl As Control In PanelStand.Controls
             If ctrl.Name = "Volk" Then
-                Befehl_ausführen("UPDATE Stockkarten SET WertX=?, WertY=? WHERE VolkID=?", ctrl.Left, ctrl.Top, ctrl.Tag)
+                Befehl_ausführen("UPDATE Stockkarten SET WertX=?, WertY=? WHERE VolkID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
             Else
-                Befehl_ausführen("UPDATE Standwerte SET WertX=?, WertY=? WHERE ID=?", ctrl.Left, ctrl.Top, ctrl.Tag)
+                Befehl_ausführen("UPDATE Standwerte SET WertX=?, WertY=? WHERE ID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
             End If
         Next
         TSSave.Enabled = False

@@ -13,8 +13,8 @@ Public Class frmStandwechsel
 
     Private Sub frmStandwechsel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = GetTerm("standwechsel") & " " & GetTerm("allevoelker")
-        Me.Top = frmStandBesuch.Top + 100
-        Me.Left = frmStandBesuch.Left + 350
+        Me.Top = frmStandWechselGross.Top + 100
+        Me.Left = frmStandWechselGross.Left + 350
         lblStandvon.Text = GetTerm("von") & " " & GetTerm("bienenstand")
         lblStandnach.Text = GetTerm("nach") & " " & GetTerm("bienenstand")
 
