@@ -63,6 +63,11 @@ Public Class StaendeTests
                Rufe(s, "btnSave_Click", s.btnSave, EventArgs.Empty)
                Assert.Equal(6L, CLng(Wert("SELECT QInsgesamt FROM Stand WHERE StandID=" & ID)))
                Assert.Equal(3L, CLng(Wert("SELECT QAnfahrt FROM Stand WHERE StandID=" & ID)))
+               ' Trachtpflanzen des Standes
+               s.btnPflanzen.PerformClick()
+               Assert.True(s.GroupStandPflanzen.Visible)
+               s.btnZu.PerformClick()
+               Assert.Equal(s.ComboBoxPflanzen.Text, Wert("SELECT Pflanze FROM StandPflanzen WHERE StandID=" & ID))
                s.Close()
            End Sub)
     End Sub
@@ -131,6 +136,11 @@ Public Class StaendeTests
                Assert.Contains("x" & vbTab, s.tbAusgabe.Text)
                s.TSPrint.DropDownItems("Click1").PerformClick()
                Assert.Contains("Heimstand", s.tbAusgabe.Text)
+               s.TSPrint.DropDownItems("Click4").PerformClick()
+               Assert.Contains("1" & vbTab & "x", s.tbAusgabe.Text)
+               modSubModule.execNQuery("INSERT INTO Honig (ID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES (7,1,'01.06." & GJahr & "'," & GJahr & ",12.5,'Raps')")
+               s.TSPrint.DropDownItems("Click3").PerformClick()
+               Assert.Contains("Summe" & vbTab & vbTab & "12,5", s.tbAusgabe.Text)
                s.Close()
            End Sub)
     End Sub
