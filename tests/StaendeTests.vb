@@ -127,7 +127,7 @@ Public Class StaendeTests
                s.btnAmtsmeldung.PerformClick()
                s.btnAdressen.PerformClick()
                s.btnMaps.PerformClick()
-               For Each Titel In {"Standbesuch: ", "Völker grafisch anzeigen: ", "Standwechsel für viele Völker: ", "frmBestandsbuch: "}
+               For Each Titel In {"Standbesuch: ", "Völker grafisch anzeigen: ", "Standwechsel für viele Völker: ", "Bestandsbuch: "}
                    Assert.Contains(Dialoge, Function(d) d.StartsWith(Titel))
                Next
                Assert.Equal(8, Dialoge.Select(Function(d) d.Split(":"c)(0)).Distinct().Count())

@@ -84,7 +84,7 @@ Public Class StartTests
                        Catch ex As Exception
                            ' Ein Formular, das ein späteres Issue füllt, nennt seinen Platzhalter.
                            Dim Grund As Exception = ex.GetBaseException()
-                           If Not TypeOf Grund Is NotImplementedException Then Console.WriteLine("MENUFAIL " & g.Key & "/" & m.Key & ": " & Grund.GetType().Name & " " & Grund.Message & " @ " & String.Join(" | ", Grund.StackTrace.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("Imkereiverwaltung_3._0")).Take(2)))
+                           Assert.True(TypeOf Grund Is NotImplementedException, g.Key & "/" & m.Key & ": " & Grund.ToString())
                            Assert.Matches("^\w+: .+", Grund.Message)
                        End Try
                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
