@@ -72,6 +72,7 @@ Public Class frmApp
     Sub Voelker_uebernehmen()
         If DT Is Nothing Then Exit Sub
         Using c As New OleDbConnection(mCnnStr)
+            c.Open()
             For Each r As DataRow In DT.Rows
                 Dim cmd As New OleDbCommand("UPDATE Stockkarten SET Beutenkennung=?, Zargenzahl=?, Brutwaben=?, Honigwaben=? WHERE VolkID=?", c)
                 cmd.Parameters.AddWithValue("?", r("Beutenkennung"))

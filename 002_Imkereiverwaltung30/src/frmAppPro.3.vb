@@ -474,7 +474,10 @@ Partial Public Class frmAppPro
 
         ThreadPool.RegisterWaitForSingleObject(result.AsyncWaitHandle, AddressOf TimeoutCallback, request, 5000, True)
 
-        allDone.WaitOne()
+        ' Mono completes the request through this (UI) thread's message loop, so it is pumped while waiting.
+        Do Until allDone.WaitOne(50)
+            Application.DoEvents()
+        Loop
 
     End Sub
 

@@ -233,7 +233,10 @@ Partial Public Class frmAppPro
         allDone.Reset()
         Dim asyncResult As IAsyncResult = CType(request.BeginGetResponse(New AsyncCallback(AddressOf RespCallback), myRequestState), IAsyncResult)
         Threading.ThreadPool.RegisterWaitForSingleObject(asyncResult.AsyncWaitHandle, New Threading.WaitOrTimerCallback(AddressOf TimeoutCallback), request, 5000, True)
-        allDone.WaitOne()
+        ' Mono completes the request through this (UI) thread's message loop, so it is pumped while waiting.
+        Do Until allDone.WaitOne(50)
+            Application.DoEvents()
+        Loop
     End Sub
 
     ''' <summary>
@@ -274,6 +277,7 @@ Partial Public Class frmAppPro
             If BSVolk.Current("Status") = GetTerm("Neu") Then
                 Neues_Volk_Anlegen(CInt(Val(BSVolk.Current("standid"))), BSVolk.Current("Stand"), BSVolk.Current("Rasse"), CShort(Val(BSVolk.Current("Beutentyp"))), BSVolk.Current("Beutenkennung"), False, "App")
                 BSVolk.Current("volkid") = VolkIDMerk
+                BSVolk.Current("Status") = "0"
             End If
         Next
         Zeilenstatus_erfassen()

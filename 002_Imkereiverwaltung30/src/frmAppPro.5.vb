@@ -438,6 +438,7 @@ Partial Public Class frmAppPro
         Dim myImageColumn2 As New DataGridViewImageColumn()
         Dim l As Byte = 0
 
+        ' Mono finds a grid column only by its exact name, so the names below keep the table's case.
         With DGVVoelkerMYSQL
             '------------------------------------------------
             ' Set column header characteristics.        
@@ -445,7 +446,7 @@ Partial Public Class frmAppPro
             ' Ids and internal values stay in the table for later use but are hidden from the
             ' user.
             .Columns("volkid").Visible = False
-            .Columns("WabeAb").Visible = False
+            .Columns("wabeAb").Visible = False
             .Columns("WabeZuAB").Visible = False
             .Columns("mittelwand").Visible = False
             .Columns("honigraummenge").Visible = False
@@ -459,9 +460,9 @@ Partial Public Class frmAppPro
             .Columns("Zargen").Width = 25
             .Columns("Beutentyp").HeaderText = Terms.GetTerm("beutentyp")
             .Columns("Beutentyp").Width = 25
-            .Columns("brutwaben").HeaderText = Terms.GetTerm("brutwabe")
+            .Columns("Brutwaben").HeaderText = Terms.GetTerm("brutwabe")
             .Columns("Brutwaben").Width = 25
-            .Columns("honigwaben").HeaderText = Terms.GetTerm("honigwabe")
+            .Columns("Honigwaben").HeaderText = Terms.GetTerm("honigwabe")
             .Columns("Honigwaben").Width = 25
             .Columns("Trenngitter").HeaderText = Terms.GetTerm("trenngitter")
             .Columns("Trenngitter").DefaultCellStyle.Format = "d"
@@ -484,7 +485,7 @@ Partial Public Class frmAppPro
             ' code stays in the row.
             .Columns("Zeichenfarbe").Visible = False
 
-            .Columns("zuechter").HeaderText = Terms.GetTerm("zuechter")
+            .Columns("Zuechter").HeaderText = Terms.GetTerm("zuechter")
             .Columns("Zuchtbuchnr").HeaderText = Terms.GetTerm("zuchtbuchnummer")
             .Columns("Eilage").HeaderText = Terms.GetTerm("eilage")
             .Columns("Eilage").DefaultCellStyle.Format = "d"
@@ -525,8 +526,8 @@ Partial Public Class frmAppPro
             .Columns("AendI").HeaderText = Terms.GetTerm("königintauschen")
             .Columns("AendI").Width = 38
             .Columns("Aend").Visible = False
-            .Columns("abstammungm").HeaderText = Terms.GetTerm("abstammnungm")
-            .Columns("abstammungd").HeaderText = Terms.GetTerm("abstammnungd")
+            .Columns("Abstammungm").HeaderText = Terms.GetTerm("abstammnungm")
+            .Columns("Abstammungd").HeaderText = Terms.GetTerm("abstammnungd")
             ' The header is built from two terms, for example "Datum/Varroa".
             .Columns("Varroadatum").HeaderText = mKeyDurchsicht + "/" + Terms.GetTerm("varroa")
             .Columns("Varroadatum").DefaultCellStyle.Format = "d"
@@ -537,8 +538,8 @@ Partial Public Class frmAppPro
             .Columns("Varroastaerke").Visible = False
             .Columns("Varroazahl").HeaderText = Terms.GetTerm("varroaanfangsbefall")
             .Columns("Varroazahl").Width = 50
-            .Columns("VarroaBehandlung").HeaderText = Terms.GetTerm("varroabehandlung")
-            .Columns("VarroaBehandlung").Width = 50
+            .Columns("Varroabehandlung").HeaderText = Terms.GetTerm("varroabehandlung")
+            .Columns("Varroabehandlung").Width = 50
             .Columns("Varroamedikament").HeaderText = Terms.GetTerm("medikament")
             .Columns("Varroamedikament").Width = 50
             .Columns("Varroamengeml").HeaderText = Terms.GetTerm("menge")
@@ -562,7 +563,7 @@ Partial Public Class frmAppPro
             .Columns("Honigsorte").Width = 50
             .Columns("Honigmenge").HeaderText = Terms.GetTerm("honigernte")
             .Columns("Honigmenge").Width = 25
-            .Columns("status").HeaderText = Terms.GetTerm("status")
+            .Columns("Status").HeaderText = Terms.GetTerm("status")
             .Columns("Datum").HeaderText = Terms.GetTerm("durchsicht")
             .Columns("Datum").Width = 85
             .Columns("Datum").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight

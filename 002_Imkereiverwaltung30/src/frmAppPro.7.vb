@@ -448,7 +448,10 @@ Partial Public Class frmAppPro
 
             ' Blocks this thread until allDone is signalled, so hives go out one at a time and the
             ' cursor is not moved while a request is pending.
-            allDone.WaitOne()
+            ' Mono completes the request through this (UI) thread's message loop, so it is pumped while waiting.
+            Do Until allDone.WaitOne(50)
+                Application.DoEvents()
+            Loop
 
 
             BSVoelker.MoveNext()

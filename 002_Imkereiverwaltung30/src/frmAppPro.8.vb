@@ -122,6 +122,8 @@ Partial Public Class frmAppPro
         mCnn.Close()
 
         Dim dtStand As DataTable = ds.Tables("Stand")
+        ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
+        txtStand.DataSource = Nothing
         BSStand.DataSource = dtStand
         With txtStand
             .DataSource = BSStand
@@ -154,7 +156,8 @@ Partial Public Class frmAppPro
         DGVStand.DataSource = BSStand
         With Me.DGVStand
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            .Columns("standid").Visible = False
+            ' Mono finds a grid column only by its exact name (StandID as selected).
+            .Columns("StandID").Visible = False
             .Columns("Adresse1").HeaderText = "Stand"
             .Columns("Adresse1").Width = 250
         End With
@@ -313,6 +316,8 @@ Partial Public Class frmAppPro
         mCnn.Close()
 
         Dim dtMedi As DataTable = ds.Tables("Krankheitsbehandlung")
+        ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
+        txtVarroaMedikament.DataSource = Nothing
         BSMedikament.DataSource = dtMedi
 
         With txtVarroaMedikament
@@ -434,6 +439,8 @@ Partial Public Class frmAppPro
         mCnn.Close()
 
         Dim dtFutter As DataTable = ds.Tables("Artikel")
+        ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
+        txtFuttersorte.DataSource = Nothing
         BSFutter.DataSource = dtFutter
 
         With txtFuttersorte
@@ -570,6 +577,8 @@ Partial Public Class frmAppPro
         mCnn.Close()
 
         Dim dtHonig As DataTable = ds.Tables("Artikel")
+        ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
+        txtSchleudersorte.DataSource = Nothing
         BSHonig.DataSource = dtHonig
 
 

@@ -58,7 +58,10 @@ Partial Public Class frmAppPro
 
         ' Blocks until RespCallback or ReadCallBack sets allDone, so the request has finished or
         ' failed before this method returns.
-        allDone.WaitOne()
+        ' Mono completes the request through this (UI) thread's message loop, so it is pumped while waiting.
+        Do Until allDone.WaitOne(50)
+            Application.DoEvents()
+        Loop
 
     End Sub
 
