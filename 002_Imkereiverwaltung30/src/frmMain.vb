@@ -834,6 +834,10 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono raises FormClosing again from the Application.Exit calls below, without end; the work is done once.
+        Static Geschlossen As Boolean
+        If Geschlossen Then Exit Sub
+        Geschlossen = True
 
         Dim QuellPfad As String
         Dim BackupPfad, DLL_Pfad As String
