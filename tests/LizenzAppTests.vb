@@ -195,6 +195,8 @@ Public Class LizenzAppTests
                r.ComboVersion.SelectedIndex = 7
                r.txtUserKey.Text = New String("A"c, 27)
                r.btnRegister.PerformClick()
+               ' Die Namen gehen unverkürzt an sevLock und bleiben im Formular.
+               Assert.Equal("Müller", r.txtUserName2.Text)
                r.Close()
            End Sub)
         Assert.Contains(Dialoge, Function(d) d.StartsWith(Titel))

@@ -1,4 +1,5 @@
 Imports System.Data.Odbc
+Imports System.Runtime.InteropServices
 
 ''' <summary>
 ''' Licensing state and calls into sevLock.dll. BIsReg and sVolumeID are set by RegistriertJaNein,
@@ -43,10 +44,11 @@ Module modDialog
     End Enum
     'Die folgenden Deklarationen sind für das Laden der DLL und den Zugriff auf die
     'Export Funktionen notwendig
-    Public Declare Function sevLock_Init Lib "sevLock.dll" Alias "Init" (ByVal sUserName As String, ByVal sOrganization As String, ByVal sLicenseKey As String) As Integer
+    ' Strings go in as plain ANSI (LPStr): Mono copies a VB string parameter back, cut short at a non-ASCII letter.
+    Public Declare Function sevLock_Init Lib "sevLock.dll" Alias "Init" (<MarshalAs(UnmanagedType.LPStr)> ByVal sUserName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal sOrganization As String, <MarshalAs(UnmanagedType.LPStr)> ByVal sLicenseKey As String) As Integer
     Public Declare Function sevLock_VerifyDLL Lib "sevLock.dll" Alias "VerifyDLL" () As String
-    Public Declare Function sevLock_SetDataFile Lib "sevLock.dll" Alias "SetDataFile" (ByVal sFilename As String) As Integer
-    Public Declare Function sevLock_StartUp Lib "sevLock.dll" Alias "StartUp" (ByVal sAppID As String) As Boolean
+    Public Declare Function sevLock_SetDataFile Lib "sevLock.dll" Alias "SetDataFile" (<MarshalAs(UnmanagedType.LPStr)> ByVal sFilename As String) As Integer
+    Public Declare Function sevLock_StartUp Lib "sevLock.dll" Alias "StartUp" (<MarshalAs(UnmanagedType.LPStr)> ByVal sAppID As String) As Boolean
     Public Declare Function sevLock_AppID Lib "sevLock.dll" Alias "AppID" () As String
     Public Declare Function sevLock_InstallDate Lib "sevLock.dll" Alias "InstallDate" () As String
     Public Declare Function sevLock_StartedCount Lib "sevLock.dll" Alias "StartedCount" () As Integer
@@ -81,22 +83,22 @@ Module modDialog
         Return Sumse1 & Tippi & Sumse3 & Sumse4
     End Function
     Public Declare Function sevLock_GetUserData Lib "sevLock.dll" Alias "GetUserData" (ByVal nData As Integer) As String
-    Public Declare Function sevLock_SetUserData Lib "sevLock.dll" Alias "SetUserData" (ByVal nData As Integer, ByVal sData As String) As Integer
+    Public Declare Function sevLock_SetUserData Lib "sevLock.dll" Alias "SetUserData" (ByVal nData As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal sData As String) As Integer
     Public Declare Function sevLock_LastErrorCode Lib "sevLock.dll" Alias "LastErrorCode" () As Integer
     Public Declare Function sevLock_Version Lib "sevLock.dll" Alias "Version" () As String
-    Public Declare Function sevLock_CheckKey Lib "sevLock.dll" Alias "CheckKey" (ByVal sKey As String) As Integer
+    Public Declare Function sevLock_CheckKey Lib "sevLock.dll" Alias "CheckKey" (<MarshalAs(UnmanagedType.LPStr)> ByVal sKey As String) As Integer
     Public Declare Function sevLock_SaveUserData Lib "sevLock.dll" Alias "SaveUserData" () As Integer
-    Public Declare Function sevLock_ReadKeyFile Lib "sevLock.dll" Alias "ReadKeyFile" (ByVal sFile As String, ByVal bDeleteFile As Integer) As Integer
+    Public Declare Function sevLock_ReadKeyFile Lib "sevLock.dll" Alias "ReadKeyFile" (<MarshalAs(UnmanagedType.LPStr)> ByVal sFile As String, ByVal bDeleteFile As Integer) As Integer
     Public Declare Sub sevLock_ReadUserData Lib "sevLock.dll" Alias "ReadUserData" ()
     Public Declare Function sevLock_RemoveData Lib "sevLock.dll" Alias "RemoveData" (ByVal nOption As Integer) As Integer
     Public Declare Function sevLock_ResetData Lib "sevLock.dll" Alias "ResetData" (ByVal nData As Integer, ByVal nMaxRestart As Integer) As Integer
     Public Declare Function sevLock_ResetUserCounter Lib "sevLock.dll" Alias "ResetUserCounter" (ByVal Index As Integer) As Integer
-    Public Declare Function sevLock_WriteKeyFile Lib "sevLock.dll" Alias "WriteKeyFile" (ByVal sFile As String) As Integer
-    Public Declare Function sevLock_CreateNewKey Lib "sevLock.dll" Alias "CreateNewKey" (ByVal sAppID As String) As String
+    Public Declare Function sevLock_WriteKeyFile Lib "sevLock.dll" Alias "WriteKeyFile" (<MarshalAs(UnmanagedType.LPStr)> ByVal sFile As String) As Integer
+    Public Declare Function sevLock_CreateNewKey Lib "sevLock.dll" Alias "CreateNewKey" (<MarshalAs(UnmanagedType.LPStr)> ByVal sAppID As String) As String
     Public Declare Function sevLock_EnumMacAddresses Lib "sevLock.dll" Alias "EnumMacAddresses" () As Integer
     Public Declare Function sevLock_MacAddress Lib "sevLock.dll" Alias "MacAddress" (ByVal nIndex As Integer) As String
     Public Declare Function sevLock_MacAdapter Lib "sevLock.dll" Alias "MacAdapter" (ByVal nIndex As Integer) As String
-    Public Declare Function sevLock_VolumeID Lib "sevLock.dll" Alias "VolumeSerialNumber" (ByVal sDriveLetter As String) As String
+    Public Declare Function sevLock_VolumeID Lib "sevLock.dll" Alias "VolumeSerialNumber" (<MarshalAs(UnmanagedType.LPStr)> ByVal sDriveLetter As String) As String
     Private nResult As eErrorCode
 
     ''' <summary>
