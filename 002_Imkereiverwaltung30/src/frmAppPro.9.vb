@@ -203,9 +203,8 @@ Partial Public Class frmAppPro
 
     Private Sub frmAppPro_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call CloseMyConnect()
-        ' The close is cancelled and the form is disposed directly, after CloseMyConnect has run.
-        e.Cancel = True
-        Me.Dispose()
+        ' The close goes on (cancelling it and disposing the form here left the main window locked on Mono);
+        ' TSExit disposes the form after Close.
 
     End Sub
 End Class
