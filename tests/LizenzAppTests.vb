@@ -25,11 +25,12 @@ Public Class LizenzAppTests
         f.OutBar1.Enabled = True
     End Sub
 
-    ''' <summary>Ruft eine (auch private) Methode eines Formulars auf; setzt ein Feld, wenn ein Wert folgt.</summary>
+    ''' <summary>Ruft eine (auch private) Methode eines Formulars auf, wie es sein Knopf täte.</summary>
     Private Shared Function Aufruf(ByVal f As Object, ByVal Name As String, ParamArray ByVal a() As Object) As Object
         Return f.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, a)
     End Function
 
+    ''' <summary>Setzt ein privates Feld eines Formulars.</summary>
     Private Shared Sub Setzen(ByVal f As Object, ByVal Feld As String, ByVal Wert As Object)
         f.GetType().GetField(Feld, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Wert)
     End Sub
