@@ -58,7 +58,10 @@ Partial Public Class frmAppPro
 
         ' Blocks until RespCallback or ReadCallBack sets allDone, so the request has finished or
         ' failed before this method returns.
-        allDone.WaitOne()
+        ' Mono completes the request through this (UI) thread's message loop, so it is pumped while waiting.
+        Do Until allDone.WaitOne(50)
+            Application.DoEvents()
+        Loop
 
     End Sub
 
@@ -200,9 +203,8 @@ Partial Public Class frmAppPro
 
     Private Sub frmAppPro_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call CloseMyConnect()
-        ' The close is cancelled and the form is disposed directly, after CloseMyConnect has run.
-        e.Cancel = True
-        Me.Dispose()
+        ' The close goes on (cancelling it and disposing the form here left the main window locked on Mono);
+        ' TSExit disposes the form after Close.
 
     End Sub
 End Class

@@ -836,6 +836,10 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono raises FormClosing again from the Application.Exit calls below, without end; the work is done once.
+        Static Geschlossen As Boolean
+        If Geschlossen Then Exit Sub
+        Geschlossen = True
 
         Dim QuellPfad As String
         Dim BackupPfad, DLL_Pfad As String
@@ -903,9 +907,7 @@ Public Class frmMain
 
       
         ' Closes the remaining forms after the main form has finished its own closing work.
-        ' Mono: Application.Exit raises FormClosing again; only call it when this close did not
-        ' come from there, else it recurses without end.
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
+        Application.Exit()
 
     End Sub
 
