@@ -387,7 +387,7 @@ Partial Public Class frmAbfüllung
 
     ' Menge (Stück) x Inhalt je Glas des Fertigprodukts (Gramm oder Kg) = Kg; Menge x Preis = Wert
     Private Sub Abfüllung_rechnen(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMenge.TextChanged, txtMengenhilfe.TextChanged, txtMengenhilfe2.TextChanged
-        If Not NEU Or BSArtikel_Fertigprodukt.Current Is Nothing Then Exit Sub
+        If Not NEU Or BSArtikel_Fertigprodukt.Count = 0 Then Exit Sub
         Dim Inhalt As Single = Val(Replace(txtMengenhilfe2.Text, ",", "."))
         If LCase(Mid(BSArtikel_Fertigprodukt.Current("Mengeneinheit").ToString, 1, 1)) = "g" Then Inhalt /= 1000
         txtMengeKg.Text = Val(txtMenge.Text) * Inhalt
@@ -404,7 +404,7 @@ Partial Public Class frmAbfüllung
     ' Rest der Charge: Schleudermenge - alle Abfüllungen der Charge - diese Abfüllung
     Private Sub Charge_Rest(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSchleuderKg.TextChanged, txtMengeKg.TextChanged
         Dim Abgefuellt As Object = Tabelle("select SUM(Kg) from Abfuellnachweis WHERE SchleuderCharge=?", txtSchleudercharge.Text).Rows(0)(0)
-        Dim Rest As Single = Val(Replace(txtSchleuderKg.Text, ",", ".")) - Val(Abgefuellt.ToString) - If(NEU, Val(Replace(txtMengeKg.Text, ",", ".")), 0)
+        Dim Rest As Single = Val(Replace(txtSchleuderKg.Text, ",", ".")) - If(IsDBNull(Abgefuellt), 0, CDbl(Abgefuellt)) - If(NEU, Val(Replace(txtMengeKg.Text, ",", ".")), 0)
         txtChargeTotal.Text = Rest
         chkabgefüllt.Checked = Rest <= 0
     End Sub
@@ -420,7 +420,7 @@ Partial Public Class frmAbfüllung
 
     ' Das Fertigprodukt bringt aus den Vorgaben Sorte und Behälter mit
     Private Sub txtArtikelFertigprodukt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtArtikelFertigprodukt.TextChanged
-        If Not NEU Or BSArtikel_Fertigprodukt.Current Is Nothing Then Exit Sub
+        If Not NEU Or BSArtikel_Fertigprodukt.Count = 0 Then Exit Sub
         BSVorgabe.DataSource = Tabelle("select * from ArtikelVorgabenFertigprodukte WHERE ArtikelNrFertig=?", BSArtikel_Fertigprodukt.Current("Artikelnummer").ToString)
         If BSVorgabe.Count = 0 Then Exit Sub
         BindingSourceSorte.Position = BindingSourceSorte.Find("Artikelnummer", BSVorgabe.Current("ArtikelNrSorte"))
@@ -429,7 +429,7 @@ Partial Public Class frmAbfüllung
 
     Private Sub BindingSourceAbfüllung_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSourceAbfüllung.PositionChanged, DGVAbfüllung.CellClick, DGVAbfüllung.SelectionChanged
         ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
-        If BindingSourceAbfüllung.Current Is Nothing Or NEU Then Exit Sub
+        If NEU OrElse Not (BindingSourceAbfüllung.Position >= 0 And BindingSourceAbfüllung.Position < BindingSourceAbfüllung.Count) Then Exit Sub
         Fertigartikel_holen()
         Control_Delete_Button(True)
     End Sub
@@ -443,11 +443,11 @@ Partial Public Class frmAbfüllung
         Dim Menge As Integer = Val(txtMenge.Text)
         Dim Kg As Single = Val(Replace(txtMengeKg.Text, ",", "."))
         If Not NEU Then
-            If BindingSourceAbfüllung.Current Is Nothing Then Exit Sub
+            If BindingSourceAbfüllung.Count = 0 Then Exit Sub
             Buchen("UPDATE Abfuellnachweis SET Datum=?, LoosNr=?, Prozent=?, Name=?, Stunden=? WHERE ID=?", txtDatum.Text, txtLoosNr.Text, _
                    Val(Replace(txtWassergehalt.Text, ",", ".")), txtAbfüller.Text, Val(Replace(txtStunden.Text, ",", ".")), BindingSourceAbfüllung.Current("ID"))
         Else
-            If BindingSourceSchleuderCharge.Current Is Nothing Or BSArtikel_Fertigprodukt.Current Is Nothing Or BindingSourceArtikel.Current Is Nothing Or Menge <= 0 Then
+            If BindingSourceSchleuderCharge.Count = 0 Or BSArtikel_Fertigprodukt.Count = 0 Or BindingSourceArtikel.Count = 0 Or Menge <= 0 Then
                 MessageBox.Show(lblSchleudercharge.Text & ", " & lblArtikel.Text & ", " & lblArtikel2.Text & ", " & lblAnzahl.Text & " ?", GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -481,7 +481,7 @@ Partial Public Class frmAbfüllung
 
     ' Löscht die Abfüllung mit ihren Lager- und Etikettenbuchungen
     Private Sub Abfüllung_löschen()
-        If BindingSourceAbfüllung.Current Is Nothing Then Exit Sub
+        If BindingSourceAbfüllung.Count = 0 Then Exit Sub
         Dim r As DataRowView = BindingSourceAbfüllung.Current
         msg = GetTerm("datensatzloeschen") & vbLf & vbLf & r("Datum") & "  " & r("LoosNr") & vbLf & r("Menge") & " x " & r("Artikel") & "  " & r("Sorte")
         If MessageBox.Show(msg, GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
@@ -499,7 +499,7 @@ Partial Public Class frmAbfüllung
             dt = dt.DefaultView.ToTable(False, "Datum", "SchleuderCharge", "LoosNr", "NrVon", "NrBis", "Sorte", "Menge", "Artikel", "Kg", "Prozent", "Wert", "Name", "Stunden")
         Else
             dt = Tabelle("select Sorte, Artikelnummer, SUM(Menge) AS Menge, SUM(Kg) AS Kg, SUM(Wert) AS Wert from Abfuellnachweis" & _
-                         If(Label1.Text = "Alle", "", " WHERE Jahr=" & Val(Label1.Text)) & " GROUP BY Sorte, Artikelnummer Order by Sorte")
+                         " WHERE Jahr=? OR ?='Alle' GROUP BY Sorte, Artikelnummer Order by Sorte", Val(Label1.Text), Label1.Text)
         End If
         Dim datei As String = MyExcelPath & "Abfuellung" & Liste & ".xls"
         My.Computer.FileSystem.CreateDirectory(MyExcelPath)

@@ -203,9 +203,9 @@ Partial Public Class frmArtikel
                 .Columns("MengeJePreis").Width = 50
                 .Columns("MengeJePreis").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 .Columns("MengeJePreis").HeaderText = lblMengeJePreis.Text
-                .Columns("MengeJeEh").Width = 50
-                .Columns("MengeJeEh").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                .Columns("MengeJeEh").HeaderText = lblMengeJeEh.Text
+                .Columns("MengeJeEH").Width = 50
+                .Columns("MengeJeEH").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                .Columns("MengeJeEH").HeaderText = lblMengeJeEh.Text
                 .Columns("Preiseinheit").Width = 50
                 .Columns("Preiseinheit").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 .Columns("Preiseinheit").HeaderText = lblPreiseinheit.Text
@@ -259,8 +259,8 @@ Partial Public Class frmArtikel
                     .Columns("Artikelgruppe").Visible = False
                     .Columns("Bezeichnung").Width = 130
                     .Columns("Bezeichnung").HeaderText = lblArtikelbezeichnung1.Text
-                    .Columns("BuchText").Width = 150
-                    .Columns("BuchText").HeaderText = lblLagerText.Text
+                    .Columns("Buchtext").Width = 150
+                    .Columns("Buchtext").HeaderText = lblLagerText.Text
                     .Columns("Zugang").Width = 50
                     .Columns("Zugang").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     .Columns("Zugang").HeaderText = "Zu"
@@ -555,8 +555,8 @@ Partial Public Class frmArtikel
     Private Sub Summe_berechnen_Lagerbestand(ByVal Neu As Boolean)
         Dim zu, ab As Single
         For Each r As DataRowView In BindingSourceLager.List
-            zu += Val(r("Zugang").ToString)
-            ab += Val(r("Abgang").ToString)
+            zu += CDbl(r("Zugang"))
+            ab += CDbl(r("Abgang"))
         Next
         Lagermenge = zu - ab
         lblSummeZu.Text = "+ " & zu
@@ -612,7 +612,7 @@ Partial Public Class frmArtikel
     End Sub
 
     Private Sub Artikel_löschen()
-        If BindingSourceArtikel.Current Is Nothing Then Exit Sub
+        If BindingSourceArtikel.Count = 0 Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceArtikel.Current("Artikelnummer") & "  " & BindingSourceArtikel.Current("Artikelbezeichnung1")
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
         Dim cmd As New OleDbCommand("DELETE FROM Artikel WHERE ID=?", conn)
@@ -625,7 +625,7 @@ Partial Public Class frmArtikel
 
     ' Bucht Zugang oder Abgang des aktuellen Artikels; mit Häkchen geht der Abgang zum Verkaufspreis in die Kasse
     Private Sub Lagerbuchung_speichern()
-        If BindingSourceArtikel.Current Is Nothing Then Exit Sub
+        If BindingSourceArtikel.Count = 0 Then Exit Sub
         Dim zu As Single = Val(Replace(txtLagerMengeZugang.Text, ",", "."))
         Dim ab As Single = Val(Replace(txtLagerMengeAbgang.Text, ",", "."))
         If zu = 0 And ab = 0 Then Exit Sub
@@ -656,7 +656,7 @@ Partial Public Class frmArtikel
                 .AddWithValue("?", ComboBoxKonto.Text)
                 .AddWithValue("?", Mid(ab & " x " & BindingSourceArtikel.Current("Artikelbezeichnung1"), 1, 50))
                 .AddWithValue("?", BindingSourceArtikel.Current("Artikelnummer"))
-                .AddWithValue("?", ab * Val(BindingSourceArtikel.Current("Verkaufspreis").ToString))
+                .AddWithValue("?", ab * CDbl(BindingSourceArtikel.Current("Verkaufspreis")))
             End With
             conn.Open()
             cmd.ExecuteNonQuery()
@@ -667,7 +667,7 @@ Partial Public Class frmArtikel
     End Sub
 
     Private Sub Lagerbuchung_löschen()
-        If BindingSourceLager.Current Is Nothing Or DGVLager.DataSource Is Nothing Then Exit Sub
+        If BindingSourceLager.Count = 0 Or DGVLager.DataSource Is Nothing Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceLager.Current("Buchtext") & vbLf & _
             " + " & BindingSourceLager.Current("Zugang") & vbLf & " - " & BindingSourceLager.Current("Abgang") & vbLf & BindingSourceLager.Current("Datum")
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
@@ -683,7 +683,7 @@ Partial Public Class frmArtikel
     ' Beim Wechsel des Artikels die Lagerbuchungen dieses Artikels zeigen
     Private Sub BindingSourceArtikel_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSourceArtikel.PositionChanged, DGVArtikel.CellClick
         ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
-        If BindingSourceArtikel.Current Is Nothing Or myDGVSettingsL Is Nothing Then Exit Sub
+        If myDGVSettingsL Is Nothing OrElse Not (BindingSourceArtikel.Position >= 0 And BindingSourceArtikel.Position < BindingSourceArtikel.Count) Then Exit Sub
         FillDGVLager("Lager", "Artikelnummer", MyString(BindingSourceArtikel.Current("Artikelnummer").ToString), True)
         Summe_berechnen_Lagerbestand(False)
         Waehrung_formatieren_fuer_die_Anzeige()
@@ -714,7 +714,7 @@ Partial Public Class frmArtikel
         Do While DruckZeile < Liste.Count And y < e.MarginBounds.Bottom
             Dim r As DataRowView = Liste(DruckZeile)
             Dim Zeile() As String = {r("Artikelnummer").ToString, r("Artikelbezeichnung1").ToString, r("Mengeneinheit").ToString, _
-                Format(Val(r("Verkaufspreis").ToString), "c"), Lagerbestand(r("Artikelnummer").ToString)}
+                Format(r("Verkaufspreis"), "c"), Lagerbestand(r("Artikelnummer").ToString)}
             For i = 0 To 4 : e.Graphics.DrawString(Zeile(i), f, Brushes.Black, x + Spalten(i), y) : Next
             y += 20
             DruckZeile += 1

@@ -521,7 +521,7 @@ Handles BSArtikelgruppe.PositionChanged
 
         ' Changing the group reloads its articles. That moves BSArtikel, whose PositionChanged
         ' recalculates the position. Mono raises it already while the form is built, before any group is loaded.
-        If BSArtikelgruppe.Current Is Nothing Then Exit Sub
+        If Not (BSArtikelgruppe.Position >= 0 And BSArtikelgruppe.Position < BSArtikelgruppe.Count) Then Exit Sub
         Combo_Einlesen_Artikel()
 
     End Sub
@@ -583,13 +583,13 @@ Handles BSArtikelgruppe.PositionChanged
             .Columns("Name").HeaderText = lblName1.Text
             .Columns("Strasse").HeaderText = lblStrasse.Text
             .Columns("Plz").HeaderText = lblPlz.Text
-            .Columns("ort").HeaderText = lblOrt.Text
-            .Columns("land").HeaderText = lblLand.Text
-            .Columns("datum").HeaderText = lblDatum.Text
+            .Columns("Ort").HeaderText = lblOrt.Text
+            .Columns("Land").HeaderText = lblLand.Text
+            .Columns("Datum").HeaderText = lblDatum.Text
             .Columns("erledigt").HeaderText = chkerledigt.Text
             .Columns("AB").Visible = False
             .Columns("LS").Visible = False
-            .Columns("RG").Visible = False
+            .Columns("Rg").Visible = False
             .Columns("TextTop").Visible = False
             .Columns("TextBottom").Visible = False
             .Columns("TextLieferung").Visible = False
@@ -624,9 +624,9 @@ Handles BSArtikelgruppe.PositionChanged
             .Columns("Summe").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             .Columns("Summe").DefaultCellStyle.Format = "c2"
 
-            .Columns("MWST").Width = 85
-            .Columns("MWST").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            .Columns("MWST").DefaultCellStyle.Format = "c2"
+            .Columns("MWSt").Width = 85
+            .Columns("MWSt").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns("MWSt").DefaultCellStyle.Format = "c2"
 
             .Columns("Endsumme").Width = 85
             .Columns("Endsumme").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight

@@ -304,7 +304,7 @@ Partial Public Class frmAuftrag
             BindingSourceMyAdress.DataSource = mTA.BindingSource
         End If
         ' Die MwSt-Sätze aus den eigenen Daten, sofern dort eingetragen
-        If BindingSourceMyAdress.Current Is Nothing Then Exit Sub
+        If BindingSourceMyAdress.Count = 0 Then Exit Sub
         If Val(BindingSourceMyAdress.Current("MWSt").ToString) > 0 Then MwstSatzA = BindingSourceMyAdress.Current("MWSt")
         If Val(BindingSourceMyAdress.Current("MWStReduziert").ToString) > 0 Then MwstSatzR = BindingSourceMyAdress.Current("MWStReduziert")
         If Val(BindingSourceMyAdress.Current("MWST3").ToString) > 0 Then MwstSatzR3 = BindingSourceMyAdress.Current("MWST3")
@@ -313,14 +313,14 @@ Partial Public Class frmAuftrag
     ' Der gewählte Auftrag: seine Nummer merken und seine Positionen zeigen
     Private Sub Auftrag_gewechselt(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAuftrag.PositionChanged, DGVAuftrag.CellClick
         ' Mono: PositionChanged kommt schon in InitializeComponent, ohne Datensatz
-        If Laedt Or BSAuftrag.Current Is Nothing Or myDGVSettingsPos Is Nothing Then Exit Sub
+        If Laedt OrElse myDGVSettingsPos Is Nothing OrElse Not (BSAuftrag.Position >= 0 And BSAuftrag.Position < BSAuftrag.Count) Then Exit Sub
         MyAuftrag = BSAuftrag.Current("Auftragsnummer").ToString
         FillDGVAuftragsPosititionen("AuftragsPosition", "Auftragsnummer", MyString(MyAuftrag), True)
         Erledigt_Status_pruefen()
     End Sub
 
     Private Sub BSAuftragsPosititionen_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAuftragsPosititionen.PositionChanged
-        If BSAuftragsPosititionen.Current Is Nothing Then Exit Sub
+        If Not (BSAuftragsPosititionen.Position >= 0 And BSAuftragsPosititionen.Position < BSAuftragsPosititionen.Count) Then Exit Sub
         ClickAID = BSAuftragsPosititionen.Current("ID")
     End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class frmAuftrag
 
     ' Erledigt setzt den Status; mit den Buchungsoptionen gehen die Positionen aus dem Lager und die Endsumme in die Kasse
     Private Sub Updaten_Auftragsstatus(ByVal Status As String)
-        If BSAuftrag.Current Is Nothing Then Exit Sub
+        If BSAuftrag.Count = 0 Then Exit Sub
         Dim AuftragsID As Integer = BSAuftrag.Current("ID")
         If Not chkerledigt.Checked Then Status = "U"
         Dim cmd As New OleDb.OleDbCommand("UPDATE Auftrag SET Status=?, erledigt=? WHERE ID=?", conn)
@@ -355,8 +355,11 @@ Partial Public Class frmAuftrag
         conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
         If Not chkerledigt.Checked Then Exit Sub
 
-        If chkLagerbuchung.Checked Then
-            For Each r As DataRowView In BSAuftragsPosititionen.List
+        Dim Betrag, Steuer As Single
+        For Each r As DataRowView In BSAuftragsPosititionen.List
+            Betrag += CSng(r("Gesamtpreis")) + CSng(r("MWSt"))
+            Steuer += CSng(r("MWSt"))
+            If chkLagerbuchung.Checked Then
                 ' Artikelnummer der Position ist "Artikelgruppe|Artikelnummer"
                 Dim Teile() As String = Split(r("Artikelnummer").ToString & "|", "|")
                 Make_My_New_Id()
@@ -365,13 +368,13 @@ Partial Public Class frmAuftrag
                     cmd.Parameters.AddWithValue("?", Wert)
                 Next
                 conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
-            Next
-        End If
+            End If
+        Next
         If chkKontoBuchung.Checked And txtKonto.Text <> "" Then
             Make_My_New_Id()
             cmd = New OleDb.OleDbCommand("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (?,?,?,?,?,?,?,?,0,?)", conn)
             For Each Wert In New Object() {MyNewID, Date.Today.Year, CStr(Date.Today), txtKonto.Text, ComboBoxKonto.Text, _
-                    Mid(Terms.GetTerm("auftrag") & " " & MyAuftrag & " " & BSAuftrag.Current("Name"), 1, 50), MyAuftrag, BSAuftrag.Current("Endsumme"), BSAuftrag.Current("MWSt")}
+                    Mid(Terms.GetTerm("auftrag") & " " & MyAuftrag & " " & BSAuftrag.Current("Name"), 1, 50), MyAuftrag, Betrag, Steuer}
                 cmd.Parameters.AddWithValue("?", Wert)
             Next
             conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
@@ -396,7 +399,7 @@ Partial Public Class frmAuftrag
 #Region "Drucken Auftrag und Liste"
     ' Druckt den aktuellen Auftrag als Auftragsbestätigung, Lieferschein oder Rechnung und hakt ihn als gedruckt ab
     Private Sub Drucken_Auftrag(ByVal Status As String)
-        If BSAuftrag.Current Is Nothing Then Exit Sub
+        If BSAuftrag.Count = 0 Then Exit Sub
         mZeilenzähler = 0 : mPageCounter = 0
         mTitle = Me.Text
         PrintPreviewDialog1.Document = PrintDocument
@@ -512,7 +515,7 @@ Partial Public Class frmAuftrag
         e.HasMorePages = mZeilenzähler < Liste.Count
         If e.HasMorePages Then Exit Sub
         Dim Gesamt As Single = 0
-        For Each A As DataRowView In Liste : Gesamt += Val(A("Endsumme").ToString) : Next
+        For Each A As DataRowView In Liste : Gesamt += CDbl(A("Endsumme")) : Next
         g.DrawLine(Pens.Black, links, y, rechts, y)
         g.DrawString(Liste.Count & "   " & Format(Gesamt, "c"), f, Brushes.Black, rechts, y + 4, sf)
         mZeilenzähler = 0
@@ -520,7 +523,7 @@ Partial Public Class frmAuftrag
 
     ' Der Auftrag als Word-Dokument aus der gewählten Vorlage (Textmarken), gespeichert im Ausgabeordner
     Private Sub Worddoc_fuellen(ByVal Titel As String)
-        If BSAuftrag.Current Is Nothing Then Exit Sub
+        If BSAuftrag.Count = 0 Then Exit Sub
         Dim A As Object = BSAuftrag.Current, M As Object = BindingSourceMyAdress.Current
         Dim Vorlage As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", "")
         Dim WordApp As Word.Application = CreateObject("Word.Application")

@@ -34,7 +34,7 @@ Public Class frmLager
         DataGrid_einrichten(DGVLager, 30, 30)
         Dim zu, ab As Single
         For Each r As DataRow In ds.Tables("Lager").Rows
-            zu += Val(r("Zugang").ToString) : ab += Val(r("Abgang").ToString)
+            zu += CDbl(r("Zugang")) : ab += CDbl(r("Abgang"))
         Next
         ToolStripStatusLabel1.Text = BindingSourceLager.Count & "   + " & zu & "   - " & ab
     End Sub
@@ -47,7 +47,7 @@ Public Class frmLager
     Private Sub TSSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSSave.Click, TSHelp.Click, TSExit.Click, DGVLager.CellDoubleClick
         Select Case sender.name
             Case "TSSave", "DGVLager"
-                If BindingSourceLager.Current Is Nothing Then Exit Sub
+                If BindingSourceLager.Count = 0 Then Exit Sub
                 frmLagerbuchungAendern.ShowDialog()
                 Lager_laden()
             Case "TSHelp" : HTMLHelp_ShowTopic("lager.htm")

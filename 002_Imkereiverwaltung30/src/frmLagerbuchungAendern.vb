@@ -15,7 +15,7 @@ Public Class frmLagerbuchungAendern
 
         With DGVLager
             .Columns("ID").Visible = False
-            .Columns("buchtext").Width = 285
+            .Columns("Buchtext").Width = 285
         End With
 
         Combo_Einlesen_Artikel_Fertigprodukt()

@@ -79,7 +79,7 @@ Public Class frmSchleuderung
 
     Private Function Summe_Kg() As Single
         For Each r As DataRowView In BSSchleuderung.List
-            Summe_Kg += Val(r("Kg").ToString)
+            Summe_Kg += CDbl(r("Kg"))
         Next
     End Function
 
@@ -101,7 +101,7 @@ Public Class frmSchleuderung
     ' Neue Charge in Schleuderung (wie frmAppPro) und ihre kg als Lagerzugang der Sorte (Artikelgruppe 1)
     Private Sub Schleuderung_speichern()
         Dim Kg As Single = Val(Replace(txtKg.Text, ",", "."))
-        If BSSorte.Current Is Nothing Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
+        If BSSorte.Count = 0 Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
             MessageBox.Show(lblSorte.Text & ", " & lblKg.Text & ", " & lblDatum.Text & " ?", Terms.GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -118,7 +118,7 @@ Public Class frmSchleuderung
 
     ' Löscht die Charge und ihre Lagerbuchung
     Private Sub Schleuderung_löschen()
-        If BSSchleuderung.Current Is Nothing Then Exit Sub
+        If BSSchleuderung.Count = 0 Then Exit Sub
         Dim r As DataRowView = BSSchleuderung.Current
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & r("Charge") & "  " & r("Sorte") & "  " & r("Kg") & " kg  " & r("Datum")
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub

@@ -1,0 +1,128 @@
+Imports System.Reflection
+Imports Imkereiverwaltung_3._0
+Imports F = Imkereiverwaltung_3._0.My.MyProject
+
+''' <summary>Adressen, Artikel und Lager, Schleuderung und Abfüllung, Aufträge (Issue 8).</summary>
+Public Class GeschaeftTests
+
+    Private Shared Sub Klick(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Frische Datenbank, Hauptfenster offen (lädt die Sprachtabellen).</summary>
+    Private Shared Sub Start()
+        FrischeDatenbank()
+        UI(Sub()
+               If Not F.Forms.frmMain.Visible Then F.Forms.frmMain.Show()
+               F.Forms.frmMain.Enabled = True
+               Dialoge.Clear()
+           End Sub)
+    End Sub
+
+    Private Shared Sub Schliessen()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not TypeOf f Is frmMain Then f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Artikel_anlegen_Lager_buchen_mit_Kasse_und_Lagerbuchungen_zeigen()
+        Start()
+        UI(Sub()
+               Dim a = F.Forms.frmArtikel
+               a.Show()
+               a.TabControl1.SelectedIndex = 3
+               a.TSNeu.PerformClick()
+               a.txtArtikelbezeichnung1.Text = "Waldhonig 250 g"
+               a.txtVerkaufspreis.Text = "4,50"
+               a.TSSave.PerformClick()
+               Assert.Equal("Waldhonig 250 g", Wert("SELECT Artikelbezeichnung1 FROM Artikel WHERE Artikelgruppe='3' AND Verkaufspreis=4.5"))
+               Assert.Equal("Waldhonig 250 g", a.BindingSourceArtikel.Current("Artikelbezeichnung1"))
+               ' Zugang 10, Abgang 3 mit Kassenbuchung zum Verkaufspreis
+               a.btnZu.PerformClick()
+               a.txtLagerMengeZugang.Text = "10"
+               a.btnSave.PerformClick()
+               a.chkkassenbuchung.Checked = True
+               a.btnAb.PerformClick()
+               a.txtLagerMengeAbgang.Text = "3"
+               a.btnSave.PerformClick()
+               Assert.Equal("7", a.txtLagermenge.Text)
+               Assert.Equal(13.5, CDbl(Wert("SELECT Einnahmebetrag FROM Kasse")))
+               Assert.Equal(a.txtKonto.Text, Wert("SELECT Konto FROM Kasse"))
+               ' Lagerbuchungen aller Artikel der Gruppe, Korrektur über frmLagerbuchungAendern
+               a.TSLager.PerformClick()
+               Assert.Contains(Dialoge, Function(d) d.StartsWith("Lagerbewegung"))
+               modVariablen.AktivTabulatorLager = 3
+               F.Forms.frmLager.Show()
+               Assert.Equal(2, F.Forms.frmLager.BindingSourceLager.Count)
+               Schliessen()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Schleudern_und_Abfuellen_buchen_Lager_und_Etiketten()
+        Start()
+        UI(Sub()
+               Dim s = F.Forms.frmSchleuderung
+               s.Show()
+               s.txtSorte.SelectedIndex = 0
+               s.txtCharge.Text = "A1"
+               s.txtKg.Text = "40"
+               s.TSSave.PerformClick()
+               Assert.Equal(1, s.BSSchleuderung.Count)
+               Assert.Equal(40.0, CDbl(Wert("SELECT Zugang FROM Lager WHERE Artikelgruppe='1' AND Artikelnummer='1001'")))
+               s.Close()
+
+               Dim a = F.Forms.frmAbfüllung
+               a.Show()
+               a.TSNeu.PerformClick()
+               a.txtSchleudercharge.SelectedIndex = 0
+               a.txtArtikelBehaelter.SelectedIndex = 0
+               a.txtArtikelFertigprodukt.SelectedIndex = 0
+               a.txtMenge.Text = "20"
+               Assert.Equal("10", a.txtMengeKg.Text)
+               Assert.Equal("30", a.txtChargeTotal.Text)
+               a.TSSave.PerformClick()
+               Assert.Equal(10.0, CDbl(Wert("SELECT Kg FROM Abfuellnachweis WHERE SchleuderCharge='A1'")))
+               Assert.Equal(30.0, CDbl(Wert("SELECT SUM(Zugang) - SUM(Abgang) FROM Lager WHERE Artikelgruppe='1'")))
+               Assert.Equal(20.0, CDbl(Wert("SELECT Abgang FROM Lager WHERE Artikelgruppe='0' AND Artikelnummer='100'")))
+               Assert.Equal(20.0, CDbl(Wert("SELECT Zugang FROM Lager WHERE Artikelgruppe='3' AND Artikelnummer='900'")))
+               Assert.Equal(20L, CLng(Wert("SELECT MengeAb FROM Etiketten WHERE AbfuellID=(SELECT ID FROM Abfuellnachweis)")))
+               Assert.Equal(1, a.BindingSourceAbfüllung.Count)
+               Schliessen()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Auftrag_mit_Position_MwSt_und_erledigt_bucht_Lager_und_Kasse()
+        Start()
+        UI(Sub()
+               Dim o = F.Forms.frmAuftrag
+               o.Show()
+               o.TSNeu.PerformClick()
+               o.txtVorname.Text = "Eva"
+               o.txtName.Text = "Muster"
+               o.TSSave.PerformClick()
+               Dim Nummer As String = Wert("SELECT Auftragsnummer FROM Auftrag WHERE Name='Muster'").ToString
+               ' Position: 2 x 10,00 mit 7 % MwSt
+               Klick(o.radioMWSTreduziert)
+               o.txtPosEinzelpreis.Text = "10"
+               o.txtPosMenge.Value = 2
+               o.TSSaveP.PerformClick()
+               Assert.Equal(20.0, CDbl(Wert("SELECT Summe FROM Auftrag")), 2)
+               Assert.Equal(1.4, CDbl(Wert("SELECT MWSt FROM Auftrag")), 2)
+               Assert.Equal(21.4, CDbl(Wert("SELECT Endsumme FROM Auftrag")), 2)
+               Assert.Equal(1, o.BSAuftragsPosititionen.Count)
+               ' Erledigt: Status E, Abgang der Position und Einnahme in der Kasse
+               o.chkLagerbuchung.Checked = True
+               o.chkKontoBuchung.Checked = True
+               Klick(o.chkerledigt)
+               Assert.Equal("E", Wert("SELECT Status FROM Auftrag"))
+               Assert.Equal(2.0, CDbl(Wert("SELECT Abgang FROM Lager")))
+               Assert.Equal(21.4, CDbl(Wert("SELECT Einnahmebetrag FROM Kasse")), 2)
+               Assert.Equal(Nummer, Wert("SELECT Beleg FROM Kasse"))
+               Schliessen()
+           End Sub)
+    End Sub
+
+End Class
