@@ -89,6 +89,9 @@ Public Class GeschaeftTests
                Assert.Equal(20.0, CDbl(Wert("SELECT Zugang FROM Lager WHERE Artikelgruppe='3' AND Artikelnummer='900'")))
                Assert.Equal(20L, CLng(Wert("SELECT MengeAb FROM Etiketten WHERE AbfuellID=(SELECT ID FROM Abfuellnachweis)")))
                Assert.Equal(1, a.BindingSourceAbfüllung.Count)
+               ' Liste 1 der Abfüllungen geht über Excel in eine Datei
+               CType(a.TSPrint.DropDownItems("Click1"), ToolStripMenuItem).PerformClick()
+               Assert.Contains("A1", IO.File.ReadAllText(modVariablen.MyExcelPath & "Abfuellung1.xls"))
                Schliessen()
            End Sub)
     End Sub
@@ -121,6 +124,67 @@ Public Class GeschaeftTests
                Assert.Equal(2.0, CDbl(Wert("SELECT Abgang FROM Lager")))
                Assert.Equal(21.4, CDbl(Wert("SELECT Einnahmebetrag FROM Kasse")), 2)
                Assert.Equal(Nummer, Wert("SELECT Beleg FROM Kasse"))
+               Schliessen()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Kleinunternehmer_ohne_MwSt_Rechnung_gedruckt_und_wieder_offen()
+        Start()
+        UI(Sub()
+               Dim o = F.Forms.frmAuftrag
+               o.Show()
+               o.TSNeu.PerformClick()
+               o.txtVorname.Text = "Max"
+               o.txtName.Text = "Klein"
+               o.TSSave.PerformClick()
+               o.chkKleinunternehmer.Checked = False
+               Klick(o.chkKleinunternehmer)
+               o.txtPosEinzelpreis.Text = "10"
+               o.txtPosMenge.Value = 3
+               o.TSSaveP.PerformClick()
+               Assert.Equal(0.0, CDbl(Wert("SELECT MWSt FROM Auftrag")))
+               Assert.Equal(30.0, CDbl(Wert("SELECT Endsumme FROM Auftrag")))
+               ' Rechnung: Vorschau, dann als gedruckt abgehakt
+               CType(o.TSPrint.DropDownItems("Click3"), ToolStripMenuItem).PerformClick()
+               Assert.True(CBool(Wert("SELECT Rg FROM Auftrag")))
+               Assert.False(CBool(Wert("SELECT AB FROM Auftrag")))
+               ' erledigt und wieder offen
+               Klick(o.chkerledigt)
+               Assert.True(CBool(Wert("SELECT erledigt FROM Auftrag")))
+               o.TabControl1.SelectedIndex = 1
+               Klick(o.chkerledigt)
+               Assert.Equal("U", Wert("SELECT Status FROM Auftrag"))
+               Assert.False(CBool(Wert("SELECT erledigt FROM Auftrag")))
+               Schliessen()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Adressbuch_Kunde_anlegen_filtern_und_in_den_Auftrag_holen()
+        Start()
+        UI(Sub()
+               Dim ad = F.Forms.frmAdressen
+               ad.Show()
+               ad.TSNeu.PerformClick()
+               ad.txtVorname.Text = "Eva"
+               ad.txtName1.Text = "Kundin"
+               ad.chkKunde.Checked = True
+               ad.TSSave.PerformClick()
+               CType(ad.TSListen.DropDownItems("Click4"), ToolStripMenuItem).PerformClick()
+               Assert.True(ad.BindingSourceAdressen.Find("Name1", "Kundin") >= 0)
+               Assert.Equal(CLng(Wert("SELECT COUNT(*) FROM Adressen WHERE Kunde<>0")), CLng(ad.BindingSourceAdressen.Count))
+               ad.Close()
+               Dim o = F.Forms.frmAuftrag
+               o.Show()
+               o.btnAdresseSuchen.PerformClick()
+               Assert.Contains(Dialoge, Function(d) d.StartsWith("Adressen"))
+               Dim h = F.Forms.frmAdresseHolen
+               h.Show()
+               h.BindingSourceAdressen.Position = h.BindingSourceAdressen.Find("Name1", "Kundin")
+               h.btnuebernhemen.PerformClick()
+               Assert.Equal("Kundin", o.txtName.Text)
+               Assert.Equal("Eva", o.txtVorname.Text)
                Schliessen()
            End Sub)
     End Sub

@@ -520,6 +520,11 @@ Partial Public Class frmAbfüllung
     Private Sub Hilfe_aufrufen()
         HTMLHelp_ShowTopic("abfuellung.htm")
     End Sub
+
+    Private Sub frmAbfüllung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory() & "tableAbfüllung.xml")
+        Me.Dispose()
+    End Sub
 #End Region
 
 End Class

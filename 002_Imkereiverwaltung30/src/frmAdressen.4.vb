@@ -15,6 +15,8 @@ Partial Public Class frmAdressen
 
 #Region "DGVAdressen"
             'lese die Daten in das BindingSource
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            Me.BindingSourceAdressen.Position = 0
             Me.BindingSourceAdressen.DataSource = mTA.BindingSource
 
             'lese die Daten in das DataGridView

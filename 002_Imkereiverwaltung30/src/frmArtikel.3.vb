@@ -744,6 +744,7 @@ Partial Public Class frmArtikel
     Private Sub frmArtikel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableArtikel.xml")
         CloseMyConnect()
+        Me.Dispose()
     End Sub
 
     ' fest und flüssig schließen sich aus

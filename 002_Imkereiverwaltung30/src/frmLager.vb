@@ -12,12 +12,12 @@ Public Class frmLager
         TSExit.Text = Terms.GetTerm("exit")
         TSExit.ToolTipText = ToolInfo & Terms.GetTerm("tippExit") & Chr(10) & " "
 
-        Dim ds As New DataSet
+        Dim ds As New DataSet, Tab As Short = AktivTabulatorLager
         Call New OleDbDataAdapter("select * from Artikelgruppe Order by Nr", mCnnStr).Fill(ds, "Artikelgruppe")
         For Each r As DataRow In ds.Tables("Artikelgruppe").Rows
             TabControl1.TabPages.Add(r("Artikelgruppe").ToString)
         Next
-        If AktivTabulatorLager < TabControl1.TabCount Then TabControl1.SelectedIndex = AktivTabulatorLager
+        If Tab < TabControl1.TabCount Then TabControl1.SelectedIndex = Tab
         Lager_laden()
     End Sub
 
@@ -57,5 +57,9 @@ Public Class frmLager
 
     Private Sub frmLager_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("lager.htm")
+    End Sub
+
+    Private Sub frmLager_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
     End Sub
 End Class

@@ -162,4 +162,8 @@ Public Class frmSchleuderung
         e.HasMorePages = Zeile < BSSchleuderung.Count
         If Not e.HasMorePages Then e.Graphics.DrawString(Summe_Kg() & " kg", f, Brushes.Black, x + Spalten(4), y + 5) : Zeile = 0
     End Sub
+
+    Private Sub frmSchleuderung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
+    End Sub
 End Class
