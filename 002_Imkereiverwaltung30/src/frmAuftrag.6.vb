@@ -343,6 +343,16 @@ Partial Public Class frmAuftrag
         chkKontoBuchung.Enabled = txtKonto.Text <> ""
     End Sub
 
+    ' Netto, MwSt und Brutto aus den Positionen des Auftrags
+    Private Function Auftragssummen() As Single()
+        Dim Netto, Steuer As Single
+        For Each r As DataRowView In BSAuftragsPosititionen.List
+            Netto += CSng(r("Gesamtpreis"))
+            Steuer += CSng(r("MWSt"))
+        Next
+        Return {Netto, Steuer, Netto + Steuer}
+    End Function
+
     ' Erledigt setzt den Status; mit den Buchungsoptionen gehen die Positionen aus dem Lager und die Endsumme in die Kasse
     Private Sub Updaten_Auftragsstatus(ByVal Status As String)
         If BSAuftrag.Count = 0 Then Exit Sub
@@ -355,10 +365,7 @@ Partial Public Class frmAuftrag
         conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
         If Not chkerledigt.Checked Then Exit Sub
 
-        Dim Betrag, Steuer As Single
         For Each r As DataRowView In BSAuftragsPosititionen.List
-            Betrag += CSng(r("Gesamtpreis")) + CSng(r("MWSt"))
-            Steuer += CSng(r("MWSt"))
             If chkLagerbuchung.Checked Then
                 ' Artikelnummer der Position ist "Artikelgruppe|Artikelnummer"
                 Dim Teile() As String = Split(r("Artikelnummer").ToString & "|", "|")
@@ -374,7 +381,7 @@ Partial Public Class frmAuftrag
             Make_My_New_Id()
             cmd = New OleDb.OleDbCommand("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (?,?,?,?,?,?,?,?,0,?)", conn)
             For Each Wert In New Object() {MyNewID, Date.Today.Year, CStr(Date.Today), txtKonto.Text, ComboBoxKonto.Text, _
-                    Mid(Terms.GetTerm("auftrag") & " " & MyAuftrag & " " & BSAuftrag.Current("Name"), 1, 50), MyAuftrag, Betrag, Steuer}
+                    Mid(Terms.GetTerm("auftrag") & " " & MyAuftrag & " " & BSAuftrag.Current("Name"), 1, 50), MyAuftrag, Auftragssummen()(2), Auftragssummen()(1)}
                 cmd.Parameters.AddWithValue("?", Wert)
             Next
             conn.Open() : cmd.ExecuteNonQuery() : conn.Close()
@@ -464,7 +471,8 @@ Partial Public Class frmAuftrag
             g.DrawLine(Pens.Black, links, y, rechts, y)
             y += 6
             If Preise Then
-                For Each Zeile In New String() {lblSumme.Text & ": " & Format(A("Summe"), "c"), lblMWST.Text & ": " & Format(A("MWSt"), "c"), lblEndsumme.Text & ": " & Format(A("Endsumme"), "c")}
+                Dim Summen() As Single = Auftragssummen()
+                For Each Zeile In New String() {lblSumme.Text & ": " & Format(Summen(0), "c"), lblMWST.Text & ": " & Format(Summen(1), "c"), lblEndsumme.Text & ": " & Format(Summen(2), "c")}
                     g.DrawString(Zeile, f, Brushes.Black, rechts, y, sf) : y += 17
                 Next
             End If
@@ -486,6 +494,7 @@ Partial Public Class frmAuftrag
 
     ' Liste der Aufträge des Tabs: 0 unerledigt, 1 erledigt, 2 alle
     Private Sub Drucken_AuftragsListen(ByVal Modus As Short)
+        Aufträge_anzeigen_nach_Tab()
         mZeilenzähler = 0
         DruckModus = Modus
         PrintPreviewDialog2.Document = PrintDocumentOrders
@@ -534,7 +543,7 @@ Partial Public Class frmAuftrag
             {"Strasse", A("Strasse").ToString}, {"PlzOrt", Trim(A("Plz") & " " & A("Ort"))}, {"Land", A("Land").ToString},
             {"Titel", Titel}, {"Auftragsnummer", A("Auftragsnummer").ToString}, {"Datum", A("Datum").ToString},
             {"KundenNr", A("KundenNr").ToString}, {"BestellNr", A("BestellNr").ToString}, {"Positionen", ""},
-            {"Summe", Format(A("Summe"), "c")}, {"MWSt", Format(A("MWSt"), "c")}, {"Endsumme", Format(A("Endsumme"), "c")}}
+            {"Summe", Format(Auftragssummen()(0), "c")}, {"MWSt", Format(Auftragssummen()(1), "c")}, {"Endsumme", Format(Auftragssummen()(2), "c")}}
         For Each Marke In Marken
             If Doc.Bookmarks.Exists(Marke.Key) Then Doc.Bookmarks(Marke.Key).Range.Text = Marke.Value
         Next
