@@ -55,6 +55,12 @@ Public Class GeschaeftTests
                modVariablen.AktivTabulatorLager = 3
                F.Forms.frmLager.Show()
                Assert.Equal(2, F.Forms.frmLager.BindingSourceLager.Count)
+               ' Korrektur: die aktuelle Buchung auf ein anderes Fertigprodukt umbuchen
+               Dim k = F.Forms.frmLagerbuchungAendern
+               k.Show()
+               k.txtArtikelFertigprodukt.SelectedValue = "Rapshonig im DIB-Glas"
+               k.TSSave.PerformClick()
+               Assert.Equal("910", Wert("SELECT Artikelnummer FROM Lager WHERE ID=" & F.Forms.frmLager.BindingSourceLager.Current("ID")))
                Schliessen()
            End Sub)
     End Sub

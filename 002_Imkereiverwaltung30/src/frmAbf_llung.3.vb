@@ -484,7 +484,7 @@ Partial Public Class frmAbfüllung
         If BindingSourceAbfüllung.Count = 0 Then Exit Sub
         Dim r As DataRowView = BindingSourceAbfüllung.Current
         msg = GetTerm("datensatzloeschen") & vbLf & vbLf & r("Datum") & "  " & r("LoosNr") & vbLf & r("Menge") & " x " & r("Artikel") & "  " & r("Sorte")
-        If MessageBox.Show(msg, GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show(msg, GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Buchen("DELETE FROM Abfuellnachweis WHERE ID=?", r("ID"))
         Buchen("DELETE FROM Etiketten WHERE AbfuellID=?", r("ID"))
         Buchen("DELETE FROM Lager WHERE Buchtext=?", Mid(GetTerm("abfuellung") & " " & r("LoosNr") & " #" & r("ID"), 1, 50))

@@ -614,7 +614,7 @@ Partial Public Class frmArtikel
     Private Sub Artikel_löschen()
         If BindingSourceArtikel.Count = 0 Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceArtikel.Current("Artikelnummer") & "  " & BindingSourceArtikel.Current("Artikelbezeichnung1")
-        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Dim cmd As New OleDbCommand("DELETE FROM Artikel WHERE ID=?", conn)
         cmd.Parameters.AddWithValue("?", BindingSourceArtikel.Current("ID"))
         conn.Open()
@@ -670,7 +670,7 @@ Partial Public Class frmArtikel
         If BindingSourceLager.Count = 0 Or DGVLager.DataSource Is Nothing Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BindingSourceLager.Current("Buchtext") & vbLf & _
             " + " & BindingSourceLager.Current("Zugang") & vbLf & " - " & BindingSourceLager.Current("Abgang") & vbLf & BindingSourceLager.Current("Datum")
-        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Dim cmd As New OleDbCommand("DELETE FROM Lager WHERE ID=?", conn)
         cmd.Parameters.AddWithValue("?", BindingSourceLager.Current("ID"))
         conn.Open()

@@ -121,7 +121,7 @@ Public Class frmSchleuderung
         If BSSchleuderung.Count = 0 Then Exit Sub
         Dim r As DataRowView = BSSchleuderung.Current
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & r("Charge") & "  " & r("Sorte") & "  " & r("Kg") & " kg  " & r("Datum")
-        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Buchen("DELETE FROM Schleuderung WHERE ID=?", r("ID"))
         Buchen("DELETE FROM Lager WHERE Artikelnummer=? AND Buchtext=? AND Datum=?", r("Artikelnummer"), Mid(Terms.GetTerm("honigschleudern") & " " & r("Charge"), 1, 50), r("Datum"))
         Schleuderungen_laden()
