@@ -444,8 +444,9 @@ Partial Public Class frmAbfüllung
         Dim Kg As Single = Val(Replace(txtMengeKg.Text, ",", "."))
         If Not NEU Then
             If BindingSourceAbfüllung.Count = 0 Then Exit Sub
+            AbfuellID = BindingSourceAbfüllung.Current("ID")
             Buchen("UPDATE Abfuellnachweis SET Datum=?, LoosNr=?, Prozent=?, Name=?, Stunden=? WHERE ID=?", txtDatum.Text, txtLoosNr.Text, _
-                   Val(Replace(txtWassergehalt.Text, ",", ".")), txtAbfüller.Text, Val(Replace(txtStunden.Text, ",", ".")), BindingSourceAbfüllung.Current("ID"))
+                   Val(Replace(txtWassergehalt.Text, ",", ".")), txtAbfüller.Text, Val(Replace(txtStunden.Text, ",", ".")), AbfuellID)
         Else
             If BindingSourceSchleuderCharge.Count = 0 Or BSArtikel_Fertigprodukt.Count = 0 Or BindingSourceArtikel.Count = 0 Or Menge <= 0 Then
                 MessageBox.Show(lblSchleudercharge.Text & ", " & lblArtikel.Text & ", " & lblArtikel2.Text & ", " & lblAnzahl.Text & " ?", GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
