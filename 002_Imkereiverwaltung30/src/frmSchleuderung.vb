@@ -96,6 +96,7 @@ Public Class frmSchleuderung
         txtProzent.Text = "0"
         txtStunden.Text = "0"
         txtKg.Focus()
+        txtKg.SelectAll()
     End Sub
 
     ' Neue Charge in Schleuderung (wie frmAppPro) und ihre kg als Lagerzugang der Sorte (Artikelgruppe 1)
