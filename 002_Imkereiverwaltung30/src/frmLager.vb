@@ -12,12 +12,12 @@ Public Class frmLager
         TSExit.Text = Terms.GetTerm("exit")
         TSExit.ToolTipText = ToolInfo & Terms.GetTerm("tippExit") & Chr(10) & " "
 
-        Dim ds As New DataSet
+        Dim ds As New DataSet, Tab As Short = AktivTabulatorLager
         Call New OleDbDataAdapter("select * from Artikelgruppe Order by Nr", mCnnStr).Fill(ds, "Artikelgruppe")
         For Each r As DataRow In ds.Tables("Artikelgruppe").Rows
             TabControl1.TabPages.Add(r("Artikelgruppe").ToString)
         Next
-        If AktivTabulatorLager < TabControl1.TabCount Then TabControl1.SelectedIndex = AktivTabulatorLager
+        If Tab < TabControl1.TabCount Then TabControl1.SelectedIndex = Tab
         Lager_laden()
     End Sub
 
@@ -34,7 +34,7 @@ Public Class frmLager
         DataGrid_einrichten(DGVLager, 30, 30)
         Dim zu, ab As Single
         For Each r As DataRow In ds.Tables("Lager").Rows
-            zu += Val(r("Zugang").ToString) : ab += Val(r("Abgang").ToString)
+            zu += CDbl(r("Zugang")) : ab += CDbl(r("Abgang"))
         Next
         ToolStripStatusLabel1.Text = BindingSourceLager.Count & "   + " & zu & "   - " & ab
     End Sub
@@ -47,7 +47,7 @@ Public Class frmLager
     Private Sub TSSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSSave.Click, TSHelp.Click, TSExit.Click, DGVLager.CellDoubleClick
         Select Case sender.name
             Case "TSSave", "DGVLager"
-                If BindingSourceLager.Current Is Nothing Then Exit Sub
+                If BindingSourceLager.Count = 0 Then Exit Sub
                 frmLagerbuchungAendern.ShowDialog()
                 Lager_laden()
             Case "TSHelp" : HTMLHelp_ShowTopic("lager.htm")
@@ -57,5 +57,9 @@ Public Class frmLager
 
     Private Sub frmLager_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("lager.htm")
+    End Sub
+
+    Private Sub frmLager_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
     End Sub
 End Class

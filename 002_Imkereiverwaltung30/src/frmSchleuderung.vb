@@ -79,7 +79,7 @@ Public Class frmSchleuderung
 
     Private Function Summe_Kg() As Single
         For Each r As DataRowView In BSSchleuderung.List
-            Summe_Kg += Val(r("Kg").ToString)
+            Summe_Kg += CDbl(r("Kg"))
         Next
     End Function
 
@@ -96,12 +96,13 @@ Public Class frmSchleuderung
         txtProzent.Text = "0"
         txtStunden.Text = "0"
         txtKg.Focus()
+        txtKg.SelectAll()
     End Sub
 
     ' Neue Charge in Schleuderung (wie frmAppPro) und ihre kg als Lagerzugang der Sorte (Artikelgruppe 1)
     Private Sub Schleuderung_speichern()
         Dim Kg As Single = Val(Replace(txtKg.Text, ",", "."))
-        If BSSorte.Current Is Nothing Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
+        If BSSorte.Count = 0 Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
             MessageBox.Show(lblSorte.Text & ", " & lblKg.Text & ", " & lblDatum.Text & " ?", Terms.GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -118,10 +119,10 @@ Public Class frmSchleuderung
 
     ' Löscht die Charge und ihre Lagerbuchung
     Private Sub Schleuderung_löschen()
-        If BSSchleuderung.Current Is Nothing Then Exit Sub
+        If BSSchleuderung.Count = 0 Then Exit Sub
         Dim r As DataRowView = BSSchleuderung.Current
         msg = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & r("Charge") & "  " & r("Sorte") & "  " & r("Kg") & " kg  " & r("Datum")
-        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Buchen("DELETE FROM Schleuderung WHERE ID=?", r("ID"))
         Buchen("DELETE FROM Lager WHERE Artikelnummer=? AND Buchtext=? AND Datum=?", r("Artikelnummer"), Mid(Terms.GetTerm("honigschleudern") & " " & r("Charge"), 1, 50), r("Datum"))
         Schleuderungen_laden()
@@ -161,5 +162,9 @@ Public Class frmSchleuderung
         Loop
         e.HasMorePages = Zeile < BSSchleuderung.Count
         If Not e.HasMorePages Then e.Graphics.DrawString(Summe_Kg() & " kg", f, Brushes.Black, x + Spalten(4), y + 5) : Zeile = 0
+    End Sub
+
+    Private Sub frmSchleuderung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
     End Sub
 End Class
