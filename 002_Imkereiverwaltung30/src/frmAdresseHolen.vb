@@ -184,6 +184,6 @@ Public Class frmAdresseHolen
         ' KommeVonVariable before each show.
         KommeVonVariable = 0
         CloseMyConnect()
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

@@ -249,7 +249,7 @@ Partial Public Class frmArtikel
 
             Case "TSExit"
                 Me.Close()
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
 
         End Select

@@ -1066,7 +1066,7 @@ Public Class frmBestandsbuch
 
         CloseMyConnect()
 
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
     End Sub
 End Class

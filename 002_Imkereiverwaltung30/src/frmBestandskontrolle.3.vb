@@ -210,7 +210,7 @@ Partial Public Class frmBestandskontrolle
         Catch ex As Exception
         End Try
 
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
 
     End Sub

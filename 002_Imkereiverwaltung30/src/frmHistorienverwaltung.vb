@@ -180,7 +180,7 @@ Public Class frmHistorienverwaltung
     Private Sub frmHistorienverwaltung_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = False
         CloseMyConnect()
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 End Class

@@ -727,6 +727,6 @@ Public Class frmkasseBuchen
         CloseMyConnect()
         e.Cancel = False
         ' The instance is disposed on close and cannot be shown again.
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

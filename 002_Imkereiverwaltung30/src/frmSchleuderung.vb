@@ -165,6 +165,6 @@ Public Class frmSchleuderung
     End Sub
 
     Private Sub frmSchleuderung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

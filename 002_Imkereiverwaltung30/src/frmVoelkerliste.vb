@@ -370,7 +370,7 @@ Public Class frmVoelkerliste
         BSStock.Position = BSStock.Find("VolkID", VolkID)
 
         Me.Close()
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub Buttons_pruefen()

@@ -334,7 +334,7 @@ Public Class frmZuchtParameter
 
         CloseMyConnect()
 
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
     End Sub
 
@@ -455,7 +455,7 @@ Public Class frmZuchtParameter
     Private Sub frmZuchtziele_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         CloseMyConnect()
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
     End Sub
 

@@ -473,7 +473,7 @@ Partial Public Class frmZuchtbuchEingabe
     End Sub
 
     Private Sub frmZucht_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
     End Sub
 End Class
