@@ -43,7 +43,8 @@ Public Class clsDGVSettings
     End Sub
 
     Public Sub WriteDGVSettings(ByVal Datei As String)
-        IO.Directory.CreateDirectory(GetBaseDirectory())
+        ' Den Ordner legt Pfade_abfragen beim Start an; bis dahin wird nichts gespeichert.
+        If Not IO.Directory.Exists(GetBaseDirectory()) Then Exit Sub
         Dim x As New XElement("Spalten")
         For Each c As DataGridViewColumn In DGV.Columns
             x.Add(New XElement("Spalte", New XAttribute("Name", c.Name), New XAttribute("Index", c.DisplayIndex),

@@ -524,7 +524,7 @@ Partial Public Class frmAbfüllung
 
     Private Sub frmAbfüllung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory() & "tableAbfüllung.xml")
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 #End Region
 

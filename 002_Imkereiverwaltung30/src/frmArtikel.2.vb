@@ -249,7 +249,7 @@ Partial Public Class frmArtikel
 
             Case "TSExit"
                 Me.Close()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
 
         End Select

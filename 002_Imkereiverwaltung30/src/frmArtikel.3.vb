@@ -744,7 +744,7 @@ Partial Public Class frmArtikel
     Private Sub frmArtikel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableArtikel.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     ' fest und flüssig schließen sich aus

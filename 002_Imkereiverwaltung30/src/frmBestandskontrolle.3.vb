@@ -210,7 +210,7 @@ Partial Public Class frmBestandskontrolle
         Catch ex As Exception
         End Try
 
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
 
     End Sub

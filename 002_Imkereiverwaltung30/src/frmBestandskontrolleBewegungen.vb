@@ -18,7 +18,7 @@ Public Class frmBestandskontrolleBewegungen
     Private Sub frmBestandskontrolleBewegungen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The layout is saved on every close and read back at the next load.
         Me.myDGVSettings.WriteDGVSettings(Me.myDGVSettings.GetBaseDirectory & "BestandskontrolleBewegungen.xml")
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
 
     End Sub

@@ -213,7 +213,7 @@ Public Class frmDropbox
 
         e.Cancel = False 'kann das Formular geschlossen werden ?
 
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 End Class

@@ -192,7 +192,7 @@ Public Class frmEinstellungen
                         ' Close raises FormClosing, which saves the Code_ colours, and FormClosed,
                         ' which closes the connection, before Dispose runs.
                         Me.Close()
-                        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+                        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
                 End Select
         End Select
     End Sub
@@ -387,7 +387,7 @@ Public Class frmEinstellungen
         My.Settings.SelectionBackColor = Code_SelectionBackColor
         My.Settings.SelectionForeColor = Code_SelectionForeColor
         My.Settings.Save()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub chkUpdateCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUpdateCheck.Click
@@ -533,7 +533,7 @@ Public Class frmEinstellungen
 
     Private Sub frmEinstellungen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub Hilfe_aufrufen()

@@ -493,7 +493,7 @@ Public Class frmEtiketten
     Private Sub frmEtiketten_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Same file name as in Etiketten_holen. Change both together.
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableEtiketten.xml")
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 End Class

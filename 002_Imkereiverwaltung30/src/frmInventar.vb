@@ -560,7 +560,7 @@ Public Class frmInventar
     Private Sub frmInventar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         myDGVSettings.WriteDGVSettings((myDGVSettings.GetBaseDirectory) & "tableInventar.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
     End Sub
 

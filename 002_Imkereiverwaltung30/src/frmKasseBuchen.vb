@@ -727,6 +727,6 @@ Public Class frmkasseBuchen
         CloseMyConnect()
         e.Cancel = False
         ' The instance is disposed on close and cannot be shown again.
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

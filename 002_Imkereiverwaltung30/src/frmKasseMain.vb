@@ -198,7 +198,7 @@ Public Class frmKasseMain
 
     Private Sub frmKasseMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 End Class

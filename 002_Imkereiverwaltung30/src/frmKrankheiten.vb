@@ -621,7 +621,7 @@ Public Class frmKrankheiten
         myDGVSettingsK.WriteDGVSettings(myDGVSettingsK.GetBaseDirectory & "tableKrankheiten.xml")
         myDGVSettingsKB.WriteDGVSettings(myDGVSettingsKB.GetBaseDirectory & "tableKrankheitsbehandlung.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 #End Region

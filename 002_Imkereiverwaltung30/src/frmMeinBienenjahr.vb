@@ -68,7 +68,7 @@ Public Class frmMeinBienenjahr
                 Hilfe_aufrufen()
             Case "TSExit"
                 Me.Close()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         End Select
 
     End Sub
@@ -463,6 +463,6 @@ Public Class frmMeinBienenjahr
         e.Cancel = False
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableMeinBienenjahr.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

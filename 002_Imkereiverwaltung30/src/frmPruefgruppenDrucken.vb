@@ -1382,7 +1382,7 @@ TSExit.Click
   Private Sub frmPruefgruppenDrucken_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
     myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tablePruefDrucken.xml")
     e.Cancel = False
-    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+    If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
   End Sub
 
 

@@ -820,7 +820,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
             End If
         End If
         e.Cancel = False
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         CloseMyConnect()
     End Sub
 

@@ -406,7 +406,7 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
     Private Sub frmStockBeurteilung_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub frmStockBeurteilung_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown

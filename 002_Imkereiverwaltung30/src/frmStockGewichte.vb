@@ -80,7 +80,7 @@ Public Class frmStockGewichte
             Case Is = "TSLast" : BindingSourceGewichte.MoveLast()
             Case Is = "TSHelp" : Hilfe_aufrufen()
             Case Is = "TSExit" : Me.Close()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         End Select
     End Sub
     Private Sub Set_Toolbar_Tooltipps()
@@ -227,6 +227,6 @@ Public Class frmStockGewichte
     End Sub
 	Private Sub frmStockgewichte_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         myDGVSettingsGewichte.WriteDGVSettings(myDGVSettingsGewichte.GetBaseDirectory + "tableStockGewichteEinzeln.xml")
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

@@ -62,7 +62,7 @@ Public Class frmStockHistorie
                 Hilfe_aufrufen()
             Case "TSExit"
                 Me.Close()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         End Select
     End Sub
 

@@ -259,7 +259,7 @@ Public Class frmStockHonig
         ElseIf name = "TSExit" Then
             ' Close raises FormClosing, which saves the grid layout, cancels and disposes.
             Me.Close()
-            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         End If
     End Sub
     Private Sub Set_Toolbar_Tooltipps()
@@ -552,6 +552,6 @@ Public Class frmStockHonig
         ' The layout must be written before Dispose, while the grid still exists.
         myDGVSettingsHonig.WriteDGVSettings(myDGVSettingsHonig.GetBaseDirectory() & "tableStockHonigEinzeln.xml")
         e.Cancel = True
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

@@ -275,7 +275,7 @@ Public Class frmStockkarteVorbelegung
 
 #Region "Controlevents abfangen"
     Private Sub frmStockkarteVorbelegung_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         e.Cancel = False
     End Sub
 #End Region

@@ -685,7 +685,7 @@ Public Class frmTermine
     Private Sub frmTermine_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory() & "tableTermine.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
     Private Sub radioPrio0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioPrio0.CheckedChanged
 

@@ -370,7 +370,7 @@ Public Class frmVoelkerliste
         BSStock.Position = BSStock.Find("VolkID", VolkID)
 
         Me.Close()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub Buttons_pruefen()

@@ -564,6 +564,6 @@ Public Class frmWetter
         ' CreateData_Wetter reads this file back.
         myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableWetter.xml")
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

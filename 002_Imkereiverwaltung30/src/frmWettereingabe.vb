@@ -757,7 +757,7 @@ Public Class frmWettereingabe
         Registry_Werte_setzen()
         CloseMyConnect()
 
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
 
     End Sub
 End Class

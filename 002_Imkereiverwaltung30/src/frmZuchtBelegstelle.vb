@@ -957,7 +957,7 @@ Public Class frmZuchtBelegstelle
     ' Saves the grid layout to the same file that list view reads.
     myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory() & "tableBelegstelle.xml")
     CloseMyConnect()
-    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+    If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     e.Cancel = False
   End Sub
 End Class

@@ -177,6 +177,6 @@ Partial Public Class frmZuchtBesamungsbuch
   Private Sub frmZuchtBesamungsbuch_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     myDGVSettings.WriteDGVSettings(myDGVSettings.GetBaseDirectory & "tableZuchtBesamungsBuch.xml")
     CloseMyConnect()
-    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+    If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
   End Sub
 End Class

@@ -703,7 +703,7 @@ Public Class frmZuchtVerwendung
     End Sub
 
     Private Sub frmZuchtVerwendung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
     ' Hilfe aufrufen
     Private Sub Hilfe_aufrufen()

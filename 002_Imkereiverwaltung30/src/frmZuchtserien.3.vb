@@ -181,7 +181,7 @@ Partial Public Class frmZuchtserien
         ' Closes the connection before Dispose, so the form's own teardown does not depend on it
         ' being open.
         CloseMyConnect()
-        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
 End Class
