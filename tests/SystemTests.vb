@@ -260,6 +260,7 @@ Public Class SystemTests
                z.btnReset.PerformClick()
                z.Close()
                Forms.frmMain.JahrTextBox.Text = CStr(Jahr)   ' wie nach dem Start, den andere Tests prüfen
+               modVariablen.GJahr = Jahr
            End Sub)
         Assert.Equal(Jahr + 1, CInt(Wert("SELECT MAX(Jahr) FROM Geschaeftsjahr")))
         Assert.Equal(17, CInt(Wert("SELECT KöniginNr FROM GetCounter WHERE ID = 1")))

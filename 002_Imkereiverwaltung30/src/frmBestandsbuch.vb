@@ -1061,6 +1061,8 @@ Public Class frmBestandsbuch
 
 
     Private Sub frmBestandsbuch_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono cancels the close when a bound field fails its validation; the form closes all the same.
+        e.Cancel = False
         ' Saves the grid layout to the same file that Bestandsbuch_anzeigen reads.
         myDGVSettingsKrankheit.WriteDGVSettings(myDGVSettingsKrankheit.GetBaseDirectory & "tableStockKrankheitEinzeln.xml")
 
