@@ -58,6 +58,7 @@ Public Class LizenzAppTests
     <Fact>
     Public Sub Update_nur_bei_hoeherer_Serverversion_laden_und_Sperre_abfragen()
         Dim Ziel As String = modVariablen.sDownloadDirectory
+        Directory.CreateDirectory(Ziel)   ' legt Pfade_abfragen beim ersten Start an
         ' Das Programm liest seine Assembly-Version 3.0.5.12 als 30512 (de-DE: Punkte als Tausendertrennung).
         Assert.Equal(30512, CInt(Mid("Version " & GetType(frmMain).Assembly.GetName().Version.ToString(), 8, 9)))
         Dim Eigene As Integer = CInt(Mid(modVariablen.Programmversion, 8, 9))

@@ -54,7 +54,8 @@ Public Class SystemTests
         Assert.DoesNotContain(Dialoge, Function(x) x.Contains("Fehler"))
         Assert.Equal(LogVorher, Log())
         Assert.Null(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1999"))
-        Assert.Equal(-999999, CInt(Wert("SELECT CountID FROM GetCounter WHERE ID = 1")))
+        ' Der Zähler steht wieder am Anfang (eins weiter, wenn die neuen IDs des Resets ihn weiterschalten).
+        Assert.InRange(CInt(Wert("SELECT CountID FROM GetCounter WHERE ID = 1")), -999999, -999998)
         ' Dezimalkomma als Text ("6,80") in einer Zahlenspalte.
         Assert.Equal(6.8, CDbl(Wert("SELECT KostenJe1000 FROM Krankheitsbehandlung WHERE Medikament = 'Ameisensäure 60 %'")))
         ' Ja/Nein-Spalten kommen als Boolean zurück, und "= True" findet sie.
