@@ -26,6 +26,7 @@ Partial Public Class frmStockkarte
         DGVKrankheit.ContextMenuStrip = ContextMenuKrankheit
         DGVFutter.ReadOnly = True : DGVHonig.ReadOnly = True : DGVKrankheit.ReadOnly = True
         Menues_erstellen()
+        Call ZXing_da()     ' zxing.dll für den QR-Code (PicQR)
 
         ' Vom Stand oder aus der Visualisierung kommt die gewählte VolkID mit
         If Not (KommeVomStand Or KommeVonVisualisierung) Then VolkIDMerk = 0
@@ -89,10 +90,17 @@ Partial Public Class frmStockkarte
         Me.Tag = VolkID
         lblVolkID.Text = VolkID
         Stocktermine_Anzeigen()
+        PicQR.Visible = False
         If VolkID > 0 Then
             Anzeigen_StockType(0)
             Beutenfarbe_holen_aus_Datenbank()
             KöniginFarbeAnzeigen(txtZeichenFarbe.Text)
+            ' QR-Code der Beutenkennung, sobald zxing.dll da ist (ZXing_da beim Laden)
+            Try
+                PicQR.Image = frmPruefgruppenDrucken.CreateQrCodeDynamic(Terms.BSStock.Current("Beutenkennung").ToString, New IO.FileInfo(sDownloadDirectory & qrixi))
+                PicQR.Visible = PicQR.Image IsNot Nothing
+            Catch ex As Exception
+            End Try
         End If
         Futter_laden() : DataGrid_Futter_einrichten()
         Honig_laden() : DataGrid_Honig_einrichten()

@@ -1,6 +1,7 @@
 ' Stand-in for the maker's web server and mail server (GUIDE "Stand-ins", map/system.md §2 "Web endpoints").
 ' HTTP on port 80 for any host name; a path is matched on its tail, so the program's hidden base URLs stay as they are:
-'   .../download/<x>/<file>        a file from the update folder (Version.txt, Imkereiverwaltung 3.0.exe, Beekeeper3.chm)
+'   .../download/<x>/<file>        a file from the update folder (Version.txt, Imkereiverwaltung 3.0.exe, Beekeeper3.chm,
+'                                  zxing.dll: start.sh puts it there)
 '   .../activate/getmy.php?mKey=   the licence records of that key (none is registered here, so the answer is empty)
 '   .../app/<name>.php             frmAppPro's sync: get_userdaten_me, go_userdaten_new, get_/create_ stand, honey,
 '                                  futter, medikamente, get_hives, create_new_hive, delete_hive

@@ -4,7 +4,7 @@
 # dnsmasq answering every name with 127.0.0.1 (bind-mounted resolv.conf); the server listens there on ports 80 and
 # 25, and Mono trusts its certificate authority, made once in stubs/server/bin (cert-sync --user: the user's Mono
 # trust list then holds this one certificate; the machine's list stays as it is). Server and dnsmasq end with the
-# command.
+# command. The update folder gets zxing.dll (ZXing.Net), which the program downloads for its QR codes.
 # Usage: stubs/server/start.sh <update-folder> -- <command ...>
 #   MAKER_DATA: the server's data folder (default /tmp/makerserver), exported to the command; server.log is there.
 set -e
@@ -16,6 +16,8 @@ export MAKER_DATA="${MAKER_DATA:-/tmp/makerserver}"
 mkdir -p "$MAKER_DATA"
 MAKER_DATA=$(cd "$MAKER_DATA" && pwd)
 dotnet build -nologo -v q "$hier/MakerServer.vbproj" -o "$hier/bin/net48" >&2
+# The QR code library the program downloads (zxing.dll of the NuGet package ZXing.Net, restored by the build)
+cp "$hier/bin/net48/zxing.dll" "$update/"
 if [ ! -f "$hier/bin/ca.crt" ]; then
   openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=MakerServer stand-in CA $(openssl rand -hex 4)" \
     -keyout "$hier/bin/ca.key" -out "$hier/bin/ca.crt" 2>/dev/null
