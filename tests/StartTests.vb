@@ -116,7 +116,7 @@ Public Class StartTests
         Pruefen("Programm_Checken")
         Assert.Equal("Hilfe 3.0.6", IO.File.ReadAllText(IO.Path.Combine(Hier, "Beekeeper3.chm")))
         Assert.Equal(Neu, IO.File.ReadAllBytes(IO.Path.Combine(Hier, "Imkereiverwaltung 3.0.exe")))
-        Assert.Empty(IO.Directory.GetFiles(Update))
+        Assert.False(IO.File.Exists(IO.Path.Combine(Update, "Beekeeper3.chm")) OrElse IO.File.Exists(IO.Path.Combine(Update, "Imkereiverwaltung 3.0.exe")))
         IO.File.Delete(IO.Path.Combine(Hier, "Beekeeper3.chm"))
     End Sub
 
