@@ -110,14 +110,13 @@ Public Class AusgabeTests
         Assert.Equal(Vorlage, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", ""))
     End Sub
 
-    ' Die Artikelliste (Verwaltung › Artikel, TSPrint) druckt Drucken_Artikel, den Platzhalter des Issues 8;
-    ' bis dahin zeigt die Liste der Gewinnermittlung den Weg über PrintDocument und Mono's Druckvorschau.
+    ' Die Artikelliste (Verwaltung › Artikel, TSPrint) über PrintDocument und Mono's Druckvorschau.
     <Fact>
-    Public Sub Druckvorschau_der_Gewinnermittlung_zeigt_ihre_Seiten()
+    Public Sub Druckvorschau_der_Artikelliste_zeigt_ihre_Seiten()
         FrischeDatenbank()
         Dim Seiten As PreviewPageInfo() = Nothing
-        Aus_dem_Menue("verwaltung", "gundv", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmGewinn_Verlust,
-                      Sub(f As frmGewinn_Verlust)
+        Aus_dem_Menue("verwaltung", "artikel", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmArtikel,
+                      Sub(f As frmArtikel)
                           AddHandler f.PrintPreviewDialog1.Shown, Sub()
                                                                       Dim Vorschau = f.PrintPreviewDialog1.PrintPreviewControl
                                                                       Vorschau.Refresh()
@@ -125,8 +124,7 @@ Public Class AusgabeTests
                                                                   End Sub
                           f.TSPrint.PerformClick()
                       End Sub)
-        ' Seite 1 die Einnahmen, Seite 2 die Ausgaben mit der Übersicht.
-        Assert.Equal(2, Seiten.Length)
+        Assert.Equal(1, Seiten.Length)
     End Sub
 
 End Class
