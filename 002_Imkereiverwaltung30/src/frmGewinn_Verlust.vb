@@ -9,7 +9,7 @@ Public Class frmGewinn_Verlust
     Private WithEvents DT As DataTable
     Private WithEvents myDV As DataView
     Private WithEvents mDV As DataView
-    Public WithEvents mTA As clsTableAdapter
+    Public WithEvents mTA As clsDbIO.clsTableAdapter
     Private DR As DataRow
     Private conn As New OleDbConnection(modConnect.mCnnStr)
     Private la As OleDb.OleDbDataAdapter = Nothing

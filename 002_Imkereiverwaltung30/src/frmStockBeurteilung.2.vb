@@ -72,7 +72,7 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
 
-    Public WithEvents mTA As clsTableAdapter
+    Public WithEvents mTA As clsDbIO.clsTableAdapter
 
     Public Sub CreateKontextMenu_Print()
         Dim X1 = CreateMenuItem("", "Clicki1")

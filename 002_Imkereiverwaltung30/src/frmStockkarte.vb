@@ -62,7 +62,7 @@ Partial Public Class frmStockkarte
     ''' With WithEvents, a Handles clause on these fields follows whatever object is currently
     ''' assigned. When a new object is assigned, events of the old one stop reaching this form.
     ''' </summary>
-    Private WithEvents mTA As clsTableAdapter
+    Private WithEvents mTA As clsDbIO.clsTableAdapter
     Private WithEvents mDV As DataView
     ''' <summary>
     ''' PositionChanged and CurrentChanged on this manager fire when the current record changes,

@@ -3,7 +3,7 @@ Imports Imkereiverwaltung_3._0.clsDbIO
 Public Class frmTextbausteine
 	Dim myDGVSettings As clsDGVSettings
 	Dim conn As New OleDb.OleDbConnection(mCnnStr)
-	Public WithEvents mTA As clsTableAdapter
+	Public WithEvents mTA As clsDbIO.clsTableAdapter
 
 	Private Sub frmTextbausteine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Me.Text = GetMenuCaption("mnuTextbausteine")
