@@ -78,36 +78,47 @@ Public Class AusgabeTests
         Assert.Equal({"Honig"}, Namen)
     End Sub
 
-    ' frmAuftrag lädt erst mit den Teilen des Issues 8 (Check_Lagerbuchung, FillMe, Worddoc_fuellen): bis dahin
-    ' der Weg, den sein Load für Word baut, und die Wahl der Vorlage über ContextMenu_Click_Word.
+    ' Aufträge › Auftrag: Auftrag mit Kunde und Position anlegen, Vorlage wählen (Clicki4), Rechnung nach Word (Clicki3).
     <Fact>
-    Public Sub Auftrag_bietet_Word_an_und_merkt_sich_die_Vorlage()
+    Public Sub Auftrag_nach_Word_mit_Vorlage_schreibt_Kopf_und_Positionen()
         FrischeDatenbank()
-        Dim Vorlage As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".dotx")
+        Dim Ordner As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "Imkereiverwaltung 3.0", "Vorlagen")
+        Dim Vorlage As String = IO.Path.Combine(IO.Directory.CreateDirectory(Ordner).FullName, "Rechnung.dotx")
         IO.File.WriteAllText(Vorlage, "")
-        ' Word gilt als installiert, weil install-office.sh seine ProgId registriert hat; Access nicht.
-        Assert.True(modSubModule.OfficeAppInstalled(modVariablen.MSOfficeComponent.MSWord))
-        Assert.False(modSubModule.OfficeAppInstalled(modVariablen.MSOfficeComponent.MSAccess))
-        UI(Sub()
-               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmAuftrag
-               f.CreateKontextMenu_Print_Word()
-               Assert.Equal({"Clicki1", "Clicki2", "Clicki3", "Clicki4"}, f.TSPrintWord.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Name))
-               ' Im Dateidialog die Vorlage eintragen und öffnen, sobald er wartet (der Schließer der Dialoge ruht bis dahin).
-               Dim Schliesser As Timer = GetType(Umgebung).GetProperty("Schliesser", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-               Dim Eintragen As EventHandler = Nothing
-               Eintragen = Sub()
-                               RemoveHandler Application.Idle, Eintragen
-                               Schliesser.Start()
-                               Dim Dialog As Form = Application.OpenForms.Cast(Of Form).Last(Function(d) d.Modal)
-                               Dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Vorlage
-                               CType(Dialog.AcceptButton, Button).PerformClick()
-                           End Sub
-               AddHandler Application.Idle, Eintragen
-               Schliesser.Stop()
-               f.TSPrintWord.DropDownItems("Clicki4").PerformClick()
-               f.Dispose()
-           End Sub)
-        Assert.Equal(Vorlage, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", ""))
+        Dim Nummer As String = "", Datei As String = ""
+        Aus_dem_Menue("auftrag", "auftrag", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmAuftrag,
+                      Sub(f As frmAuftrag)
+                          f.TSNeu.PerformClick()
+                          f.txtVorname.Text = "Eva"
+                          f.txtName.Text = "Muster"
+                          f.TSSave.PerformClick()
+                          Nummer = Wert("SELECT Auftragsnummer FROM Auftrag WHERE Name='Muster'").ToString
+                          f.txtPosArtikel.Text = "Waldhonig 500 g"
+                          f.txtPosEinzelpreis.Text = "6"
+                          f.txtPosMenge.Value = 3
+                          f.TSSaveP.PerformClick()
+                          Assert.True(f.TSPrintWord.Visible) ' Word gilt als installiert (install-office.sh)
+                          ' Im Dateidialog die Vorlage wählen, sobald er wartet (der Schließer der Dialoge ruht bis dahin).
+                          Dim Schliesser As Timer = GetType(Umgebung).GetProperty("Schliesser", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+                          Dim Eintragen As EventHandler = Nothing
+                          Eintragen = Sub()
+                                          RemoveHandler Application.Idle, Eintragen
+                                          Schliesser.Start()
+                                          Dim Dialog As Form = Application.OpenForms.Cast(Of Form).Last(Function(d) d.Modal)
+                                          Dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = "Rechnung.dotx"
+                                          CType(Dialog.AcceptButton, Button).PerformClick()
+                                      End Sub
+                          AddHandler Application.Idle, Eintragen
+                          Schliesser.Stop()
+                          f.TSPrintWord.DropDownItems("Clicki4").PerformClick()
+                          f.TSPrintWord.DropDownItems("Clicki3").PerformClick()
+                          Datei = modVariablen.MyExcelPath.Replace("\", "/") & f.TSPrintWord.DropDownItems("Clicki3").Text.Trim() & " " & Nummer & ".docx"
+                      End Sub)
+        Assert.Equal(Vorlage, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Vorlage\", "").Replace("\", "/"))
+        Dim Text As String = IO.File.ReadAllText(Datei)
+        For Each Teil In {"Eva Muster", Nummer, String.Join(vbTab, "1", "3", "Waldhonig 500 g", Format(6, "c"), Format(18, "c"))}
+            Assert.Contains(Teil, Text)
+        Next
     End Sub
 
     ' Die Artikelliste (Verwaltung › Artikel, TSPrint) druckt Drucken_Artikel, den Platzhalter des Issues 8;
