@@ -52,7 +52,9 @@ Namespace Global.sevSoft
             If GroupItems Is Nothing OrElse GroupItems.Count = 0 Then Return
             If Gewaehlt Is Nothing Then Gewaehlt = GroupItems(Math.Max(0, Math.Min(GroupStartUp - 1, GroupItems.Count - 1)))
             Dim h As Integer = Gewaehlt.Kopf.Font.Height + 14, y As Integer = 0
-            Dim frei As Integer = Math.Max(0, ClientSize.Height - GroupItems.Count * h)
+            ' Nur der im Formular sichtbare Teil zählt, damit alle Kopfzeilen erreichbar bleiben.
+            Dim hoehe As Integer = If(Parent Is Nothing, ClientSize.Height, Math.Min(ClientSize.Height, Parent.ClientSize.Height - Top))
+            Dim frei As Integer = Math.Max(0, hoehe - GroupItems.Count * h)
             For Each g As GroupItem In GroupItems
                 g.Kopf.SetBounds(0, y, ClientSize.Width, h)
                 y += h
