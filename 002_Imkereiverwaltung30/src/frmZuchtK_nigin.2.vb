@@ -25,6 +25,8 @@ Partial Public Class frmZuchtKönigin
         Call Meine_Züchterdaten_holen()
         ' VolkID has to be set before Koenigin_Daten_holen, whose query filters on it. It comes
         ' from the current row of BSStock, so a stock row must be selected when this form opens.
+        ' Opened from the Zucht menu before any colony card was shown, the active colonies are loaded first.
+        If BSStock.Count = 0 Then frmStockkarte.Stock_laden(0)
         VolkID = BSStock.Current("VolkID")
         ' Copied from the default instance of frmStockkarte, which must already hold the hive
         ' identifier.
