@@ -71,6 +71,9 @@ Public Module Umgebung
         modConnect.CloseMyConnect()
         IO.File.Delete(modConnect.MYAppPath)
         modConnect.Datenbank_anbinden()
+        ' Die Geschäftsjahre, die frmMain beim Start liest.
+        modVariablen.GJahr = modSubModule.Geschäftsjahr_lesen(modVariablen.GJahr)
+        modVariablen.GJBeginn = modSubModule.Geschäftsjahrbeginn_lesen(modVariablen.GJBeginn)
     End Sub
 
     ''' <summary>Eine Zeile der Datenbank als Text, über die OleDb-Schicht des Programms.</summary>

@@ -94,10 +94,10 @@ Public Class frmBlühzeiten
         If NEU Then
             Make_My_New_Id()
             MerkID = MyNewID
-            Befehl_ausführen("INSERT INTO Pflanzen (ID,Pflanze,LatName,Blühmonate,Pollen,Nektar) VALUES (?,?,?,?,?,?)", {CObj(MerkID)}.Concat(Werte).ToArray())
+            Befehl_mit_Werten("INSERT INTO Pflanzen (ID,Pflanze,LatName,Blühmonate,Pollen,Nektar) VALUES (?,?,?,?,?,?)", {CObj(MerkID)}.Concat(Werte).ToArray())
         Else
             MerkID = BSPflanzen.Current("ID")
-            Befehl_ausführen("UPDATE Pflanzen SET Pflanze=?, LatName=?, Blühmonate=?, Pollen=?, Nektar=? WHERE ID=?", Werte.Concat({CObj(MerkID)}).ToArray())
+            Befehl_mit_Werten("UPDATE Pflanzen SET Pflanze=?, LatName=?, Blühmonate=?, Pollen=?, Nektar=? WHERE ID=?", Werte.Concat({CObj(MerkID)}).ToArray())
         End If
         NEU = False
         Call Get_Pflanzen()
@@ -109,25 +109,10 @@ Public Class frmBlühzeiten
         If BSPflanzen.Current Is Nothing Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & Chr(10) & Chr(10) & txtPflanze.Text
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        Befehl_ausführen("DELETE FROM Pflanzen WHERE ID=?", BSPflanzen.Current("ID"))
+        Befehl_mit_Werten("DELETE FROM Pflanzen WHERE ID=?", BSPflanzen.Current("ID"))
         Call Get_Pflanzen()
     End Sub
 
-    ' OleDb bindet die Parameter nach ihrer Reihenfolge
-    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        CloseMyConnect()
-        Using cmd As New OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
-    End Sub
 
     Private Sub frmBlühzeiten_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("bluehzeiten.htm")

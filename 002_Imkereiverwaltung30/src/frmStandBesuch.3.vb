@@ -655,17 +655,17 @@ Partial Public Class frmStandBesuch
             If radioAll.Checked OrElse BindingSourceVölker.Current("Typ") = 4 Then
                 If chkHonigerntenchk.Checked AndAlso chkverteilenHonig.Checked AndAlso Honig > 0 Then
                     Make_My_New_Id()
-                    Befehl_ausführen("INSERT INTO Honig (ID,SorteID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES (?,?,?,?,?,?,?)", _
+                    Befehl_mit_Werten("INSERT INTO Honig (ID,SorteID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES (?,?,?,?,?,?,?)", _
                                      MyNewID, BindingSourceHonigsorten.Current("ID"), VolkID, txtDatum.Text, Jahr, Honig, ComboHonigsorte.Text)
                 End If
                 If chkFütterung.Checked AndAlso chkverteilenFutter.Checked AndAlso Futter > 0 Then
                     Make_My_New_Id()
-                    Befehl_ausführen("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest,Flüssig,Sorte,Preis) VALUES (?,?,?,?,?,?,?,?,?)", _
+                    Befehl_mit_Werten("INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Fest,Flüssig,Sorte,Preis) VALUES (?,?,?,?,?,?,?,?,?)", _
                                      MyNewID, VolkID, txtDatum.Text, Jahr, Futter, chkFutterfest.Checked, chkFutterFlüssig.Checked, ComboFutter.Text, Math.Round(Preis * Futter, 2))
                 End If
                 If chkVarroabehandlung.Checked AndAlso chkverteilenVarroa.Checked AndAlso Behandlung > 0 Then
                     Make_My_New_Id()
-                    Befehl_ausführen("INSERT INTO StockKrankheiten (ID,VolkID,Anzahl,StandID,Stand,Datum,Jahr,WartezeitTage,Krankheit,Medikament,Behandlung,Menge,Mengeneinheit,KostenAnwendung,Bemerkung,Beutenkennung) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                    Befehl_mit_Werten("INSERT INTO StockKrankheiten (ID,VolkID,Anzahl,StandID,Stand,Datum,Jahr,WartezeitTage,Krankheit,Medikament,Behandlung,Menge,Mengeneinheit,KostenAnwendung,Bemerkung,Beutenkennung) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
                                      MyNewID, VolkID, Anzahl, StandID, txtStand.Text, txtDatum.Text, Jahr, Val(txtWartezeit.Text), "Varroa", ComboKrankheit.Text, Terms.GetTerm("durchschnitt"), _
                                      Behandlung, txtMengeneinheit.Text, Math.Round(KostenJe1000 / If(txtMengeneinheit.Text = "ml", 1000, 1) * Behandlung, 2), Me.Text, BindingSourceVölker.Current("Beutenkennung"))
                 End If
@@ -681,29 +681,14 @@ Partial Public Class frmStandBesuch
         If Not Haken.Any(Function(h) h.Checked) Then Exit Sub
         If BindingSourceStocktermine.Count = 0 Then
             Make_My_New_Id()
-            Befehl_ausführen("INSERT INTO Stocktermine (ID,VolkID,Jahr) VALUES (?,?,?)", MyNewID, VolkID, GJahr)
+            Befehl_mit_Werten("INSERT INTO Stocktermine (ID,VolkID,Jahr) VALUES (?,?,?)", MyNewID, VolkID, GJahr)
             Call getStocktermine(VolkID, GJahr)
         End If
         For n As Integer = 0 To 5
-            If Haken(n).Checked Then Befehl_ausführen("UPDATE Stocktermine SET " & Spalten(n) & "=? WHERE ID=?", txtDatum.Text, BindingSourceStocktermine.Current("ID"))
+            If Haken(n).Checked Then Befehl_mit_Werten("UPDATE Stocktermine SET " & Spalten(n) & "=? WHERE ID=?", txtDatum.Text, BindingSourceStocktermine.Current("ID"))
         Next
     End Sub
 
-    ' OleDb bindet die Parameter nach ihrer Reihenfolge
-    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        CloseMyConnect()
-        Using cmd As New OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
-    End Sub
 
     Private Sub Hilfe_aufrufen()
         HTMLHelp_ShowTopic("standbesuch.htm")

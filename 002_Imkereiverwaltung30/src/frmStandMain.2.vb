@@ -332,18 +332,18 @@ Partial Public Class frmStandMain
         If NEU Then
             Make_My_New_Id()
             StandID = MyNewID
-            Befehl_ausführen("INSERT INTO Stand (StandID," & Spalten & ") VALUES (?" & Replace(Space(Werte.Length), " ", ",?") & ")", _
+            Befehl_mit_Werten("INSERT INTO Stand (StandID," & Spalten & ") VALUES (?" & Replace(Space(Werte.Length), " ", ",?") & ")", _
                              {CObj(StandID)}.Concat(Werte).ToArray())
             ' Vier Grundwerte der Himmelsrichtungen je Stand (wie Grundwerte_Stand)
             Dim X() As Integer = {10, 30, 60, 30}
             Dim Y() As Integer = {190, 140, 190, 240}
             For z As Integer = 0 To 3
                 Make_My_New_Id()
-                Befehl_ausführen("INSERT INTO Standwerte(ID,StandID,Richtung,WertX,WertY) VALUES (?,?,?,?,?)", MyNewID, StandID, z + 1, X(z), Y(z))
+                Befehl_mit_Werten("INSERT INTO Standwerte(ID,StandID,Richtung,WertX,WertY) VALUES (?,?,?,?,?)", MyNewID, StandID, z + 1, X(z), Y(z))
             Next
         Else
             StandID = BSStand.Current("StandID")
-            Befehl_ausführen("UPDATE Stand SET " & Replace(Spalten, ",", "=?,") & "=? WHERE StandID=?", Werte.Concat({CObj(StandID)}).ToArray())
+            Befehl_mit_Werten("UPDATE Stand SET " & Replace(Spalten, ",", "=?,") & "=? WHERE StandID=?", Werte.Concat({CObj(StandID)}).ToArray())
         End If
         NEU = False
         Call Get_Stand_Daten()
@@ -360,27 +360,12 @@ Partial Public Class frmStandMain
         msg = Terms.GetTerm("datensatzloeschen") & Chr(10) & Chr(10) & txtAdresse1.Text & Chr(10) & txtOrt.Text
         If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         For Each Tabelle As String In {"Stand", "StandPflanzen", "StandKoordinaten", "StandVerPaechter", "Standwerte"}
-            Befehl_ausführen("DELETE FROM " & Tabelle & " WHERE StandID=?", StandID)
+            Befehl_mit_Werten("DELETE FROM " & Tabelle & " WHERE StandID=?", StandID)
         Next
         Call Get_Stand_Daten()
         Call Control_Delete_Button(False)
     End Sub
 
-    ' OleDb bindet die Parameter nach ihrer Reihenfolge
-    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        CloseMyConnect()
-        Using cmd As New OleDb.OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
-    End Sub
 #End Region
 
 #Region "Formulare aufrufen"

@@ -683,7 +683,7 @@ Partial Public Class frmStandMain
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         StandID = BSStand.Current("StandID")
-        Befehl_ausführen("UPDATE Stand SET QAnfahrt=?, QGelände=?, QWasserentfernung=?, QBaumbestand=?, QBlumenbestand=?, QPollenversorgung=?, QNektarversorgung=?, QPrämie=?, QVölkerzahl=?, QInsgesamt=? WHERE StandID=?", _
+        Befehl_mit_Werten("UPDATE Stand SET QAnfahrt=?, QGelände=?, QWasserentfernung=?, QBaumbestand=?, QBlumenbestand=?, QPollenversorgung=?, QNektarversorgung=?, QPrämie=?, QVölkerzahl=?, QInsgesamt=? WHERE StandID=?", _
                          Q_Felder().Select(Function(q) CObj(CInt(q.Value))).Concat({CObj(Val(txtQ10.Text)), StandID}).ToArray())
         Call Get_Stand_Daten()
         btnSave.Enabled = False
@@ -711,7 +711,7 @@ Partial Public Class frmStandMain
 
     Private Sub Updaten_Bildpfad_einfügen()
         StandID = BSStand.Current("StandID")
-        Befehl_ausführen("UPDATE Stand SET Bild=? WHERE StandID=?", txtBildpfad.Text, StandID)
+        Befehl_mit_Werten("UPDATE Stand SET Bild=? WHERE StandID=?", txtBildpfad.Text, StandID)
         Call Get_Stand_Daten()
     End Sub
 

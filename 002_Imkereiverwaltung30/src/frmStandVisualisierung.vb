@@ -97,9 +97,9 @@ Public Class frmStandVisualisierung
         Dim Rollen As Point = PanelStand.AutoScrollPosition
         For Each ctrl As Control In PanelStand.Controls
             If ctrl.Name = "Volk" Then
-                Befehl_ausführen("UPDATE Stockkarten SET WertX=?, WertY=? WHERE VolkID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
+                Befehl_mit_Werten("UPDATE Stockkarten SET WertX=?, WertY=? WHERE VolkID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
             Else
-                Befehl_ausführen("UPDATE Standwerte SET WertX=?, WertY=? WHERE ID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
+                Befehl_mit_Werten("UPDATE Standwerte SET WertX=?, WertY=? WHERE ID=?", ctrl.Left - Rollen.X, ctrl.Top - Rollen.Y, ctrl.Tag)
             End If
         Next
         TSSave.Enabled = False
@@ -113,21 +113,6 @@ Public Class frmStandVisualisierung
         End Select
     End Sub
 
-    ' OleDb bindet die Parameter nach ihrer Reihenfolge
-    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        CloseMyConnect()
-        Using cmd As New OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
-    End Sub
 
     Private Sub frmStandVisualisierung_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("visualisierung.htm")

@@ -79,10 +79,10 @@ Public Class frmTerminArbeitsplan
         If NEU Then
             Make_My_New_Id()
             MerkID = MyNewID
-            Befehl_ausführen("INSERT INTO Arbeitsplan (ID,Tätigkeit,Startdatum,Enddatum,Wiederholung) VALUES (?,?,?,?,?)", {CObj(MerkID)}.Concat(Werte).ToArray())
+            Befehl_mit_Werten("INSERT INTO Arbeitsplan (ID,Tätigkeit,Startdatum,Enddatum,Wiederholung) VALUES (?,?,?,?,?)", {CObj(MerkID)}.Concat(Werte).ToArray())
         Else
             MerkID = BSArbeitsplan.Current("ID")
-            Befehl_ausführen("UPDATE Arbeitsplan SET Tätigkeit=?, Startdatum=?, Enddatum=?, Wiederholung=? WHERE ID=?", Werte.Concat({CObj(MerkID)}).ToArray())
+            Befehl_mit_Werten("UPDATE Arbeitsplan SET Tätigkeit=?, Startdatum=?, Enddatum=?, Wiederholung=? WHERE ID=?", Werte.Concat({CObj(MerkID)}).ToArray())
         End If
         NEU = False
         Call Get_Arbeitsplan()
@@ -94,7 +94,7 @@ Public Class frmTerminArbeitsplan
         If BSArbeitsplan.Current Is Nothing Then Exit Sub
         msg = Terms.GetTerm("datensatzloeschen") & Chr(10) & Chr(10) & txtTätigkeit.Text
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        Befehl_ausführen("DELETE FROM Arbeitsplan WHERE ID=?", BSArbeitsplan.Current("ID"))
+        Befehl_mit_Werten("DELETE FROM Arbeitsplan WHERE ID=?", BSArbeitsplan.Current("ID"))
         Call Get_Arbeitsplan()
     End Sub
 
@@ -106,28 +106,13 @@ Public Class frmTerminArbeitsplan
         Dim Tage As Integer = Val(txtWiederholung.Text)
         Do While Termin <= Ende
             Make_My_New_Id()
-            Befehl_ausführen("INSERT INTO Termine (ID,VolkID,Datum,Termin,Tätigkeit,Priorität,erinnern,erledigt) VALUES (?,?,?,?,?,?,?,?)", _
+            Befehl_mit_Werten("INSERT INTO Termine (ID,VolkID,Datum,Termin,Tätigkeit,Priorität,erinnern,erledigt) VALUES (?,?,?,?,?,?,?,?)", _
                              MyNewID, 0, Date.Today.ToString("dd.MM.yyyy"), Termin.ToString("dd.MM.yyyy"), txtTätigkeit.Text, 0, True, False)
             If Tage <= 0 Then Exit Do
             Termin = Termin.AddDays(Tage)
         Loop
     End Sub
 
-    ' OleDb bindet die Parameter nach ihrer Reihenfolge
-    Private Sub Befehl_ausführen(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        CloseMyConnect()
-        Using cmd As New OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
-    End Sub
 
     Private Sub frmTerminArbeitsplan_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("termine.htm")

@@ -98,19 +98,6 @@ Public Class frmZuchtLandesverbaende
         If e.KeyCode = Keys.F1 Then HTMLHelp_ShowTopic("zuchtlandesverbaende.htm")
     End Sub
 
-    Private Sub Befehl_mit_Werten(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        Using cmd As New OleDbCommand(sqlText, Terms.mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            Terms.mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                Terms.mCnn.Close()
-            End Try
-        End Using
-    End Sub
 
     Private Sub frmZuchtLandesverbaende_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' beim nächsten Aufruf frisch laden

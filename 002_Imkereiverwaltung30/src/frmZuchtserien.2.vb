@@ -726,17 +726,6 @@ Partial Public Class frmZuchtserien
         frmZuchtVerwendung.ShowDialog()
     End Sub
 
-    Private Sub Befehl_mit_Werten(ByVal sqlText As String, ByVal ParamArray werte() As Object)
-        Using cmd As New OleDb.OleDbCommand(sqlText, mCnn)
-            For Each wert As Object In werte
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            If mCnn.State = ConnectionState.Open Then mCnn.Close()
-            mCnn.Open()
-            cmd.ExecuteNonQuery()
-            mCnn.Close()
-        End Using
-    End Sub
 #End Region
 
 End Class

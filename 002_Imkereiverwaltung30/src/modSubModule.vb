@@ -685,6 +685,22 @@ Module modSubModule
         mCnn.Close()
     End Sub
 
+    ''' <summary>Führt einen Befehl mit ?-Parametern aus; OleDb bindet sie nach ihrer Reihenfolge.</summary>
+    Sub Befehl_mit_Werten(ByVal sqlText As String, ByVal ParamArray werte() As Object)
+        CloseMyConnect()
+        Using cmd As New OleDbCommand(sqlText, mCnn)
+            For Each wert As Object In werte
+                cmd.Parameters.AddWithValue("?", wert)
+            Next
+            mCnn.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mCnn.Close()
+            End Try
+        End Using
+    End Sub
+
     Function MehrwertSt(Betrag As Single, MwstSatza As Single) As Single
 
         MehrwertSt = (Betrag / 100) * MwstSatza
