@@ -46,10 +46,13 @@ Public Module Umgebung
         If Fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Fehler).Throw()
     End Sub
 
-    ''' <summary>Schließt jeden modalen Dialog und merkt sich seinen Titel und seine Texte.</summary>
+    ' Monos Form setzt is_loaded, wenn ihr Load zu Ende ist (ein Load mit DoEvents lässt den Takt schon vorher laufen).
+    Private ReadOnly Geladen As Reflection.FieldInfo = GetType(Form).GetField("is_loaded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>Schließt jeden modalen Dialog, dessen Load zu Ende ist, und merkt sich seinen Titel und seine Texte.</summary>
     Private Sub Schliesser_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Schliesser.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal Then
+            If f.Modal AndAlso CBool(Geladen.GetValue(f)) Then
                 Dialoge.Add(f.Text & ": " & String.Join(" ", Alle_Texte(f)))
                 f.Close()
             End If
