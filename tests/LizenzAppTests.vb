@@ -211,7 +211,9 @@ Public Class LizenzAppTests
         FrischeDatenbank()
         ' Ein zweites Wirtschaftsvolk und ein Ableger: Honig, Futter und Varroamittel gehen je zur Hälfte an die Wirtschaftsvölker.
         modSubModule.execNQuery("INSERT INTO Stockkarten (StockID,VolkID,StandID,Stand,Typ,Beutenkennung,inaktiv) VALUES (901,2,53,'Heimstand',4,'W2',0),(902,3,53,'Heimstand',3,'A1',0)")
-        File.WriteAllText(Path.Combine(Daten, "userdaten.txt"), Schluessel & "|53|Heimstand|5|Blütenhonig|25|14.12.2026|1|Blütenhonig|20|14.12.2026|10|1|Zuckerwasser|l|14.12.2026|Oxalsäure|1|30|Träufeln")
+        ' Das Futter ist ein Artikel der Gruppe 2 (Artikelnummer 220); sein Preis gilt je Liter.
+        modSubModule.execNQuery("UPDATE Artikel SET Einkaufspreis=2 WHERE Artikelbezeichnung1='Futter-Flüssig'")
+        File.WriteAllText(Path.Combine(Daten, "userdaten.txt"), Schluessel & "|53|Heimstand|5|Blütenhonig|25|14.12.2026|1|Blütenhonig|20|14.12.2026|10|1|Futter-Flüssig|l|14.12.2026|Oxalsäure|1|30|Träufeln")
         UI(Sub()
                Dim f = App_oeffnen()
                f.TSUser.Enabled = True    ' Lizenzsperre einer Testversion: dahinter geprüft
@@ -220,6 +222,7 @@ Public Class LizenzAppTests
                f.chkSchleuderung.Checked = True
                f.chkHonig.Checked = True
                f.chkFutter.Checked = True
+               Assert.Equal("Futter-Flüssig", f.txtFuttersorte.Text)
                f.chkVarroa.Checked = True
                f.chkStandbesuch.Checked = True
                For Each b In {f.BtnVerkauf, f.BtnSchleuderung, f.BtnFutter, f.BtnVarroa, f.BtnStandbesuch}
@@ -232,7 +235,7 @@ Public Class LizenzAppTests
         Assert.Equal(20.0, CDbl(Wert("SELECT Kg FROM Schleuderung WHERE Name='App'")))
         Assert.Equal(1, Anzahl("Lager WHERE Zugang=20"))
         Assert.Equal(20.0, CDbl(Wert("SELECT SUM(Menge) FROM Honig WHERE VolkID IN (1,2)")))
-        Assert.Equal(2, Anzahl("Futter WHERE VolkID IN (1,2) AND Menge=5"))
+        Assert.Equal(2, Anzahl("Futter WHERE VolkID IN (1,2) AND Menge=5 AND Sorte='Futter-Flüssig' AND Preis=10"))
         Assert.Equal(2, Anzahl("StockKrankheiten WHERE Bemerkung='App' AND Menge=15"))
         Assert.Equal(0, Anzahl("Honig WHERE VolkID=3") + Anzahl("Futter WHERE VolkID=3"))
         Assert.Equal(1, Anzahl("Standbesuch WHERE StandID=53"))
@@ -288,7 +291,7 @@ Public Class LizenzAppTests
         FrischeDatenbank()
         ' Volk 1 hat eine Stockkarte, Volk 99 ist in der App neu.
         For Each v In {"1", "99"}
-            Server("create_new_hive.php?volkID=" & v & "&standid=53&stand=Heimstand&beutenkennung=App" & v & "&beutentyp=4&zargenzahl=3&brutwaben=9&honigwaben=4&gewicht=31&rasse=Carnica&sanftmut=3&schwarm=2&volksstaerke=3&wabensitz=3")
+            Server("create_new_hive.php?volkID=" & v & "&standid=53&stand=Heimstand&beutenkennung=App" & v & "&beutentyp=Zander&zargenzahl=3&brutwaben=9&honigwaben=4&gewicht=31&rasse=Carnica&sanftmut=3&schwarm=2&volksstaerke=3&wabensitz=3")
         Next
         UI(Sub()
                Dim f = App_oeffnen()
@@ -296,6 +299,7 @@ Public Class LizenzAppTests
                f.TSVoelker.PerformClick()
                f.TSHandyImport.PerformClick()
                Assert.Equal(2, f.BSVolk.Count)
+               Assert.IsType(Of DataGridViewImageColumn)(f.DGVVoelkerMYSQL.Columns("KoeDaI"))
                Assert.True(f.TSNeu.Visible)
                f.TSNeu.PerformClick()
                Assert.False(f.TSNeu.Visible)
@@ -306,7 +310,8 @@ Public Class LizenzAppTests
                f.Close()
            End Sub)
         Assert.Equal(1, Anzahl("Stockkarten WHERE Beutenkennung='App99' AND Rasse='Carnica' AND Brutwaben=9"))
-        Assert.Equal(1, Anzahl("Stockkarten WHERE VolkID=1 AND Rasse='Carnica' AND Zargenzahl=3"))
+        ' Der Beutentyp der App ändert den Volkstyp nicht: Volk 1 bleibt Wirtschaftsvolk (Typ 4).
+        Assert.Equal(1, Anzahl("Stockkarten WHERE VolkID=1 AND Rasse='Carnica' AND Zargenzahl=3 AND Beutentyp='Zander' AND Typ=4"))
         Assert.Equal(1, Anzahl("StockGewichte WHERE VolkID=1 AND Gewicht=31"))
         Assert.DoesNotContain(Schluessel, File.ReadAllText(Path.Combine(Daten, "hives.txt")))
     End Sub

@@ -151,6 +151,9 @@ Partial Public Class frmAppPro
         mCnn.Close()
 
         Dim dtStand As DataTable = ds.Tables("Stand")
+        ' On Mono the combo that Combo_Stand_einlesen bound to BSStand throws when the source changes, so it is let go
+        ' first (the user view binds it again).
+        txtStand.DataSource = Nothing
         BSStand.DataSource = dtStand
 
         DGVStand.DataSource = BSStand
@@ -451,7 +454,7 @@ Partial Public Class frmAppPro
         End With
 
         txtFuttersorte.DataBindings.Clear()
-        txtFuttersorte.DataBindings.Add("Text", BSFutter, "Artikelnummer")
+        txtFuttersorte.DataBindings.Add("Text", BSFutter, "Artikelbezeichnung1")
 
         txtFutterID.DataBindings.Clear()
         txtFutterID.DataBindings.Add(New Windows.Forms.Binding("Text", BSFutter, "ID", True))
