@@ -345,7 +345,7 @@ Partial Public Class frmFahrzeuge
             'Formatiere die Anzeige der Kosten
             lblGesamteKosten.Text = New Decimal(GesamteKosten).ToString("c")
             lblSchnitt.Text = New Decimal(GesamteKosten / Kmgesamtgefahren).ToString("c")
-            lblSchnittLiter.Text = Format(lblGesamteKm.Text / GesamtLiter, "##.## L")
+            lblSchnittLiter.Text = Format(Kmgesamtgefahren / GesamtLiter, "##.## L")
             Updaten_Fahrzeugdaten_Schnitt()
         Else
             lblGesamteKm.Text = "0"
@@ -383,7 +383,8 @@ Partial Public Class frmFahrzeuge
         Else
             Dim Kmgesamtgefahren As Single
             Try
-                Kmgesamtgefahren = CSng(txtKmStand.Text) - CSng(txtKmAnfang.Text)
+                ' Die erste Kostenbuchung zählt ab dem Anfangs-Kilometerstand des Fahrzeugs.
+                Kmgesamtgefahren = CSng(txtKmStand.Text) - If(BSFahrzeugKosten.Count = 0, BSFahrzeuge.Current("BeginnKilometer"), CSng(txtKmAnfang.Text))
             Catch ex As Exception
                 Kmgesamtgefahren = 0
             End Try

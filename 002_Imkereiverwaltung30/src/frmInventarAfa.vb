@@ -33,16 +33,18 @@ Partial Public Class frmInventarAfa
         '-1-ID aus Inventar übernehmen und eintragen- - - 
         Me.InventarID = frmInventar.BindingSourceInventar.Current("ID")
         Me.lblID.Text = Me.InventarID
+        ' Die mit Afa_speichern gesicherte Abschreibungsart steht in der Zeile des Inventars.
+        Me.mTA = clsDbIO.GetTableAdapter(Terms.mCnn, "Inventar", System.Data.ConflictOption.CompareAllSearchableValues, False, True, "ID", Me.InventarID)
+        If Me.mTA.FillTable Then Me.BSInventar.DataSource = Me.mTA.BindingSource
         Call GetInventarAfa("InventarAfa", "InventarID", Me.InventarID, True)
         Me.txtKaufpreis.Text = frmInventar.txtKaufpreis.Text
         '----- Daten holen------------------------------
         Me.lblKenn.Text = frmInventar.txtKennung.Text
-        Me.lblBezeichnung.Text = frmInventar.txtBezeichnung.Text
+        Me.lblBez.Text = frmInventar.txtBezeichnung.Text
         ' The price from the binding source replaces the text copied from frmInventar above.
         Me.txtKaufpreis.Text = frmInventar.BindingSourceInventar.Current("Kaufpreis")
         Call DataGrid_einrichten(Me.DGVInventarAfa, 30, 30)
-        ' The hidden labels are read as flags; any text other than "1" counts as off.
-        If Me.lblAfa.Text = "1" Then
+        If Me.BSInventar.Current("Afa") = 1 Then
             Me.Afa = 1
             ' Setting Checked raises the CheckedChanged handlers, which reset begin year, usage,
             ' end year and percentage to defaults, so values loaded earlier are overwritten here.
@@ -51,14 +53,14 @@ Partial Public Class frmInventarAfa
             Me.Afa = 0
             Me.radioKeine.Checked = True
         End If
-        If lblLinear.Text = "1" Then
+        If Me.BSInventar.Current("AfaLinear") Then
             Linear = 1
             Me.radioLinear.Checked = True
         Else
             Linear = 0
             Me.radioLinear.Checked = False
         End If
-        If lblDegressiv.Text = "1" Then
+        If Me.BSInventar.Current("Afadegressiv") Then
             Me.Degressiv = 1
             Me.radioDegressiv.Checked = True
         Else
@@ -66,7 +68,6 @@ Partial Public Class frmInventarAfa
             Me.radioDegressiv.Checked = False
         End If
         Call SetLabels()
-        ' Replaces the heading set from the item name above.
         Me.lblBezeichnung.Text = GetTerm("abschreibungsplan") & " : " & Me.lblKenn.Text
         Call Set_Toolbar_Tooltipps()
 
