@@ -61,6 +61,11 @@ Public Class BusinessTests
                b.TSSave.PerformClick()
                Assert.Equal("Honig 10 Gläser|22.61", Wert("SELECT Buchtext || '|' || round(Mwst, 2) FROM Kasse WHERE Konto = '5000'"))
                Assert.False(modVariablen.KasseÄndernModus)
+               ' Mit der letzten Zeile gewählt ins Vorjahr (eine Buchung): dessen Summen.
+               modSubModule.execNQuery("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Buchtext,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (1," & (Today.Year - 1) & ",'20.08." & (Today.Year - 1) & "','5000','Fest',200,0,0)")
+               k.DGVKasse.CurrentCell = k.DGVKasse.Rows(1).Cells("Buchtext")
+               k.TabControl1.SelectedIndex -= 1
+               Assert.Equal({200D.ToString("c"), 0D.ToString("c"), 200D.ToString("c")}, {k.txtEinnahmen.Text, k.txtAusgaben.Text, k.txtSaldo.Text})
            End Sub)
     End Sub
 
@@ -189,6 +194,12 @@ Public Class BusinessTests
                g.radioKalender.PerformClick()
                Assert.Equal({300D.ToString("c"), 0D.ToString("c"), 300D.ToString("c")}, {g.lblEinnahme.Text, g.lblAusgabe.Text, g.lblSumme.Text})
                Assert.Contains("01.01." & J & "-31.12." & J, g.lblGewinnermittlung.Text)
+               ' Mit der Tastatur auf "Alle" (kein Click), dann Wirtschaftsjahr und ein Klick auf das Jahr.
+               g.TabControl1.SelectedIndex = g.TabControl1.TabCount - 1
+               g.radioWiJahr.PerformClick()
+               g.TabControl1.SelectedIndex = g.TabControl1.TabCount - 3
+               GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g.TabControl1, {EventArgs.Empty})
+               Assert.Equal({"01.07." & J & "-30.06." & (J + 1), 200D.ToString("c"), 50D.ToString("c")}, {g.lblWiJahr.Text, g.lblEinnahme.Text, g.lblAusgabe.Text})
                g.Close()
            End Sub)
     End Sub
@@ -238,6 +249,23 @@ Public Class BusinessTests
                bb.TSPrint2.PerformClick()
                Assert.Equal("Report_BestandsbuchNEU2.rdlc:1", Druck())
                F.frmDrucken.Close()
+               ' Dezember des Vorjahres: Jahr aus dem gewählten Datum, Kosten mit Cent (250 ml zu 6,80 € je 1000 ml).
+               Dim J As Integer = Today.Year - 1
+               bb.TSNeu.PerformClick()
+               bb.txtDatum.Value = New Date(J, 12, 20)
+               bb.txtMenge.Text = "250"
+               Assert.Equal(1.7D.ToString("c"), bb.txtKostenAnwendung.Text)
+               bb.TSSave.PerformClick()
+               Assert.Equal(J.ToString, Wert("SELECT Jahr FROM StockKrankheiten WHERE Menge = 250").ToString)
+               ' Unter "Alle" die ältere Zeile ändern: ihr Datum bleibt.
+               bb.TabControl1.SelectedIndex = bb.TabControl1.TabCount - 1
+               bb.DGVBestandsbuch.CurrentCell = bb.DGVBestandsbuch.Rows(1).Cells("Stand")
+               bb.DGVBestandsbuch.CurrentCell = bb.DGVBestandsbuch.Rows(0).Cells("Stand")
+               bb.TSSave.PerformClick()
+               Assert.Equal("20.12." & J, Wert("SELECT Datum FROM StockKrankheiten WHERE Menge = 250"))
+               ' Von "Alle" (zwei Zeilen) ins Vorjahr: die Liste zeigt dessen eine Zeile.
+               bb.TabControl1.SelectedIndex = bb.TabControl1.TabCount - 3
+               Assert.Equal(1, bb.DGVBestandsbuch.RowCount)
                bb.Close()
            End Sub)
     End Sub

@@ -167,6 +167,8 @@ Public Class frmBestandsbuch
 
         tabBestandsbuch = RECordsetM.Tables("StockKrankheiten")
 
+        ' Mono: a position past the end of the new, shorter list throws on rebinding; first to row 0.
+        BSBestandsbuch.Position = 0
         BSBestandsbuch.DataSource = tabBestandsbuch
         BSBestandsbuch.MoveFirst()
         i = BSBestandsbuch.Count
@@ -826,7 +828,7 @@ Public Class frmBestandsbuch
     Private Sub txtMenge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMenge.TextChanged
 
         Dim t As Short
-        Dim e1 As Short
+        Dim e1 As Double
         Dim s As Short
 
         ' Writing "0" into txtMenge re-enters this handler once before the calculation. Empty help
@@ -836,12 +838,11 @@ Public Class frmBestandsbuch
         If txtMengeHelp.Text = "" Then txtMengeHelp.Text = "0"
 
         ' CShort rounds fractional amounts to whole numbers and throws on non-numeric text or
-        ' values outside the Short range.
+        ' values outside the Short range. The price keeps its cents (250 ml at 6,80 € = 1,70 €).
         t = CShort(txtMenge.Text)
-        e1 = CShort(txtKostenJe1000.Text)
-        ' Cost = Menge × KostenJe1000 ÷ MengeHelp, e.g. 2 × 30 ÷ 10 = 6. t * e1 is Short
-        ' arithmetic and overflows above 32767. "/" yields a Double, so a MengeHelp of 0 gives
-        ' Infinity or NaN instead of an exception.
+        e1 = CDbl(txtKostenJe1000.Text)
+        ' Cost = Menge × KostenJe1000 ÷ MengeHelp, e.g. 2 × 30 ÷ 10 = 6. "/" yields a Double, so a
+        ' MengeHelp of 0 gives Infinity or NaN instead of an exception.
         s = CShort(txtMengeHelp.Text)
 
         '1. Messung
@@ -868,7 +869,8 @@ Public Class frmBestandsbuch
         End Try
 
     End Sub
-    Private Sub txtDatum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDatum.TextChanged
+    ' Mono's DateTimePicker raises no TextChanged, only ValueChanged.
+    Private Sub txtDatum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDatum.ValueChanged
         ' Relies on the dd.MM.yyyy format set in Load. For "05.03.2024", characters 7 to 10 are
         ' "2024". A one-digit month, as in the designer's "dd.M.yyyy", would shift the year by one
         ' character.
@@ -919,9 +921,10 @@ Public Class frmBestandsbuch
                 ClickID = 0
             End Try
             Try
-                ' Setting txtDatum also rewrites txtJahr through its TextChanged handler. The
-                ' explicit Jahr assignment below then wins.
-                txtDatum.Text = DGVBestandsbuch.CurrentRow.Cells("Datum").Value.ToString
+                ' Setting txtDatum also rewrites txtJahr through its ValueChanged handler. The
+                ' explicit Jahr assignment below then wins. Mono: the date itself, as a text with
+                ' time part shows today.
+                txtDatum.Value = DGVBestandsbuch.CurrentRow.Cells("Datum").Value
             Catch ex As Exception
                 txtDatum.Text = ""
             End Try

@@ -187,11 +187,11 @@ Public Class frmGewinn_Verlust
     ''' </summary>
     Private Sub radioWiJahr_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles radioWiJahr.Click
         Gesamteinnahme = 0
+        Selektiermodus = True
         ' wenn ganze Akte angezeigt wird   abfangen
         If TabControl1.SelectedTab.Text = "Alle" Then
             Exit Sub
         End If
-        Selektiermodus = True
         einnahme_ausgabe_auf0()
 
         'Registerkarten und datensatzbezogene Labels abarbeiten

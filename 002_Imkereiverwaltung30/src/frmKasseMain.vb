@@ -61,6 +61,8 @@ Public Class frmKasseMain
             da = New OleDbDataAdapter("SELECT * FROM Kasse", conn)
         End If
         da.Fill(ds, "Kasse")
+        ' Mono: steht die Zeile hinter dem Ende der neuen, kürzeren Liste, wirft das Neubinden; erst auf die erste Zeile.
+        BSKasse.Position = 0
         BSKasse.DataSource = ds.Tables("Kasse")
         DGVKasse.DataSource = BSKasse
 
