@@ -195,4 +195,43 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
+    ' Züchter und Verband landen in ihren Zuchttabellen; "übernehmen" im modalen Adressdialog füllt den Verpächter
+    <Fact>
+    Public Sub Zuechter_und_Verband_anlegen_und_als_Verpaechter_holen()
+        Start()
+        UI(Sub()
+               Dim ad = F.Forms.frmAdressen
+               ad.Show()
+               ad.TSNeu.PerformClick()
+               ad.txtVorname.Text = "Hans"
+               ad.txtName1.Text = "Zuechter"
+               ad.chkZüchter.Checked = True
+               ad.txtZuechterNr.Text = "7"
+               ad.chkLandesverband.Checked = True
+               ad.txtLandesverband.Text = "LV Nord"
+               ad.TSSave.PerformClick()
+               Assert.Equal("007", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name1='Zuechter'"))
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM ZuchtLandesverbaende WHERE Landesverband='LV Nord'")))
+               ad.Close()
+               F.Forms.frmStandMain.Show()
+               Dim v = F.Forms.frmStandVerpaechter
+               v.Show()
+               Dim Schliesser As Timer = GetType(Umgebung).GetProperty("Schliesser", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+               Dim Holen As EventHandler = Nothing
+               Holen = Sub()
+                           Dim h = Application.OpenForms.OfType(Of frmAdresseHolen).FirstOrDefault(Function(d) d.Modal)
+                           If h Is Nothing Then Return
+                           RemoveHandler Application.Idle, Holen
+                           Schliesser.Start()
+                           h.BindingSourceAdressen.Position = h.BindingSourceAdressen.Find("Name1", "Zuechter")
+                           h.btnuebernhemen.PerformClick()
+                       End Sub
+               AddHandler Application.Idle, Holen
+               Schliesser.Stop()
+               v.TSAdresseSuchen.PerformClick()
+               Assert.Equal("Hans Zuechter", v.txtName.Text)
+               Schliessen()
+           End Sub)
+    End Sub
+
 End Class

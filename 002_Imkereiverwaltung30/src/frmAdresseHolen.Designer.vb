@@ -72,7 +72,8 @@ Partial Class frmAdresseHolen
         '
         'btnuebernhemen
         '
-        Me.btnuebernhemen.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        ' Mono schließt den Dialog sonst schon vor dem Click-Handler (und setzt KommeVonVariable zurück)
+        Me.btnuebernhemen.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnuebernhemen.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnuebernhemen.Image = CType(resources.GetObject("btnuebernhemen.Image"), System.Drawing.Image)
         Me.btnuebernhemen.ImageAlign = System.Drawing.ContentAlignment.MiddleRight

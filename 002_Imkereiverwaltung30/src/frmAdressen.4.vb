@@ -183,7 +183,8 @@ Partial Public Class frmAdressen
             execNQuery(SQL)
             FillDGVAdressen("Adressen", "", CStr(ClickID), False)
 
-            BindingSourceAdressen.MoveLast()
+            ' Die neue Adresse, nicht die letzte Zeile: die IDs aus GetCounter sind negativ
+            BindingSourceAdressen.Position = BindingSourceAdressen.Find("ID", MyNewID)
 
 
             If chkZüchter.Checked Then
