@@ -419,7 +419,8 @@ Partial Public Class frmAbfüllung
     End Sub
 
     ' Das Fertigprodukt bringt aus den Vorgaben Sorte und Behälter mit
-    Private Sub txtArtikelFertigprodukt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtArtikelFertigprodukt.TextChanged
+    ' Mono: TextChanged der Combo kommt, bevor die Auswahl die Liste bewegt; daher erst beim Positionswechsel.
+    Private Sub txtArtikelFertigprodukt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSArtikel_Fertigprodukt.PositionChanged
         If Not NEU Or BSArtikel_Fertigprodukt.Count = 0 Then Exit Sub
         BSVorgabe.DataSource = Tabelle("select * from ArtikelVorgabenFertigprodukte WHERE ArtikelNrFertig=?", BSArtikel_Fertigprodukt.Current("Artikelnummer").ToString)
         If BSVorgabe.Count = 0 Then Exit Sub

@@ -245,6 +245,8 @@ Partial Public Class frmArtikel
         mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
         mTA.ReadOnly = False
         If mTA.FillTable = True Then
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BindingSourceLager.Position = 0
             BindingSourceLager.DataSource = mTA.BindingSource
             DGVLager.DataSource = BindingSourceLager
             ' With no rows, the grid is unbound and the column setup and saved layout are skipped.

@@ -204,8 +204,13 @@ Public Class frmArtikelvorgaben
 
         Dim dt As DataTable = ds.Tables("Artikel")
         ' This also replaces the grid's source, so the grid shows only the matching rows until
-        ' Artikel_Vorgaben_laden_alle reloads them.
+        ' Artikel_Vorgaben_laden_alle reloads them. The boxes keep the user's choice for the save:
+        ' PositionChanged would write the stored values back into them.
+        RemoveHandler BSVorgabe.PositionChanged, AddressOf BSVorgabe_PositionChanged
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+        BSVorgabe.Position = 0
         BSVorgabe.DataSource = dt
+        AddHandler BSVorgabe.PositionChanged, AddressOf BSVorgabe_PositionChanged
 
     End Sub
     ''' <summary>
