@@ -27,7 +27,8 @@ Public Class frmEtiketten
         Call Feld_Sorte_auf_50()
         Call TabsEinlesen_Honigsorten()
         Call Set_Labels()
-        Call Etiketten_holen(TabControl1.SelectedTab.Text)
+        ' Mono meldet beim Entfernen des Platzhalter-Reiters keinen Reiterwechsel; der Handler setzt auch Sorte und SorteID.
+        Call TabControl1_SelectedIndexChanged(TabControl1, EventArgs.Empty)
         ' Runs after Etiketten_holen, because the bindings name columns of the table placed in
         ' BSEtikettenSelektiert. Binding errors are swallowed inside.
         Call Felder_anbinden()
@@ -167,6 +168,8 @@ Public Class frmEtiketten
 
             ' The grid and the text boxes share this binding source. Selecting a grid row
             ' therefore shows that row in the fields.
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BSEtikettenSelektiert.Position = 0
             BSEtikettenSelektiert.DataSource = Tabelle
             DGV1.DataSource = BSEtikettenSelektiert
 
