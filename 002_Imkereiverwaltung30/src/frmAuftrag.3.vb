@@ -570,6 +570,8 @@ Handles BSArtikelgruppe.PositionChanged
         mTA.ReadOnly = False
 
         If mTA.FillTable Then
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BSAuftrag.Position = 0
             BSAuftrag.DataSource = mTA.BindingSource
             DGVAuftrag.DataSource = BSAuftrag
         End If

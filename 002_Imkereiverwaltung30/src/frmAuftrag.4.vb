@@ -321,6 +321,8 @@ Partial Public Class frmAuftrag
         ' The sources are rebound only when the fill succeeds. Otherwise the previous source stays
         ' bound, and the column setup below applies to it.
         If mTA.FillTable Then
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BSAuftragsPosititionen.Position = 0
             BSAuftragsPosititionen.DataSource = mTA.BindingSource
             DGVPositionen.DataSource = BSAuftragsPosititionen
         End If
@@ -408,6 +410,8 @@ Partial Public Class frmAuftrag
         mTA = clsDbIO.GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
         mTA.ReadOnly = False
         If mTA.FillTable Then
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BSAuftragsPosititionen.Position = 0
             BSAuftragsPosititionen.DataSource = mTA.BindingSource
             DGVPositionen.DataSource = BSAuftragsPosititionen
         End If

@@ -169,9 +169,8 @@ Partial Public Class frmAuftrag
         Else
             PrintTextWerbung = False
         End If
-        ' Written with this casing; the loader reads "PrintTextWerbung", which addresses the same
-        ' value.
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextWERBUNG", PrintTextWerbung)
+        ' Mono: registry value names are case-sensitive, so the name is written as the loader reads it.
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextWerbung", PrintTextWerbung)
     End Sub
 
     Private Sub chkKleinunternehmer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkKleinunternehmer.Click
@@ -241,8 +240,6 @@ Partial Public Class frmAuftrag
         If PrintTextRabatt = True Then chkTextRabatt.Checked = True Else chkTextRabatt.Checked = False
         PrintTextSkonto = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextSkonto", "True")
         If PrintTextSkonto = True Then chkTextSkonto.Checked = True Else chkTextSkonto.Checked = False
-        ' Registry value names are case-insensitive, so this reads the value the Werbung handler
-        ' writes as "PrintTextWERBUNG".
         PrintTextWerbung = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextWerbung", "True")
         If PrintTextWerbung = True Then chkTextWerbung.Checked = True Else chkTextWerbung.Checked = False
         PrintTextMWST = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextMWST", "True")
