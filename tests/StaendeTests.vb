@@ -114,6 +114,38 @@ Public Class StaendeTests
     End Sub
 
     <Fact>
+    Public Sub Standbesuch_bearbeiten_behaelt_das_Fahrzeug_und_der_letzte_Besuch_laesst_sich_loeschen()
+        FrischeDatenbank()
+        modSubModule.execNQuery("INSERT INTO Fahrzeuge (ID,Kennzeichen,kmpreis) VALUES (1,'B-EE 1',0.3),(2,'B-EE 2',0.5)")
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               F.frmStandMain.Show()
+               Dim b = F.frmStandBesuch
+               b.Show()
+               For Each Fahrzeug In {"B-EE 2", "B-EE 1"}
+                   b.TSNeu.PerformClick()
+                   b.ComboFahrzeuge.Text = Fahrzeug
+                   b.txtKilometer.Text = "10"
+                   b.TSSave.PerformClick()
+               Next
+               b.DGVStandBesuch.CurrentCell = b.DGVStandBesuch.Rows(0).Cells(1)
+               Assert.Equal("B-EE 2", b.ComboFahrzeuge.Text)
+               b.TSSave.PerformClick()
+               Assert.Equal(5.0, CDbl(Wert("SELECT Fahrtkosten FROM Standbesuch WHERE Fahrzeug='B-EE 2'")))
+               ' Den Besuch der letzten Zeile löschen (Ja), dann schließen
+               b.DGVStandBesuch.CurrentCell = b.DGVStandBesuch.Rows(1).Cells(1)
+               ' Die erste Nachricht der Rückfrage drückt "Yes" (Mono), vor dem Schließer der Umgebung
+               b.BeginInvoke(Sub() Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal).SelectMany(Function(d) d.Controls.OfType(Of Button)).First(Function(k) k.Text = "Yes").PerformClick())
+               b.TSCancel.PerformClick()
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Standbesuch")))
+               b.TSExit.PerformClick()
+               Application.DoEvents()
+               Assert.True(b.IsDisposed)
+               F.frmStandMain.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Stand_oeffnet_seine_Formulare_und_druckt_die_Listen()
         FrischeDatenbank()
         UI(Sub()
@@ -233,6 +265,11 @@ Public Class StaendeTests
                w.TSSave.PerformClick()
                Assert.Equal("7", Wert("SELECT Sternzeichen FROM Wetter WHERE Datum='25.01.2024'").ToString)
                w.Close()
+               Assert.IsType(Of DataGridViewImageColumn)(F.frmWetter.DGVWetter.Columns("Wetter"))
+               ' Beenden der Eingabe, die das Wetterbuch als Dialog öffnet: das Wetterbuch bleibt bedienbar
+               F.frmWetter.BeginInvoke(Sub() Application.OpenForms.OfType(Of frmWettereingabe).First(Function(d) d.Modal).TSExit.PerformClick())
+               F.frmWetter.TSNeu.PerformClick()
+               Assert.True(F.frmWetter.Enabled)
                F.frmWetter.Close()
            End Sub)
     End Sub

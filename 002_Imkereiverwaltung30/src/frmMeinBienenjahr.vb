@@ -266,7 +266,7 @@ Public Class frmMeinBienenjahr
                 txtVolkid.Text = ""
             End Try
             Try
-                txtDatum.Text = DGVHistorie.CurrentRow.Cells("Datum").Value.ToString
+                txtDatum.Value = DGVHistorie.CurrentRow.Cells("Datum").Value ' Mono: Text mit Uhrzeit zeigt das heutige Datum
             Catch ex As Exception
                 txtDatum.Text = ""
             End Try

@@ -147,6 +147,11 @@ Partial Public Class frmStandBesuch
         Control_Delete_Button(False)  'Delete Button
     End Sub
 
+    ' Je Aufruf ein neues Formular: Load liest Stand, Combos und Bindungen neu ein (Mono wirft beim Neubinden sichtbarer Combos)
+    Private Sub frmStandBesuch_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+    End Sub
+
 #End Region
 
 

@@ -274,6 +274,8 @@ Partial Public Class frmStandBesuch
             .DataSource = BSFahrzeuge
             .DisplayMember = "Kennzeichen"
             .ValueMember = "Kennzeichen"
+            ' Das Fahrzeug des gewählten Besuchs; erst nach der Liste, deren Laden sonst das erste Fahrzeug wählt
+            .DataBindings.Add("Text", BSStandbesuch, "Fahrzeug", True)
         End With
     End Sub
     Private Sub Get_Fahrzeuge()
@@ -478,6 +480,7 @@ Partial Public Class frmStandBesuch
             End If
 
             ' The list is reloaded so the grid and BindingSource drop the deleted row.
+            BSStandbesuch.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
             Call Get_StandBesuch(StandID)
 
         End If

@@ -327,11 +327,11 @@ Partial Class frmStandBesuch
         '
         'lblkm
         '
-        Me.lblkm.AutoSize = True
+        Me.lblkm.AutoSize = False ' Mono: AutoSize mit Rahmen zeigt keinen Text
         Me.lblkm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblkm.Location = New System.Drawing.Point(156, 17)
         Me.lblkm.Name = "lblkm"
-        Me.lblkm.Size = New System.Drawing.Size(34, 15)
+        Me.lblkm.Size = New System.Drawing.Size(50, 15)
         Me.lblkm.TabIndex = 207
         Me.lblkm.Text = "0,00"
         '
@@ -346,12 +346,12 @@ Partial Class frmStandBesuch
         '
         'lblGesamtkostenEuro
         '
-        Me.lblGesamtkostenEuro.AutoSize = True
+        Me.lblGesamtkostenEuro.AutoSize = False ' Mono: AutoSize mit Rahmen zeigt keinen Text
         Me.lblGesamtkostenEuro.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblGesamtkostenEuro.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblGesamtkostenEuro.Location = New System.Drawing.Point(547, 43)
         Me.lblGesamtkostenEuro.Name = "lblGesamtkostenEuro"
-        Me.lblGesamtkostenEuro.Size = New System.Drawing.Size(15, 18)
+        Me.lblGesamtkostenEuro.Size = New System.Drawing.Size(65, 18)
         Me.lblGesamtkostenEuro.TabIndex = 203
         Me.lblGesamtkostenEuro.Text = "."
         Me.lblGesamtkostenEuro.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -367,12 +367,12 @@ Partial Class frmStandBesuch
         '
         'lblArbeitskostenEuro
         '
-        Me.lblArbeitskostenEuro.AutoSize = True
+        Me.lblArbeitskostenEuro.AutoSize = False ' Mono: AutoSize mit Rahmen zeigt keinen Text
         Me.lblArbeitskostenEuro.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblArbeitskostenEuro.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblArbeitskostenEuro.Location = New System.Drawing.Point(358, 43)
         Me.lblArbeitskostenEuro.Name = "lblArbeitskostenEuro"
-        Me.lblArbeitskostenEuro.Size = New System.Drawing.Size(13, 15)
+        Me.lblArbeitskostenEuro.Size = New System.Drawing.Size(70, 15)
         Me.lblArbeitskostenEuro.TabIndex = 202
         Me.lblArbeitskostenEuro.Text = "."
         Me.lblArbeitskostenEuro.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -388,23 +388,23 @@ Partial Class frmStandBesuch
         '
         'lblFahrtkostenEuro
         '
-        Me.lblFahrtkostenEuro.AutoSize = True
+        Me.lblFahrtkostenEuro.AutoSize = False ' Mono: AutoSize mit Rahmen zeigt keinen Text
         Me.lblFahrtkostenEuro.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFahrtkostenEuro.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblFahrtkostenEuro.Location = New System.Drawing.Point(358, 17)
         Me.lblFahrtkostenEuro.Name = "lblFahrtkostenEuro"
-        Me.lblFahrtkostenEuro.Size = New System.Drawing.Size(13, 15)
+        Me.lblFahrtkostenEuro.Size = New System.Drawing.Size(70, 15)
         Me.lblFahrtkostenEuro.TabIndex = 201
         Me.lblFahrtkostenEuro.Text = "."
         Me.lblFahrtkostenEuro.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblStd
         '
-        Me.lblStd.AutoSize = True
+        Me.lblStd.AutoSize = False ' Mono: AutoSize mit Rahmen zeigt keinen Text
         Me.lblStd.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblStd.Location = New System.Drawing.Point(156, 43)
         Me.lblStd.Name = "lblStd"
-        Me.lblStd.Size = New System.Drawing.Size(34, 15)
+        Me.lblStd.Size = New System.Drawing.Size(50, 15)
         Me.lblStd.TabIndex = 200
         Me.lblStd.Text = "0,00"
         '

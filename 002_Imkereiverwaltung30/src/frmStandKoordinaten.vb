@@ -13,6 +13,8 @@ Public Class frmStandKoordinaten
         Call GetKoordinaten("StandKoordinaten", "StandID", StandID)
         If BSKoordinate.Count = 0 Then
             Call Make_My_New_Id()
+            ' Das Formular wird wiederverwendet: ohne das stünden hier die Werte des zuletzt gespeicherten Standes
+            Breite = "0" : Laenge = "0" : Hoehe = "0" : Flur = "0"
             SQL = "INSERT INTO StandKoordinaten" _
             & " (ID,StandID,Breitengrad,Längengrad,Meereshoehe,Fluradresse)" _
             & " VALUES ('" & MyNewID & "', '" & StandID & "', " _

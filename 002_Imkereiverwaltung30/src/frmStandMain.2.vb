@@ -100,6 +100,7 @@ Partial Public Class frmStandMain
         DataGrid_einrichten(DGVPflanzen, 30, 35)
         btnSave.Enabled = False
         GroupStandPflanzen.Visible = False
+        GroupBoxStandQualität.Visible = True ' das wiederverwendete Formular zeigt sonst nach den Pflanzen keine der beiden Gruppen
         lblBildpfad.Visible = False
         txtBildpfad.Visible = False
         ToolTip1.SetToolTip(btnMaps, Toolmsg)
@@ -155,6 +156,8 @@ Partial Public Class frmStandMain
     End Sub
 
     Public Sub CreateKontextMenu_Print()
+        ' Load runs again at each opening of the reused form, so the items of the last opening go first.
+        TSPrint.DropDownItems.Clear()
         ' The owners are created with empty text, so appending their Text to a caption only adds
         ' the preceding space.
         Dim myPrintItem1 As ToolStripMenuItem = CreateMenuItem(text:="", name:="Click1")

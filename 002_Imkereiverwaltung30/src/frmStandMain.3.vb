@@ -25,6 +25,7 @@ Partial Public Class frmStandMain
         la.Fill(ds, "Pflanzen")
         Terms.mCnn.Close()
         Dim dt As DataTable = ds.Tables("Pflanzen")
+        ComboBoxPflanzen.DataSource = Nothing ' Mono: die sichtbare Combo liest die neue Tabelle sonst mit den Spalten der alten
         BSPflanzenSorten.DataSource = dt
         With ComboBoxPflanzen
             .DataSource = BSPflanzenSorten
@@ -48,6 +49,7 @@ Partial Public Class frmStandMain
         la.Fill(ds, "StandPflanzen")
         Terms.mCnn.Close()
         Dim dt As DataTable = ds.Tables("StandPflanzen")
+        BSStandPflanzen.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
         BSStandPflanzen.DataSource = dt
         DGVPflanzen.DataSource = BSStandPflanzen
         With DGVPflanzen

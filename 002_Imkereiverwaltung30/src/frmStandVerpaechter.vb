@@ -148,6 +148,8 @@ Public Class frmStandVerpaechter
     End Sub
 
     Private Sub txtPacht_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPacht.TextChanged
+        ' Nicht während der Eingabe umformatieren, sonst wird der getippte Betrag verstümmelt
+        If txtPacht.Focused Then Exit Sub
         If txtPacht.Text > "" Then
             txtPacht.Text = CDec(txtPacht.Text).ToString("c")
         Else

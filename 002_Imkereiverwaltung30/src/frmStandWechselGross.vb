@@ -243,8 +243,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim Bereich As Int16
         Dim ctrl As Control
         ctrl = sender
-        ' NeueStandID stays 0 unless a Ctrl-drop below picks a region, and the staging update
-        ' after the Select runs on every mouse-up anyway.
+        ' NeueStandID stays 0 unless a Ctrl-drop below picks a region; only a Ctrl-drop is staged.
         Dim NeueStandID As Integer
         Dim VolkID As Integer
         'Cursor auf v zurückstellen, das ursprungscursorbild wiedergeben!
@@ -353,9 +352,9 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
                     ctrl.Width = STOCK_SIZE
                     ctrl.Height = STOCK_SIZE
             End Select
+            'Beim Mouse up mit STRG --> die Tabelle STandwechsel ändern und den entsprechenden Wert eintragen  NeueStandID
+            Call Neue_Standposition_speichern_in_Tabelle_Standwechsel(VolkID, NeueStandID, Standname)
         End If
-        'Beim Mouse up --> Jedesmal die Tabelle STandwechsel ändern und den entsprechenden Wert eintragen  NeueStandID
-        Call Neue_Standposition_speichern_in_Tabelle_Standwechsel(VolkID, NeueStandID, Standname)
     End Sub
 
     ''' <summary>
@@ -452,15 +451,14 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
 
 
     ''' <summary>
-    ''' Updates only the staged row and writes no log. StandIDAlt comes from the AlteStandID field,
-    ''' which only Standwechsel_Übertragen assigns, so before the first save it is 0. Single quotes
-    ''' in names are doubled for the SQL literal.
+    ''' Updates only the staged row and writes no log. The old site is the source site of Box1
+    ''' (txtBox1, ComboBox1). Single quotes in names are doubled for the SQL literal.
     ''' </summary>
     Private Sub Neue_Standposition_speichern_in_Tabelle_Standwechsel(ByVal Volki As Integer, ByVal WechselID As Integer, ByVal Standname As String)
         'hier wird lediglich in Standwechsel die ID und Bezeichnung eingetragen.
         'Log wird nicht geführt.
 
-        SQLStr = "UPDATE Standwechsel SET StandID= '" & WechselID & "',Standname= '" & Replace(Standname, "'", "''") & "',StandIDAlt= '" & AlteStandID & "',StandNameAlt= '" & Replace(AlterStandName, "'", "''") & " ' WHERE VolkID = " & Volki
+        SQLStr = "UPDATE Standwechsel SET StandID= '" & WechselID & "',Standname= '" & Replace(Standname, "'", "''") & "',StandIDAlt= '" & txtBox1.Text & "',StandNameAlt= '" & Replace(ComboBox1.Text, "'", "''") & "' WHERE VolkID = " & Volki
         Call execNQuery(SQLStr)
 
         StrandwechselErfolgt = True
@@ -516,7 +514,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
 
                 ' The hive record is updated for every staged row, including rows whose site did
                 ' not change.
-                SQLStr = "UPDATE Stockkarten SET StandID= '" & StandID & "',Stand= '" & Replace(Standname, "'", "''") & " ' WHERE VolkID = " & Volki
+                SQLStr = "UPDATE Stockkarten SET StandID= '" & StandID & "',Stand= '" & Replace(Standname, "'", "''") & "' WHERE VolkID = " & Volki
                 Call execNQuery(SQLStr)
 
                 'Eintragen in Standbewegungsbuch

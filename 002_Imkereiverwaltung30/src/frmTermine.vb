@@ -175,6 +175,7 @@ Public Class frmTermine
         la.Fill(ds, "Termine")
         mCnn.Close()
         dt = ds.Tables("Termine")
+        BSTermine.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
         BSTermine.DataSource = dt
         BSTermine.MoveFirst()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0", "Anzeige-Termine\Anzeigemodus", Anzeigemodus)
@@ -240,6 +241,8 @@ Public Class frmTermine
 
         mDV.Sort = mDT.Columns("Termin").ColumnName
         DGVTermine.DataSource = mDV
+        ' Das Neubinden erzeugt die Spalten neu, daher nach jedem Laden einrichten
+        Call Grid_einrichten()
         Call GridZeilenFarbigmachen()
 
     End Sub
@@ -474,7 +477,8 @@ Public Class frmTermine
     End Sub
     Private Sub Update_Termine()
 
-        Dim strVolkID As String = Mid(ComboBoxVolk.Text, 1, 2)
+        ' Beim Bearbeiten ist die Combo verborgen; das Volk bleibt das des gewählten Termins
+        Dim strVolkID As String = DGVTermine.CurrentRow.Cells("VolkID").Value.ToString
 
         ' The record updated is the one selected in the grid, not BSTermine's current row.
         ClickID = CInt(DGVTermine.CurrentRow.Cells("ID").Value.ToString)
@@ -616,7 +620,7 @@ Public Class frmTermine
             Priorität = CInt(DGVTermine.CurrentRow.Cells("Priorität").Value.ToString)
             MerkID = mCM.Position
             Try
-                txtDatum.Text = DGVTermine.CurrentRow.Cells("Datum").Value.ToString
+                txtDatum.Value = DGVTermine.CurrentRow.Cells("Datum").Value ' Mono: Text mit Uhrzeit zeigt das heutige Datum
             Catch ex As Exception
                 txtDatum.Text = ""
             End Try
@@ -636,7 +640,7 @@ Public Class frmTermine
                 txtOrt.Text = ""
             End Try
             Try
-                txtTermin.Text = DGVTermine.CurrentRow.Cells("Termin").Value.ToString
+                txtTermin.Value = DGVTermine.CurrentRow.Cells("Termin").Value ' Mono: Text mit Uhrzeit zeigt das heutige Datum
             Catch ex As Exception
                 txtTermin.Text = ""
             End Try

@@ -259,7 +259,15 @@ Public Class frmWetter
         ' Set the bindingcontext for the currencymanager.
         mCm = CType(Me.BindingContext.Item(mDV), CurrencyManager)
         mDV.Sort = mDT.Columns("Datum").ColumnName
+        DGVWetter.Columns.Clear()
         DGVWetter.DataSource = mDV
+        ' Mono: an Bild-Spalten der Tabelle zeigt das Grid sonst den Text "System.Drawing.Bitmap";
+        ' die Spalten werden daher nach jedem Neubinden (oben geleert, in der Reihenfolge der Tabelle) ersetzt
+        For Each Spalte As String In {"Wetter", "Windrichtung", "Elemente", "Sternzeichen", "Mondphase"}
+            Dim Index As Integer = DGVWetter.Columns(Spalte).Index
+            DGVWetter.Columns.RemoveAt(Index)
+            DGVWetter.Columns.Insert(Index, New DataGridViewImageColumn With {.Name = Spalte, .DataPropertyName = Spalte})
+        Next
 
         With DGVWetter
 

@@ -84,7 +84,7 @@ Public Class frmWettereingabe
             Case "TSHelp"
                 Hilfe_aufrufen()
             Case "TSExit"
-                Schließen()
+                Me.Close() ' Mono: erst schließen (FormClosing ruft Schließen), sonst bleiben die Fenster darunter gesperrt
         End Select
     End Sub
     Private Sub Set_Toolbar_Tooltipps()
