@@ -310,6 +310,10 @@ Partial Public Class frmZuchtserien
     End Sub
 
     Private Sub FillDGVZuchtserie(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile
+        ' (vor mTA, denn PositionChanged lädt über den Kalender die Zuchtparameter in mTA), danach zurück.
+        Dim Pos As Integer = BindingSourceZucht.Position
+        BindingSourceZucht.Position = 0
         mTA = clsDbIO.GetTableAdapter(Terms.mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
         mTA.ReadOnly = False
         If mTA.FillTable() Then
@@ -317,6 +321,7 @@ Partial Public Class frmZuchtserien
             ' PositionChanged and the bound fields follow the grid selection.
             BindingSourceZucht.DataSource = mTA.BindingSource
             DGVZuchtserien.DataSource = BindingSourceZucht
+            BindingSourceZucht.Position = Pos
             With DGVZuchtserien
                 ' Columns(name) returns Nothing for an unknown name, so every column listed here
                 ' must exist in Zuchtserien or setting Visible throws.
@@ -427,9 +432,10 @@ Partial Public Class frmZuchtserien
     Private Sub BindingSourceZucht_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSourceZucht.PositionChanged
         Try
             ' Setting SelectionStart raises DateChanged, which rewrites Beginntag and recalculates
-            ' every step date. An empty or unparsable Umlarven text is ignored and the calendar
+            ' every step date. An empty or unparsable Umlarven date is ignored and the calendar
             ' keeps its date.
-            MonthCalendar1.SelectionStart = CDate(txtUmlarven.Text)
+            ' Mono: PositionChanged kommt vor dem Nachladen der gebundenen Felder; das Datum daher aus dem Datensatz.
+            MonthCalendar1.SelectionStart = CDate(BindingSourceZucht.Current("Umlarvdatum"))
 
         Catch ex As Exception
 
@@ -545,7 +551,8 @@ Partial Public Class frmZuchtserien
             {txtBemerkung, "Bemerkung"}, {txtLinie, "Linie"}, {txtGF, "GF"}, {txtDatum, "Datum"}, {txtRasse, "Rasse"},
             {txtBelegstelle, "Belegstelle"}, {txtMutter, "AbstammungMutter"}, {txtLV2ATextBox, "LV2A"}, {txtZ2ATextBox, "Z2A"},
             {txtNR2ATextBox, "NR2A"}, {txtJ2ATextBox, "J2A"}, {txtLV4ATextBox, "LV4A"}, {txtZ4ATextBox, "Z4A"},
-            {txtNR4ATextBox, "NR4A"}, {txtJ4ATextBox, "J4A"}}
+            {txtNR4ATextBox, "NR4A"}, {txtJ4ATextBox, "J4A"}, {txtPflegevolk, "Pflegevolk"}, {txtUmlarven, "Umlarvdatum"}, {txtAnnahmekontrolle, "Kontrolle"},
+            {txtUmhängen, "umhängen"}, {txtKäfigen6, "käfigen6"}, {txtKäfigen12, "käfigen12"}, {txtSchlupf, "Schlupf"}, {txtVölkchen, "Völkchen"}, {txtVonBelegstelle, "VonBelegstelle"}}
         For n As Integer = 0 To Paare.GetUpperBound(0)
             CType(Paare(n, 0), Control).DataBindings.Add("Text", BindingSourceZucht, Paare(n, 1), True, DataSourceUpdateMode.Never)
         Next
@@ -695,8 +702,8 @@ Partial Public Class frmZuchtserien
         For n As Integer = 1 To CInt(Z("Erfolgsmenge"))
             Get_Neue_KöniginNr()
             Befehl_mit_Werten("INSERT INTO Zuchtbuch (ZuchtbuchNr, Zuchtserie, ZuchtserieMenge, Rasse, Linie, GF, LV1A, Z1A, NR1A, J1A, " &
-                "LV2A, Z2A, Nr2A, J2A, LV4A, Z4A, Nr4A, J4A, Landesverband, Zuechter, ZuechterKurz, Belegstelle, Schlupf, Paartyp, Zeichenfarbe, VolkID) " &
-                "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,?,0)",
+                "LV2A, Z2A, Nr2A, J2A, LV4A, Z4A, Nr4A, J4A, Landesverband, Zuechter, ZuechterKurz, Belegstelle, Schlupf, Paartyp, Zeichenfarbe, VolkID, AbstammungB) " &
+                "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,?,0,'')",
                 MyZuchtbuchnummer(txtLandesverbandNr.Text, txtZuechterNr.Text, CStr(KöniginNr), Jahr, False), Z("Serie") & "", CInt(Z("Erfolgsmenge")),
                 Z("Rasse") & "", Z("Linie") & "", Z("GF"), txtLandesverbandNr.Text, txtZuechterNr.Text, CStr(KöniginNr), Jahr,
                 Z("LV2A") & "", Z("Z2A") & "", Z("NR2A") & "", Z("J2A") & "", Z("LV4A") & "", Z("Z4A") & "", Z("NR4A") & "", Z("J4A") & "",
@@ -712,7 +719,12 @@ Partial Public Class frmZuchtserien
     ''' </summary>
     Private Sub Zuchtserie_verwenden()
         If BindingSourceZucht.Count = 0 Then Exit Sub
-        frmZuchtbuch.Daten_für_Grid_holen("Alle")
+        ' frmZuchtVerwendung liest auch Jahr (Tab) und Grid des Zuchtbuchs: es wird dafür geöffnet, auf das Jahr der
+        ' Serie gestellt und danach wieder geschlossen.
+        frmZuchtbuch.Show()
+        For Each t As TabPage In frmZuchtbuch.TabControl1.TabPages
+            If t.Text = BindingSourceZucht.Current("Jahr").ToString Then frmZuchtbuch.TabControl1.SelectedTab = t
+        Next
         Dim Pos As Integer = frmZuchtbuch.BSAnpaarung.Find("Zuchtserie", BindingSourceZucht.Current("Serie"))
         If Pos < 0 Then
             MessageBox.Show(Terms.GetMessage("msgZuchtbucheintrag2"), Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -724,6 +736,7 @@ Partial Public Class frmZuchtserien
         KommeVonZuchtbuch = False
         frmZuchtVerwendung.Tag = BindingSourceZucht.Current("Erfolgsmenge")
         frmZuchtVerwendung.ShowDialog()
+        frmZuchtbuch.Close()
     End Sub
 
 #End Region
