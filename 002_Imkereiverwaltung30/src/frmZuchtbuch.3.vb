@@ -468,6 +468,10 @@ Partial Public Class frmZuchtbuch
         If e.KeyCode = Keys.F1 Then Hilfe_aufrufen()
     End Sub
 
+    Private Sub frmZuchtbuch_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
+    End Sub
+
     Private Sub FillMe(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
         mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
         mTA.ReadOnly = False
