@@ -509,9 +509,9 @@ Partial Public Class frmZuchtbuchEingabe
 
         Dim Einstellung As String
 
-        ' Falls back to Paarung "5" when no type is stored or txtPaarung is "0". That value must
-        ' exist in ZuchtPaarungstyp.
-        If Paartyp = "" Or txtPaarung.Text = "0" Then Paartyp = "5"
+        ' Falls back to Paarung "5" when no type is stored or the stored type is "0" (ZuchtPaarungstyp
+        ' has no row 0). That value must exist in ZuchtPaarungstyp.
+        If Paartyp = "" Or Paartyp = "0" Then Paartyp = "5"
 
         With BindingSourcePaarungstyp
             .Position = .Find("Paarung", Paartyp)
@@ -589,6 +589,8 @@ Partial Public Class frmZuchtbuchEingabe
             Next
         Catch ex As Exception
         End Try
+        ' Ohne eigene Belegstelle zeigt die Box keine (die Liste bleibt trotzdem auf einer Zeile stehen).
+        If TextBox1.Text = "" Then txtBelegstelle.Text = ""
 
     End Sub
     ''' <summary>

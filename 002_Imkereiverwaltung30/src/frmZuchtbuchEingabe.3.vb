@@ -130,18 +130,19 @@ Partial Public Class frmZuchtbuchEingabe
             If AbstammungB = "" Then AbstammungB = "?"
 
             ' Empty mating station texts are stored as "?" and empty numbers as "0", so these
-            ' columns never receive an empty string.
+            ' columns never receive an empty string. Without a station in the box, the other station
+            ' fields (bound to the station list) are not taken either.
             Belegstelle = txtBelegstelle.Text
             If Belegstelle = "" Then Belegstelle = "?"
 
             BelegstelleKurz = txtBelegKurz.Text
-            If BelegstelleKurz = "" Then BelegstelleKurz = "?"
+            If BelegstelleKurz = "" Or Belegstelle = "?" Then BelegstelleKurz = "?"
 
             BelegstellenNr = txtBelegstellenNr.Text
-            If BelegstellenNr = "" Then BelegstellenNr = "0"
+            If BelegstellenNr = "" Or Belegstelle = "?" Then BelegstellenNr = "0"
 
             BelegstellenID = txtBelegstellenID.Text
-            If BelegstellenID = "" Then BelegstellenID = "0"
+            If BelegstellenID = "" Or Belegstelle = "?" Then BelegstellenID = "0"
 
             ' The unbound 4A overlay boxes need a value because MyZuchtbuchnummerB_Neu reads them.
             ' Writing "0" into them also shows the zero on screen.
