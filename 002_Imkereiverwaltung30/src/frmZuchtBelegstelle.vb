@@ -37,6 +37,8 @@ Public Class frmZuchtBelegstelle
 
     '///// DGV unsichtbar machen
     DGV.Visible = False
+    ' Mono: ein Grid ohne ganze sichtbare Zeile wirft beim Wechsel des Datensatzes (Scrollen), die Felder folgen dann nicht mehr.
+    DGV.Height = Group.Height
 
     '//// Labels
     Call Set_Labels()
@@ -156,8 +158,12 @@ Public Class frmZuchtBelegstelle
     ' If FillTable fails, the binding source keeps its previous data, and the count below reflects
     ' that data.
     If mTA.FillTable() = True Then
+      ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile, danach zurück.
+      Dim Pos As Integer = BSAdressBelegstelle.Position
+      BSAdressBelegstelle.Position = 0
       BSAdressBelegstelle.DataSource = mTA.BindingSource
       DGV.DataSource = BSAdressBelegstelle
+      BSAdressBelegstelle.Position = Pos
     End If
 
     ToolStripStatusLabel1.Text = BSAdressBelegstelle.Count & " Belegstellen"
