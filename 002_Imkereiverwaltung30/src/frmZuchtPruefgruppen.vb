@@ -88,6 +88,8 @@ Public Class frmZuchtPruefgruppen
             ' instead of ending it early.
             SQL = "UPDATE Stockkarten SET Pruefgruppe= '" & txtPruefName.Text.Replace("'", "''") & "' WHERE VolkID = " & VolkID
             Call execNQuery(SQL)
+            ' auch in den Datensatz der Stockkarte, aus dem die Beurteilung die Gruppe ins Prüfergebnis schreibt
+            BSStock.Current("Pruefgruppe") = txtPruefName.Text
         Catch ex As Exception
             Call Zentrale_Fehlerbehandlung("Updaten_Beutendaten_Pruefgruppe", ErrorToString(), SQL)
         End Try
