@@ -38,6 +38,16 @@ Public Class ZuchtTests
                z.btnSave.PerformClick()
                z.TSUebergeben.PerformClick()
                z.TSVerwenden.PerformClick()
+               ' eine übergebene Königin zur Belegstelle (Verwendung aus dem Zuchtbuch)
+               F.frmZuchtbuch.Show()
+               KommeVonZuchtSerien = False : KommeVonZuchtbuch = True
+               Dim v = F.frmZuchtVerwendung
+               v.Show()
+               v.radioBelegstelle.PerformClick()
+               v.ComboBelegstelle.Text = "Gebirgsbelegstelle Torfhaus"
+               v.btnAnpaarungÜbergeben.PerformClick()
+               v.Close()
+               F.frmZuchtbuch.Close()
                z.TSParameter.PerformClick()
                ' Druck: Terminplan (Vorschau) und Serienliste (frmDrucken)
                z.TSPrint.DropDownItems(0).PerformClick()
@@ -50,10 +60,35 @@ Public Class ZuchtTests
         Assert.Equal("80", Wert("SELECT ErfolgProzent FROM Zuchtserien").ToString)
         Assert.Equal(8L, CLng(Wert("SELECT COUNT(*) FROM Zuchtbuch WHERE Zuchtserie = 'ZS-" & Jahr & "-1'")))
         Assert.Equal(Today.ToString("dd.MM.yyyy"), Wert("SELECT übergeben FROM Zuchtserien"))
+        Assert.Equal("3", Wert("SELECT Paartyp FROM Zuchtbuch WHERE Belegstelle = 'Gebirgsbelegstelle Torfhaus'").ToString)
         Assert.Contains(Dialoge, Function(d) d.StartsWith("Zuchtparameter"))
         Assert.Contains(Dialoge, Function(d) d.StartsWith("8 "))
         ' jede übergebene Königin: Mutter als 2A, Jahresfarbe aus ImageNo
         Assert.Matches("^\d\d-\d{3}-\d{5}-" & Jahr & "$", Wert("SELECT ZuchtbuchNr FROM Zuchtbuch ORDER BY ID"))
+    End Sub
+
+    <Fact>
+    Public Sub Zuchtserien_waehlen_zeigt_ihre_Termine_auch_nach_Jahreswechsel()
+        UI(Sub()
+               Start()
+               Dim z = F.frmZuchtserien
+               z.Show()
+               For Each d In {#6/1/2025#, #5/10/2026#, #6/20/2026#}
+                   z.TSNeu.PerformClick()
+                   z.MonthCalendar1.SetDate(d)
+                   z.TSSave.PerformClick()
+               Next
+               z.BindingSourceZucht.Position = 0
+               Assert.Equal({"10.05.2026", "23.05.2026"}, {z.txtUmlarven.Text, z.txtZurBelegstelle.Text})
+               ' gespeicherte Termine bleiben, auch wenn die Zuchtparameter inzwischen andere sind
+               modSubModule.execNQuery("UPDATE Zuchtparameter SET Tage = Tage + 1")
+               z.BindingSourceZucht.Position = 1
+               Assert.Equal({"20.06.2026", "02.07.2026"}, {z.txtUmlarven.Text, z.txtSchlupf.Text})
+               ' die zweite Zeile steht hinter dem Ende der Liste von 2025
+               z.TabControl1.SelectedTab = z.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2025")
+               Assert.Equal("01.06.2025", z.txtUmlarven.Text)
+               z.Close()
+           End Sub)
     End Sub
 
     <Fact>
@@ -163,6 +198,67 @@ Public Class ZuchtTests
         Assert.Equal(1L, CLng(Wert("SELECT VolkID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")))
         Assert.Equal("Testverband", Wert("SELECT Landesverband FROM ZuchtLandesverbaende WHERE LandesverbandNr = '77'"))
     End Sub
+
+    <Fact>
+    Public Sub Zuchtbucheintrag_ohne_Paarung_und_Belegstelle_speichern()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               Dim e = F.frmZuchtbuchEingabe
+               e.Tag = Wert("SELECT ID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               e.Show()
+               e.TSSave.PerformClick()
+               e.Close()
+           End Sub)
+        ' Paarung 0 hat keine Zeile in ZuchtPaarungstyp und wird wie vorgesehen Standbegattung (5), nicht Besamung (1)
+        Assert.Equal("5|?|?|0|0", Wert("SELECT Paartyp || '|' || Belegstelle || '|' || BelegstelleKurz || '|' || BelegstellenNr || '|' || BelegstelleID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
+    End Sub
+
+    <Fact>
+    Public Sub Belegstelle_anlegen_blaettern_und_wieder_speichern()
+        UI(Sub()
+               Start()
+               Dim s = F.frmZuchtBelegstelle
+               s.Show()
+               s.TSNeu.PerformClick()
+               s.txtRasse.Text = "CARNICA" : s.txtName.Text = "Meine Belegstelle" : s.txtVeterinär.Text = "Amt"
+               s.txtBelegNr.Text = "7" : s.txtBelegLV.Text = "1" : s.txtSchutzkreis.Text = "5"
+               s.TSSave.PerformClick()
+               Assert.Equal(3, s.BSAdressBelegstelle.Count)
+               s.TSFirst.PerformClick()
+               For i = 1 To 2
+                   s.TSNext.PerformClick()
+                   Assert.Equal(s.BSAdressBelegstelle.Current("Name"), s.txtName.Text)
+               Next
+               s.TSFirst.PerformClick()
+               s.txtBetreiber1.Text = "Verein"
+               s.TSSave.PerformClick()
+               ' die letzte löschen: die Löschfrage wird mit Ja beantwortet, bevor der Schließer sie schließt
+               s.TSLast.PerformClick()
+               Assert.Equal("Gebirgsbelegstelle Torfhaus", s.txtName.Text)
+               Dim Haupt As Form = F.frmMain
+               Threading.ThreadPool.QueueUserWorkItem(Sub()
+                                                          For i = 1 To 100
+                                                              Threading.Thread.Sleep(10)
+                                                              If CBool(Haupt.Invoke(Function() Ja_klicken())) Then Exit For
+                                                          Next
+                                                      End Sub)
+               s.TSCancel.PerformClick()
+               Assert.Equal(s.BSAdressBelegstelle.Current("Name"), s.txtName.Text)
+               s.Close()
+           End Sub)
+        Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
+        Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Gebirgsbelegstelle Torfhaus'"))
+    End Sub
+
+    ' Mono: die erste Taste der Ja/Nein-Box ist "Yes"
+    Private Shared Function Ja_klicken() As Boolean
+        For Each f As Form In Application.OpenForms
+            Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
+            If f.Modal AndAlso Ja IsNot Nothing Then Ja.PerformClick() : Return True
+        Next
+        Return False
+    End Function
 
     <Fact>
     Public Sub Zuchtbuchnummer_und_Jahresfarbe()
