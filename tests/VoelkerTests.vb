@@ -271,4 +271,70 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    ' Ein Schritt auf dem UI-Thread, der nach 30 s als hängend gilt (ein hängender Schritt sperrt den UI-Thread).
+    Private Shared Sub UI_ohne_Haengen(ByVal Schritt As Action)
+        Assert.True(Threading.Tasks.Task.Run(Sub() UI(Schritt)).Wait(30000), "hängt")
+    End Sub
+
+    <Fact>
+    Public Sub Karte_Honig_Gewichte_Futter_schliessen_ohne_Sperre()
+        FrischeDatenbank()
+        Dim f As frmStockFutter = Nothing
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               ' Honig: der Schließer der Umgebung schließt den Dialog; die Karte bleibt bedienbar.
+               Karte.btnHonigNeu.PerformClick()
+               Assert.True(Karte.Enabled)
+               ' Gewichte: das letzte löschen, dann das nun letzte ändern und schließen.
+               Dim g = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockGewichte
+               g.Show()
+               For Each kg In {"20", "21"}
+                   g.TSNeu.PerformClick()
+                   g.txtGewicht.Text = kg
+                   g.TSSave.PerformClick()
+               Next
+               g.TSLast.PerformClick()
+               Ja_sagen()
+               g.TSCancel.PerformClick()
+               g.txtGewicht.Text = "19"
+               g.TSSave.PerformClick()
+               Assert.Equal("19", Wert("SELECT Gewicht FROM Stockgewichte WHERE VolkID = " & ID).ToString)
+               g.Close()
+               Assert.True(g.IsDisposed)
+               ' Futter mit mehrmals gewechselter Sorte speichern; das Schließen darf nicht hängen.
+               f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockFutter
+               f.Show()
+               f.TSNeu.PerformClick()
+               For Each i In {1, 0, 1, 0}
+                   f.txtSorte.SelectedIndex = i
+               Next
+               f.txtMenge.Text = "5"
+               f.TSSave.PerformClick()
+           End Sub)
+        UI_ohne_Haengen(Sub() f.Close())
+        UI(Sub() Karte.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Voelker_erstellen_Beenden_gibt_den_Stand_frei()
+        FrischeDatenbank()
+        Dim s As frmStandMain = Nothing
+        UI(Sub()
+               s = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStandMain
+               s.Show()
+               Dim v = Imkereiverwaltung_3._0.My.MyProject.Forms.frmVölkerErstellen
+               AddHandler v.Shown, Sub()
+                                       v.txtAnzahl.Text = "2"
+                                       v.btnErstellen.PerformClick()
+                                       v.btnCancel.PerformClick()
+                                   End Sub
+           End Sub)
+        UI_ohne_Haengen(Sub() s.TSVoelker.PerformClick())
+        UI(Sub()
+               Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM Stockkarten WHERE Beutenkennung = 'Wirtschaft'")))
+               s.Close()
+               Assert.True(s.IsDisposed)
+           End Sub)
+    End Sub
+
 End Class

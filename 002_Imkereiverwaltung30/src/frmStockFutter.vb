@@ -17,7 +17,7 @@ Partial Public Class frmStockFutter
         txtDatum.Format = DateTimePickerFormat.Custom
         txtDatum.CustomFormat = "dd.MM.yyyy"
         myDGVSettingsFutter = New clsDGVSettings(DGVFutter)
-        Me.Height = 380
+        ' Mono hält die Mindesthöhe des Designers nicht ein: mit einer kleineren Höhe fehlen Art, Menge und Preis
         Me.Text = Terms.GetMenuCaption("mnufutter")
         Combo_Einlesen_Artikelgruppe()
         Set_Labels_Futter()
@@ -217,16 +217,16 @@ Partial Public Class frmStockFutter
         SQL = "INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Sorte,Preis,Flüssig,Fest) VALUES ('" & MyNewID & "', '" & VolkID & "', '" & txtDatum.Text & "', '" & txtJahr.Text & "', '" & txtMenge.Text & "', '" & sSorte & "', '" & txtPrice.Text & "', '" & ChkFlüssig.CheckState & "', '" & ChkFest.CheckState & "')"
         execNQuery(SQL)
         If chkFutterbuchung.Checked = True Then Futter_Lagerabbuchung()
-        Futter_laden()
-        BSFutter.MoveLast()
-        frmStockkarte.Futter_laden()
-        frmStockkarte.DataGrid_Futter_einrichten()
-        NEU = False
         Dim msfutterhistorie As String = "" ' für Ausgabe in die Historie
         If ChkFlüssig.CheckState = CheckState.Checked Then msfutterhistorie = GetTerm("flüssigfutter")
         If ChkFest.CheckState = CheckState.Checked Then msfutterhistorie = GetTerm("festesfutter")
         If frmStockkarte.BSEinstellungen.Current("HistorieFuttergabe") = True Then Historien_Eintrag(VolkID, txtDatum.Text, _
         txtJahr.Text, txtMenge.Text, GetTerm("futtergaben") & " : " & msfutterhistorie)
+        Futter_laden()
+        BSFutter.MoveLast()
+        frmStockkarte.Futter_laden()
+        frmStockkarte.DataGrid_Futter_einrichten()
+        NEU = False
         Text_Check(Me.Controls, NEU)
     End Sub
     Private Sub Updaten_Futter()
@@ -368,7 +368,8 @@ Partial Public Class frmStockFutter
     End Sub
     Private Sub txtArt_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) _
     Handles txtSorte.SelectedIndexChanged
-        Felder_anbinden()
+        ' Mono: DataBindings.Clear lässt die alten Bindungen am Validating hängen, und beim Schließen schreiben sie
+        ' alle in die Artikelliste zurück, ohne Ende; die Felder folgen BSSorten schon seit Combo_Einlesen_Artikelgruppe
         Try
             txtHelpPrice.Text = FormatCurrency(CDec(txtHelpPrice.Text).ToString("c"))
         Catch ex As Exception
@@ -412,7 +413,7 @@ Partial Public Class frmStockFutter
             Catch ex As Exception : ClickID = 0
             End Try
             Try
-                txtDatum.Text = DGVFutter.CurrentRow.Cells.Item("Datum").Value.ToString
+                txtDatum.Value = DGVFutter.CurrentRow.Cells.Item("Datum").Value   ' Mono: ein Text mit Uhrzeit zeigt heute
             Catch ex As Exception : txtDatum.Text = ""
             End Try
             Try

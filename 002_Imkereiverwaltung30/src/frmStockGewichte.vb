@@ -211,6 +211,7 @@ Public Class frmStockGewichte
 		Else
 			Exit Sub
 		End If
+		BindingSourceGewichte.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
 		FillDGV("Stockgewichte", "VolkID", ClickID.ToString, True)
 		BindingSourceGewichte.MoveNext()
 	End Sub

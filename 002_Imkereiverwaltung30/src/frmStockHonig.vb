@@ -257,7 +257,7 @@ Public Class frmStockHonig
             Hilfe_aufrufen()
 
         ElseIf name = "TSExit" Then
-            ' Close raises FormClosing, which saves the grid layout, cancels and disposes.
+            ' Close raises FormClosing, which saves the grid layout and disposes.
             Me.Close()
             If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
         End If
@@ -372,6 +372,11 @@ Public Class frmStockHonig
             txtMenge.Text, _
             txtTrachtSorte.Text)
 
+        If frmStockkarte.BSEinstellungen.Current("HistorieHonigernte") = True Then
+            'Historien-Eintrag erstellen
+            Historien_Eintrag(VolkID, txtDatum.Text, txtJahr.Text, txtMenge.Text, txtTrachtSorte.Text)
+        End If
+
         Honig_laden()
         BSHonig.MoveLast()
 
@@ -379,11 +384,6 @@ Public Class frmStockHonig
         frmStockkarte.DataGrid_Honig_einrichten()
         ' NEU is reset here so the final Text_Check shows edit mode for the new row.
         NEU = False
-
-        If frmStockkarte.BSEinstellungen.Current("HistorieHonigernte") = True Then
-            'Historien-Eintrag erstellen
-            Historien_Eintrag(VolkID, txtDatum.Text, txtJahr.Text, txtMenge.Text, txtTrachtSorte.Text)
-        End If
         Text_Check(Controls, NEU)
     End Sub
 
@@ -499,7 +499,7 @@ Public Class frmStockHonig
             ' from the ID cell before building SQL.
             MerkID = mCM.Position
             Try
-                txtDatum.Text = Me.DGVHonig.CurrentRow.Cells("Datum").Value.ToString
+                txtDatum.Value = Me.DGVHonig.CurrentRow.Cells("Datum").Value   ' Mono: ein Text mit Uhrzeit zeigt heute
             Catch ex As Exception
                 txtDatum.Text = ""
             End Try
@@ -551,7 +551,6 @@ Public Class frmStockHonig
     Private Sub frmStockHonig_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The layout must be written before Dispose, while the grid still exists.
         myDGVSettingsHonig.WriteDGVSettings(myDGVSettingsHonig.GetBaseDirectory() & "tableStockHonigEinzeln.xml")
-        e.Cancel = True
         If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 End Class

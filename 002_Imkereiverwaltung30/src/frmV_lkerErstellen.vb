@@ -81,7 +81,7 @@ Public Class frmVölkerErstellen
 #Region " Beenden "
     Private Sub bntCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         CloseMyConnect()
-        Dispose()
+        Close()   ' Mono: Dispose im offenen Dialog lässt den Aufrufer gesperrt; FormClosing gibt das Formular frei
     End Sub
 #End Region
 
@@ -255,7 +255,7 @@ Public Class frmVölkerErstellen
 
     Private Sub frmVölkerErstellen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         CloseMyConnect()
-        Dispose()
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Dispose)) Else Dispose()   ' Mono: erst nach dem Schließen, sonst scheitert ShowDialog
     End Sub
 
     Private Sub CheckBox1_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
