@@ -88,6 +88,8 @@ Public Class frmStandVisualisierung
         VolkIDMerk = sender.Tag
         Me.Tag = VolkIDMerk
         KommeVonVisualisierung = True
+        ' Aus der offenen Stockkarte geöffnet: dort das Volk zeigen (ShowDialog einer offenen Form wirft)
+        If frmStockkarte.Visible Then frmStockkarte.Stock_laden(VolkIDMerk) : frmStockkarte.Daten_Anzeigen_Stock() : Close() : Exit Sub
         frmStockkarte.ShowDialog()
     End Sub
 

@@ -191,7 +191,7 @@ Public Class frmStockHistorie
                 txtVolkid.Text = ""
             End Try
             Try
-                txtDatum.Text = DGV1.CurrentRow.Cells("Datum").Value.ToString
+                txtDatum.Value = DGV1.CurrentRow.Cells("Datum").Value   ' Mono: ein Text mit Uhrzeit zeigt heute
             Catch ex As Exception
                 txtDatum.Text = ""
             End Try
@@ -224,11 +224,11 @@ Public Class frmStockHistorie
     Private Sub Set_Labels()
         Try
             Me.lblDatum.Text = Terms.GetTerm("datum")
-            DGV1.Columns("datum").HeaderText = Me.lblDatum.Text
+            DGV1.Columns("Datum").HeaderText = Me.lblDatum.Text   ' Mono: Spaltennamen nur in ihrer Schreibweise
             Me.lblMenge.Text = Terms.GetTerm("Menge")
             DGV1.Columns("Menge").HeaderText = Me.lblMenge.Text
             Me.lblAktion.Text = Terms.GetTerm("ereignis")
-            DGV1.Columns("ereignis").HeaderText = Me.lblAktion.Text
+            DGV1.Columns("Ereignis").HeaderText = Me.lblAktion.Text
             DGV1.Columns("ID").Visible = False
             DGV1.Columns("VolkID").Visible = False
             DGV1.Columns("Jahr").Visible = False

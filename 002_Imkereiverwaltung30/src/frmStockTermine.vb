@@ -25,9 +25,9 @@ Public Class frmStockTermine
         End If
 
         With DGVTermine
-            ' Column names must match the table's fields, or the lookup throws.
+            ' Column names must match the table's fields, or the lookup throws (Mono: also in their case).
             .Columns("ID").Visible = False
-            .Columns("VOLKID").Visible = False
+            .Columns("VolkID").Visible = False
             .Columns("erinnern").Width = 50
             .Columns("erinnern").Visible = False
             .Columns("ZeitSoll").Visible = False
@@ -47,8 +47,8 @@ Public Class frmStockTermine
             .Columns("Ort").Width = 150
             .Columns("Ort").HeaderText = GetTerm("Ort")
             .Columns("erledigt").HeaderText = GetTerm("erledigt")
-            .Columns("beutenkennung").Width = 150
-            .Columns("beutenkennung").HeaderText = GetTerm("beutenkennung")
+            .Columns("Beutenkennung").Width = 150
+            .Columns("Beutenkennung").HeaderText = GetTerm("beutenkennung")
 
 
             'die schrift in der dgv - farbe von grau auf schwarz ändern

@@ -203,7 +203,10 @@ Partial Public Class frmStockkarte
         TSPrint.DropDownItems.Add(GetTerm("notiz"), Nothing, Sub() Drucken_Vorschau(PrintZusatzseite))
         TSPrint.DropDownItems.Add(GetTerm("beurteilung"), Nothing, Sub() Drucken_Beurteilungsbogen())
         TSHistorie.DropDownItems.Add(GetTerm("historie"), Nothing, Sub() frmStockHistorie.ShowDialog())
-        TSHistorie.DropDownItems.Add(GetTerm("historie") & " - " & GetMenuCaption("mnueinstellung"), Nothing, Sub() frmHistorienverwaltung.ShowDialog())
+        TSHistorie.DropDownItems.Add(GetTerm("historie") & " - " & GetMenuCaption("mnueinstellung"), Nothing, Sub()
+                frmHistorienverwaltung.ShowDialog()
+                BSEinstellungen.DataSource = Tabelle_holen("select * from Einstellungen WHERE ID = 1")   ' die geänderten Einstellungen
+            End Sub)
     End Sub
 
     Private Sub TSNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSNeu.Click, TSSave.Click, TSCancel.Click,
@@ -221,7 +224,7 @@ Partial Public Class frmStockkarte
             Case "TSNext" : Terms.BSStock.MoveNext()
             Case "TSLast" : Terms.BSStock.MoveLast()
             Case "TSGewicht" : If VolkID > 0 Then frmStockGewichte.ShowDialog()
-            Case "TSVisual" : KommeVonVisualisierung = True : frmStandVisualisierung.ShowDialog()
+            Case "TSVisual" : StandID = Val(txtStandhilfe.Text) : KommeVonVisualisierung = True : frmStandVisualisierung.ShowDialog()
             Case "TSTermine" : If VolkID > 0 Then frmStockTermine.ShowDialog()
             Case "TSBeurteilung" : If VolkID > 0 Then VolkIDMerk = VolkID : frmStockBeurteilung.ShowDialog()
             Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog()
@@ -324,7 +327,9 @@ Partial Public Class frmStockkarte
     End Sub
 
     Private Sub PictureBoxKö_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBoxKö.Click
-        If VolkID > 0 Then frmZuchtKönigin.ShowDialog()
+        If VolkID = 0 Then Exit Sub
+        frmZuchtKönigin.ShowDialog()
+        Stock_laden(Terms.BSStock.Current("VolkID")) : Daten_Anzeigen_Stock()   ' die Königinnenkarte schreibt in Stockkarten
     End Sub
 
     Private Sub PicTyp_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PicEwK.MouseMove, PicBegattung.MouseMove, PicAbleger.MouseMove, PicWirtschaft.MouseMove
@@ -347,6 +352,7 @@ Partial Public Class frmStockkarte
 
 #Region " Futter, Honig, Krankheit "
     Public Sub Futter_laden()
+        BSFutter.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         BSFutter.DataSource = Tabelle_holen("select ID, VolkID, Datum, Jahr, Menge, Sorte, Preis, Fest, Flüssig from Futter WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
         DGVFutter.DataSource = Nothing ' Mono: die Tabelle zeigt neue Zeilen nur nach neuer Bindung
         DGVFutter.DataSource = BSFutter
@@ -369,6 +375,7 @@ Partial Public Class frmStockkarte
     End Sub
 
     Public Sub Honig_laden()
+        BSHonig.Position = 0   ' Mono: wie bei Futter_laden
         BSHonig.DataSource = Tabelle_holen("select ID, SorteID, VolkID, Datum, Jahr, Menge, Trachtsorte from Honig WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
         DGVHonig.DataSource = Nothing 
         DGVHonig.DataSource = BSHonig
@@ -388,6 +395,7 @@ Partial Public Class frmStockkarte
     End Sub
 
     Public Sub Krankheit_laden()
+        BSKrankheit.Position = 0   ' Mono: wie bei Futter_laden
         BSKrankheit.DataSource = Tabelle_holen("select ID, VolkID, Datum, Krankheit, Medikament, Behandlung, Menge, Mengeneinheit, WartezeitTage from StockKrankheiten WHERE VolkID = " & CInt(VolkID) & " ORDER BY ID")
         DGVKrankheit.DataSource = Nothing 
         DGVKrankheit.DataSource = BSKrankheit
@@ -424,12 +432,15 @@ Partial Public Class frmStockkarte
         frmStockHonig.ShowDialog()
     End Sub
 
-    ' Behandlungen erfasst das Bestandsbuch; es öffnet mit diesem Volk
+    ' Behandlungen erfasst das Bestandsbuch; es öffnet mit diesem Volk und seinem Stand
     Private Sub btnKrankheitNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKrankheitNeu.Click, ToolStripMenuItemKrankheitNeu.Click, DGVKrankheit.MouseClick
         If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         Dim f As frmBestandsbuch = frmBestandsbuch
-        Dim Kennung As String = txtBeutenkennung.Text
-        AddHandler f.Shown, Sub() f.ComboVolk.Text = Kennung
+        Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text
+        AddHandler f.Shown, Sub()
+                                f.ComboVolk.Text = Kennung
+                                f.txtStand.Text = Stand
+                            End Sub
         f.ShowDialog()
         Krankheit_laden()
     End Sub
@@ -524,6 +535,7 @@ Partial Public Class frmStockkarte
     ' Der Beurteilungsbogen ist der von frmPruefgruppenDrucken, mit den Daten dieses Volks
     Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         frmPruefgruppenDrucken.BSVolkdaten.DataSource = Tabelle_holen("select * from Stockkarten WHERE VolkID = " & CInt(VolkID))
+        frmPruefgruppenDrucken.PruefWichtungen_holen()   ' die Wichtungen füllt sonst erst ihr Load
         frmPruefgruppenDrucken.PrintDocument3_PrintPage(sender, e)
     End Sub
 #End Region

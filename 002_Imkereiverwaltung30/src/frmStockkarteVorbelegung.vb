@@ -104,6 +104,7 @@ Public Class frmStockkarteVorbelegung
             ' The hive colour is stored as an ARGB integer, e.g. Color.Red.ToArgb() = &HFFFF0000 =
             ' -65536.
             Beutenfarbe_einlesen(Color.FromArgb(Beutenfarbe))
+            txtBeutentyp.Text = My.Settings.Vorbelegung_Beutentyp
             txtWabenmass.Text = My.Settings.Vorbelegung_Wabenmass
             txtBrutwaben.Text = My.Settings.Vorbelegung_Brutwaben
             txtHonigwaben.Text = My.Settings.Vorbelegung_Honigwaben

@@ -355,7 +355,10 @@ Public Class frmVoelkerliste
             .AcceptChanges()
         End With
         mDV = New DataView(mDT)
+        ' Mono: eine Bildspalte der Tabelle zeigt ohne Bildspalte im Grid nur den Text "System.Drawing.Bitmap"
+        If Not DGV.Columns.Contains("zeichenfarbeI") Then DGV.Columns.Add(New DataGridViewImageColumn With {.Name = "zeichenfarbeI", .DataPropertyName = "zeichenfarbeI"})
         DGV.DataSource = mDV
+        DGV.Columns("zeichenfarbeI").DisplayIndex = DGV.Columns.Count - 1
         ' AllowUserToAddRows is False, so RowCount has no empty new row and equals the number of
         ' colonies.
         ToolStripStatusLabel1.Text = CStr(DGV.RowCount) & " " & GetTerm("bienenvölker")

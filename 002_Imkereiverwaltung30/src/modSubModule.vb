@@ -533,7 +533,8 @@ Module modSubModule
         Try
 
             Dim pfad As String = sDownloadDirectory & qrixi
-            If My.Computer.FileSystem.FileExists(pfad) = False Then
+            ' Mono: ein gescheiterter Download hinterlässt eine leere Datei
+            If My.Computer.FileSystem.FileExists(pfad) = False OrElse My.Computer.FileSystem.GetFileInfo(pfad).Length = 0 Then
                 pfad = sDownloadDirectory & qrixi
                 Call Download_DLL(pfad, sDomain & ImkiVerw & qrixi)
             End If
