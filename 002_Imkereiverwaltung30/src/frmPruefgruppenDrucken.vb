@@ -145,7 +145,7 @@ TSExit.Click
     mDT = New DataTable
     With mDT
       .Columns.Add("ID", GetType(Int32))               ' ID ist der Index Wert
-      .Columns.Add("VOLKID", GetType(Int32))             ' VOLKID ist der Wert des Volkes
+      .Columns.Add("VolkID", GetType(Int32))             ' VolkID ist der Wert des Volkes
       .Columns.Add("gruppen", GetType(String))                          'Pruefgruppe
       .Columns.Add("bienenstand", GetType(String))          'Stand
       .Columns.Add("Beutenkennung", GetType(String))              ' Beutenkennung
@@ -188,7 +188,7 @@ TSExit.Click
       End If
       BSWichtung.Position = BSWichtung.Find("ID", 8)
       If CInt(BSWichtung.Current("aktiviert")) <> 0 Then
-        .Columns.Add("Wabenstetigkeit", GetType(String))
+        .Columns.Add("wabenstetigkeit", GetType(String))
         _wabenStetigkeit = 1
       End If
       BSWichtung.Position = BSWichtung.Find("ID", 9)
@@ -236,14 +236,14 @@ TSExit.Click
         .Columns.Add("wachs", GetType(String))
         _wachs = 1
       End If
-      BSWichtung.Position = BSWichtung.Find("ID", 18)
+      BSWichtung.Position = BSWichtung.Find("ID", 19)
       If CInt(BSWichtung.Current("aktiviert")) <> 0 Then
         .Columns.Add("honigernte", GetType(String))
         _honig = 1
       End If
-      BSWichtung.Position = BSWichtung.Find("ID", 19)
+      BSWichtung.Position = BSWichtung.Find("ID", 18)
       If CInt(BSWichtung.Current("aktiviert")) <> 0 Then
-        .Columns.Add("Varroa", GetType(String))
+        .Columns.Add("varroa", GetType(String))
         _varroa = 1
       End If
 
@@ -288,7 +288,6 @@ TSExit.Click
 
         r = .NewRow()
         r("ID") = BSErgebnis.Current("ID")
-        ' DataRow lookup also ignores case here, so "VolkID" reaches the "VOLKID" column.
         r("VolkID") = BSErgebnis.Current("VolkID")
         If Not IsDBNull(BSErgebnis.Current("Pruefgruppe")) Then
           r("gruppen") = CStr(BSErgebnis.Current("Pruefgruppe"))
@@ -506,9 +505,9 @@ TSExit.Click
     DGV.DataSource = mDV
     With DGV
 
-      ' DataGridView looks up columns by name without regard to case. That is why "VolkID",
-      ' "wabenstetigkeit" and "varroa" find the columns created as "VOLKID", "Wabenstetigkeit" and
-      ' "Varroa". Each trait column is set up only when its flag is set, because the column exists
+      ' Mono's DataGridView looks up columns by name with regard to case, so "VolkID",
+      ' "wabenstetigkeit" and "varroa" are created in that case above. Each trait column is set up
+      ' only when its flag is set, because the column exists
       ' only then.
       .Columns("ID").Visible = False
       .Columns("VolkID").Visible = False
@@ -1207,11 +1206,13 @@ TSExit.Click
           nachricht.DrawString(Mid(Bezeichnung, 1, 14), FontiKlein, Brushes.Black, VarPos, y_höhe - 10)
           BSErgebnis.MoveFirst()
           ' The first result row gives the score and the last row gives the percentage, the same
-          ' pairing as the grid. A DBNull value or an empty result set makes this line throw, and
-          ' it sits outside the inner Try blocks.
+          ' pairing as the grid. A DBNull value makes this line throw, and it sits outside the inner
+          ' Try blocks. A colony without results (sheet printed from its card) gets empty cells.
+          If BSErgebnis.Count > 0 Then
           nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)), "##.#"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 30)
           BSErgebnis.MoveLast()
           nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)) / 100, "##.# %"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 70)
+          End If
           If Wichtung > 0 Then 'Zeile -Zwischendrucken
             ' Example: a weighting of 15 gives 0.15, printed as "+ 15 % ". A weighting of zero
             ' prints nothing.
@@ -1299,9 +1300,11 @@ TSExit.Click
 
             nachricht.DrawString(Mid(Bezeichnung, 1, 14), FontiKlein, Brushes.Black, VarPos, y_höhe - 10)
             BSErgebnis.MoveFirst()
+            If BSErgebnis.Count > 0 Then
             nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)), "##.#"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 30)
             BSErgebnis.MoveLast()
             nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)) / 100, "##.# %"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 70)
+            End If
             If Wichtung > 0 Then           'Zeile - bei akt. Nur bei >0
               nachricht.DrawString(Format(Wichtung / 100, "+ ## % "), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 105)
               Wichtung = 0                                                ' Überlauf löschen

@@ -37,6 +37,7 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
     Private Sub FillUrteil(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
+        BSBeurteilung.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         Tabelle_an(BSBeurteilung, Tabelle, IDCode, Clickcode, Alle)
         DGVUrteil.DataSource = BSBeurteilung
         lblAnzahlBewertung.Text = BSBeurteilung.Count
@@ -101,6 +102,11 @@ Partial Public Class frmStockBeurteilung
         lblBemerkung.Text = GetTerm("bemerkung")
         Noten_festlegen()
         txtKöniginZellen.Visible = False
+        ' Mono: ein AutoSize-Label mit Rahmen zeigt keinen Text; die Ergebnisse stehen ohne Rahmen
+        Dim Alle As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(Alle(k)))
+        For Each l In Alle(Me).OfType(Of Label).Where(Function(k) k.Name.StartsWith("lblSumme") OrElse k Is lblProzentGesamt)
+            l.BorderStyle = BorderStyle.None
+        Next
     End Sub
 
     Private Sub Control_Neu_Button(ByVal modi As Boolean)
@@ -129,6 +135,7 @@ Partial Public Class frmStockBeurteilung
     ' Textfelder zeigen die gewählte Beurteilung (ohne Bindung, damit Neu leere Felder zeigen kann)
     Private Sub Daten_Anbinden_Textfelder()
         Dim Zeile = BSBeurteilung.Current
+        For Each c In BoxKrankheiten.Controls.OfType(Of CheckBox)() : c.Checked = False : Next   ' die Häkchen gehören zur gespeicherten Bemerkung
         For i = 0 To Noten.GetUpperBound(0)
             Noten(i, 0).Text = If(Zeile Is Nothing, "", Zeile(Noten(i, 1)).ToString)
         Next
@@ -323,6 +330,8 @@ Partial Public Class frmStockBeurteilung
                 Next
                 txtErfassungstag.Text = Today.Date
                 txtBemerkung.Text = ""
+                chkKöZellen.Checked = False : chkKögesehen.Checked = False : chkStifte.Checked = False
+                For Each c In BoxKrankheiten.Controls.OfType(Of CheckBox)() : c.Checked = False : Next
                 Control_Save_Button(True)
                 Text_Check(Me.Controls, Neu)
             Case "TSSave" : Beurteilung_speichern()
@@ -358,7 +367,7 @@ Partial Public Class frmStockBeurteilung
         If krank > 0 And Not Bemerkung.Contains(txtSonstigeKrankheit.Text) Then Bemerkung = Trim(Bemerkung & " " & txtSonstigeKrankheit.Text)
         Werte.AddRange({Val(txtVarroaAnfangsbefall.Text), Val(txtVarroaBefall.Text), Val(txtFutterVorrat2.Text), If(chkKöZellen.Checked, CInt(Val(txtKöniginZellen.Text)), 0),
                         If(chkKögesehen.Checked, 1, 0), If(chkStifte.Checked, 1, 0), Microsoft.VisualBasic.Left(Bemerkung, 255)})
-        If Neu Or BSBeurteilung.Current Is Nothing Then
+        If Neu OrElse BSBeurteilung.Current Is Nothing Then
             Make_My_New_Id()
             Spalten.Insert(0, "ID")
             Werte.Insert(0, MyNewID)
