@@ -1206,13 +1206,11 @@ TSExit.Click
           nachricht.DrawString(Mid(Bezeichnung, 1, 14), FontiKlein, Brushes.Black, VarPos, y_höhe - 10)
           BSErgebnis.MoveFirst()
           ' The first result row gives the score and the last row gives the percentage, the same
-          ' pairing as the grid. A DBNull value makes this line throw, and it sits outside the inner
-          ' Try blocks. A colony without results (sheet printed from its card) gets empty cells.
-          If BSErgebnis.Count > 0 Then
+          ' pairing as the grid. A DBNull value or an empty result set makes this line throw, and
+          ' it sits outside the inner Try blocks.
           nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)), "##.#"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 30)
           BSErgebnis.MoveLast()
           nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)) / 100, "##.# %"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 70)
-          End If
           If Wichtung > 0 Then 'Zeile -Zwischendrucken
             ' Example: a weighting of 15 gives 0.15, printed as "+ 15 % ". A weighting of zero
             ' prints nothing.
@@ -1300,11 +1298,9 @@ TSExit.Click
 
             nachricht.DrawString(Mid(Bezeichnung, 1, 14), FontiKlein, Brushes.Black, VarPos, y_höhe - 10)
             BSErgebnis.MoveFirst()
-            If BSErgebnis.Count > 0 Then
             nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)), "##.#"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 30)
             BSErgebnis.MoveLast()
             nachricht.DrawString(Format(CSng(BSErgebnis.Current(VarAttribut)) / 100, "##.# %"), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 70)
-            End If
             If Wichtung > 0 Then           'Zeile - bei akt. Nur bei >0
               nachricht.DrawString(Format(Wichtung / 100, "+ ## % "), FontiKlein, Brushes.Black, VarPos + 20, y_höhe + 105)
               Wichtung = 0                                                ' Überlauf löschen
