@@ -134,8 +134,7 @@ Public Class StaendeTests
                Assert.Equal(5.0, CDbl(Wert("SELECT Fahrtkosten FROM Standbesuch WHERE Fahrzeug='B-EE 2'")))
                ' Den Besuch der letzten Zeile löschen (Ja), dann schließen
                b.DGVStandBesuch.CurrentCell = b.DGVStandBesuch.Rows(1).Cells(1)
-               ' Die erste Nachricht der Rückfrage drückt "Yes" (Mono), vor dem Schließer der Umgebung
-               b.BeginInvoke(Sub() Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal).SelectMany(Function(d) d.Controls.OfType(Of Button)).First(Function(k) k.Text = "Yes").PerformClick())
+               Ja_sagen()
                b.TSCancel.PerformClick()
                Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Standbesuch")))
                b.TSExit.PerformClick()

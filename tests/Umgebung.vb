@@ -54,9 +54,18 @@ Public Module Umgebung
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso CBool(Geladen.GetValue(f)) Then
                 Dialoge.Add(f.Text & ": " & String.Join(" ", Alle_Texte(f)))
-                f.Close()
+                ' Mono: die Ja-Taste der Ja/Nein-Box heißt "Yes"
+                Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
+                If JaSagen AndAlso Ja IsNot Nothing Then JaSagen = False : Ja.PerformClick() Else f.Close()
             End If
         Next
+    End Sub
+
+    Private JaSagen As Boolean
+
+    ''' <summary>Die nächste Ja/Nein-Frage beantwortet der Schließer mit Ja statt sie zu schließen.</summary>
+    Public Sub Ja_sagen()
+        JaSagen = True
     End Sub
 
     Private Function Alle_Texte(ByVal c As Control) As IEnumerable(Of String)
@@ -71,6 +80,7 @@ Public Module Umgebung
                    If Not TypeOf f Is frmMain Then f.Close()
                Next
            End Sub)
+        JaSagen = False
         modConnect.CloseMyConnect()
         IO.File.Delete(modConnect.MYAppPath)
         modConnect.Datenbank_anbinden()

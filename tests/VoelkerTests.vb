@@ -138,26 +138,6 @@ Public Class VoelkerTests
     End Sub
 
     ' Beantwortet die nächste Ja/Nein-Frage mit Ja, bevor der Schließer der Umgebung sie schließt.
-    Private Shared Sub Ja_sagen()
-        Dim Haupt As Form = Imkereiverwaltung_3._0.My.MyProject.Forms.frmMain
-        Dim Suche = Function() As Boolean
-                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                            ' Mono: die erste Taste der Ja/Nein-Box ist "Yes"
-                            Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
-                            If f.Modal AndAlso Ja IsNot Nothing Then Ja.PerformClick() : Return True
-                        Next
-                        Return False
-                    End Function
-        Dim t As New Threading.Thread(Sub()
-                                          For i = 1 To 100
-                                              Threading.Thread.Sleep(10)
-                                              If CBool(Haupt.Invoke(Suche)) Then Exit For
-                                          Next
-                                      End Sub)
-        t.IsBackground = True
-        t.Start()
-    End Sub
-
     Private Shared Sub Zeile_waehlen(ByVal DGV As DataGridView, ByVal ID As Integer)
         Dim Zeile = DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("VolkID").Value) = ID)
         DGV.CurrentCell = Zeile.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)

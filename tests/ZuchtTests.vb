@@ -233,16 +233,10 @@ Public Class ZuchtTests
                s.TSFirst.PerformClick()
                s.txtBetreiber1.Text = "Verein"
                s.TSSave.PerformClick()
-               ' die letzte löschen: die Löschfrage wird mit Ja beantwortet, bevor der Schließer sie schließt
+               ' die letzte löschen: die Löschfrage wird mit Ja beantwortet
                s.TSLast.PerformClick()
                Assert.Equal("Gebirgsbelegstelle Torfhaus", s.txtName.Text)
-               Dim Haupt As Form = F.frmMain
-               Threading.ThreadPool.QueueUserWorkItem(Sub()
-                                                          For i = 1 To 100
-                                                              Threading.Thread.Sleep(10)
-                                                              If CBool(Haupt.Invoke(Function() Ja_klicken())) Then Exit For
-                                                          Next
-                                                      End Sub)
+               Ja_sagen()
                s.TSCancel.PerformClick()
                Assert.Equal(s.BSAdressBelegstelle.Current("Name"), s.txtName.Text)
                s.Close()
@@ -250,15 +244,6 @@ Public Class ZuchtTests
         Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
         Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Gebirgsbelegstelle Torfhaus'"))
     End Sub
-
-    ' Mono: die erste Taste der Ja/Nein-Box ist "Yes"
-    Private Shared Function Ja_klicken() As Boolean
-        For Each f As Form In Application.OpenForms
-            Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")
-            If f.Modal AndAlso Ja IsNot Nothing Then Ja.PerformClick() : Return True
-        Next
-        Return False
-    End Function
 
     <Fact>
     Public Sub Zuchtbuchnummer_und_Jahresfarbe()
