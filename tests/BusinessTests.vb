@@ -177,6 +177,58 @@ Public Class BusinessTests
     End Sub
 
     <Fact>
+    Public Sub Abschreibung_wieder_geoeffnet_zeigt_den_gespeicherten_Plan()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               F.frmMain.OutBar1.RaiseItemClick("verwaltung", "inventar")
+               Dim inv = F.frmInventar
+               inv.TSNeu.PerformClick()
+               inv.txtKennung.Text = "Wagen"
+               inv.txtBezeichnung.Text = "Wanderwagen"
+               inv.txtKaufpreis.Text = "2400"
+               inv.TSSave.PerformClick()
+               Dim afa = F.frmInventarAfa
+               afa.Show()
+               afa.radioLinear.Checked = True
+               afa.txtBeginn.Text = "2025"
+               afa.txtNutzung.Text = "8"
+               afa.TSNeu.PerformClick()
+               afa.TSSave.PerformClick()
+               afa.Close()
+               ' Wieder geöffnet: der gespeicherte Plan (2400 / 8 = 300 je Jahr), nicht die Vorgaben der Radios.
+               afa = F.frmInventarAfa
+               afa.Show()
+               Assert.Equal({"2025", "8", "2033", "300"}, {afa.txtBeginn.Text, afa.txtNutzung.Text, afa.txtEnde.Text, afa.txtAfaJahr.Text})
+               afa.Close()
+               inv.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Gewinnermittlung_Wirtschaftsjahr_mit_erstem_und_letztem_Tag_und_ohne_Buchung_im_ersten_Jahr()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               ' Wirtschaftsjahr 2025 (01.07.2025-30.06.2026): 50 + 100 + 30 Einnahmen, 20 Ausgaben; 777 und 999 liegen davor und danach.
+               ' Wirtschaftsjahr 2023 hat nur eine Buchung im Folgejahr (15.05.2024: 15).
+               For Each z In {"1|30.06.2025|777|0", "2|01.07.2025|50|0", "3|15.10.2025|100|0", "4|15.03.2026|0|20", "5|30.06.2026|30|0", "6|01.07.2026|999|0", "7|15.05.2024|15|0"}
+                   Dim t = z.Split("|"c)
+                   modSubModule.execNQuery("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (" & t(0) & "," & Mid(t(1), 7) & ",'" & t(1) & "','5000','Honigverkauf','x','-'," & t(2) & "," & t(3) & ",0)")
+               Next
+               Dim g = F.frmGewinn_Verlust
+               g.Show()
+               For Each WJ In {"2025", "2023"}
+                   g.TabControl1.SelectedTab = g.TabControl1.TabPages.Cast(Of TabPage).First(Function(p) p.Text = WJ)
+                   GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g.TabControl1, {EventArgs.Empty})
+                   Dim Soll = If(WJ = "2025", {180D, 20D, 160D}, {15D, 0D, 15D})
+                   Assert.Equal(Soll.Select(Function(d) d.ToString("c")), {g.lblEinnahme.Text, g.lblAusgabe.Text, g.lblSumme.Text})
+               Next
+               g.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Gewinnermittlung_Wirtschaftsjahr_Juli_bis_Juni_und_Kalenderjahr()
         FrischeDatenbank()
         UI(Sub()
@@ -225,6 +277,8 @@ Public Class BusinessTests
                ' (100 + 50) € auf 1000 km
                Assert.Equal("B-BI 1|11000.0|100.0|50.0", Wert("SELECT Kennzeichen || '|' || kmStand || '|' || Kraftstoffe || '|' || Steuern FROM Fahrzeugkosten"))
                Assert.Equal(0.15D.ToString("c"), fz.lblSchnitt.Text)
+               ' 50 L auf 1000 km: 5 L je 100 km
+               Assert.Equal("5 L", fz.lblSchnittLiter.Text)
                Assert.Equal(0.15, CDbl(Wert("SELECT kmpreis FROM Fahrzeuge")), 3)
                fz.Close()
            End Sub)

@@ -345,7 +345,7 @@ Partial Public Class frmFahrzeuge
             'Formatiere die Anzeige der Kosten
             lblGesamteKosten.Text = New Decimal(GesamteKosten).ToString("c")
             lblSchnitt.Text = New Decimal(GesamteKosten / Kmgesamtgefahren).ToString("c")
-            lblSchnittLiter.Text = Format(Kmgesamtgefahren / GesamtLiter, "##.## L")
+            lblSchnittLiter.Text = Format(GesamtLiter * 100 / Kmgesamtgefahren, "##.## L")
             Updaten_Fahrzeugdaten_Schnitt()
         Else
             lblGesamteKm.Text = "0"

@@ -483,9 +483,8 @@ Public Class frmGewinn_Verlust
         anzahlak = anzahlzu
         ProgressBar1.Maximum = anzahlzu + anzahlgefiltert + 1
 
-        ' If the selected year has no entries, the run ends here, before the following year is
-        ' read.
-        If anzahlak = 0 Then
+        ' Only when neither year has entries does the run end here.
+        If anzahlak + anzahlgefiltert = 0 Then
             ProgressBar1.Visible = False
             lblEinnahme.Text = ""
             lblAusgabe.Text = ""
@@ -535,8 +534,6 @@ Public Class frmGewinn_Verlust
                 DateSelect = CType(BSKasse.Current("Datum"), Date)
             Catch ex As Exception
                 ' When the date cannot be converted, the entry gets the business-year start date.
-                ' That value is not greater than SelektDatumZuerst, so such entries are dropped
-                ' from the first year.
                 DateSelect = "01.07." & Jahr
             End Try
 
@@ -544,7 +541,7 @@ Public Class frmGewinn_Verlust
             Ausgabebetrag = BSKasse.Current("Ausgabebetrag")
             mwst = BSKasse.Current("mwst")
             ' wenn Datensätze vor dem selektierten gefunden, ignorieren
-            If DateSelect > SelektDatumZuerst Then
+            If DateSelect >= SelektDatumZuerst Then
 
 
                 ' Haben und Sollbuchungen auf eine Buchung reduzieren und befüllen
@@ -634,7 +631,7 @@ Public Class frmGewinn_Verlust
             Ausgabebetrag = BSKasse.Current("Ausgabebetrag")
             mwst = BSKasse.Current("mwst")
             ' wenn Datensätze nach dem selektierten gefunden, ignorieren
-            If DateSelect < SelektDatum2Jahr Then
+            If DateSelect <= SelektDatum2Jahr Then
 
                 SQL = "INSERT INTO Gewinnermittlung (" _
                  & "ID,Jahr,Bezeichnung,Konto,BuchText,Beleg,Datum,Einnahmebetrag,Ausgabebetrag,Mwst" _

@@ -46,8 +46,6 @@ Partial Public Class frmInventarAfa
         Call DataGrid_einrichten(Me.DGVInventarAfa, 30, 30)
         If Me.BSInventar.Current("Afa") = 1 Then
             Me.Afa = 1
-            ' Setting Checked raises the CheckedChanged handlers, which reset begin year, usage,
-            ' end year and percentage to defaults, so values loaded earlier are overwritten here.
             Me.radioKeine.Checked = False
         Else
             Me.Afa = 0
@@ -66,6 +64,14 @@ Partial Public Class frmInventarAfa
         Else
             Me.Degressiv = 0
             Me.radioDegressiv.Checked = False
+        End If
+        ' Die Radios setzen Beginn, Nutzung, Ende, Prozent und Betrag auf Vorgaben: die gespeicherten Werte zurückholen.
+        If Me.Afa = 1 Then
+            Me.txtBeginn.Text = Me.BSInventar.Current("BeginnJahr")
+            Me.txtNutzung.Text = Me.BSInventar.Current("NutzungJahre")
+            Me.txtEnde.Text = Me.BSInventar.Current("EndeJahr")
+            Me.txtAfaProz.Text = Me.BSInventar.Current("AfaProz")
+            Me.txtAfaJahr.Text = Me.BSInventar.Current("Afa_je_Jahr")
         End If
         Call SetLabels()
         Me.lblBezeichnung.Text = GetTerm("abschreibungsplan") & " : " & Me.lblKenn.Text
