@@ -165,6 +165,31 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Zuchtbuch_letzte_Zeile_loeschen_und_weiter_waehlen()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               modSubModule.execNQuery("INSERT INTO Zuchtbuch (ZuchtbuchNr, Zuchtserie, ZuchtserieMenge, LV1A, Z1A, NR1A, J1A, Paartyp, Zeichenfarbe, VolkID) VALUES ('01-012-00004-2026', 'ZS-2026-1', 1, '1', '12', '4', '2026', 0, 1, 0)")
+               Dim b = F.frmZuchtbuch
+               b.Show()
+               b.TabControl1.SelectedTab = b.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2026")
+               Assert.Equal(2, b.BSAnpaarung.Count)
+               ' die letzte Zeile anklicken (schaltet Löschen frei) und löschen: die Frage wird mit Ja beantwortet
+               b.BSAnpaarung.MoveLast()
+               GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b.DGVZA, {New DataGridViewCellEventArgs(1, 1)})
+               Ja_sagen()
+               b.TSCancel.PerformClick()
+               Assert.Equal(1, b.BSAnpaarung.Count)
+               ' eine Zeile anklicken geht danach weiter
+               b.DGVZA.CurrentCell = b.DGVZA.Rows(0).Cells(1)
+               Assert.Equal(b.BSAnpaarung.Current("ZuchtbuchNr"), b.DGVZA.Rows(0).Cells("ZuchtbuchNr").Value)
+               b.Close()
+           End Sub)
+        Assert.Null(Wert("SELECT ID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00004-2026'"))
+        Assert.Equal(3L, CLng(Wert("SELECT COUNT(*) FROM Zuchtbuch")))
+    End Sub
+
+    <Fact>
     Public Sub Koenigin_aus_dem_Zuchtbuch_einweiseln_und_Verband_uebernehmen()
         UI(Sub()
                Start()
@@ -243,6 +268,29 @@ Public Class ZuchtTests
            End Sub)
         Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
         Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Gebirgsbelegstelle Torfhaus'"))
+    End Sub
+
+    <Fact>
+    Public Sub Drohnen_neu_speichern_dann_aendern_und_loeschen()
+        UI(Sub()
+               Start()
+               F.frmZuchtBelegstelle.Show()
+               Dim d = F.frmZuchtBelegstellenDrohnen
+               d.Show()
+               d.TabControl1.SelectedTab = d.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2026")
+               d.TSNeu.PerformClick()
+               d.txtZuchtmutter1.Text = "Mutter A"
+               d.TSSave.PerformClick()
+               ' gleich danach ändern, dann löschen (die Frage wird mit Ja beantwortet)
+               d.txtZuchtmutter1.Text = "Mutter B"
+               d.TSSave.PerformClick()
+               Assert.Equal("Mutter B", Wert("SELECT Zuchtmutter1 FROM ZuchtDrohnen WHERE Jahr = 2026"))
+               Ja_sagen()
+               d.TSCancel.PerformClick()
+               d.Close()
+               F.frmZuchtBelegstelle.Close()
+           End Sub)
+        Assert.Equal(0L, CLng(Wert("SELECT COUNT(*) FROM ZuchtDrohnen WHERE Jahr = 2026")))
     End Sub
 
     <Fact>

@@ -940,7 +940,8 @@ TSExit.Click
 
       With PrintPreviewDialog1
         .Document = PrintDocument3
-        .Document.DefaultPageSettings.Landscape = True
+        ' Mono: Vorschau und PageBounds bleiben bei Landscape hochkant; daher statt Landscape das Papier A4 quer
+        .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
         ' Prints only when the preview dialog returns OK.
         If .ShowDialog() = Windows.Forms.DialogResult.OK Then
           Me.PrintDocument3.Print()

@@ -391,6 +391,8 @@ Public Class frmZuchtBelegstellenDrohnen
                                     _Abstammung1, _Abstammung2, _Kommentar1, _Kommentar2, _Rasse1, _Rasse2})
             'Not New Anymore
             NEU = False
+            ' Neu laden, damit Ändern und Löschen den neuen Datensatz als aktuelle Zeile haben
+            Drohnen_laden(AktuellesJahrDrohnen, BelegstelleID)
         End If
     End Sub
     Private Sub Drohnen_updaten()

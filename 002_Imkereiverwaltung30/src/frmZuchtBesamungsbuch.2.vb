@@ -406,7 +406,8 @@ Partial Public Class frmZuchtBesamungsbuch
     Private Sub Drucken_Besamungsbuch()
         With PrintPreviewDialog
             .Document = PrintDocument1
-            .Document.DefaultPageSettings.Landscape = True
+            ' Mono: Vorschau und PageBounds bleiben bei Landscape hochkant; daher statt Landscape das Papier A4 quer
+            .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
             BSBesamung.MoveFirst()
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
         End With

@@ -103,6 +103,8 @@ Partial Public Class frmZuchtbuch
         End If
 
         ' Reloads the year table after the delete, then steps one row forward.
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+        BSAnpaarung.Position = 0
         GetZucht("ZuchtBuch", "J1A", MyString(AktuellesJahrZuchtPaarung), True)
         BSAnpaarung.MoveNext()
 
@@ -421,7 +423,8 @@ Partial Public Class frmZuchtbuch
 
         With Me.PrintPreviewDialog1
             .Document = Me.PrintDocument1
-            .Document.DefaultPageSettings.Landscape = True
+            ' Mono: Vorschau und PageBounds bleiben bei Landscape hochkant; daher statt Landscape das Papier A4 quer
+            .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
             ' The preview runs the page handlers, which advance the binding source and counters.
             ' They are therefore reset before the preview and again before the real print.
             BSAnpaarung.MoveFirst()
@@ -440,7 +443,7 @@ Partial Public Class frmZuchtbuch
         ' was printed.
         With Me.PrintPreviewDialog1
             .Document = Me.PrintDocument2
-            .Document.DefaultPageSettings.Landscape = True
+            .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
             BSAnpaarung.MoveFirst()
             mZeilenzähler = 0
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -448,7 +451,7 @@ Partial Public Class frmZuchtbuch
                 mPageCounter = 0
                 von = 0
                 .Document = Me.PrintDocument2
-                .Document.DefaultPageSettings.Landscape = True
+                .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
                 PrintDocument2.Print()
             End If
 
