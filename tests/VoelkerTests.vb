@@ -229,6 +229,30 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Behandlung_von_der_Karte_mit_Stand_und_Bemerkung_des_Volks()
+        FrischeDatenbank()
+        SQL_ausfuehren("INSERT INTO Stand (StandID,Adresse1) VALUES (54,'Waldstand')")
+        ' Im Bestandsbuch steht schon ein Eintrag des ersten Volks vom Heimstand.
+        SQL_ausfuehren("INSERT INTO StockKrankheiten (ID,VolkID,Beutenkennung,StandID,Stand,Datum,Jahr,Menge,Bemerkung) VALUES (941,1,'x',53,'Heimstand','01.05." & GJahr & "'," & GJahr & ",20,'Bemerkung x')")
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               Karte.txtStandAnzeige.SelectedValue = 54
+               Karte.btnÜbernehmen.PerformClick()
+               Dim b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestandsbuch
+               ' Nach der Vorbelegung der Karte: Neu, Menge eingeben, das Feld verlassen, Speichern.
+               AddHandler b.Shown, Sub() b.BeginInvoke(Sub()
+                                                           b.TSNeu.PerformClick()
+                                                           b.txtMenge.Text = "30"
+                                                           b.txtBehandlungText.Focus()
+                                                           b.TSSave.PerformClick()
+                                                       End Sub)
+               Karte.btnKrankheitNeu.PerformClick()
+               Assert.Equal("Waldstand 54 -", Wert("SELECT Stand || ' ' || StandID || ' ' || Bemerkung FROM StockKrankheiten WHERE VolkID = " & ID))
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Standbesuch_schreibt_Stocktermine_neu_oder_aendert_sie()
         FrischeDatenbank()
         UI(Sub()

@@ -174,6 +174,7 @@ Partial Public Class frmStockkarte
         ' The colour is written as quoted text, and the value comes from the field BeutenFarbe.
         SQL = "UPDATE Stockkarten SET Beutenfarbe= '" & BeutenFarbe & "' WHERE VolkID = " & VolkID
         execNQuery(SQL)
+        BSStock.Current("Beutenfarbe") = BeutenFarbe
     End Sub
     Private Sub Beutenfarbe_holen_aus_Datenbank()
 

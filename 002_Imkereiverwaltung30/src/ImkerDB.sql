@@ -153,15 +153,15 @@ INSERT INTO Artikelgruppe (ID,Nr,Artikelgruppe) VALUES
 (1, 1, 'Honigsorten'),
 (2, 2, 'Futter'),
 (3, 3, 'Fertigprodukte');
-INSERT INTO Artikel (ID,Artikelnummer,Artikelgruppe,Artikelbezeichnung1,Artikelbezeichnung2,Artikelbeschreibung,MengeJePreis,Preiseinheit,MengeJeEH,Mengeneinheit,Herstellkosten,Einkaufspreis,Verkaufspreis,Anlagedatum) VALUES
-(60, '100', '0', 'Honigglas neutral', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026'),
-(61, '110', '0', 'Honigglas DIB', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026'),
-(62, '1001', '1', 'Blütenhonig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026'),
-(63, '1002', '1', 'Rapshonig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026'),
-(64, '200', '2', 'Futter-Fest', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '1', 'Kg', 0, 0, 0, '01.01.2026'),
-(65, '220', '2', 'Futter-Flüssig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '1', 'Liter', 0, 0, 0, '01.01.2026'),
-(66, '900', '3', 'Blütenhonig im Neutralglas', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026'),
-(67, '910', '3', 'Rapshonig im DIB-Glas', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026');
+INSERT INTO Artikel (ID,Artikelnummer,Artikelgruppe,Artikelbezeichnung1,Artikelbezeichnung2,Artikelbeschreibung,MengeJePreis,Preiseinheit,MengeJeEH,Mengeneinheit,Herstellkosten,Einkaufspreis,Verkaufspreis,Anlagedatum,fest,flüssig) VALUES
+(60, '100', '0', 'Honigglas neutral', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0),
+(61, '110', '0', 'Honigglas DIB', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0),
+(62, '1001', '1', 'Blütenhonig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0),
+(63, '1002', '1', 'Rapshonig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0),
+(64, '200', '2', 'Futter-Fest', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '1', 'Kg', 0, 0, 0, '01.01.2026', 1, 0),
+(65, '220', '2', 'Futter-Flüssig', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '1', 'Liter', 0, 0, 0, '01.01.2026', 0, 1),
+(66, '900', '3', 'Blütenhonig im Neutralglas', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0),
+(67, '910', '3', 'Rapshonig im DIB-Glas', 'Artikelbezeichnung', 'Artikelbeschreibung', 1, 'Stück', '500', 'Gramm', 0, 0, 0, '01.01.2026', 0, 0);
 INSERT INTO ZuchtRassen (ID,Rasse) VALUES
 (68, 'CARNICA'),
 (69, 'BUCKFAST'),

@@ -803,17 +803,17 @@ TSExit.Click
         End If
       End If
 
-      If _honig = 1 Then
-        i = i + 1
-        If Not IsDBNull(BSErgebnis.Current("Honigernte")) Then
-          xlSheet.Cells(E, i) = Format(CSng(BSErgebnis.Current("Honigernte")) / 100, "##.# %")
-        End If
-      End If
-
       If _varroa = 1 Then
         i = i + 1
         If Not IsDBNull(BSErgebnis.Current("Varroa")) Then
           xlSheet.Cells(E, i) = Format(CSng(BSErgebnis.Current("Varroa")) / 100, "##.# %")
+        End If
+      End If
+
+      If _honig = 1 Then
+        i = i + 1
+        If Not IsDBNull(BSErgebnis.Current("Honigernte")) Then
+          xlSheet.Cells(E, i) = Format(CSng(BSErgebnis.Current("Honigernte")) / 100, "##.# %")
         End If
       End If
 

@@ -107,6 +107,8 @@ Partial Public Class frmStockBeurteilung
         For Each l In Alle(Me).OfType(Of Label).Where(Function(k) k.Name.StartsWith("lblSumme") OrElse k Is lblProzentGesamt)
             l.BorderStyle = BorderStyle.None
         Next
+        ' Mono: das neu erzeugte Label liegt nun über den Wichtungs-Panels; diese wieder nach vorn
+        Panel_Beurteilung.BringToFront() : Panel_Waben.BringToFront() : Panel_Sonstiges.BringToFront()
     End Sub
 
     Private Sub Control_Neu_Button(ByVal modi As Boolean)

@@ -438,6 +438,8 @@ Partial Public Class frmStockkarte
         Dim f As frmBestandsbuch = frmBestandsbuch
         Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text
         AddHandler f.Shown, Sub()
+                                ' Felder vom angezeigten Eintrag lösen: sonst holt das Verlassen eines Feldes dessen Stand und Bemerkung zurück
+                                f.BSBestandsbuch.SuspendBinding()
                                 f.ComboVolk.Text = Kennung
                                 f.txtStand.Text = Stand
                             End Sub
