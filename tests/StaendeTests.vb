@@ -20,6 +20,13 @@ Public Class StaendeTests
         If Gruppe IsNot Nothing Then F.frmMain.OutBar1.RaiseItemClick(Gruppe, Punkt)
     End Sub
 
+    ''' <summary>Ein Klick auf den Eintrag der aufgeklappten Liste, wie mit der Maus (Monos Liste: listbox_ctrl).</summary>
+    Private Shared Sub Listeneintrag_klicken(ByVal cb As ComboBox, ByVal Eintrag As String)
+        cb.DroppedDown = True
+        Dim Liste = GetType(ComboBox).GetField("listbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(cb)
+        Rufe(Liste, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, cb.ItemHeight * cb.FindStringExact(Eintrag) + 2, 0))
+    End Sub
+
     <Fact>
     Public Sub Menue_oeffnet_die_Formulare_des_Bereichs()
         FrischeDatenbank()
@@ -68,6 +75,30 @@ Public Class StaendeTests
                Assert.True(s.GroupStandPflanzen.Visible)
                s.btnZu.PerformClick()
                Assert.Equal(s.ComboBoxPflanzen.Text, Wert("SELECT Pflanze FROM StandPflanzen WHERE StandID=" & ID))
+               s.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Amtsmeldung_zeigt_Veterinaer_und_Inspektor_des_neuen_Standes()
+        FrischeDatenbank()
+        modSubModule.execNQuery("INSERT INTO Adressen (ID,Vorname,Name1,Veterinär,Bieneninspektor) VALUES (70,'Anna','Huber',1,0),(71,'Bernd','Maier',0,1)")
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               Dim s = F.frmStandMain
+               s.Show()
+               s.TSNeu.PerformClick()
+               s.txtAdresse1.Text = "Waldrand"
+               ' Der zweite Veterinär; der einzige Inspektor, auf dem die Liste schon steht
+               Listeneintrag_klicken(s.txtVeterinär, "Huber")
+               Listeneintrag_klicken(s.txtInspektor, "Maier")
+               s.TSSave.PerformClick()
+               Dim ID = s.BSStand.Current("StandID")
+               Assert.Equal("70", Wert("SELECT VetID FROM Stand WHERE StandID=" & ID))
+               Assert.Equal(71L, CLng(Wert("SELECT BieneninspektorID FROM Stand WHERE StandID=" & ID)))
+               Dialoge.Clear()
+               s.btnAmtsmeldung.PerformClick()
+               Assert.Contains(Dialoge, Function(d) d.StartsWith("Bestandskontrolle: ") AndAlso d.Contains("Anna Huber") AndAlso d.Contains("Bernd Maier"))
                s.Close()
            End Sub)
     End Sub

@@ -155,6 +155,12 @@ Partial Public Class frmStandMain
         txtInspektorID.Text = txtInspektorHelpID.Text
     End Sub
 
+    Private Sub Adresse_gewählt(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVeterinär.SelectedIndexChanged, txtInspektor.SelectedIndexChanged
+        ' Die ID der gewählten Adresse kommt in das gespeicherte ID-Feld, auch wenn die schon angezeigte gewählt wird
+        If sender.SelectedIndex < 0 Then Exit Sub
+        If sender Is txtVeterinär Then txtVetID.Text = sender.SelectedItem("ID") Else txtInspektorID.Text = sender.SelectedItem("ID")
+    End Sub
+
     Public Sub CreateKontextMenu_Print()
         ' Load runs again at each opening of the reused form, so the items of the last opening go first.
         TSPrint.DropDownItems.Clear()
