@@ -102,6 +102,32 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
+    ' Zweimal dieselbe Sorte aus der angebotenen Charge: beide mit Sorte und Los-Nr. der Charge, die Etiketten zählen beide
+    <Fact>
+    Public Sub Zwei_Abfuellungen_derselben_Sorte_aus_der_angebotenen_Charge()
+        Start()
+        UI(Sub()
+               Dim s = F.Forms.frmSchleuderung
+               s.Show()
+               s.txtSorte.SelectedIndex = 0
+               s.txtCharge.Text = "B7"
+               s.txtKg.Text = "60"
+               s.TSSave.PerformClick()
+               s.Close()
+               Dim a = F.Forms.frmAbfüllung
+               a.Show()
+               For Each Menge In {"20", "30"}
+                   a.TSNeu.PerformClick()
+                   a.txtMenge.Text = Menge
+                   a.TSSave.PerformClick()
+               Next
+               Dim Sorte As String = Wert("SELECT Sorte FROM Schleuderung").ToString
+               Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM Abfuellnachweis WHERE Sorte='" & Sorte & "' AND LoosNr='B7 - " & Date.Today.Year & "'")))
+               Assert.Equal(50L, CLng(Wert("SELECT SUM(MengeAb) FROM Etiketten WHERE Sorte='" & Sorte & "'")))
+               Schliessen()
+           End Sub)
+    End Sub
+
     <Fact>
     Public Sub Auftrag_mit_Position_MwSt_und_erledigt_bucht_Lager_und_Kasse()
         Start()
@@ -130,6 +156,43 @@ Public Class GeschaeftTests
                Assert.Equal(2.0, CDbl(Wert("SELECT Abgang FROM Lager")))
                Assert.Equal(21.4, CDbl(Wert("SELECT Einnahmebetrag FROM Kasse")), 2)
                Assert.Equal(Nummer, Wert("SELECT Beleg FROM Kasse"))
+               Schliessen()
+           End Sub)
+    End Sub
+
+    ' Position unter 1 € mit geänderter Menge, danach eine neue Position (Menge 1); Summen nach dem Wechsel und nach dem Löschen
+    <Fact>
+    Public Sub Auftragssummen_mit_Cent_Preis_nach_Wechsel_und_Loeschen()
+        Start()
+        UI(Sub()
+               Dim o = F.Forms.frmAuftrag
+               o.Show()
+               For Each Name In {"Muster", "Klein"}
+                   o.TSNeu.PerformClick()
+                   o.txtVorname.Text = "Eva"
+                   o.txtName.Text = Name
+                   o.TSSave.PerformClick()
+                   o.txtPosEinzelpreis.Text = "0,50"
+                   o.txtPosMenge.Text = "12"
+                   o.TSSaveP.PerformClick()
+                   o.TSNeuP.PerformClick()
+                   o.txtPosEinzelpreis.Text = "4,20"
+                   o.TSSaveP.PerformClick()
+               Next
+               Assert.Equal(10.2, CDbl(Wert("SELECT Summe FROM Auftrag WHERE Name='Muster'")), 2)
+               ' Wechsel über die Navigation: die Summenfelder zeigen die Summen des Auftrags
+               o.TSFirst.PerformClick()
+               Assert.Equal(10.2, CDbl(o.txtSumme.Text), 2)
+               o.TSNext.PerformClick()
+               Assert.Equal(10.2, CDbl(o.txtSumme.Text), 2)
+               ' Löschen der Position zu 4,20: Summe 6,00, auch nach einem Wechsel
+               o.BSAuftragsPosititionen.Position = 1
+               Ja_sagen()
+               o.TSCancelP.PerformClick()
+               Assert.Equal(6.0, CDbl(Wert("SELECT Summe FROM Auftrag WHERE Name='Klein'")), 2)
+               o.TSFirst.PerformClick()
+               o.TSNext.PerformClick()
+               Assert.Equal(6.0, CDbl(o.txtSumme.Text), 2)
                Schliessen()
            End Sub)
     End Sub

@@ -15,6 +15,8 @@ Partial Public Class frmAbfüllung
         mTA.ReadOnly = False
         Dim found As Boolean = mTA.FillTable()
         If found Then
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BindingSourceAbfüllung.Position = 0
             BindingSourceAbfüllung.DataSource = mTA.BindingSource
             DGVAbfüllung.DataSource = BindingSourceAbfüllung
         End If
@@ -215,12 +217,8 @@ Partial Public Class frmAbfüllung
         btnEtiketten.Visible = False
         txtDatum.Text = DateTime.Today
         txtJahr.Text = DateTime.Today.Year
-        ' Uses the Schleudercharge combo text as it stands before the combo is refilled further
-        ' down. Example: charge "A3" gives "A3 - " followed by the current year.
-        txtLoosNr.Text = txtSchleudercharge.Text & " - " & txtJahr.Text
         txtNrvon.Text = "0"
         txtNrbis.Text = "0"
-        txtSorte.Text = ""
         txtMenge.Text = "0"
         txtMengeKg.Text = "0"
         txtWassergehalt.Text = "0"
@@ -230,6 +228,9 @@ Partial Public Class frmAbfüllung
         ' nothing otherwise.
         NEU = True
         Combo_Einlesen_SchleuderCharge()
+        ' Uses the Schleudercharge combo text of the list just loaded. Example: charge "A3" gives
+        ' "A3 - " followed by the current year.
+        txtLoosNr.Text = txtSchleudercharge.Text & " - " & txtJahr.Text
         Control_Neu_Button(False)
         Control_Save_Button(True)
         Control_Delete_Button(False)

@@ -189,6 +189,7 @@ Partial Public Class frmAdressen
         txtLandesverbandNr.Text = ""
         txtZuechterKurz.Text = ""
         txtZuechterNr.Text = ""
+        txtVeterinärVIT.Text = ""
         ' Assigning a Date to Text converts it using the current culture's short date format.
         txtDatum.Text = Date.Today
         chkKunde.Checked = False

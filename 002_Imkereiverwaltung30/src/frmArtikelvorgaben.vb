@@ -227,6 +227,8 @@ Public Class frmArtikelvorgaben
         mCnn.Close()
 
         Dim dt As DataTable = ds.Tables("Artikel")
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+        BSVorgabe.Position = 0
         BSVorgabe.DataSource = dt
 
         DGVVorgaben.DataSource = BSVorgabe

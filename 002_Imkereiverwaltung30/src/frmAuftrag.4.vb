@@ -28,6 +28,7 @@ Partial Public Class frmAuftrag
             SQL = "DELETE FROM AuftragsPosition WHERE ID =" & ZielID
             execNQuery(SQL)
             Auftrags_Positionen_anzeigen()
+            Auftrag_Berechnen()
         Else
             Return
         End If

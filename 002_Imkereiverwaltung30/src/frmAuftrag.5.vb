@@ -231,6 +231,10 @@ Partial Public Class frmAuftrag
             Endsumme = Convert.ToSingle(CDec(Auftragssumme + AuftragssummeMwst))
             SQL = "UPDATE Auftrag SET Summe= '" & CStr(Auftragssumme) & "', MWSt= '" & CStr(AuftragssummeMwst) & "', Endsumme= '" & CStr(Endsumme) & "' WHERE Auftragsnummer = " & MyString(MyAuftrag)
             execNQuery(SQL)
+            ' Die Summenfelder sind an die Zeile der Auftragsliste gebunden und zeigen sie beim Wechsel wieder: auch sie bekommt die Summen.
+            With CType(BSAuftrag.Current, DataRowView).Row
+                .Item("Summe") = CDec(Auftragssumme) : .Item("MWSt") = CDec(AuftragssummeMwst) : .Item("Endsumme") = CDec(Endsumme)
+            End With
             txtSumme.Text = CType(Auftragssumme, Decimal).ToString("c")
             txtMWST.Text = CType(AuftragssummeMwst, Decimal).ToString("c")
             txtEndsumme.Text = Endsumme.ToString("c")
@@ -276,7 +280,7 @@ Partial Public Class frmAuftrag
         If txtPosMenge.Text = "" Then txtPosMenge.Text = "1"
         If txtPosArtikel.Text = "" Then txtPosArtikel.Text = "-"
         If txtPosArtikelnummer.Text = "" Then txtPosArtikelnummer.Text = "?"
-        If Val(txtPosEinzelpreis.Text) = 0 Then txtPosEinzelpreis.Text = "0,00"
+        If Val(Replace(txtPosEinzelpreis.Text, ",", ".")) = 0 Then txtPosEinzelpreis.Text = "0,00"
         If Val(txtPosGesamtpreis.Text) = 0 Then txtPosGesamtpreis.Text = "0,00"
 
         Position_berechnen()
@@ -305,7 +309,8 @@ Partial Public Class frmAuftrag
     Private Sub Position_berechnen()
         Try
             Positions_Mwst_berechnen()
-            Dim menge As Int16 = Convert.ToInt16(txtPosMenge.Value)
+            ' Mono: nach einer Änderung des Texts behält das NumericUpDown oft den alten Value; gerechnet wird die gezeigte Menge.
+            Dim menge As Int16 = Convert.ToInt16(txtPosMenge.Text)
             Dim netto As Single = txtPosEinzelpreis.Text
             txtPosGesamtpreis.Text = CDec(menge * netto)
             PosiSumme = txtPosGesamtpreis.Text
@@ -361,7 +366,8 @@ Partial Public Class frmAuftrag
         Dim Position As Integer
         Position = BSAuftragsPosititionen.Current("ID")
 
-        Dim menge As Int16 = Convert.ToInt16(txtPosMenge.Value)
+        ' Mono: die gezeigte Menge (Text), nicht der womöglich alte Value
+        Dim menge As Int16 = Convert.ToInt16(txtPosMenge.Text)
 
         SQL = "UPDATE AuftragsPosition SET Auftragsnummer = '" & Hochkomma(txtAuftragsNummer.Text) & "', Posi= '" & Hochkomma(txtPos.Text) & "', Menge= '" & CStr(menge) & "', Artikelnummer= '" & Hochkomma(txtArtikelgruppeID.Text & "|" & txtPosArtikelnummerHElp.Text) & "', Bezeichnung= '" & Hochkomma(txtPosArtikel.Text) & "', Einzelpreis= '" & Hochkomma(txtPosEinzelpreis.Text) & "', Gesamtpreis= '" & Hochkomma(txtPosGesamtpreis.Text) & "', MWSt= '" & Hochkomma(txtMwstPosSumme.Text) & "', MWStPro= '" & Hochkomma(txtmwstposProzent.Text) & "' WHERE ID = " & ClickAID
         execNQuery(SQL)
