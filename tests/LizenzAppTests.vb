@@ -143,6 +143,31 @@ Public Class LizenzAppTests
     End Sub
 
     <Fact>
+    Public Sub Bestellung_Weiter_Zurueck_und_Beenden_schliesst_das_Formular()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung
+               b.Show()
+               b.radioByMail.Checked = True
+               b.txtVorname.Text = "Jürgen"
+               b.txtName.Text = "Müller"
+               b.txtPlz.Text = "12345"
+               b.txtOrt.Text = "Bienenhausen"
+               b.txtEMail.Text = "juergen@example.org"
+               Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing
+               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1
+               ' Zurück, sobald Seite 2 modal offen ist.
+               AddHandler f.Shown, Sub() f.btnBack.PerformClick()
+               b.btnweiter.PerformClick()
+               Assert.True(b.Visible)
+               b.btnBeenden.PerformClick()
+               Assert.True(b.IsDisposed)
+               Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing   ' die weiteren Tests ohne den Handler
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Preis_nach_Modulen_Versand_und_Upgrade_aus_frmVersionen()
         FrischeDatenbank()
         Try
@@ -289,9 +314,9 @@ Public Class LizenzAppTests
     <Fact>
     Public Sub App_Voelker_abgleichen_uebernehmen_und_in_der_App_loeschen()
         FrischeDatenbank()
-        ' Volk 1 hat eine Stockkarte, Volk 99 ist in der App neu.
+        ' Volk 1 hat eine Stockkarte, Volk 99 ist in der App neu (Paarung 3 und 1).
         For Each v In {"1", "99"}
-            Server("create_new_hive.php?volkID=" & v & "&standid=53&stand=Heimstand&beutenkennung=App" & v & "&beutentyp=Zander&zargenzahl=3&brutwaben=9&honigwaben=4&gewicht=31&rasse=Carnica&sanftmut=3&schwarm=2&volksstaerke=3&wabensitz=3")
+            Server("create_new_hive.php?volkID=" & v & "&standid=53&stand=Heimstand&beutenkennung=App" & v & "&beutentyp=Zander&zargenzahl=3&brutwaben=9&honigwaben=4&gewicht=31&rasse=Carnica&paarung=" & If(v = "1", "3", "1") & "&sanftmut=3&schwarm=2&volksstaerke=3&wabensitz=3")
         Next
         UI(Sub()
                Dim f = App_oeffnen()
@@ -310,8 +335,8 @@ Public Class LizenzAppTests
                f.Close()
            End Sub)
         Assert.Equal(1, Anzahl("Stockkarten WHERE Beutenkennung='App99' AND Rasse='Carnica' AND Brutwaben=9"))
-        ' Der Beutentyp der App ändert den Volkstyp nicht: Volk 1 bleibt Wirtschaftsvolk (Typ 4).
-        Assert.Equal(1, Anzahl("Stockkarten WHERE VolkID=1 AND Rasse='Carnica' AND Zargenzahl=3 AND Beutentyp='Zander' AND Typ=4"))
+        ' Der Beutentyp der App ändert den Volkstyp nicht: Volk 1 bleibt Wirtschaftsvolk (Typ 4) und bekommt seine eigene Paarung 3.
+        Assert.Equal(1, Anzahl("Stockkarten WHERE VolkID=1 AND Rasse='Carnica' AND Zargenzahl=3 AND Beutentyp='Zander' AND Typ=4 AND Paarung=3"))
         Assert.Equal(1, Anzahl("StockGewichte WHERE VolkID=1 AND Gewicht=31"))
         Assert.DoesNotContain(Schluessel, File.ReadAllText(Path.Combine(Daten, "hives.txt")))
     End Sub

@@ -173,6 +173,28 @@ Public Class SystemTests
     End Sub
 
     <Fact>
+    Public Sub Meine_Daten_aus_dem_Menue_zeigt_bei_jeder_Oeffnung_die_Datenbank()
+        FrischeDatenbank()
+        Dialoge.Clear()
+        Dim Felder As Integer
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Forms.frmMain.OutBar1.RaiseItemClick("system", "meinedaten")   ' der Schließer schließt den Dialog
+               ' Wie nach einer Rücksicherung: die Datenbank hat einen anderen Namen.
+               modSubModule.execNQuery("UPDATE MyAdress SET Name1 = 'Rückgesichert' WHERE ID = 1")
+               Dim f As frmImkerDaten = Forms.frmImkerDaten
+               AddHandler f.Load, Sub()
+                                      Felder = f.Controls.Find("txtName1", True).Length
+                                      f.TSSave.PerformClick()
+                                  End Sub
+               Forms.frmMain.OutBar1.RaiseItemClick("system", "meinedaten")
+           End Sub)
+        Assert.Equal(1, Felder)
+        Assert.Contains("Rückgesichert", Dialoge.Last())
+        Assert.Equal("Rückgesichert", Wert("SELECT Name1 FROM MyAdress WHERE ID = 1"))
+    End Sub
+
+    <Fact>
     Public Sub Sicherung_legt_Datei_mit_Datum_und_Zeit_an_und_Ruecksicherung_holt_die_Daten_zurueck()
         FrischeDatenbank()
         Dim Ordner As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName

@@ -49,10 +49,10 @@ Public Module Umgebung
     ' Monos Form setzt is_loaded, wenn ihr Load zu Ende ist (ein Load mit DoEvents lässt den Takt schon vorher laufen).
     Private ReadOnly Geladen As Reflection.FieldInfo = GetType(Form).GetField("is_loaded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
-    ''' <summary>Schließt jeden modalen Dialog, dessen Load zu Ende ist, und merkt sich seinen Titel und seine Texte.</summary>
+    ''' <summary>Schließt jeden sichtbaren modalen Dialog, dessen Load zu Ende ist, und merkt sich seinen Titel und seine Texte.</summary>
     Private Sub Schliesser_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Schliesser.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso CBool(Geladen.GetValue(f)) Then
+            If f.Modal AndAlso f.Visible AndAlso CBool(Geladen.GetValue(f)) Then
                 Dialoge.Add(f.Text & ": " & String.Join(" ", Alle_Texte(f)))
                 ' Mono: die Ja-Taste der Ja/Nein-Box heißt "Yes"
                 Dim Ja = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes")

@@ -36,6 +36,7 @@ Partial Public Class frmAppPro
         Abstammungm = Hochkomma(BSVolk.Current("Abstammungm"))
         Abstammungd = Hochkomma(BSVolk.Current("Abstammungd"))
         Zuchtbuchnr = BSVolk.Current("Zuchtbuchnr")
+        Paarung = BSVolk.Current("Paarung")
         If IsDBNull(BSVolk.Current("Datum")) = False Then
             DatumDurchsicht = BSVolk.Current("Datum")
             If DatumDurchsicht = "" Or DatumDurchsicht = "0" Then

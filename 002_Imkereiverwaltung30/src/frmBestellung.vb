@@ -316,6 +316,8 @@ Public Class frmBestellung
         ' shown modally.
         Me.Hide()
         frmBestellung1.ShowDialog()
+        ' Mono: page 2 hidden by Zurück (not closed) leaves this page disabled when its modal loop ends.
+        Me.Enabled = True
 
 
     End Sub

@@ -631,6 +631,7 @@ Public Class frmMain
                         frmEinstellungen.Show()
                     Case "meinedaten"
                         frmImkerDaten.ShowDialog()
+                        frmImkerDaten.Dispose()   ' jede Öffnung liest MyAdress neu
                     Case "datenbank"
                         frmDatenbank.ShowDialog()
                     Case "registrieren"
