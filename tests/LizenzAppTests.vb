@@ -121,18 +121,26 @@ Public Class LizenzAppTests
                b.txtPlz.Text = "12345"
                b.txtOrt.Text = "Bienenhausen"
                b.txtEMail.Text = "juergen@example.org"
-               b.btnweiter.PerformClick()
+               Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing
                Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1
-               f.Show()
-               f.CheckBox1.Checked = True
+               ' Seite 2 ist modal offen: senden, dann das Formular drucken.
+               Dim Fehler As Exception = Nothing
+               AddHandler f.Shown, Sub()
+                                       f.CheckBox1.Checked = True
+                                       Try
+                                           f.btnVersenden.PerformClick()
+                                       Catch ex As Exception
+                                           Fehler = ex
+                                       End Try
+                                       f.RadioButton_Print.PerformClick()
+                                       f.btnPrint.PerformClick()
+                                       f.Close()
+                                   End Sub
+               b.btnweiter.PerformClick()
                ' Nach beiden Mails öffnet die Partnerseite; Monos Shell-Start gibt dabei auf (auch mit xdg-open).
-               Assert.Throws(Of System.ComponentModel.Win32Exception)(Sub() f.btnVersenden.PerformClick())
-               f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1
-               f.Show()
-               f.RadioButton_Print.PerformClick()
-               f.btnPrint.PerformClick()
-               f.Close()
-               b.Close()
+               Assert.IsType(Of System.ComponentModel.Win32Exception)(Fehler)
+               Assert.True(b.IsDisposed)
+               Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing
            End Sub)
         Assert.Equal("Müller", Wert("SELECT Name1 FROM MyAdress WHERE ID=1"))
         Dim Neu = Directory.GetFiles(Mails).Except(Vorher).Select(Function(d) File.ReadAllText(d)).ToList()
@@ -162,6 +170,15 @@ Public Class LizenzAppTests
                b.btnweiter.PerformClick()
                Assert.True(b.Visible)
                b.btnBeenden.PerformClick()
+               Assert.True(b.IsDisposed)
+               ' Weiter, dann auf Seite 2 Abbrechen: auch die verborgene Seite 1 schließt.
+               b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung
+               b.Show()
+               b.txtEMail.Text = "juergen@example.org"
+               Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing
+               f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1
+               AddHandler f.Shown, Sub() f.btnEnd.PerformClick()
+               b.btnweiter.PerformClick()
                Assert.True(b.IsDisposed)
                Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestellung1 = Nothing   ' die weiteren Tests ohne den Handler
            End Sub)

@@ -316,8 +316,10 @@ Public Class frmBestellung
         ' shown modally.
         Me.Hide()
         frmBestellung1.ShowDialog()
-        ' Mono: page 2 hidden by Zurück (not closed) leaves this page disabled when its modal loop ends.
+        ' Mono: page 2 hidden by Zurück (not closed) leaves this page disabled when its modal loop ends; a page 1
+        ' still hidden after page 2 (sent or cancelled) does not end its own modal loop, so it is closed here.
         Me.Enabled = True
+        If Not Me.Visible Then Me.Close()
 
 
     End Sub
