@@ -136,17 +136,8 @@ Partial Public Class frmBestandskontrolle
         If NEU = False Then Updaten_Stand_Bestandskontrolle() : Exit Sub
         Jahr = TabControl1.SelectedTab.Text
         Make_My_New_Id()
-        Using cmd As New OleDbCommand("INSERT INTO StandBestandskontrolle(ID,StandID,VeterinärID,InspektorID,Jahr,Datum,Datum_Einwinterung,Anzahl_Einwinterung,Datum_Auswinterung,Anzahl_Auswinterung) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", mCnn)
-            For Each wert As Object In {MyNewID, StandID, VeterinärID, InspektorID, Jahr, datum, datum, 0, datum, 0}
-                cmd.Parameters.AddWithValue("?", wert)
-            Next
-            mCnn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                mCnn.Close()
-            End Try
-        End Using
+        Befehl_mit_Werten("INSERT INTO StandBestandskontrolle(ID,StandID,VeterinärID,InspektorID,Jahr,Datum,Datum_Einwinterung,Anzahl_Einwinterung,Datum_Auswinterung,Anzahl_Auswinterung) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                          MyNewID, StandID, VeterinärID, InspektorID, Jahr, datum, datum, 0, datum, 0)
         NEU = False
         Get_Jahreswerte_StandBestandskontrolle(Jahr, StandID)
     End Sub

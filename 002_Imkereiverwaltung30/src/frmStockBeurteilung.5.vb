@@ -58,20 +58,6 @@ Partial Public Class frmStockBeurteilung
         Return ds.Tables("T")
     End Function
 
-    Private Sub ExecParameter(ByVal SQLText As String, ByVal ParamArray Werte() As Object)
-        If mCnn.State And ConnectionState.Open Then mCnn.Close()
-        Dim cmd As New OleDbCommand(SQLText, mCnn)
-        For Each Wert In Werte
-            cmd.Parameters.AddWithValue("?", Wert)
-        Next
-        mCnn.Open()
-        Try
-            cmd.ExecuteNonQuery()
-        Finally
-            mCnn.Close()
-        End Try
-    End Sub
-
     Public Sub PruefWichtungen_holen()
         BSWichtung.DataSource = Tabelle_holen("select * from PruefWichtungen ORDER BY ID")
     End Sub
@@ -81,13 +67,13 @@ Partial Public Class frmStockBeurteilung
     End Sub
 
     Public Sub Löschen_PruefErgebnisse(ByVal VolkIDPruef As Integer)
-        ExecParameter("DELETE FROM PruefErgebnisse WHERE VolkID = ?", VolkIDPruef)
+        Befehl_mit_Werten("DELETE FROM PruefErgebnisse WHERE VolkID = ?", VolkIDPruef)
     End Sub
 
     ''' <summary>schreibt die Prozentwerte aus Summe_berechnen als Prüfergebnis des Volks</summary>
     Public Sub Beurteilungs_PruefErgebnisse_speichern()
         Make_My_New_Id()
-        ExecParameter("INSERT INTO PruefErgebnisse (ID,VolkID,Pruefgruppe,StandName,Beutenkennung,Sanftmut,Schwarmneigung,Volksstaerke,Belagert,WabenBrut,Wabensitz,Wabenbau,Wabenstetigkeit,Wirrbau,VitalitätBienen,VitalitätBrut,Winterfestigkeit,Frühjahrsentwicklung,Fruchtbarkeit,Pollen,Propolis,Wachs,Honigernte,Varroa) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
+        Befehl_mit_Werten("INSERT INTO PruefErgebnisse (ID,VolkID,Pruefgruppe,StandName,Beutenkennung,Sanftmut,Schwarmneigung,Volksstaerke,Belagert,WabenBrut,Wabensitz,Wabenbau,Wabenstetigkeit,Wirrbau,VitalitätBienen,VitalitätBrut,Winterfestigkeit,Frühjahrsentwicklung,Fruchtbarkeit,Pollen,Propolis,Wachs,Honigernte,Varroa) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)",
             MyNewID, VolkID, Terms.BSStock.Current("Pruefgruppe").ToString, Terms.BSStock.Current("Stand").ToString, Terms.BSStock.Current("Beutenkennung").ToString,
             SummeSanftmutP, SummeSchwarmneigungP, SummeVolksstärkeP, SummeWabenBelagertP, SummeWabenBrutP, SummeWabensitzP, SummeWabenbauP,
             SummeWabenStetigkeitP, SummeWirrbauP, SummeVitalitätBienenP, SummeVitalitätBrutP, SummeWinterP, SummeFrühjahrP, SummeFruchtbarkeitP,
@@ -193,7 +179,7 @@ Partial Public Class frmStockBeurteilung
 
     Private Sub btnSaveWichtung_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveWichtung.Click
         For i = 0 To Noten.GetUpperBound(0)
-            ExecParameter("UPDATE PruefWichtungen SET aktiviert = ?, Wichtung = ? WHERE ID = ?", If(Noten(i, 2).Checked, 1, 0), Val(Noten(i, 3).Text), i + 1)
+            Befehl_mit_Werten("UPDATE PruefWichtungen SET aktiviert = ?, Wichtung = ? WHERE ID = ?", If(Noten(i, 2).Checked, 1, 0), Val(Noten(i, 3).Text), i + 1)
         Next
         Wichtung_ein()
         Summe_berechnen()
@@ -225,7 +211,7 @@ Partial Public Class frmStockBeurteilung
     Private Sub lblWertungSystem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblWertungSystem.Click
         ' wechselt reihum zwischen den Wertesystemen 1-4, 1-5 und 1-6 (die Noten der Vorbelegung)
         Wertung = If(Wertung >= 6, 4, Wertung + 1)
-        ExecParameter("UPDATE Einstellungen SET Wertesystem = ? WHERE ID = 1", Wertung)
+        Befehl_mit_Werten("UPDATE Einstellungen SET Wertesystem = ? WHERE ID = 1", Wertung)
         lblWertungSystem.Text = "System  : " & Wertung
         TSVorbelegung.DropDownItems.Clear()
         CreateKontextMenu_Print()
@@ -373,11 +359,11 @@ Partial Public Class frmStockBeurteilung
             Make_My_New_Id()
             Spalten.Insert(0, "ID")
             Werte.Insert(0, MyNewID)
-            ExecParameter("INSERT INTO Stockbeurteilung (" & String.Join(",", Spalten) & ") VALUES (" & String.Join(",", Spalten.Select(Function(s) "?")) & ")", Werte.ToArray)
+            Befehl_mit_Werten("INSERT INTO Stockbeurteilung (" & String.Join(",", Spalten) & ") VALUES (" & String.Join(",", Spalten.Select(Function(s) "?")) & ")", Werte.ToArray)
             If BSEinstellungen.Current("HistorieÄnderungBeurteilung") = True Then Historien_Eintrag(ClickID, txtErfassungstag.Text, Mid(txtErfassungstag.Text, 7, 4), 1, GetTerm("beurteilung"))
         Else
             Werte.Add(BSBeurteilung.Current("ID"))
-            ExecParameter("UPDATE Stockbeurteilung SET " & String.Join("=?,", Spalten) & "=? WHERE ID = ?", Werte.ToArray)
+            Befehl_mit_Werten("UPDATE Stockbeurteilung SET " & String.Join("=?,", Spalten) & "=? WHERE ID = ?", Werte.ToArray)
         End If
         Neu = False
         FillUrteil("Stockbeurteilung", "VolkID", ClickID, True)
@@ -391,7 +377,7 @@ Partial Public Class frmStockBeurteilung
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetTerm("datensatzloeschen") & vbLf & vbLf & BSBeurteilung.Current("Datum").ToString
         If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        ExecParameter("DELETE FROM Stockbeurteilung WHERE ID = ?", BSBeurteilung.Current("ID"))
+        Befehl_mit_Werten("DELETE FROM Stockbeurteilung WHERE ID = ?", BSBeurteilung.Current("ID"))
         FillUrteil("Stockbeurteilung", "VolkID", ClickID, True)
         Daten_Anbinden_Textfelder()
         Summe_berechnen()

@@ -12,22 +12,7 @@ Partial Public Class frmStockWaben
 
     ' Umkehrung von Wabenfarben_Zarge1_holen: die Farben einer Zarge nach Wert1 bis Wert17
     Private Sub Zarge_speichern(ByVal Zarge As Integer, ByVal SQLText As String, ByVal ParamArray Mehr() As Object)
-        Dim cmd As New OleDbCommand(SQLText, mCnn)
-        For Each Wabe In Waben(Zarge)
-            cmd.Parameters.AddWithValue("?", Wabe.BackColor.ToArgb)
-        Next
-        For Each Wert In Mehr
-            cmd.Parameters.AddWithValue("?", Wert)
-        Next
-        cmd.Parameters.AddWithValue("?", VolkIDMerk)
-        cmd.Parameters.AddWithValue("?", Zarge)
-        If mCnn.State And ConnectionState.Open Then mCnn.Close()
-        mCnn.Open()
-        Try
-            cmd.ExecuteNonQuery()
-        Finally
-            mCnn.Close()
-        End Try
+        Befehl_mit_Werten(SQLText, Waben(Zarge).Select(Function(Wabe) CObj(Wabe.BackColor.ToArgb)).Concat(Mehr).Concat(New Object() {VolkIDMerk, Zarge}).ToArray)
     End Sub
 
     Private ReadOnly Property Wert_SQL As String

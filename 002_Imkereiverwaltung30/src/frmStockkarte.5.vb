@@ -155,10 +155,10 @@ Partial Public Class frmStockkarte
         If BSStocktermine.Count = 0 Then
             Make_My_New_Id()
             Werte.InsertRange(0, {MyNewID, VolkID, GJahr})
-            ExecParameter("INSERT INTO Stocktermine (ID,VolkID,Jahr," & String.Join(",", TerminSpalten) & ") VALUES (?,?,?,?,?,?,?,?,?,?,?,?)", Werte.ToArray)
+            Befehl_mit_Werten("INSERT INTO Stocktermine (ID,VolkID,Jahr," & String.Join(",", TerminSpalten) & ") VALUES (?,?,?,?,?,?,?,?,?,?,?,?)", Werte.ToArray)
         Else
             Werte.Add(BSStocktermine.Current("ID"))
-            ExecParameter("UPDATE Stocktermine SET " & String.Join("=?,", TerminSpalten) & "=? WHERE ID = ?", Werte.ToArray)
+            Befehl_mit_Werten("UPDATE Stocktermine SET " & String.Join("=?,", TerminSpalten) & "=? WHERE ID = ?", Werte.ToArray)
         End If
     End Sub
 
@@ -253,7 +253,7 @@ Partial Public Class frmStockkarte
     ''' <summary>schreibt die Felder der Karte in Stockkarten und die Termine in Stocktermine</summary>
     Private Sub Stock_Speichern()
         If VolkID = 0 Then Exit Sub
-        ExecParameter("UPDATE Stockkarten SET Beutenkennung=?, Typ=?, Beutenfarbe=?, Beutentyp=?, Wabenmass=?, Zargenzahl=?, Brutwaben=?, Honigwaben=?, Rasse=?, Schlupftag=?, ErsteEilage=?, Zeichenfarbe=?, Zeichennummer=?, Zuechter=?, ZuechterNr=?, Paarung=?, ZuchtbuchNr=?, Belegstelle=?, BelegstellenNr=?, Nachzuchteignung=?, gekört=?, inaktiv=?, Notizen=? WHERE VolkID = ?",
+        Befehl_mit_Werten("UPDATE Stockkarten SET Beutenkennung=?, Typ=?, Beutenfarbe=?, Beutentyp=?, Wabenmass=?, Zargenzahl=?, Brutwaben=?, Honigwaben=?, Rasse=?, Schlupftag=?, ErsteEilage=?, Zeichenfarbe=?, Zeichennummer=?, Zuechter=?, ZuechterNr=?, Paarung=?, ZuchtbuchNr=?, Belegstelle=?, BelegstellenNr=?, Nachzuchteignung=?, gekört=?, inaktiv=?, Notizen=? WHERE VolkID = ?",
             txtBeutenkennung.Text, Val(txtTyp.Text), Val(txtBeutenfarbe.Text), txtBeutentyp.Text, txtWabenmass.Text, Val(txtZargenzahl.Text),
             CInt(txtBrutwaben.Value), CInt(txtHonigwaben.Value), txtRasse.Text, txtSchlupftag.Text, txtErsteEilage.Text, Val(txtZeichenFarbe.Text),
             txtZeichennummer.Text, txtZuechter.Text, txtZuechterNr.Text, Val(txtPaarung.Text), txtZuchtbuchNr.Text, txtBelegstelle.Text,
@@ -274,7 +274,7 @@ Partial Public Class frmStockkarte
         msgTopp = GetMessage("msgbestaetigen")
         msg = chkInaktiv.Text & ": " & txtBeutenkennung.Text & " ?"
         If Fragen AndAlso MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        ExecParameter("UPDATE Stockkarten SET inaktiv = ? WHERE VolkID = ?", True, VolkID)
+        Befehl_mit_Werten("UPDATE Stockkarten SET inaktiv = ? WHERE VolkID = ?", True, VolkID)
         Dim pos As Integer = Math.Max(Terms.BSStock.Position - 1, 0)
         Stock_laden(0)
         If Terms.BSStock.Count > 0 Then Terms.BSStock.Position = pos
@@ -286,26 +286,13 @@ Partial Public Class frmStockkarte
         If chkInaktiv.Checked Then Volk_Deaktivieren(False)
     End Sub
 
-    Private Sub ExecParameter(ByVal SQLText As String, ByVal ParamArray Werte() As Object)
-        If mCnn.State And ConnectionState.Open Then mCnn.Close()
-        Dim cmd As New OleDbCommand(SQLText, mCnn)
-        For Each Wert In Werte
-            cmd.Parameters.AddWithValue("?", Wert)
-        Next
-        mCnn.Open()
-        Try
-            cmd.ExecuteNonQuery()
-        Finally
-            mCnn.Close()
-        End Try
-    End Sub
 #End Region
 
 #Region " Stand, Königin, Beutentyp "
     Private Sub btnÜbernehmen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÜbernehmen.Click
         If VolkID = 0 Or txtStandAnzeige.SelectedValue Is Nothing Then Exit Sub
         Dim AlterStand As String = txtStandhilfe2.Text
-        ExecParameter("UPDATE Stockkarten SET StandID = ?, Stand = ? WHERE VolkID = ?", txtStandAnzeige.SelectedValue, txtStandAnzeige.Text, VolkID)
+        Befehl_mit_Werten("UPDATE Stockkarten SET StandID = ?, Stand = ? WHERE VolkID = ?", txtStandAnzeige.SelectedValue, txtStandAnzeige.Text, VolkID)
         If BSEinstellungen.Current("HistorieStandwechsel") = True Then Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, 1, GetTerm("standwechsel") & ": " & AlterStand & " > " & txtStandAnzeige.Text)
         Stock_laden(VolkID)
         Daten_Anzeigen_Stock()
@@ -321,7 +308,7 @@ Partial Public Class frmStockkarte
         txtZeichenFarbe.Text = Nr
         KöniginFarbeAnzeigen(Nr)
         If VolkID = 0 Then Exit Sub
-        ExecParameter("UPDATE Stockkarten SET Zeichenfarbe = ? WHERE VolkID = ?", Nr, VolkID)
+        Befehl_mit_Werten("UPDATE Stockkarten SET Zeichenfarbe = ? WHERE VolkID = ?", Nr, VolkID)
         If BSEinstellungen.Current("HistorieÄnderungKönigin") = True Then Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, 1, GetTerm("zeichenfarbe"))
         Terms.BSStock.Current("Zeichenfarbe") = Nr
     End Sub
@@ -455,7 +442,7 @@ Partial Public Class frmStockkarte
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetTerm("datensatzloeschen") & vbLf & vbLf & BS.Current("Datum").ToString & vbLf & BS.Current("Menge").ToString
         If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        ExecParameter("DELETE FROM " & Tabelle & " WHERE ID = ?", BS.Current("ID"))
+        Befehl_mit_Werten("DELETE FROM " & Tabelle & " WHERE ID = ?", BS.Current("ID"))
         Futter_laden() : Honig_laden() : Krankheit_laden()
     End Sub
 
