@@ -104,6 +104,28 @@ Public Class StaendeTests
     End Sub
 
     <Fact>
+    Public Sub Neuer_Stand_bleibt_nach_dem_Speichern_gewaehlt()
+        FrischeDatenbank()
+        ' Zwei Stände mit höheren IDs als jede neue: der neue Stand steht nach dem Neuladen vorn
+        modSubModule.execNQuery("INSERT INTO Stand (StandID,Adresse1) VALUES (2147483000,'Wiese'),(2147483001,'Waldrand')")
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               Dim s = F.frmStandMain
+               s.Show()
+               s.TSNext.PerformClick()
+               s.TSNeu.PerformClick()
+               s.txtAdresse1.Text = "Bergwiese"
+               s.TSSave.PerformClick()
+               Assert.Equal("Bergwiese", s.txtAdresse1.Text)
+               Assert.Equal(CInt(Wert("SELECT StandID FROM Stand WHERE Adresse1='Bergwiese'")), StandID)
+               Dialoge.Clear()
+               s.btnAmtsmeldung.PerformClick()
+               Assert.Contains(Dialoge, Function(d) d.StartsWith("Bestandskontrolle: ") AndAlso d.Contains("Bergwiese"))
+               s.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Standbesuch_Kosten_und_Verteilung_auf_die_Voelker()
         FrischeDatenbank()
         modSubModule.execNQuery("INSERT INTO Fahrzeuge (ID,Kennzeichen,kmpreis) VALUES (1,'B-EE 1',0.3)")

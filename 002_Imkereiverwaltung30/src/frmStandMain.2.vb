@@ -159,6 +159,7 @@ Partial Public Class frmStandMain
         ' Die ID der gewählten Adresse kommt in das gespeicherte ID-Feld, auch wenn die schon angezeigte gewählt wird
         If sender.SelectedIndex < 0 Then Exit Sub
         If sender Is txtVeterinär Then txtVetID.Text = sender.SelectedItem("ID") Else txtInspektorID.Text = sender.SelectedItem("ID")
+        sender.Text = sender.SelectedItem("Name1") ' Mono: der Eintrag, auf dem die Liste schon steht, kommt nicht in das leere Feld
     End Sub
 
     Public Sub CreateKontextMenu_Print()
@@ -355,8 +356,10 @@ Partial Public Class frmStandMain
             Befehl_mit_Werten("UPDATE Stand SET " & Replace(Spalten, ",", "=?,") & "=? WHERE StandID=?", Werte.Concat({CObj(StandID)}).ToArray())
         End If
         NEU = False
+        ' Das Neuladen setzt die globale StandID (PositionChanged → Get_Völker) auf die alte Zeile
+        Dim Gespeichert As Integer = StandID
         Call Get_Stand_Daten()
-        BSStand.Position = BSStand.Find("StandID", StandID)
+        BSStand.Position = BSStand.Find("StandID", Gespeichert)
         ChangeStand = False
         Call Control_Save_Button(False)
         Call Text_Check(Controls, NEU)

@@ -491,12 +491,14 @@ Public Class frmTermine
              "',erledigt = '" & chkerledigt.CheckState & "' WHERE ID = " & ClickID
 
         Call execNQuery(SQL)
+        Dim Bearbeitet As Integer = ClickID ' das Neuladen wählt die erste Zeile des Rasters und setzt ClickID auf sie
         ' Only open appointments are reloaded, so a record saved as done drops out of the grid.
         Call Anzeigemodus_ausführen(3)
         ComboBoxVolk.Visible = False
         txtVolkBeutenennung.Visible = True
         NEU = False
-        BSTermine.Position = BSTermine.Find("ID", ClickID)
+        BSTermine.Position = BSTermine.Find("ID", Bearbeitet)
+        mCM.Position = mDV.Cast(Of DataRowView).ToList().FindIndex(Function(r) r("ID") = Bearbeitet) ' das Raster zeigt mDV
     End Sub
     Private Sub Update_Termine_erledigt()
         Try
@@ -515,9 +517,11 @@ Public Class frmTermine
             ClickID = CInt(DGVTermine.CurrentRow.Cells("ID").Value.ToString)
             SQL = "UPDATE Termine SET Priorität= '" & Priorität & "' WHERE ID = " & ClickID
             Call execNQuery(SQL)
+            Dim Bearbeitet As Integer = ClickID ' das Neuladen wählt die erste Zeile des Rasters und setzt ClickID auf sie
             Call Anzeigemodus_ausführen(3)
             NEU = False
-            BSTermine.Position = BSTermine.Find("ID", ClickID)
+            BSTermine.Position = BSTermine.Find("ID", Bearbeitet)
+            mCM.Position = mDV.Cast(Of DataRowView).ToList().FindIndex(Function(r) r("ID") = Bearbeitet) ' das Raster zeigt mDV
         Catch ex As Exception
         End Try
     End Sub
