@@ -102,9 +102,9 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
-    ' Zweimal dieselbe Sorte aus der angebotenen Charge: beide mit Sorte und Los-Nr. der Charge, die Etiketten zählen beide
+    ' Viermal nacheinander ("Neu") dieselbe Sorte aus der angebotenen ersten von zwei Chargen: alle mit Sorte und Los-Nr. der Charge, die Etiketten zählen alle
     <Fact>
-    Public Sub Zwei_Abfuellungen_derselben_Sorte_aus_der_angebotenen_Charge()
+    Public Sub Vier_Abfuellungen_derselben_Sorte_aus_der_angebotenen_Charge()
         Start()
         UI(Sub()
                Dim s = F.Forms.frmSchleuderung
@@ -113,17 +113,21 @@ Public Class GeschaeftTests
                s.txtCharge.Text = "B7"
                s.txtKg.Text = "60"
                s.TSSave.PerformClick()
+               s.TSNeu.PerformClick()
+               s.txtCharge.Text = "B8"
+               s.txtKg.Text = "60"
+               s.TSSave.PerformClick()
                s.Close()
                Dim a = F.Forms.frmAbfüllung
                a.Show()
-               For Each Menge In {"20", "30"}
+               For Each Menge In {"20", "30", "10", "15"}
                    a.TSNeu.PerformClick()
                    a.txtMenge.Text = Menge
                    a.TSSave.PerformClick()
                Next
                Dim Sorte As String = Wert("SELECT Sorte FROM Schleuderung").ToString
-               Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM Abfuellnachweis WHERE Sorte='" & Sorte & "' AND LoosNr='B7 - " & Date.Today.Year & "'")))
-               Assert.Equal(50L, CLng(Wert("SELECT SUM(MengeAb) FROM Etiketten WHERE Sorte='" & Sorte & "'")))
+               Assert.Equal(4L, CLng(Wert("SELECT COUNT(*) FROM Abfuellnachweis WHERE Sorte='" & Sorte & "' AND LoosNr='B7 - " & Date.Today.Year & "'")))
+               Assert.Equal(75L, CLng(Wert("SELECT SUM(MengeAb) FROM Etiketten WHERE Sorte='" & Sorte & "'")))
                Schliessen()
            End Sub)
     End Sub
@@ -193,6 +197,11 @@ Public Class GeschaeftTests
                o.TSFirst.PerformClick()
                o.TSNext.PerformClick()
                Assert.Equal(6.0, CDbl(o.txtSumme.Text), 2)
+               ' Löschen der einzigen Position: Summen 0 im Formular und in der Datenbank
+               Ja_sagen()
+               o.TSCancelP.PerformClick()
+               Assert.Equal(0.0, CDbl(Wert("SELECT Endsumme FROM Auftrag WHERE Name='Klein'")), 2)
+               Assert.Equal(0.0, CDbl(o.txtEndsumme.Text), 2)
                Schliessen()
            End Sub)
     End Sub

@@ -375,6 +375,7 @@ Partial Public Class frmAbfüllung
 
     ' Die Chargen aus Schleuderung; Kg, Sorte und ID der gewählten Charge in die Hilfsfelder
     Private Sub Combo_Einlesen_SchleuderCharge()
+        txtSchleudercharge.DataSource = Nothing ' Mono: die Combo liest beim nächsten "Neu" ihre alten Einträge sonst mit der Spalte der neuen Tabelle
         BindingSourceSchleuderCharge.DataSource = Tabelle("select * from Schleuderung Order by ID")
         txtSchleudercharge.DataSource = BindingSourceSchleuderCharge
         txtSchleudercharge.DisplayMember = "Charge"

@@ -207,39 +207,38 @@ Partial Public Class frmAuftrag
     End Sub
 
     Private Sub Auftrag_Berechnen()
-        If BSAuftragsPosititionen.Count > 0 Then
-            Dim Position As Integer
-            Position = BSAuftragsPosititionen.Current("ID")
+        ' Ohne Positionen (die einzige gelöscht) läuft die Schleife nicht: die Summen werden 0.
+        Dim Position As Integer
+        If BSAuftragsPosititionen.Count > 0 Then Position = BSAuftragsPosititionen.Current("ID")
 
-            Dim Anzahl As Int16
-            Dim AnzahlCount As Int16
-            Auftragssumme = 0
-            AuftragssummeMwst = 0
-            Endsumme = 0
-            AnzahlCount = 0
-            Anzahl = BSAuftragsPosititionen.Count
-            BSAuftragsPosititionen.MoveFirst()
-            For AnzahlCount = 1 To Anzahl
-                PosiSumme = BSAuftragsPosititionen.Current("Gesamtpreis")
-                Auftragssumme += PosiSumme
-                PosisummeMwst = BSAuftragsPosititionen.Current("MWSt")
-                AuftragssummeMwst += PosisummeMwst
+        Dim Anzahl As Int16
+        Dim AnzahlCount As Int16
+        Auftragssumme = 0
+        AuftragssummeMwst = 0
+        Endsumme = 0
+        AnzahlCount = 0
+        Anzahl = BSAuftragsPosititionen.Count
+        BSAuftragsPosititionen.MoveFirst()
+        For AnzahlCount = 1 To Anzahl
+            PosiSumme = BSAuftragsPosititionen.Current("Gesamtpreis")
+            Auftragssumme += PosiSumme
+            PosisummeMwst = BSAuftragsPosititionen.Current("MWSt")
+            AuftragssummeMwst += PosisummeMwst
 
-                BSAuftragsPosititionen.MoveNext()
-            Next
+            BSAuftragsPosititionen.MoveNext()
+        Next
 
-            Endsumme = Convert.ToSingle(CDec(Auftragssumme + AuftragssummeMwst))
-            SQL = "UPDATE Auftrag SET Summe= '" & CStr(Auftragssumme) & "', MWSt= '" & CStr(AuftragssummeMwst) & "', Endsumme= '" & CStr(Endsumme) & "' WHERE Auftragsnummer = " & MyString(MyAuftrag)
-            execNQuery(SQL)
-            ' Die Summenfelder sind an die Zeile der Auftragsliste gebunden und zeigen sie beim Wechsel wieder: auch sie bekommt die Summen.
-            With CType(BSAuftrag.Current, DataRowView).Row
-                .Item("Summe") = CDec(Auftragssumme) : .Item("MWSt") = CDec(AuftragssummeMwst) : .Item("Endsumme") = CDec(Endsumme)
-            End With
-            txtSumme.Text = CType(Auftragssumme, Decimal).ToString("c")
-            txtMWST.Text = CType(AuftragssummeMwst, Decimal).ToString("c")
-            txtEndsumme.Text = Endsumme.ToString("c")
-            BSAuftragsPosititionen.Position = BSAuftragsPosititionen.Find("ID", Position)
-        End If
+        Endsumme = Convert.ToSingle(CDec(Auftragssumme + AuftragssummeMwst))
+        SQL = "UPDATE Auftrag SET Summe= '" & CStr(Auftragssumme) & "', MWSt= '" & CStr(AuftragssummeMwst) & "', Endsumme= '" & CStr(Endsumme) & "' WHERE Auftragsnummer = " & MyString(MyAuftrag)
+        execNQuery(SQL)
+        ' Die Summenfelder sind an die Zeile der Auftragsliste gebunden und zeigen sie beim Wechsel wieder: auch sie bekommt die Summen.
+        With CType(BSAuftrag.Current, DataRowView).Row
+            .Item("Summe") = CDec(Auftragssumme) : .Item("MWSt") = CDec(AuftragssummeMwst) : .Item("Endsumme") = CDec(Endsumme)
+        End With
+        txtSumme.Text = CType(Auftragssumme, Decimal).ToString("c")
+        txtMWST.Text = CType(AuftragssummeMwst, Decimal).ToString("c")
+        txtEndsumme.Text = Endsumme.ToString("c")
+        If BSAuftragsPosititionen.Count > 0 Then BSAuftragsPosititionen.Position = BSAuftragsPosititionen.Find("ID", Position)
 
     End Sub
 

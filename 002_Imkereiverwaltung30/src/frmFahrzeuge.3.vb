@@ -390,7 +390,7 @@ Partial Public Class frmFahrzeuge
             End Try
             Make_My_New_Id()
             SQL = "INSERT INTO Fahrzeugkosten (ID,Kennzeichen,Datum,Liter,Steuern,Versicherung,Kraftstoffe,Sonstiges,kmStand,kmgefahren) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
-            Exec_Parameter_Query(SQL, CStr(MyNewID), lblKennz.Text, txtKDatum.Text, CStr(Val(txtLiter.Text)), txtKSteuern.Text, txtKVersicherung.Text, txtKKraftstoffe.Text, txtKSonstigeKosten.Text, txtKmStand.Text, CStr(Kmgesamtgefahren))
+            Exec_Parameter_Query(SQL, CStr(MyNewID), lblKennz.Text, txtKDatum.Text, CStr(CSng(txtLiter.Text)), txtKSteuern.Text, txtKVersicherung.Text, txtKKraftstoffe.Text, txtKSonstigeKosten.Text, txtKmStand.Text, CStr(Kmgesamtgefahren))
             Get_Fahrzeug_Kosten(MyString(lblKennz.Text))
             BSFahrzeugKosten.MoveLast()
             NEUEKOSTEN = False
