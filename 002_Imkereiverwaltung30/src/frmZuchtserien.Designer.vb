@@ -248,7 +248,7 @@ Partial Class frmZuchtserien
         '
         'MonthCalendar1
         '
-        Me.MonthCalendar1.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MonthCalendar1.Font = New System.Drawing.Font("Verdana", 8.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte)) ' Mono: in Verdana 9 fett ist die Zeile höher als Monos Tageszellen, es zeichnet dann keine Tage
         Me.MonthCalendar1.Location = New System.Drawing.Point(396, 352)
         Me.MonthCalendar1.Margin = New System.Windows.Forms.Padding(10, 9, 10, 9)
         Me.MonthCalendar1.Name = "MonthCalendar1"
