@@ -190,6 +190,31 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Belegstelle_ohne_Drohnen_uebernimmt_nicht_die_Drohnenlinie_der_vorigen()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               modSubModule.execNQuery("INSERT INTO ZuchtDrohnen (ID, BelegstelleID, Jahr, LV4A, Z4A, Nr4A, J4A, Zuchtmutter1) VALUES (90, 85, 2026, '44', '072', '1', '2025', 'B44')")
+               modSubModule.execNQuery("UPDATE Zuchtbuch SET AbstammungB = ''")
+               Dim b = F.frmZuchtbuch
+               b.Show()
+               b.TabControl1.SelectedTab = b.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2026")
+               KommeVonZuchtSerien = False : KommeVonZuchtbuch = True
+               Dim v = F.frmZuchtVerwendung
+               v.Show()
+               v.radioBelegstelle.PerformClick()
+               v.ComboBelegstelle.Text = "Inselbelegstelle Baltrum"
+               Assert.Equal("44", v.txtLV4A.Text)
+               ' Torfhaus hat 2026 keine Drohnen
+               v.ComboBelegstelle.Text = "Gebirgsbelegstelle Torfhaus"
+               v.btnAnpaarungÜbergeben.PerformClick()
+               v.Close()
+               b.Close()
+           End Sub)
+        Assert.Equal("Gebirgsbelegstelle Torfhaus||||", Wert("SELECT Belegstelle || '|' || LV4A || '|' || Z4A || '|' || Nr4A || '|' || J4A FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
+    End Sub
+
+    <Fact>
     Public Sub Koenigin_aus_dem_Zuchtbuch_einweiseln_und_Verband_uebernehmen()
         UI(Sub()
                Start()

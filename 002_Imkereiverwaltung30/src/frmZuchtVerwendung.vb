@@ -274,6 +274,13 @@ Public Class frmZuchtVerwendung
         ' Replacing the data source moves every BSDrohnen binding to the drone rows of the chosen
         ' station and year.
         BSDrohnen.DataSource = Tabelle1
+        ' Mono: gebundene Felder behalten bei leerer Liste ihren Text (.NET leert sie); ohne Drohnen der Belegstelle bliebe sonst die Drohnenlinie der vorigen stehen
+        If Tabelle1.Rows.Count = 0 Then
+            For Each t As TextBox In {txtAnpaarung, txtLV4A, txtZ4A, txtNr4A, txtJ4A, txtBelegstelleDrohnen}
+                t.Text = ""
+            Next
+            chkBuckfast.Checked = False
+        End If
     End Sub
 
     ''' <summary>
