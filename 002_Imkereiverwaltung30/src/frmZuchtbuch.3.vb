@@ -490,12 +490,24 @@ Partial Public Class frmZuchtbuch
         Zuchtbuch_Seite_drucken(e, New String() {"ZuchtbuchNr", "LV1A", "Z1A", "NR1A", "J1A", "LV2A", "Z2A", "NR2A", "J2A", "LV4A", "Z4A", "NR4A", "J4A", "Verbleib", "Bemerkung"})
     End Sub
 
+    Private Links() As Single ' linke Kante jeder Druckspalte, auf Seite 1 bemessen
+
     Private Sub Zuchtbuch_Seite_drucken(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Spalten() As String)
         Dim g As Graphics = e.Graphics
         Dim Höhe As Single = 20
-        Dim Breite As Single = (e.PageBounds.Width - 100) / Spalten.Length
         mNumRowsToPrint = BSAnpaarung.Count
         mPageCounter += 1
+        ' jede Spalte so breit wie ihr breitester Kopf oder Wert (gleich breite Spalten ließen auf Seite 2 Köpfe und Zuchtbuchnummern übereinander stehen)
+        If mPageCounter = 1 Then
+            ReDim Links(Spalten.Length)
+            Links(0) = 50
+            For i = 0 To Spalten.Length - 1
+                Links(i + 1) = Links(i) + 10 + g.MeasureString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett).Width
+                For Each r As DataRowView In BSAnpaarung.List
+                    Links(i + 1) = Math.Max(Links(i + 1), Links(i) + 10 + g.MeasureString(CStr(If(IsDBNull(r(Spalten(i))), "", r(Spalten(i)))), FontiSehrKlein).Width)
+                Next
+            Next
+        End If
         g.DrawString(GetMenuCaption("mnuzuchtbuch") & "  " & TabControl1.SelectedTab.Text, Fonti14, Brushes.Black, 50, Höhe)
         g.DrawString(GetTerm("datum") & " : " & CStr(Date.Today) & "   Page : " & mPageCounter, Fonti10, Brushes.Black, e.PageBounds.Width - 300, Höhe)
         Höhe += 30
@@ -504,7 +516,7 @@ Partial Public Class frmZuchtbuch
         End If
         Höhe += 30
         For i = 0 To Spalten.Length - 1
-            g.DrawString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett, Brushes.Black, 50 + i * Breite, Höhe)
+            g.DrawString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett, Brushes.Black, Links(i), Höhe)
         Next
         g.DrawString(New String("_", 218), FontiMini, Brushes.Black, 50, Höhe + 10)
         ' 30 Zeilen je Seite, die Position der BindingSource läuft über die Seiten weiter
@@ -515,7 +527,7 @@ Partial Public Class frmZuchtbuch
             End If
             Höhe += 20
             For i = 0 To Spalten.Length - 1
-                g.DrawString(CStr(If(IsDBNull(BSAnpaarung.Current(Spalten(i))), "", BSAnpaarung.Current(Spalten(i)))), FontiSehrKlein, Brushes.Black, 50 + i * Breite, Höhe)
+                g.DrawString(CStr(If(IsDBNull(BSAnpaarung.Current(Spalten(i))), "", BSAnpaarung.Current(Spalten(i)))), FontiSehrKlein, Brushes.Black, Links(i), Höhe)
             Next
             mZeilenzähler += 1
             BSAnpaarung.MoveNext()
