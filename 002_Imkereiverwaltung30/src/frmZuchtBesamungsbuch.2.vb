@@ -399,6 +399,8 @@ Partial Public Class frmZuchtBesamungsbuch
         Dim msg As String = Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BSBesamung.Current("lfdNummer") & " : " & BSBesamung.Current("zuchtbuchnr")
         If MessageBox.Show(msg, Terms.GetMessage("msgpositioncancel"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Befehl_mit_Werten("DELETE FROM ZuchtBesamungsbuch WHERE ID = ?", BSBesamung.Current("ID"))
+            ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+            BSBesamung.Position = 0
             FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
         End If
     End Sub
