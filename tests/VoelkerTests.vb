@@ -113,6 +113,30 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Beurteilung_dritte_Beurteilung_geht_in_die_Pruefwertung_ein()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               VolkIDMerk = ID
+               Dim b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockBeurteilung
+               b.Show()
+               ' Drei Beurteilungen mit überall Note 2, 3 und 4 im System 1-4: 9 von 12 Punkten = 75 %.
+               For Each Note In {"2", "3", "4"}
+                   b.TSNeu.PerformClick()
+                   For Each t In {b.txtSanftmut, b.txtSchwarmneigung, b.txtVolksstärke, b.txtBelagert, b.txtWabenBrut, b.txtWabensitz, b.txtWabenbau, b.txtWabenstetigkeit, b.txtWirrbau, b.txtVitalitätBienen, b.txtVitalitätBrut, b.txtWinterfestigkeit, b.txtFrühjahrsentwicklung, b.txtFruchtbarkeit, b.txtPolleneintrag, b.txtPropolis, b.txtWachsertrag, b.txtVarroa, b.txtHonigernte}
+                       t.Text = Note
+                   Next
+                   b.TSSave.PerformClick()
+               Next
+               Assert.Equal(3L, CLng(Wert("SELECT COUNT(*) FROM Stockbeurteilung WHERE VolkID = " & ID)))
+               Assert.Equal(75L, CLng(Wert("SELECT Verhalten FROM Stockkarten WHERE VolkID = " & ID)))
+               Assert.Equal("75 %", b.lblProzentGesamt.Text)
+               b.Close()
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Waben_malen_und_Zargen_speichern()
         FrischeDatenbank()
         UI(Sub()
@@ -132,6 +156,24 @@ Public Class VoelkerTests
                Assert.NotEqual(CLng(Blau), CLng(Wert("SELECT Wert1 FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 3")))
                Assert.Equal(8L, CLng(Wert("SELECT Wabenzahl FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
                Assert.True(CBool(Wert("SELECT Grossraum FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
+               w.btnBeenden.PerformClick()
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Waben_Grossraum_bleibt_nach_Speichern_und_Oeffnen()
+        FrischeDatenbank()
+        UI(Sub()
+               Neues_Volk()
+               Dim w = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockWaben
+               w.Show()
+               w.radioGross.Checked = True
+               w.btnSave.PerformClick()
+               w.btnBeenden.PerformClick()
+               w = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockWaben
+               w.Show()
+               Assert.True(w.radioGross.Checked)
                w.btnBeenden.PerformClick()
                Karte.Close()
            End Sub)

@@ -144,8 +144,9 @@ Partial Public Class frmStockkarte
         txtTyp.Text = My.Settings.Vorbelegung_Beute_Volkstyp
 
 
-        txtBrutwaben.Text = My.Settings.Vorbelegung_Brutwaben
-        txtHonigwaben.Text = My.Settings.Vorbelegung_Honigwaben
+        ' Mono: ein per Code gesetzter Text einer NumericUpDown ändert Value nicht immer; Bindung und Speichern lesen Value
+        txtBrutwaben.Value = Val(My.Settings.Vorbelegung_Brutwaben)
+        txtHonigwaben.Value = Val(My.Settings.Vorbelegung_Honigwaben)
         txtPaarung.Text = My.Settings.Vorbelegung_Paarung
         txtPaarungstyp.Text = My.Settings.Vorbelegung_Paarungstyp
 

@@ -926,7 +926,9 @@ TSExit.Click
 
       ' Any failure while loading or printing is caught and dropped, and the user then sees no
       ' sheet.
+      Dim Liste As Object = BSErgebnis.DataSource   ' die ganze Ergebnisliste für den Excel-Export behalten
       Call Drucken_Beurteilungsbogen()
+      BSErgebnis.DataSource = Liste
 
     Catch ex As Exception
 
@@ -1104,10 +1106,9 @@ TSExit.Click
       '  die Beurteilung als Tabelle aufbauen und aus der View holen
       ' die View liegt als BSErgebnis vor
       ' holen der Stockkarten Daten des angeklickten Volkes
-      la = New OleDbDataAdapter("select * from Stockbeurteilung WHERE VOLKID=" & VolkID, mCnnStr)
-      ' Both queries filter by the VolkID variable, not ClickID, so VolkID must hold the selected
-      ' colony when the page is drawn. The adapters are built from mCnnStr and open their own
-      ' connection.
+      ' Both queries filter by the colony of BSVolkdaten, the one the sheet is drawn for. The
+      ' adapters are built from mCnnStr and open their own connection.
+      la = New OleDbDataAdapter("select * from Stockbeurteilung WHERE VOLKID=" & BSVolkdaten.Current("VolkID"), mCnnStr)
       mCnn.Open()
       Dim ds3 As New DataSet
       la.Fill(ds3, "Stockbeurteilung")
@@ -1117,16 +1118,15 @@ TSExit.Click
       BSBeurteilung.DataSource = DT3
       ' Prüfergebnis mit Prüfergebnisliste der Prüfung ergänzen
 
-      la = New OleDbDataAdapter("select * from Pruefergebnisse WHERE VOLKID=" & VolkID, mCnnStr)
+      la = New OleDbDataAdapter("select * from Pruefergebnisse WHERE VOLKID=" & BSVolkdaten.Current("VolkID"), mCnnStr)
       mCnn.Open()
       Dim ds2 As New DataSet
       la.Fill(ds2, "Pruefergebnisse")
       mCnn.Close()
 
       Dim DT2 As DataTable = ds2.Tables("Pruefergebnisse")
-      ' From here on, BSErgebnis holds only this colony's PruefErgebnisse rows, not the full list
-      ' loaded in Pruefgruppe_laden. A later Excel export reads BSErgebnis, so it then covers only
-      ' these rows.
+      ' While the sheet is drawn, BSErgebnis holds only this colony's PruefErgebnisse rows;
+      ' Drucken_Beurteilung_vorbereiten gives it the full list of Pruefgruppe_laden back.
       BSErgebnis.DataSource = DT2
 
       ' ###############################################################################

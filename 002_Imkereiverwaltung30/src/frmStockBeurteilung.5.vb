@@ -39,7 +39,6 @@ Partial Public Class frmStockBeurteilung
     Private Sub FillUrteil(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, ByVal Alle As Boolean)
         BSBeurteilung.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         Tabelle_an(BSBeurteilung, Tabelle, IDCode, Clickcode, Alle)
-        DGVUrteil.DataSource = BSBeurteilung
         lblAnzahlBewertung.Text = BSBeurteilung.Count
     End Sub
 
@@ -173,7 +172,11 @@ Partial Public Class frmStockBeurteilung
     Private Sub Wichtung_geaendert(ByVal sender As Object, ByVal e As EventArgs) Handles chksanftmut.Click, chkschwarm.Click, chkvolksstaerke.Click,
         chkwabenbelagert.Click, chkwabenBrut.Click, chkwabensitz.Click, chkwabenbau.Click, chkwabenstetigkeit.Click, chkwirrbau.Click, chkVitalitätBienen.Click,
         chkvitalitaetbrut.Click, chkWinter.Click, chkFruehjahr.Click, chkFruchtbarkeit.Click, chkPolleneintrag.Click, chkPropolis.Click, chkWachs.Click,
-        chkvarroa.Click, chkHonig.Click, chkschwarm.CheckedChanged, chkVitalitätBienen.CheckedChanged
+        chkvarroa.Click, chkHonig.Click, chkschwarm.CheckedChanged, chkVitalitätBienen.CheckedChanged, txtWichtungSanftmut.TextChanged, txtWichtungSchwarm.TextChanged,
+        txtWichtungVolksstaerke.TextChanged, txtWichtungWabenbelagert.TextChanged, txtWichtungBrut.TextChanged, txtWichtungWabensitz.TextChanged, txtWichtungWabenbau.TextChanged,
+        txtWichtungWabenStetigkeit.TextChanged, txtWichtungWirrbau.TextChanged, txtWichtungVitalBienen.TextChanged, txtWichtungVitalBrut.TextChanged, txtWichtungWinter.TextChanged,
+        txtWichtungFruehjahr.TextChanged, txtWichtungFruchtbarkeit.TextChanged, txtWichtungPollen.TextChanged, txtWichtungPropolis.TextChanged, txtWichtungWachs.TextChanged,
+        txtWichtungVarroa.TextChanged, txtWichtungHonig.TextChanged
         btnSaveWichtung.Enabled = True
     End Sub
 
@@ -329,6 +332,7 @@ Partial Public Class frmStockBeurteilung
                 PrintPreviewDialog1.ShowDialog()
             Case "TSPrintErgebnis" : frmPruefgruppenDrucken.ShowDialog()
             Case "TSTabelle"
+                DGVUrteil.DataSource = BSBeurteilung   ' Mono: erst hier binden; der verborgene 2x6-Grid wirft sonst beim MoveNext von Summe_berechnen
                 DGVUrteil.SetBounds(10, TStrip1.Bottom + 5, ClientSize.Width - 60, ClientSize.Height - TStrip1.Bottom - 40)
                 DGVUrteil.Visible = True
                 DGVUrteil.BringToFront()
