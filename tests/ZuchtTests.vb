@@ -255,19 +255,38 @@ Public Class ZuchtTests
                    s.TSNext.PerformClick()
                    Assert.Equal(s.BSAdressBelegstelle.Current("Name"), s.txtName.Text)
                Next
-               s.TSFirst.PerformClick()
+               s.TSLast.PerformClick()
                s.txtBetreiber1.Text = "Verein"
                s.TSSave.PerformClick()
+               Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
                ' die letzte löschen: die Löschfrage wird mit Ja beantwortet
                s.TSLast.PerformClick()
-               Assert.Equal("Gebirgsbelegstelle Torfhaus", s.txtName.Text)
+               Assert.Equal("Meine Belegstelle", s.txtName.Text)
                Ja_sagen()
                s.TSCancel.PerformClick()
                Assert.Equal(s.BSAdressBelegstelle.Current("Name"), s.txtName.Text)
                s.Close()
            End Sub)
-        Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
-        Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Gebirgsbelegstelle Torfhaus'"))
+        Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
+    End Sub
+
+    <Fact>
+    Public Sub Zuechter_neu_speichern_und_gleich_berichtigen()
+        UI(Sub()
+               Start()
+               Dim z = F.frmZuechterKurz
+               z.Show()
+               z.TSNeu.PerformClick()
+               z.txtName.Text = "Erika Neuzucht" : z.txtZuechterNr.Text = "55"
+               z.TSSave.PerformClick()
+               Assert.Equal("Erika Neuzucht", z.txtName.Text)
+               ' gleich danach die Nummer berichtigen: sie gilt dem neuen Züchter
+               z.txtZuechterNr.Text = "74"
+               z.TSSave.PerformClick()
+               z.Close()
+           End Sub)
+        Assert.Equal("074", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name = 'Erika Neuzucht'"))
+        Assert.Equal("01", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name = 'Jonas Musterimker'"))
     End Sub
 
     <Fact>

@@ -140,7 +140,11 @@ Public Class frmRassen
         Me.mTA.ReadOnly = False
         ' If FillTable fails, BSRasse keeps its previous data source.
         If Me.mTA.FillTable Then
+            ' Mono: die gebundene Combo liest beim Neuladen (im wieder geöffneten Formular) ihre alten Zeilen mit der neuen Tabelle; erst lösen, dann neu binden.
+            ' Steht das Grid auf der letzten Zeile, wirft das Neubinden nach dem Löschen ("list position"); erst auf die erste Zeile.
+            Me.txtRasse.DataSource = Nothing : Me.BSRasse.Position = 0
             Me.BSRasse.DataSource = Me.mTA.BindingSource
+            Me.txtRasse.DataSource = Me.BSRasse : Me.txtRasse.DisplayMember = "Rasse"
         End If
     End Sub
 

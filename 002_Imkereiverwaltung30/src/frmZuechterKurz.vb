@@ -112,6 +112,8 @@ Public Class frmZuechterKurz
         Terms.mCnn.Close()
 
         Dim tblZuechter As DataTable = ds1.Tables("ZuchtZuechterKurz")
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste (die neue Zeile steht zuletzt), wirft das Neubinden nach dem Löschen; erst auf die erste Zeile.
+        BSZuechter.Position = 0
         BSZuechter.DataSource = tblZuechter
         DGVZuechter.DataSource = BSZuechter
 
