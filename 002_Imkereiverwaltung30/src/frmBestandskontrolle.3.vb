@@ -108,11 +108,13 @@ Partial Public Class frmBestandskontrolle
     End Sub
 
     Private Sub Get_Jahreswerte_Bewegung_Zugang(ByVal BJahr As Integer, ByVal BStandID As Integer)
+        BSJahrBewegungZu.Position = 0 ' Mono: a position past the end of the new, shorter list throws on rebinding
         BSJahrBewegungZu.DataSource = Tabelle_lesen("SELECT * FROM StandBestandsBewegungen WHERE Jahr = ? AND StandID = ? AND Zugang <> ''", BJahr, BStandID)
         Bewegung_anzeigen(DGVBewegungZu, BSJahrBewegungZu, "Abgang", "Ziel", "ZielStand")
     End Sub
 
     Private Sub Get_Jahreswerte_Bewegung_Abgang(ByVal BJahr As Integer, ByVal BStandID As Integer)
+        BSJahrBewegungAb.Position = 0 ' Mono: as above
         BSJahrBewegungAb.DataSource = Tabelle_lesen("SELECT * FROM StandBestandsBewegungen WHERE Jahr = ? AND StandID = ? AND Abgang <> ''", BJahr, BStandID)
         Bewegung_anzeigen(DGVBewegungAb, BSJahrBewegungAb, "Zugang", "Herkunft")
     End Sub

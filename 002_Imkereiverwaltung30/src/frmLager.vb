@@ -27,6 +27,7 @@ Public Class frmLager
         cmd.Parameters.AddWithValue("?", CStr(TabControl1.SelectedIndex))
         Dim ds As New DataSet
         Call New OleDbDataAdapter(cmd).Fill(ds, "Lager")
+        BindingSourceLager.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
         BindingSourceLager.DataSource = ds.Tables("Lager")
         DGVLager.DataSource = BindingSourceLager
         DGVLager.Columns("ID").Visible = False

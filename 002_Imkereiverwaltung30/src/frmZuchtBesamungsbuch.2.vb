@@ -324,6 +324,8 @@ Partial Public Class frmZuchtBesamungsbuch
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         If myDGVSettings Is Nothing OrElse TabControl1.SelectedTab Is Nothing Then Exit Sub
         execNQuery("UPDATE Einstellungen SET ActiveTabZuchtBesamung= '" & TabControl1.SelectedIndex & "'")
+        ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
+        BSBesamung.Position = 0
         FillDGVZucht("ZuchtBesamungsbuch", "Jahr", TabControl1.SelectedTab.Text, True)
     End Sub
 
