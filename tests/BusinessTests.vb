@@ -284,6 +284,43 @@ Public Class BusinessTests
            End Sub)
     End Sub
 
+    ' Issue 36 (J31): ein Fahrzeug mit drei Kostenbuchungen, dann eines mit zwei (das Öffnen lädt das letzte)
+    <Fact>
+    Public Sub Fahrzeug_mit_weniger_Kosten_nach_einem_mit_mehr()
+        FrischeDatenbank()
+        UI(Sub()
+               Hauptfenster_zeigen()
+               Dim fz = F.frmFahrzeuge
+               fz.Show()
+               For Each Fahrzeug In {"HH-AB 11", "HH-CD 22"}
+                   fz.TSNeu.PerformClick()
+                   fz.txtKennzeichen.Text = Fahrzeug
+                   fz.txtBeginnKilometer.Text = "10000"
+                   fz.TSSave.PerformClick()
+                   fz.TSKosten.PerformClick()
+                   For km = 11000 To If(Fahrzeug = "HH-AB 11", 13000, 12000) Step 1000
+                       If km > 11000 Then fz.TSNeuK.PerformClick()
+                       fz.txtKmStand.Text = km
+                       fz.txtKKraftstoffe.Text = "40"
+                       fz.TSSaveK.PerformClick()
+                   Next
+                   fz.TSCar.PerformClick()
+               Next
+               fz.Close()
+               fz = F.frmFahrzeuge
+               fz.Show()
+               Assert.Equal("HH-CD 22", fz.lblKennz.Text)
+               Assert.Equal(80D.ToString("c"), fz.lblGesamteKosten.Text)
+               fz.TSKosten.PerformClick()
+               fz.TSNeuK.PerformClick()
+               fz.txtKmStand.Text = "13000"
+               fz.txtKKraftstoffe.Text = "40"
+               fz.TSSaveK.PerformClick()
+               Assert.Equal(3L, CLng(Wert("SELECT COUNT(*) FROM Fahrzeugkosten WHERE Kennzeichen='HH-CD 22'")))
+               fz.Close()
+           End Sub)
+    End Sub
+
     <Fact>
     Public Sub Bestandsbuch_Behandlung_eintragen_und_beide_Listen_drucken()
         FrischeDatenbank()

@@ -65,6 +65,26 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
+    ' Issue 36 (J7): der dritte Artikel eines Tabs gewählt, dann ein Tab mit zwei Artikeln
+    <Fact>
+    Public Sub Tabwechsel_vom_dritten_Artikel_zu_einem_Tab_mit_zwei_Artikeln()
+        Start()
+        UI(Sub()
+               Dim a = F.Forms.frmArtikel
+               a.Show()
+               a.TabControl1.SelectedIndex = 3
+               a.TSNeu.PerformClick()
+               a.txtArtikelbezeichnung1.Text = "Lindenhonig 250 g"
+               a.TSSave.PerformClick()
+               a.BindingSourceArtikel.Position = 2
+               a.TabControl1.SelectedIndex = 1
+               Assert.Equal("2 Artikel", a.ToolStripStatusLabel1.Text)
+               Assert.Equal(a.BindingSourceArtikel.Current("Artikelbezeichnung1"), a.txtArtikelbezeichnung1.Text)
+               Assert.Contains(a.txtArtikelbezeichnung1.Text, {"Blütenhonig", "Rapshonig"})
+               Schliessen()
+           End Sub)
+    End Sub
+
     <Fact>
     Public Sub Schleudern_und_Abfuellen_buchen_Lager_und_Etiketten()
         Start()

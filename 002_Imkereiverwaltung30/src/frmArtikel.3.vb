@@ -181,6 +181,8 @@ Partial Public Class frmArtikel
     End Sub
     Private Sub FillDGVArtikel(ByVal Tabelle As String, ByVal IDCode As String, ByVal Clickcode As String, _
         ByVal Alle As Boolean)
+        ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile (vor mTA, das PositionChanged mit dem Lager neu lädt)
+        BindingSourceArtikel.Position = 0
         mTA = GetTableAdapter(mCnn, Tabelle, ConflictOption.CompareAllSearchableValues, False, Alle, IDCode, Clickcode)
         mTA.ReadOnly = False
         If mTA.FillTable = True Then

@@ -219,6 +219,7 @@ Partial Public Class frmFahrzeuge
         la.Fill(ds, "Fahrzeugkosten")
         mCnn.Close()
         Dim tablekaufvertrag As DataTable = ds.Tables("Fahrzeugkosten")
+        BSFahrzeugKosten.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         BSFahrzeugKosten.DataSource = tablekaufvertrag
         Fahrzeugkosten_anzeigen()
 

@@ -101,7 +101,7 @@ Public Class frmSchleuderung
 
     ' Neue Charge in Schleuderung (wie frmAppPro) und ihre kg als Lagerzugang der Sorte (Artikelgruppe 1)
     Private Sub Schleuderung_speichern()
-        Dim Kg As Single = Val(Replace(txtKg.Text, ",", "."))
+        Dim Kg As Double = Val(Replace(txtKg.Text, ",", "."))
         If BSSorte.Count = 0 Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
             MessageBox.Show(lblSorte.Text & ", " & lblKg.Text & ", " & lblDatum.Text & " ?", Terms.GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
