@@ -53,6 +53,7 @@ Public Class frmSchleuderung
     End Sub
 
     Private Sub Schleuderungen_laden()
+        BSSchleuderung.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         If TabControl1.SelectedTab.Text = "Alle" Then
             BSSchleuderung.DataSource = Tabelle("select * from Schleuderung Order by Datum")
         Else
