@@ -53,6 +53,7 @@ Public Class frmSchleuderung
     End Sub
 
     Private Sub Schleuderungen_laden()
+        BSSchleuderung.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         If TabControl1.SelectedTab.Text = "Alle" Then
             BSSchleuderung.DataSource = Tabelle("select * from Schleuderung Order by Datum")
         Else
@@ -101,7 +102,7 @@ Public Class frmSchleuderung
 
     ' Neue Charge in Schleuderung (wie frmAppPro) und ihre kg als Lagerzugang der Sorte (Artikelgruppe 1)
     Private Sub Schleuderung_speichern()
-        Dim Kg As Single = Val(Replace(txtKg.Text, ",", "."))
+        Dim Kg As Double = Val(Replace(txtKg.Text, ",", "."))
         If BSSorte.Count = 0 Or Kg <= 0 Or Not IsDate(txtDatum.Text) Then
             MessageBox.Show(lblSorte.Text & ", " & lblKg.Text & ", " & lblDatum.Text & " ?", Terms.GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
