@@ -295,6 +295,34 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Behandlung_fuer_anderes_Volk_dann_Karte_speichern_trifft_die_eigene_Zeile()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim Anderes = Neues_Volk()
+               Karte.txtBeutenkennung.Text = "N-54"
+               Karte.TSSave.PerformClick()
+               Dim ID = Neues_Volk()
+               Karte.txtBeutenkennung.Text = "K-51"
+               Karte.TSSave.PerformClick()
+               ' Im Bestandsbuch von K-51 aus eine Behandlung für N-54 speichern.
+               Dim b = Imkereiverwaltung_3._0.My.MyProject.Forms.frmBestandsbuch
+               AddHandler b.Shown, Sub() b.BeginInvoke(Sub()
+                                                           b.TSNeu.PerformClick()
+                                                           b.ComboVolk.SelectedIndex = b.ComboVolk.FindStringExact("N-54")
+                                                           b.txtMenge.Text = "2"
+                                                           b.TSSave.PerformClick()
+                                                       End Sub)
+               Karte.btnKrankheitNeu.PerformClick()
+               Assert.Equal(CLng(Anderes), CLng(Wert("SELECT VolkID FROM StockKrankheiten")))
+               Karte.txtRasse.Text = "Carnica"
+               Karte.TSSave.PerformClick()
+               Assert.Equal("N-54 ?", Wert("SELECT Beutenkennung || ' ' || Rasse FROM Stockkarten WHERE VolkID = " & Anderes))
+               Assert.Equal("K-51 Carnica", Wert("SELECT Beutenkennung || ' ' || Rasse FROM Stockkarten WHERE VolkID = " & ID))
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Standbesuch_schreibt_Stocktermine_neu_oder_aendert_sie()
         FrischeDatenbank()
         UI(Sub()

@@ -423,7 +423,7 @@ Partial Public Class frmStockkarte
     Private Sub btnKrankheitNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKrankheitNeu.Click, ToolStripMenuItemKrankheitNeu.Click, DGVKrankheit.MouseClick
         If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         Dim f As frmBestandsbuch = frmBestandsbuch
-        Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text
+        Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text, KartenVolk As Integer = VolkID
         AddHandler f.Shown, Sub()
                                 ' Felder vom angezeigten Eintrag lösen: sonst holt das Verlassen eines Feldes dessen Stand und Bemerkung zurück
                                 f.BSBestandsbuch.SuspendBinding()
@@ -431,6 +431,7 @@ Partial Public Class frmStockkarte
                                 f.txtStand.Text = Stand
                             End Sub
         f.ShowDialog()
+        VolkID = KartenVolk     ' das Bestandsbuch setzt VolkID auf das Volk seines Eintrags
         Krankheit_laden()
     End Sub
 
