@@ -227,7 +227,8 @@ Partial Public Class frmStockkarte
             Case "TSVisual" : StandID = Val(txtStandhilfe.Text) : KommeVonVisualisierung = True : frmStandVisualisierung.ShowDialog()
             Case "TSTermine" : If VolkID > 0 Then frmStockTermine.ShowDialog()
             Case "TSBeurteilung" : If VolkID > 0 Then VolkIDMerk = VolkID : frmStockBeurteilung.ShowDialog()
-            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog()
+            ' die Wabenanzeige speichert die Zargenzahl selbst: die Karte übernimmt sie, sonst schreibt Speichern die alte zurück (Mono: das gebundene Feld folgt der Zeile nicht)
+            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog() : Terms.BSStock.Current("Zargenzahl") = Tabelle_holen("select Zargenzahl from Stockkarten WHERE VolkID = " & CInt(VolkID)).Rows(0)(0) : txtZargenzahl.Text = Terms.BSStock.Current("Zargenzahl").ToString
             Case "TSHelp" : Hilfe_aufrufen()
             Case "TSExit" : Me.Close()
         End Select
