@@ -323,6 +323,24 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Krankheiten_nach_gezeigter_Behandlung_schliessen_gibt_das_Hauptfenster_frei()
+        FrischeDatenbank()
+        Dim h = Imkereiverwaltung_3._0.My.MyProject.Forms.frmMain
+        UI(Sub()
+               h.Show()
+               h.Enabled = True
+               ' Eine Behandlung anklicken (Kosten als "16,00 €"), dann Beenden.
+               Dim k = Imkereiverwaltung_3._0.My.MyProject.Forms.frmKrankheiten
+               AddHandler k.Shown, Sub() k.BeginInvoke(Sub()
+                                                           k.DGVKrankheitsBehandlung.CurrentCell = k.DGVKrankheitsBehandlung.Rows(1).Cells(2)
+                                                           k.TSExit.PerformClick()
+                                                       End Sub)
+           End Sub)
+        UI_ohne_Haengen(Sub() h.OutBar1.RaiseItemClick("extra", "krank"))
+        UI(Sub() Assert.True(h.Enabled))
+    End Sub
+
+    <Fact>
     Public Sub Standbesuch_schreibt_Stocktermine_neu_oder_aendert_sie()
         FrischeDatenbank()
         UI(Sub()

@@ -618,6 +618,7 @@ Public Class frmKrankheiten
     End Sub
 
     Private Sub frmKrankheiten_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False    ' Mono: die Prüfung der gebundenen Felder ("19,50 €", leere Wartezeit) bricht das Schließen sonst ab
         myDGVSettingsK.WriteDGVSettings(myDGVSettingsK.GetBaseDirectory & "tableKrankheiten.xml")
         myDGVSettingsKB.WriteDGVSettings(myDGVSettingsKB.GetBaseDirectory & "tableKrankheitsbehandlung.xml")
         CloseMyConnect()
