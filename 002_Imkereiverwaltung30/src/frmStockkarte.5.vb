@@ -227,7 +227,8 @@ Partial Public Class frmStockkarte
             Case "TSVisual" : StandID = Val(txtStandhilfe.Text) : KommeVonVisualisierung = True : frmStandVisualisierung.ShowDialog()
             Case "TSTermine" : If VolkID > 0 Then frmStockTermine.ShowDialog()
             Case "TSBeurteilung" : If VolkID > 0 Then VolkIDMerk = VolkID : frmStockBeurteilung.ShowDialog()
-            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog()
+            ' die Wabenanzeige speichert die Zargenzahl selbst: die Karte übernimmt sie, sonst schreibt Speichern die alte zurück (Mono: das gebundene Feld folgt der Zeile nicht)
+            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog() : Terms.BSStock.Current("Zargenzahl") = Tabelle_holen("select Zargenzahl from Stockkarten WHERE VolkID = " & CInt(VolkID)).Rows(0)(0) : txtZargenzahl.Text = Terms.BSStock.Current("Zargenzahl").ToString
             Case "TSHelp" : Hilfe_aufrufen()
             Case "TSExit" : Me.Close()
         End Select
@@ -423,7 +424,7 @@ Partial Public Class frmStockkarte
     Private Sub btnKrankheitNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnKrankheitNeu.Click, ToolStripMenuItemKrankheitNeu.Click, DGVKrankheit.MouseClick
         If VolkID = 0 Or Not Auswahl_oder_Knopf(sender, e) Then Exit Sub
         Dim f As frmBestandsbuch = frmBestandsbuch
-        Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text
+        Dim Kennung As String = txtBeutenkennung.Text, Stand As String = txtStandhilfe2.Text, KartenVolk As Integer = VolkID
         AddHandler f.Shown, Sub()
                                 ' Felder vom angezeigten Eintrag lösen: sonst holt das Verlassen eines Feldes dessen Stand und Bemerkung zurück
                                 f.BSBestandsbuch.SuspendBinding()
@@ -431,6 +432,7 @@ Partial Public Class frmStockkarte
                                 f.txtStand.Text = Stand
                             End Sub
         f.ShowDialog()
+        VolkID = KartenVolk     ' das Bestandsbuch setzt VolkID auf das Volk seines Eintrags
         Krankheit_laden()
     End Sub
 
