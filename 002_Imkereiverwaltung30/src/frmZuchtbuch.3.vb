@@ -504,10 +504,14 @@ Partial Public Class frmZuchtbuch
             For i = 0 To Spalten.Length - 1
                 Links(i + 1) = Links(i) + 10 + g.MeasureString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett).Width
                 For Each r As DataRowView In BSAnpaarung.List
-                    Links(i + 1) = Math.Max(Links(i + 1), Links(i) + 10 + g.MeasureString(CStr(If(IsDBNull(r(Spalten(i))), "", r(Spalten(i)))), FontiSehrKlein).Width)
+                    Links(i + 1) = Math.Max(Links(i + 1), Links(i) + 10 + Math.Min(400, g.MeasureString(CStr(If(IsDBNull(r(Spalten(i))), "", r(Spalten(i)))), FontiSehrKlein).Width))
                 Next
             Next
         End If
+        ' breiter als die Seite: die ganze Seite im gleichen Maß kleiner (sonst fehlten auf Seite 2 Verbleib und Bemerkung); ein Wert über 400 breit endet mit ... in seiner Spalte
+        Dim Faktor As Single = Math.Min(1, e.MarginBounds.Right / Links(Spalten.Length))
+        g.ScaleTransform(Faktor, Faktor)
+        Dim Abschneiden As New StringFormat(StringFormatFlags.LineLimit) With {.Trimming = StringTrimming.EllipsisWord}
         g.DrawString(GetMenuCaption("mnuzuchtbuch") & "  " & TabControl1.SelectedTab.Text, Fonti14, Brushes.Black, 50, Höhe)
         g.DrawString(GetTerm("datum") & " : " & CStr(Date.Today) & "   Page : " & mPageCounter, Fonti10, Brushes.Black, e.PageBounds.Width - 300, Höhe)
         Höhe += 30
@@ -516,7 +520,7 @@ Partial Public Class frmZuchtbuch
         End If
         Höhe += 30
         For i = 0 To Spalten.Length - 1
-            g.DrawString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett, Brushes.Black, Links(i), Höhe)
+            g.DrawString(DGVZA.Columns(Spalten(i)).HeaderText, FontikleinFett, Brushes.Black, New RectangleF(Links(i), Höhe, Links(i + 1) - Links(i), 20), Abschneiden)
         Next
         g.DrawString(New String("_", 218), FontiMini, Brushes.Black, 50, Höhe + 10)
         ' 30 Zeilen je Seite, die Position der BindingSource läuft über die Seiten weiter
@@ -527,7 +531,7 @@ Partial Public Class frmZuchtbuch
             End If
             Höhe += 20
             For i = 0 To Spalten.Length - 1
-                g.DrawString(CStr(If(IsDBNull(BSAnpaarung.Current(Spalten(i))), "", BSAnpaarung.Current(Spalten(i)))), FontiSehrKlein, Brushes.Black, Links(i), Höhe)
+                g.DrawString(CStr(If(IsDBNull(BSAnpaarung.Current(Spalten(i))), "", BSAnpaarung.Current(Spalten(i)))), FontiSehrKlein, Brushes.Black, New RectangleF(Links(i), Höhe, Links(i + 1) - Links(i), 20), Abschneiden)
             Next
             mZeilenzähler += 1
             BSAnpaarung.MoveNext()
