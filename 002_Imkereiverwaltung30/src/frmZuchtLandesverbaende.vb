@@ -54,8 +54,10 @@ Public Class frmZuchtLandesverbaende
                 ElseIf BSVerbaende.Current IsNot Nothing Then
                     Befehl_mit_Werten("UPDATE ZuchtLandesverbaende SET Landesverband = ?, LandesverbandNr = ?, Buckfast = ? WHERE ID = ?", txtLandesverband.Text, txtLandesverbandNr.Text, chkBuckfast.Checked, BSVerbaende.Current("ID"))
                 End If
-                NEU = False
                 Verbaende_holen()
+                ' ein neuer Verband (höchste ID) wird die aktuelle Zeile, sonst ändert das nächste Speichern die erste
+                If NEU Then BSVerbaende.Position = BSVerbaende.Find("ID", BSVerbaende.DataSource.Compute("MAX(ID)", ""))
+                NEU = False
             Case "TSCancel"
                 If BSVerbaende.Current Is Nothing Then Exit Sub
                 If MessageBox.Show(Terms.GetTerm("datensatzloeschen") & vbLf & vbLf & BSVerbaende.Current("Landesverband"), Terms.GetMessage("msgpositioncancel"),
