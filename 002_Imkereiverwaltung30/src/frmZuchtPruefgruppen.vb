@@ -150,6 +150,7 @@ Public Class frmZuchtPruefgruppen
         ' ---------------------------------------------------------- 
 
         Call Pruefgruppen_holen() ' neu laden
+        BSPruef.Position = BSPruef.Find("ID", MyNewID) ' auf die neue Gruppe, sonst ändert das nächste Speichern die erste Zeile
         ' -----------------------------------------------
         NEU = False
         ' Leaving new mode after the insert means a second Save goes to the edit branch rather
