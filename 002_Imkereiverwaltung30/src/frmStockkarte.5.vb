@@ -37,9 +37,12 @@ Partial Public Class frmStockkarte
         Daten_Anzeigen_Stock()
     End Sub
 
-    Private Function Tabelle_holen(ByVal SQLText As String) As DataTable
+    Private Function Tabelle_holen(ByVal SQLText As String, ByVal ParamArray Werte() As Object) As DataTable
         Dim ds As New DataSet
         la = New OleDbDataAdapter(SQLText, mCnnStr)
+        For Each Wert In Werte
+            la.SelectCommand.Parameters.AddWithValue("?", Wert)
+        Next
         la.Fill(ds, "T")
         Return ds.Tables("T")
     End Function
@@ -228,7 +231,7 @@ Partial Public Class frmStockkarte
             Case "TSTermine" : If VolkID > 0 Then frmStockTermine.ShowDialog()
             Case "TSBeurteilung" : If VolkID > 0 Then VolkIDMerk = VolkID : frmStockBeurteilung.ShowDialog()
             ' die Wabenanzeige speichert die Zargenzahl selbst: die Karte übernimmt sie, sonst schreibt Speichern die alte zurück (Mono: das gebundene Feld folgt der Zeile nicht)
-            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog() : Terms.BSStock.Current("Zargenzahl") = Tabelle_holen("select Zargenzahl from Stockkarten WHERE VolkID = " & CInt(VolkID)).Rows(0)(0) : txtZargenzahl.Text = Terms.BSStock.Current("Zargenzahl").ToString
+            Case "TSWaben" : If VolkID > 0 Then frmStockWaben.ShowDialog() : Terms.BSStock.Current("Zargenzahl") = Tabelle_holen("select Zargenzahl from Stockkarten WHERE VolkID = ?", VolkID).Rows(0)(0) : txtZargenzahl.Text = Terms.BSStock.Current("Zargenzahl").ToString
             Case "TSHelp" : Hilfe_aufrufen()
             Case "TSExit" : Me.Close()
         End Select
