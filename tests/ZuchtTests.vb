@@ -265,6 +265,23 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Zuchtbucheintrag_an_der_zweiten_Belegstelle_behaelt_beim_Speichern_die_Anpaarung()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               ' Torfhaus steht in der Belegstellen-Liste an zweiter Stelle
+               modSubModule.execNQuery("UPDATE Zuchtbuch SET Paartyp = 3, Belegstelle = 'Gebirgsbelegstelle Torfhaus', BelegstelleID = 88, LV4A = '8', Z4A = '061', Nr4A = '5', J4A = '2025', Verbleib = 'Stand Ost' WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               Dim e = F.frmZuchtbuchEingabe
+               e.Tag = Wert("SELECT ID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               e.Show()
+               e.TSSave.PerformClick()
+               e.Close()
+               F.frmZuchtbuch = Nothing ' vom Speichern neu geladen, aber nie gezeigt
+           End Sub)
+        Assert.Equal("3|8|061|5|2025|Stand Ost", Wert("SELECT Paartyp || '|' || LV4A || '|' || Z4A || '|' || Nr4A || '|' || J4A || '|' || Verbleib FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
+    End Sub
+
+    <Fact>
     Public Sub Belegstelle_anlegen_blaettern_und_wieder_speichern()
         UI(Sub()
                Start()

@@ -512,6 +512,8 @@ Partial Public Class frmZuchtbuchEingabe
         ' Falls back to Paarung "5" when no type is stored or the stored type is "0" (ZuchtPaarungstyp
         ' has no row 0). That value must exist in ZuchtPaarungstyp.
         If Paartyp = "" Or Paartyp = "0" Then Paartyp = "5"
+        ' Mono: das Anbinden von txtBelegstelle (Load) rückt die Belegstellen-Liste und ruft hierher, bevor Combo_Einlesen_Paarung die Liste füllt; Find wirft dann und beendet den Load.
+        If BindingSourcePaarungstyp.DataSource Is Nothing Then Exit Sub
 
         With BindingSourcePaarungstyp
             .Position = .Find("Paarung", Paartyp)
