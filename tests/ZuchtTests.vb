@@ -332,6 +332,29 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Zuechterliste_nach_Uebergaben_wieder_geoeffnet()
+        UI(Sub()
+               Start()
+               Dim k = F.frmZuchtKönigin
+               Dim z = F.frmZuechterKurz
+               Dim Zeile As Integer
+               ' nach jedem Load im Dialog: die Zeile doppelklicken und übergeben (in die Königin, 25)
+               AddHandler z.Load, Sub() z.BeginInvoke(Sub()
+                                                          z.DGVZuechter.CurrentCell = z.DGVZuechter.Rows(Zeile).Cells("Name")
+                                                          GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(z.DGVZuechter, {New DataGridViewCellEventArgs(0, Zeile)})
+                                                          z.TSUebernehmen.PerformClick()
+                                                      End Sub)
+               ' dasselbe Formular dreimal geöffnet
+               For Each Zeile In {1, 0, 1}
+                   KommeVonVariable = 25
+                   z.ShowDialog()
+               Next
+               Assert.False(z.DGVZuechter.Columns("ID").Visible)
+               Assert.Equal("Jonas Musterimker|Landesverband Niedersächsischer Buckfastimker e.V.|00", k.txtZüchtername.Text & "|" & k.txtLandesverband.Text & "|" & k.txtLandesverbandNr.Text)
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Drohnen_neu_speichern_dann_aendern_und_loeschen()
         UI(Sub()
                Start()

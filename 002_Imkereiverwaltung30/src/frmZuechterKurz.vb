@@ -166,6 +166,8 @@ Public Class frmZuechterKurz
     ''' </summary>
     Private Sub Combo_Einlesen_Landesverband()
 
+        ' Mono: die gebundene Combo liest beim Neuladen (im wieder geöffneten Formular) ihre alten Zeilen mit der neuen Tabelle; erst lösen, dann neu binden.
+        Me.txtLandesverband.DataSource = Nothing
         getLandesverband("ZuchtLandesverbaende", "", "", False)
 
         With Me.txtLandesverband
