@@ -195,7 +195,7 @@ Partial Public Class frmAdressen
                     myZuchtZuechterNr = "0" + myZuchtZuechterNr
                 End If
                 SQL = "INSERT INTO ZuchtZuechterKurz " +
-                "(ID,Name1,ZüchterNummer,ZuechterKurz,Landesverband,LandesverbandNr)" +
+                "(ID,Name,ZüchterNummer,ZuechterKurz,Landesverband,LandesverbandNr)" +
                         " VALUES (" +
                         "'" & MyNewID & "'" + ", " +
                         "'" & Hochkomma(txtName1.Text) & "'" + ", " +
