@@ -265,6 +265,23 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Zuchtbucheintrag_an_der_zweiten_Belegstelle_behaelt_beim_Speichern_die_Anpaarung()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               ' Torfhaus steht in der Belegstellen-Liste an zweiter Stelle
+               modSubModule.execNQuery("UPDATE Zuchtbuch SET Paartyp = 3, Belegstelle = 'Gebirgsbelegstelle Torfhaus', BelegstelleID = 88, LV4A = '8', Z4A = '061', Nr4A = '5', J4A = '2025', Verbleib = 'Stand Ost' WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               Dim e = F.frmZuchtbuchEingabe
+               e.Tag = Wert("SELECT ID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               e.Show()
+               e.TSSave.PerformClick()
+               e.Close()
+               F.frmZuchtbuch = Nothing ' vom Speichern neu geladen, aber nie gezeigt
+           End Sub)
+        Assert.Equal("3|8|061|5|2025|Stand Ost", Wert("SELECT Paartyp || '|' || LV4A || '|' || Z4A || '|' || Nr4A || '|' || J4A || '|' || Verbleib FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
+    End Sub
+
+    <Fact>
     Public Sub Belegstelle_anlegen_blaettern_und_wieder_speichern()
         UI(Sub()
                Start()
@@ -312,6 +329,29 @@ Public Class ZuchtTests
            End Sub)
         Assert.Equal("074", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name = 'Erika Neuzucht'"))
         Assert.Equal("01", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name = 'Jonas Musterimker'"))
+    End Sub
+
+    <Fact>
+    Public Sub Zuechterliste_nach_Uebergaben_wieder_geoeffnet()
+        UI(Sub()
+               Start()
+               Dim k = F.frmZuchtKönigin
+               Dim z = F.frmZuechterKurz
+               Dim Zeile As Integer
+               ' nach jedem Load im Dialog: die Zeile doppelklicken und übergeben (in die Königin, 25)
+               AddHandler z.Load, Sub() z.BeginInvoke(Sub()
+                                                          z.DGVZuechter.CurrentCell = z.DGVZuechter.Rows(Zeile).Cells("Name")
+                                                          GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(z.DGVZuechter, {New DataGridViewCellEventArgs(0, Zeile)})
+                                                          z.TSUebernehmen.PerformClick()
+                                                      End Sub)
+               ' dasselbe Formular dreimal geöffnet
+               For Each Zeile In {1, 0, 1}
+                   KommeVonVariable = 25
+                   z.ShowDialog()
+               Next
+               Assert.False(z.DGVZuechter.Columns("ID").Visible)
+               Assert.Equal("Jonas Musterimker|Landesverband Niedersächsischer Buckfastimker e.V.|00", k.txtZüchtername.Text & "|" & k.txtLandesverband.Text & "|" & k.txtLandesverbandNr.Text)
+           End Sub)
     End Sub
 
     <Fact>
