@@ -302,7 +302,7 @@ Public Class GeschaeftTests
                ad.chkLandesverband.Checked = True
                ad.txtLandesverband.Text = "LV Nord"
                ad.TSSave.PerformClick()
-               Assert.Equal("007", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name1='Zuechter'"))
+               Assert.Equal("007", Wert("SELECT ZüchterNummer FROM ZuchtZuechterKurz WHERE Name='Zuechter'"))
                Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM ZuchtLandesverbaende WHERE Landesverband='LV Nord'")))
                ad.Close()
                F.Forms.frmStandMain.Show()
