@@ -33,8 +33,9 @@ Public Class StartTests
         Assert.True(modSubModule.ColumnsFromMDBTable(modConnect.MYAppPath, "StandVerPaechter"))
         Assert.False(modSubModule.ColumnsFromMDBTable(modConnect.MYAppPath, "Standverpaechter"))
         ' Get_New_CounterID schreibt die Zahl als Text in eine Zahlenspalte.
+        Dim Vorher = CLng(Wert("SELECT CountID FROM GetCounter"))
         modSubModule.Get_New_CounterID()
-        Assert.Equal(-999998L, CLng(Wert("SELECT CountID FROM GetCounter")))
+        Assert.Equal(Vorher + 1, CLng(Wert("SELECT CountID FROM GetCounter")))
     End Sub
 
     <Fact>
