@@ -159,10 +159,11 @@ Partial Public Class frmStockkarte
     Private Sub PicBeutenfarbe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBeutenfarbe.Click
 
         ColorDialog1.FullOpen = True
-        ' On Cancel, e_color keeps the last chosen colour (Color.Empty, ToArgb 0, on first use),
-        ' and that value is still shown and written below.
+        ' On Cancel, nothing is shown or written, and e_color keeps the last chosen colour.
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             e_color = ColorDialog1.Color
+        Else
+            Exit Sub
         End If
         BeutenFarbe = e_color.ToArgb
         txtBeutenfarbe.Text = BeutenFarbe
@@ -181,13 +182,13 @@ Partial Public Class frmStockkarte
 
         Dim ex As Exception
         Try
-            ' If the column is DBNull or cannot be converted, BeutenFarbe keeps its previous
-            ' value. The picture turns white only when that value is 0 or -1; otherwise it keeps
-            ' its old colour.
+            ' If the column is DBNull or cannot be converted, BeutenFarbe is reset to 0 and the
+            ' picture turns white.
             BeutenFarbe = BSStock.Current("Beutenfarbe")
             PicBeutenfarbe.BackColor = Color.FromArgb(BeutenFarbe)
 
         Catch ex
+            BeutenFarbe = 0
 
             If BeutenFarbe = 0 Or BeutenFarbe = -1 Then
                 PicBeutenfarbe.BackColor = Color.White
@@ -228,6 +229,7 @@ Partial Public Class frmStockkarte
             ' Code 4 is set only in the text box; the Typ column is not written here.
             txtTyp.Text = "4"
             Call Updaten_Beutendaten_Volkstyp_Änderung("Zuchtvolk", True)
+            If Not mVolkstypGespeichert Then Exit Sub
             btnZuchtvolk.BackColor = Color.Lime
 
         Else
@@ -244,6 +246,7 @@ Partial Public Class frmStockkarte
         If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
             Call Updaten_Beutendaten_Volkstyp_Änderung("Drohnenvolk", True)
+            If Not mVolkstypGespeichert Then Exit Sub
             btnDrohnenvolk.BackColor = Color.Lime
         Else
             Call Updaten_Beutendaten_Volkstyp_Änderung("Drohnenvolk", False)
@@ -257,6 +260,7 @@ Partial Public Class frmStockkarte
         msg = GetMessage("msgpruefen")
         If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Call Updaten_Beutendaten_Volkstyp_Änderung("Prüfvolk", True)
+            If Not mVolkstypGespeichert Then Exit Sub
             btnPrüfvolk.BackColor = Color.Lime
             lblPruefgruppeBezeichnung.Visible = True
             frmZuchtPruefgruppen.ShowDialog()
@@ -271,8 +275,10 @@ Partial Public Class frmStockkarte
     Private Sub txtStandAnzeige_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStandAnzeige.SelectedIndexChanged
         btnÜbernehmen.Visible = True
     End Sub
+    Private mVolkstypGespeichert As Boolean
     Private Sub Updaten_Beutendaten_Volkstyp_Änderung(ByVal Volsktyp As String, ByVal modi As Boolean)
         Dim Änderung As Integer = 0
+        mVolkstypGespeichert = False
         Dim ex As Exception
         ' True is stored as -1 and false as 0; Pics_An treats any nonzero value as set.
         If modi = True Then
@@ -291,14 +297,16 @@ Partial Public Class frmStockkarte
                     SQL = "UPDATE Stockkarten SET Drohnenvolk= " & Änderung & " WHERE VolkID = " & VolkID
             End Select
             execNQuery(SQL)
+            mVolkstypGespeichert = True
 
             ' A history entry is written only when the setting allows it. Errors here are
-            ' swallowed, but the display below is refreshed either way.
+            ' reported, and the display below is refreshed either way.
             If BSEinstellungen.Current("HistorieÄnderungBeute") = True Then
                 Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, 1, GetTerm("change") & Volsktyp)
                 NEU = False
             End If
         Catch ex
+            Call Zentrale_Fehlerbehandlung("Updaten_Beutendaten_Volkstyp_Änderung", ErrorToString(), "")
         End Try
 
         Call Daten_Anzeigen_Stock()
@@ -323,6 +331,9 @@ Partial Public Class frmStockkarte
             End If
 
         Catch ex
+            Call Zentrale_Fehlerbehandlung("Updaten_Beutendaten_Nur_Typänderung", ErrorToString(), "")
+            Call Anzeigen_StockType(typi)
+            txtTyp.Text = BSA.Current("typ")
         End Try
 
 
@@ -428,10 +439,10 @@ Partial Public Class frmStockkarte
                 btnPrüfvolk.BackColor = Color.Lime
                 lblPruefgruppeBezeichnung.Visible = True
                 lblVerhaltenInProzent.Visible = True
-                laenge = Len(lblVerhaltenInProzent.Text)
+                laenge = TextRenderer.MeasureText(lblVerhaltenInProzent.Text, lblVerhaltenInProzent.Font).Width
                 lblProzent.Visible = True
-                ' laenge is a character count added to a pixel position, for example 10 characters
-                ' place the label 50 pixels to the right of the other label's left edge.
+                ' laenge is the text width in pixels, so the label starts 40 pixels after the end
+                ' of the other label's text.
                 lblProzent.Left = lblVerhaltenInProzent.Left + laenge + 40
             End If
             zucht = BSA.Current("Drohnenvolk")
@@ -502,6 +513,8 @@ Partial Public Class frmStockkarte
             End With
 
         Catch ex
+            Call Zentrale_Fehlerbehandlung("Drucken_Beurteilungsbogen", ErrorToString(), "")
+            MessageBox.Show(ex.Message)
         End Try
 
 
