@@ -29,8 +29,8 @@ Module Terms
 
     ''' <summary>
     ''' GetValue returns "German" when the value is missing, but Nothing when the key is missing.
-    ''' Nothing compares equal to "" in VB, so that case falls through to English. Only NewLanguage
-    ''' gets the fallback; strProgLanguage keeps what was read and names the column that the lookups
+    ''' Nothing compares equal to "" in VB, so that case falls through to English. NewLanguage and
+    ''' strProgLanguage both get the fallback; strProgLanguage names the column that the lookups
     ''' read.
     ''' </summary>
     Sub Get_ProgLanguage()
@@ -43,6 +43,7 @@ Module Terms
         Else
 
             NewLanguage = "English"
+            strProgLanguage = NewLanguage
         End If
     End Sub
 
@@ -125,7 +126,9 @@ Module Terms
     Public Function GetMenuCaption(ByVal strName As String) As String
 
         Try
-            BSMenuCaption.Position = BSMenuCaption.Find("Name", strName)
+            Dim iPos As Integer = BSMenuCaption.Find("Name", strName)
+            If iPos < 0 Then Return strName
+            BSMenuCaption.Position = iPos
 
             If Not IsDBNull(BSMenuCaption.Current(strProgLanguage)) Then
                 Return BSMenuCaption.Current(strProgLanguage)
@@ -142,7 +145,9 @@ Module Terms
     Public Function GetTerm(ByVal strName As String) As String
 
         Try
-            BSTerms.Position = BSTerms.Find("Name", strName)
+            Dim iPos As Integer = BSTerms.Find("Name", strName)
+            If iPos < 0 Then Return strName
+            BSTerms.Position = iPos
 
             If Not IsDBNull(BSTerms.Current(strProgLanguage)) Then
                 Return BSTerms.Current(strProgLanguage)
@@ -161,7 +166,9 @@ Module Terms
     Public Function GetMessage(ByVal strName As String) As String
 
         Try
-            BSMessage.Position = BSMessage.Find("Name", strName)
+            Dim iPos As Integer = BSMessage.Find("Name", strName)
+            If iPos < 0 Then Return strName
+            BSMessage.Position = iPos
 
             If Not IsDBNull(BSMessage.Current(strProgLanguage)) Then
                 Return BSMessage.Current(strProgLanguage)
