@@ -248,7 +248,7 @@ Partial Public Class frmAbfüllung
     End Sub
     ''' <summary>
     ''' Runs only for a new run (NEU). NrVon becomes the last label's NrBis plus one, and NrBis
-    ''' becomes NrVon plus Menge. Example: last NrBis 120 and Menge 24 give NrVon 121 and NrBis 145.
+    ''' becomes NrVon plus Menge minus one. Example: last NrBis 120 and Menge 24 give NrVon 121 and NrBis 144.
     ''' </summary>
     Private Sub Etiketten_Nummern_Berechnen()
         If NEU Then
@@ -280,9 +280,8 @@ Partial Public Class frmAbfüllung
                 If CDbl(txtMenge.Text) > 0 Then
                     nVon = CInt(txtNrvon.Text)
                     Menge = CInt(txtMenge.Text)
-                    txtNrbis.Text = (nVon + Menge).ToString
+                    txtNrbis.Text = (nVon + Menge - 1).ToString
                 Else
-                    txtNrvon.Text = "1"
                     nVonn = CInt(txtNrvon.Text)
                     Mengee = CInt(txtMenge.Text)
                     txtNrbis.Text = (nVonn + Mengee).ToString
@@ -291,7 +290,7 @@ Partial Public Class frmAbfüllung
                 txtNrvon.Text = "1"
                 nVonn = CInt(txtNrvon.Text)
                 Mengee = CInt(txtMenge.Text)
-                txtNrbis.Text = (nVonn + Mengee).ToString
+                txtNrbis.Text = (nVonn + Mengee - 1).ToString
             End Try
         End If
     End Sub
