@@ -61,18 +61,24 @@ Partial Public Class frmAdressen
         Dim da5 As New OleDb.OleDbDataAdapter(SQL, mCnn)
         Dim ds5 As DataSet
         mCnn.Open()
-        ds5 = New DataSet
-        da5.Fill(ds5, "Adressen")
-        mCnn.Close()
+        Try
+            ds5 = New DataSet
+            da5.Fill(ds5, "Adressen")
+        Finally
+            mCnn.Close()
+        End Try
 
         'EMail auf 255 setzen
         SQL = "ALTER TABLE Adressen ALTER COLUMN [EMail] varchar(255)"
         Dim da58 As New OleDb.OleDbDataAdapter(SQL, mCnn)
         Dim ds58 As DataSet
         mCnn.Open()
-        ds58 = New DataSet
-        da58.Fill(ds58, "Adressen")
-        mCnn.Close()
+        Try
+            ds58 = New DataSet
+            da58.Fill(ds58, "Adressen")
+        Finally
+            mCnn.Close()
+        End Try
 
     End Sub
 
