@@ -265,9 +265,11 @@ Partial Public Class frmAdressen
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetMessage("msgposistionwaehlen")
 
-        MerkID = DGVAdressen.CurrentRow.Cells(0).Value.ToString
+        If DGVAdressen.CurrentRow IsNot Nothing Then
+            MerkID = DGVAdressen.CurrentRow.Cells(0).Value.ToString
+        End If
 
-        If Val(MerkID) = 0 Then
+        If DGVAdressen.CurrentRow Is Nothing OrElse Val(MerkID) = 0 Then
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             SQL = "DELETE FROM Adressen WHERE ID = " & MerkID
