@@ -433,7 +433,7 @@ Partial Public Class frmAppPro
 
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
         Next
@@ -525,7 +525,9 @@ Partial Public Class frmAppPro
             txtSchleuderungMenge.Text = Trim(txtSchleuderungMenge.Text)
             Kg = CSng(txtSchleuderungMenge.Text)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            GroupSchleuderung.Enabled = True
+            Exit Sub
         End Try
 
         Charge = "1"
