@@ -136,7 +136,7 @@ Partial Public Class frmAppPro
                         Dim preis As String
                         Dim einheit As String
                         preis = BSArtikel.Current("Einkaufspreis")
-                        einheit = BSArtikel.Current("MengeJeEh")
+                        einheit = BSArtikel.Current("Mengeneinheit")
                         Dim divide As Integer = 0
                         If einheit = "ml" Then
                             divide = 1000
