@@ -80,7 +80,7 @@ Partial Public Class frmAppPro
         If chkVoelkerFutter.CheckState = CheckState.Checked Then
             If IsDBNull(BSVolk.Current("Futtersorte")) = False Then Futtersorte = BSVolk.Current("Futtersorte") Else Futtersorte = "-"
             If IsDBNull(BSVolk.Current("Futtermenge")) = False Then Futtermenge = BSVolk.Current("Futtermenge") Else Futtermenge = "0"
-            If IsDBNull(BSVolk.Current("Futterart")) = False Then Futterart = BSVolk.Current("Futterart")
+            If IsDBNull(BSVolk.Current("Futterart")) = False Then Futterart = BSVolk.Current("Futterart") Else Futterart = ""
 
             Futterdatum = "0"
             If IsDBNull(BSVolk.Current("Futterdatum")) = False Then Futterdatum = BSVolk.Current("Futterdatum")
@@ -113,7 +113,7 @@ Partial Public Class frmAppPro
                 SQL = "INSERT INTO Honig (ID,SorteID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES ('" & MyNewID & "', '0', '" & Hochkomma(VolkID) & "', '" & Hochkomma(Honigdatum) & "', '" & Year & "', '" & Hochkomma(Honigmenge) & "', '" & Hochkomma(Honigsorte) & "')"
                 execNQuery(SQL)
                 If BSEinstellungen.Current("HistorieHonigernte") = True Then
-                    Historien_Eintrag(CInt(VolkID), Dates, Year, Honigmenge, Terms.GetTerm("honigernte") & " : " & Hochkomma(Honigsorte))
+                    Historien_Eintrag(CInt(VolkID), Honigdatum, Year, Honigmenge, Terms.GetTerm("honigernte") & " : " & Hochkomma(Honigsorte))
                 End If
             End If
         End If
@@ -185,16 +185,22 @@ Partial Public Class frmAppPro
             Else
                 KoeDa = "0"
             End If
+        Else
+            KoeDa = "0"
         End If
 
         If IsDBNull(BSVolk.Current("Weiselzellen")) = False Then
             WeiselzellenGesehen = BSVolk.Current("Weiselzellen")
             If WeiselzellenGesehen = True Then Weiselzellen = -1 Else Weiselzellen = "0"
+        Else
+            Weiselzellen = "0"
         End If
 
         If IsDBNull(BSVolk.Current("Stifte")) = False Then
             StifteGesehen = BSVolk.Current("Stifte")
             If StifteGesehen = True Then Stifte = -1 Else Stifte = "0"   ' Bruteier
+        Else
+            Stifte = "0"
         End If
 
         If IsDBNull(BSVolk.Current("Varroastaerke")) = False Then
