@@ -177,8 +177,8 @@ Partial Public Class frmAppPro
 
             ' This StandID is a local String and hides the Integer field of the same name inside
             ' the loop.
-            StandID = BSVoelker.Current("Standid")
-            Vororts = BSVoelker.Current("Stand")
+            StandID = Convert.ToString(BSVoelker.Current("Standid"))
+            Vororts = Convert.ToString(BSVoelker.Current("Stand"))
             volkID = BSVoelker.Current("VolkID")
 
             ' Each field first gets a default. A read that fails, for example on DBNull, keeps the
@@ -205,7 +205,7 @@ Partial Public Class frmAppPro
             Try
                 brutwaben = BSVoelker.Current("brutwaben")
             Catch ex As Exception
-                brutwaben = "10"
+                brutwaben = "0"
             End Try
             honigwaben = "0"
             Try
@@ -416,17 +416,17 @@ Partial Public Class frmAppPro
             ' Honey super quantity, foundation and closed comb are always sent as "0".
             Anzahl = "0" 'honigraummenge
 
-            ' Values are joined into the query string as they stand. The service reads them by
+            ' Values are escaped and joined into the query string. The service reads them by
             ' these parameter names, so renaming one breaks the upload for that field.
-            webNotizen = WebstringMain & "app/create_new_hive.php?mKey=" & mKey & "&volkID=" & volkID & "&stand=" & Vororts & "&standid=" & StandID & "&beutenkennung=" & Volkname &
-                          "&beutentyp=" & beutentyp & "&zargenzahl=" & zargenzahl1 &
-                         "&brutwaben=" & brutwaben & "&honigwaben=" & honigwaben & "&mittelwand=" & "0" & "&wabeZu=" & "0" & "&wabeZu=" & "0" &
-                          "&drohnenschnitt=" & drohnenbrutschnitt & "&trenngitter=" & trenngitter & "&honigraummenge=" & Anzahl & "&honigraumdatum=" & honigaufsatz &
-                          "&gewicht=" & gewicht & "&rasse=" & rasse &
-                          "&schlupf=" & schlupftag & "&eilage=" & ErsteEilage & "&eingeweiselt=" & koeniginwechsel & "&zeichenfarbe=" & zeichenfarbe &
-                         "&zeichennr=" & zeichennummer & "&zuechter=" & züchter & "&abstammungM=" & AbstammungMutter & "&abstammungD=" & AbstammungDrohn &
-                         "&paarung=" & Paarung & "&zuchtbuchnr=" & zuchtbuchNr & "&sanftmut=" & Sanftmut & "&schwarm=" & Schwarmneigung & "&volksstaerke=" & Volksstärke &
-                         "&wabensitz=" & Wabensitz & "&varroadatum=" & Varroadatum & "&bemerkung=" & Bemerkung
+            webNotizen = WebstringMain & "app/create_new_hive.php?mKey=" & Uri.EscapeDataString(mKey) & "&volkID=" & Uri.EscapeDataString(volkID) & "&stand=" & Uri.EscapeDataString(Vororts) & "&standid=" & Uri.EscapeDataString(StandID) & "&beutenkennung=" & Uri.EscapeDataString(Volkname) &
+                          "&beutentyp=" & Uri.EscapeDataString(beutentyp) & "&zargenzahl=" & Uri.EscapeDataString(zargenzahl1) &
+                         "&brutwaben=" & Uri.EscapeDataString(brutwaben) & "&honigwaben=" & Uri.EscapeDataString(honigwaben) & "&mittelwand=" & "0" & "&wabeZu=" & "0" & "&wabeZu=" & "0" &
+                          "&drohnenschnitt=" & Uri.EscapeDataString(drohnenbrutschnitt) & "&trenngitter=" & Uri.EscapeDataString(trenngitter) & "&honigraummenge=" & Anzahl & "&honigraumdatum=" & Uri.EscapeDataString(honigaufsatz) &
+                          "&gewicht=" & Uri.EscapeDataString(gewicht) & "&rasse=" & Uri.EscapeDataString(rasse) &
+                          "&schlupf=" & Uri.EscapeDataString(schlupftag) & "&eilage=" & Uri.EscapeDataString(ErsteEilage) & "&eingeweiselt=" & Uri.EscapeDataString(koeniginwechsel) & "&zeichenfarbe=" & Uri.EscapeDataString(zeichenfarbe) &
+                         "&zeichennr=" & Uri.EscapeDataString(zeichennummer) & "&zuechter=" & Uri.EscapeDataString(züchter) & "&abstammungM=" & Uri.EscapeDataString(AbstammungMutter) & "&abstammungD=" & Uri.EscapeDataString(AbstammungDrohn) &
+                         "&paarung=" & Uri.EscapeDataString(Paarung) & "&zuchtbuchnr=" & Uri.EscapeDataString(zuchtbuchNr) & "&sanftmut=" & Uri.EscapeDataString(Sanftmut) & "&schwarm=" & Uri.EscapeDataString(Schwarmneigung) & "&volksstaerke=" & Uri.EscapeDataString(Volksstärke) &
+                         "&wabensitz=" & Uri.EscapeDataString(Wabensitz) & "&varroadatum=" & Uri.EscapeDataString(Varroadatum) & "&bemerkung=" & Uri.EscapeDataString(Bemerkung)
 
             WebReqNew = DirectCast(WebRequest.Create(webNotizen), HttpWebRequest)
 
@@ -463,13 +463,14 @@ Partial Public Class frmAppPro
 
         ProgressBar1.Visible = False
 
+        TSImk1.Enabled = True
         TSHandyImport.Enabled = True
     End Sub
 
     Private Sub txtSchleudersorte_TextChanged(sender As Object, e As System.EventArgs) Handles txtSchleudersorte.TextChanged
         ' Assigning the trimmed text raises TextChanged again only when it differs, so the second
         ' call finds nothing left to trim and the loop stops.
-        txtSchleudersorte.Text = Trim(txtSchleudersorte.Text)
+        txtSchleudersorte.Text = LTrim(txtSchleudersorte.Text)
     End Sub
 
     ''' <summary>
