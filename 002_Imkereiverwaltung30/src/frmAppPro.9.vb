@@ -19,16 +19,16 @@ Partial Public Class frmAppPro
         Select Case modi
 
             Case 1
-                vtoken = WebstringMain & "app/create_honey.php?" & "sorte=" & sorte & "&" & "id=" & id
+                vtoken = WebstringMain & "app/create_honey.php?" & "sorte=" & Uri.EscapeDataString(sorte) & "&" & "id=" & id
 
             Case 2
-                vtoken = WebstringMain & "app/create_futter.php?" & "sorte=" & sorte & "&" & "art=" & art & "&" & "id=" & id
+                vtoken = WebstringMain & "app/create_futter.php?" & "sorte=" & Uri.EscapeDataString(sorte) & "&" & "art=" & Uri.EscapeDataString(art) & "&" & "id=" & id
 
             Case 3
-                vtoken = WebstringMain & "app/create_stand.php?" & "standname=" & sorte & "&" & "standid=" & art & "&" & "id=" & id
+                vtoken = WebstringMain & "app/create_stand.php?" & "standname=" & Uri.EscapeDataString(sorte) & "&" & "standid=" & Uri.EscapeDataString(art) & "&" & "id=" & id
 
             Case 4
-                vtoken = WebstringMain & "app/create_medikamente.php?" & "medikament=" & sorte & "&" & "id=" & id
+                vtoken = WebstringMain & "app/create_medikamente.php?" & "medikament=" & Uri.EscapeDataString(sorte) & "&" & "id=" & id
 
             Case 5
                 vtoken = WebstringMain & "app/create_new_stand.php?" & "mKey=" & mKey
@@ -131,6 +131,9 @@ Partial Public Class frmAppPro
 
 
         Catch e As WebException
+            Dim failedState As RequestState = CType(asyncResult.AsyncState, RequestState)
+            failedState.streamResponse.Close()
+            failedState.response.Close()
             Console.WriteLine(vbLf & "ReadCallBack Exception raised!")
             Console.WriteLine(vbLf & "Message:{0}", e.Message)
             Console.WriteLine(vbLf & "Status:{0}", e.Status)
