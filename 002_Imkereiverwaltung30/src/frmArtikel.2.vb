@@ -139,6 +139,7 @@ Partial Public Class frmArtikel
 
         ' Fill is used only to execute the ALTER statement; it returns no rows, so the data sets
         ' stay empty.
+        Try
         SQL = "ALTER TABLE Artikel ALTER COLUMN [Artikelbezeichnung1]  Varchar(50)"
         Data = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
@@ -159,6 +160,9 @@ Partial Public Class frmArtikel
         Dim ds3 As New DataSet
         Data.Fill(ds3, "Artikel")
         mCnn.Close()
+        Finally
+            If mCnn.State = ConnectionState.Open Then mCnn.Close()
+        End Try
 
 
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "ReorgArtikel2", True)
@@ -180,7 +184,7 @@ Partial Public Class frmArtikel
         BoxArtikelnummer.Visible = False
 
         Me.ToolTip1.SetToolTip(lblMengeneinheit, GetTerm("gewichtsbegriffe"))
-        Me.ToolTip1.SetToolTip(txtArtikelbeschreibung, GetTerm("gewichtsbegriffe"))
+        Me.ToolTip1.SetToolTip(txtMengeneinheit, GetTerm("gewichtsbegriffe"))
         Me.ToolTip1.SetToolTip(lblPreiseinheit, GetTerm("gewichtsbegriffe"))
         Me.ToolTip1.SetToolTip(txtPreiseinheit, GetTerm("gewichtsbegriffe"))
         Me.ToolTip1.SetToolTip(lblMengeJeEh, GetTerm("mengenbegriffe"))
