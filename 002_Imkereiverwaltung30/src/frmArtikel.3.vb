@@ -74,8 +74,11 @@ Partial Public Class frmArtikel
         la = New OleDbDataAdapter(SQL, mCnnStr)
         mCnn.Open()
         Dim mDataSet As New DataSet()
-        la.Fill(mDataSet, "Artikelgruppe")
-        mCnn.Close()
+        Try
+            la.Fill(mDataSet, "Artikelgruppe")
+        Finally
+            mCnn.Close()
+        End Try
         Dim mDataTable As DataTable = mDataSet.Tables("Artikelgruppe")
 
         BindingSourceArtikelgruppe.DataSource = mDataTable
