@@ -230,6 +230,8 @@ Public Class frmArtikelgruppen
             Control_DeleteButton(True)
         End If
 
+        ' Choosing a row leaves a pending new entry, so Save renames the chosen row.
+        NEU = False
         Control_SaveButton(True)
     End Sub
 
