@@ -320,7 +320,7 @@ TSFirstP.Click, TSNextP.Click, TSBackP.Click, TSNeuP.Click
             ofd.InitialDirectory = vorlagenOrdner
         End If
         ofd.Filter = _
-            "Textdatei (*.dot,*.doc)|*.dotx|Alle Dateien (*.*|*.*"
+            "Textdatei (*.dot,*.doc)|*.dot;*.dotx;*.doc|Alle Dateien (*.*|*.*"
 
         ofd.FilterIndex = 1
         ofd.RestoreDirectory = True
