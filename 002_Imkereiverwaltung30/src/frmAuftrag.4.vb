@@ -285,6 +285,14 @@ Partial Public Class frmAuftrag
             txtPosGesamtpreis.Text = BSAuftragsPosititionen.Current("Gesamtpreis")
             txtMwstPosSumme.Text = BSAuftragsPosititionen.Current("MWSt")
         Catch ex As Exception
+            txtPos.Text = ""
+            txtPosMenge.Text = ""
+            txtPosArtikel.Text = ""
+            txtPosArtikelnummer.Text = ""
+            txtPosEinzelpreis.Text = ""
+            txtPosGesamtpreis.Text = ""
+            txtMwstPosSumme.Text = ""
+            MessageBox.Show(ex.Message, GetTerm("hinweis"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Combo_Einlesen_Artikelgruppe()
         End Try
     End Sub
@@ -425,13 +433,17 @@ Partial Public Class frmAuftrag
         ' between sessions.
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Auftrags\JahrAnzeige", chkundJahr.Checked)
         If NEU Then
-            ' The year is appended here whatever the new Checked state is. The module field is
+            ' The year is appended here only when the box is checked. The module field is
             ' used for a new order, and the stored number of the current row is used otherwise.
-            txtAuftragsNummer.Text = Auftragsnummer.ToString & Mid(txtDatum.Text, 7, 4)
+            If chkundJahr.Checked Then
+                txtAuftragsNummer.Text = Auftragsnummer.ToString & Mid(txtDatum.Text, 7, 4)
+            Else
+                txtAuftragsNummer.Text = Auftragsnummer.ToString
+            End If
         Else
             ' This local variable hides the module-level Auftragsnummer inside this branch.
             Dim Auftragsnummer As String = BSAuftrag.Current("Auftragsnummer")
-            txtAuftragsNummer.Text = Auftragsnummer & Mid(txtDatum.Text, 7, 4)
+            txtAuftragsNummer.Text = Auftragsnummer
 
         End If
     End Sub
