@@ -28,6 +28,8 @@ Partial Public Class frmBestandskontrolle
             execNQuery(SQL)
             Get_Jahreswerte_StandBestandskontrolle(TabControl1.SelectedTab.Text, StandID)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         NEU = False
         Text_Check(Controls, NEU)
@@ -42,7 +44,12 @@ Partial Public Class frmBestandskontrolle
         Stand = Hochkomma(lblStandbezeichnung.Text)
         Datum = Hochkomma(txtDatumZugang.Text)
         If txtAnzahl_Zugang.Text = "" Then txtAnzahl_Zugang.Text = "0"
-        Anzahl = Hochkomma(CInt(txtAnzahl_Zugang.Text))
+        Try
+            Anzahl = Hochkomma(CInt(txtAnzahl_Zugang.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         Zugang = Hochkomma(txtZugang.Text)
         If Zugang = "" Then Zugang = "?"
         Herkunft = Hochkomma(txtHerkunft_Zugang.Text)
@@ -69,7 +76,12 @@ Partial Public Class frmBestandskontrolle
         Stand = Hochkomma(lblStandbezeichnung.Text)
         Datum = Hochkomma(txtDatumAbgang.Text)
         If txtAnzahl_Abgang.Text = "" Then txtAnzahl_Abgang.Text = "0"
-        Anzahl = txtAnzahl_Abgang.Text
+        Try
+            Anzahl = txtAnzahl_Abgang.Text
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         Abgang = Hochkomma(txtAbgang.Text)
         If Abgang = "" Then Abgang = "?"
         Ziel = Hochkomma(txtZiel_Abgang.Text)
@@ -107,6 +119,7 @@ Partial Public Class frmBestandskontrolle
             execNQuery(SQL)
             Get_Jahreswerte_Bewegung_Zugang(TabControl1.SelectedTab.Text, StandID)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
         NEUBewegungZu = False
@@ -133,6 +146,7 @@ Partial Public Class frmBestandskontrolle
             execNQuery(SQL)
             Get_Jahreswerte_Bewegung_Abgang(TabControl1.SelectedTab.Text, StandID)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
         NEUBewegungAb = False
@@ -158,6 +172,7 @@ Partial Public Class frmBestandskontrolle
             End If
             Get_Jahreswerte_Bewegung_Zugang(TabControl1.SelectedTab.Text, StandID)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub TSAbCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSAbCancel.Click
