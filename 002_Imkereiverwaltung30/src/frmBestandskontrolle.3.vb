@@ -149,7 +149,7 @@ Partial Public Class frmBestandskontrolle
     ''' <summary>
     ''' The tab text serves as the year. A year with no stored figures is saved at once with NEU
     ''' set. The count is then checked again, and only if it is still zero are the fields cleared
-    ''' and TSNeu enabled. Any exception is swallowed.
+    ''' and TSNeu enabled. Any exception is shown to the user.
     ''' </summary>
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Try
@@ -169,6 +169,7 @@ Partial Public Class frmBestandskontrolle
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
