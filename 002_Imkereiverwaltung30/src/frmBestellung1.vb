@@ -125,7 +125,7 @@ Partial Public Class frmBestellung1
             Y += 20
 
             Y += 100
-            g.DrawString(StrDup(100, "_"), New Font("Arial", 12), Brushes.Black, 40, Y)
+            g.DrawString(StrDup(100, "_"), fnt, Brushes.Black, 40, Y)
 
             g.DrawString(Terms.GetMessage("msglizenzgebuehr"), fnt, Brushes.Black, 50, Y)
             Y += 20
@@ -150,8 +150,9 @@ Partial Public Class frmBestellung1
             Y += 20
             g.DrawString(Terms.GetMessage("msgdanke"), fnt, Brushes.Black, 50, Y)
             Y += 20
-            g.DrawString(StrDup(100, "_"), New Font("Arial", 12), Brushes.Black, 40, Y)
+            g.DrawString(StrDup(100, "_"), fnt, Brushes.Black, 40, Y)
         End Using
+        fnt.Dispose()
     End Sub
     ''' <summary>
     ''' The other order forms close first, and this form closes after the message.
