@@ -114,9 +114,12 @@ Public Class frmDatenbank
         TargetName = My.Application.Info.DirectoryPath
         pBar1.Value = 200
         ' Backs up the current database before it is overwritten, without updating the labels.
-        ' With no backup path this shows the warning and returns, but the restore still goes on.
+        ' With no backup path this shows the warning and returns, and the restore is not carried out.
+        MySaveFile = ""
         Datenbank_sichern(False)
+        If MySaveFile = "" OrElse Not My.Computer.FileSystem.FileExists(MySaveFile) Then Exit Sub
 
+        TextBox1.Text = ""
         Call Pfad_der_zurueck_zu_holenden_Datenbank_einlesen()
 
         MycopyFile = TextBox1.Text
@@ -191,8 +194,8 @@ Public Class frmDatenbank
         ' session.
         sBackupDirectory = txtTextBox1.Text
 
-        ' A non-empty cloud path replaces the local database as the copy source.
-        If CloudPath > "" Then
+        ' A non-empty, active cloud path replaces the local database as the copy source.
+        If CloudPath > "" AndAlso CloudPath <> "inaktiv" Then
             sQuellDatei = CloudPath
         End If
 
@@ -204,12 +207,11 @@ Public Class frmDatenbank
         End If
         Dim sNow As String = Now()
         Dim sTima As String
-        ' Takes characters 12, 15 and 18 of the current-culture time string. With a 10-character
-        ' date plus a space, these are hour, minute and second. Dots replace the colons, which are
+        ' Takes hour, minute and second of the current time. Dots replace the colons, which are
         ' not allowed in file names.
-        sTima = Mid$(Now.ToString, 12, 2) & "." & Mid$(Now.ToString, 15, 2) & "." & Mid$(Now.ToString, 18, 2)
+        sTima = Now.ToString("HH.mm.ss")
         sNow = sTima
-        MySaveFile = sBackupDirectory & "\ImkerDB_" & Date.Today.ToLocalTime & "_" & sNow & ".mdb"
+        MySaveFile = sBackupDirectory & "\ImkerDB_" & Date.Today.ToLocalTime.ToString("dd.MM.yyyy") & "_" & sNow & ".mdb"
         'Allenfalls bereits vorhandene Sicherungsdatenbank löschen
 
         If My.Computer.FileSystem.FileExists(MySaveFile) Then
@@ -231,6 +233,8 @@ Public Class frmDatenbank
             ' file is deleted above first.
             My.Computer.FileSystem.CopyFile(sQuellDatei, MySaveFile)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
         End Try
         If Not SichModi Then Exit Sub
 
