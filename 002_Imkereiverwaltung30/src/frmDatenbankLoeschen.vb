@@ -1121,7 +1121,7 @@ Public Class frmDatenbankLoeschen
         Make_My_New_Id()
         Konto_schreiben(MyNewID, "Kerzenformen", "2500", "A")
         Make_My_New_Id()
-        Konto_schreiben(MyNewID, "Einkauf Wachs für Kerzen", "1000", "A")
+        Konto_schreiben(MyNewID, "Einkauf Wachs für Kerzen", "2600", "A")
         Make_My_New_Id()
         Konto_schreiben(MyNewID, "Honigherstellung", "3000", "A")
         Make_My_New_Id()
