@@ -133,9 +133,9 @@ Public Class frmDropbox
             CloudPath = CloudPath & sTeststr1
             msg = "Der Pfad : " & vbLf & CloudPath & vbLf & "muß angelegt werden !" & vbLf & vbLf & "Mit >JA< automatisch anlegen !"
             If MessageBox.Show(msg, msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
-                ' An existing folder is registered without backup or copy, so a database already
-                ' in it is not overwritten.
-                If My.Computer.FileSystem.DirectoryExists(CloudPath) Then
+                ' A folder that already holds the database is registered without backup or copy,
+                ' so that database is not overwritten.
+                If My.Computer.FileSystem.FileExists(CloudPath & "ImkerDB.mdb") Then
                     msg = "Der Pfad : " & vbLf & CloudPath & vbLf & "existiert bereits !"
                     MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     CloudPath = CloudPath & "ImkerDB.mdb"
@@ -154,7 +154,7 @@ Public Class frmDropbox
                 CloudPath = CloudPath & "ImkerDB.mdb"
                 ' A failed backup only shows a message; the copy below still runs.
                 Datenbank_sichern()
-                ' The folder was created just above, so the target file cannot already exist for
+                ' The target file was found missing above, so it cannot already exist for
                 ' CopyFile.
                 My.Computer.FileSystem.CopyFile(MYAppPath, CloudPath)
 
