@@ -256,11 +256,20 @@ Public Class frmEinstellungen
         End Select
 
         ' Each preset paints its own preview grid. Presets 1 to 3 also write to My.Settings, while
-        ' 4 does not. The shared Code_ fields end up holding scheme 4, and FormClosing saves that.
+        ' 4 does not. Afterwards the saved colours are put back into the Code_ fields and My.Settings.
+        Dim sRows As Color = My.Settings.RowsDefaultCellStyle
+        Dim sAlt As Color = My.Settings.AlternatingRowsDefaultCellStyle
+        Dim sSelBack As Color = My.Settings.SelectionBackColor
+        Dim sSelFore As Color = My.Settings.SelectionForeColor
         Design_einrichten_1()
         Design_einrichten_2()
         Design_einrichten_3()
         Design_einrichten_4()
+        Code_RowsDefaultCellStyle = sRows
+        Code_AlternatingRowsDefaultCellStyle = sAlt
+        Code_SelectionBackColor = sSelBack
+        Code_SelectionForeColor = sSelFore
+        Design_wegspeichern()
     End Sub
 
     Private Sub Design_einrichten_1()
@@ -418,7 +427,7 @@ Public Class frmEinstellungen
 
     Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
 
-        If CheckBox1.CheckState = CheckState.Unchecked Then
+        If CheckBox1.CheckState = CheckState.Checked Then
             SchriftBold = True
         Else
             SchriftBold = False
