@@ -240,8 +240,8 @@ Public Class frmEtiketten
         End With
 
         ' Removes the designer's placeholder tab once one tab per honey variety has been added. If
-        ' the query returns no varieties, no tab is left.
-        TabControl1.TabPages.RemoveAt(0)
+        ' the query returns no varieties, the placeholder tab stays.
+        If anzTags > 0 Then TabControl1.TabPages.RemoveAt(0)
 
     End Sub
 
@@ -332,8 +332,8 @@ Public Class frmEtiketten
         ' text.
         BindingSourceSorte.Position = (BindingSourceSorte.Find("Artikelbezeichnung1", Sorte))
         ' SorteID is only assigned here. Etiketten_speichern writes whatever value it holds at
-        ' that moment.
-        SorteID = BindingSourceSorte.Current("ID")
+        ' that moment. With no variety (only the placeholder tab) there is no current row.
+        If BindingSourceSorte.Count > 0 Then SorteID = BindingSourceSorte.Current("ID")
     End Sub
 
 
