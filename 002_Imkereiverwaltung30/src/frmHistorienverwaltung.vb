@@ -23,8 +23,8 @@ Public Class frmHistorienverwaltung
         chkVolkKrankheit.DataBindings.Add("Checked", BindingSourceEinstellungen, "HistorieKrankheitsbehandlung")
         chkVolkSchwarm.DataBindings.Add("Checked", BindingSourceEinstellungen, "HistorieSchwarmabgang")
         ' The "True" default applies only when the value is missing under an existing key. If the
-        ' key itself is absent, GetValue returns Nothing instead.
-        HistorieONOFF = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Historie", "True")
+        ' key itself is absent, GetValue returns Nothing, and "True" is used then as well.
+        HistorieONOFF = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Historie", "True"), "True")
         ' The group of checkboxes is editable only while history is switched on.
         If HistorieONOFF = True Then
             Me.TSHistorie.Checked = True
