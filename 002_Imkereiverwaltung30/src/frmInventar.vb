@@ -393,6 +393,10 @@ Public Class frmInventar
         msg = GetMessage("msgposistionwaehlen")
         ' Cell 0 is the hidden ID column. Val returns 0 for empty or non-numeric text, which shows
         ' the "choose a position" message instead of deleting.
+        If DGVInventar.CurrentRow Is Nothing Then
+            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         MerkID = DGVInventar.CurrentRow.Cells(0).Value.ToString
 
         If Val(MerkID) = 0 Then
@@ -521,21 +525,31 @@ Public Class frmInventar
             xlSheet.Cells(AbzufragendeZeile, 1) = AbzufragendeZeile - 1
             ' The export follows the binding source's current order and leaves the position on the
             ' last row.
-            xlSheet.Cells(AbzufragendeZeile, 2) = CStr(BindingSourceInventar.Current("Kennung"))
-            xlSheet.Cells(AbzufragendeZeile, 3) = CStr(BindingSourceInventar.Current("Bezeichnung"))
-            xlSheet.Cells(AbzufragendeZeile, 4) = CStr(BindingSourceInventar.Current("Kaufdatum"))
-            xlSheet.Cells(AbzufragendeZeile, 5) = CStr(BindingSourceInventar.Current("gekauftbei"))
-            xlSheet.Cells(AbzufragendeZeile, 6) = CStr(BindingSourceInventar.Current("Menge"))
+            xlSheet.Cells(AbzufragendeZeile, 2) = Zelltext(BindingSourceInventar.Current("Kennung"))
+            xlSheet.Cells(AbzufragendeZeile, 3) = Zelltext(BindingSourceInventar.Current("Bezeichnung"))
+            xlSheet.Cells(AbzufragendeZeile, 4) = Zelltext(BindingSourceInventar.Current("Kaufdatum"))
+            xlSheet.Cells(AbzufragendeZeile, 5) = Zelltext(BindingSourceInventar.Current("gekauftbei"))
+            xlSheet.Cells(AbzufragendeZeile, 6) = Zelltext(BindingSourceInventar.Current("Menge"))
             ' Prices are written as formatted currency text, not as numbers, so the sheet cannot
             ' sum them without conversion.
-            xlSheet.Cells(AbzufragendeZeile, 7) = CDec(BindingSourceInventar.Current("Kaufpreis")).ToString("C")
-            xlSheet.Cells(AbzufragendeZeile, 8) = CDec(BindingSourceInventar.Current("Restbuchwert")).ToString("C")
+            xlSheet.Cells(AbzufragendeZeile, 7) = Preistext(BindingSourceInventar.Current("Kaufpreis"))
+            xlSheet.Cells(AbzufragendeZeile, 8) = Preistext(BindingSourceInventar.Current("Restbuchwert"))
             BindingSourceInventar.MoveNext()
         Next
         xlSheet.SaveAs(strDestination)
         ' Excel is shown with the saved workbook still open for the user to work with.
         xlSheet.Application.Visible = True
     End Sub
+
+    Private Function Zelltext(ByVal wert As Object) As String
+        If wert Is Nothing OrElse IsDBNull(wert) Then Return ""
+        Return CStr(wert)
+    End Function
+
+    Private Function Preistext(ByVal wert As Object) As String
+        If wert Is Nothing OrElse IsDBNull(wert) Then Return ""
+        Return CDec(wert).ToString("C")
+    End Function
 
     Private Sub Hilfe_aufrufen()
         HTMLHelp_ShowTopic("inventar.htm")
