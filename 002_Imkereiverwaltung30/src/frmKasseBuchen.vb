@@ -132,7 +132,7 @@ Public Class frmkasseBuchen
             Try
                 txtDatum.Text = BindingSourceKasse.Current("Datum")
             Catch ex As Exception
-                txtDatum.Text = "0"
+                txtDatum.Value = Date.Today
             End Try
             Try
                 txtKonto.Text = BindingSourceKasse.Current("Konto")
@@ -208,7 +208,7 @@ Public Class frmkasseBuchen
 
         '#### prüft, ob berechnet werden soll.
 
-        Dim MwstAktiv As Short = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Mwst", "1")
+        Dim MwstAktiv As Short = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Mwst", "1"), "1")
 
         If MwstAktiv = 1 Then
             chkMwst.CheckState = CheckState.Checked
