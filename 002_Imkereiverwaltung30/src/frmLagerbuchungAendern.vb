@@ -114,9 +114,10 @@ Public Class frmLagerbuchungAendern
 
             BSAlle.DataSource = DT_Artikel
             ' From here on the grid shows this table instead of frmLager's bookings.
-            DGVLager.DataSource = DT_Artikel
+            DGVLager.DataSource = BSAlle
 
         Catch ex As System.Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -128,14 +129,18 @@ Public Class frmLagerbuchungAendern
         Entnahmeart = "3"           'Verkauf
         Buchtext = "Ändersorte"
         Datum2 = "Buchungsänderung"
-        ' The booking changed is always the current row of frmLager's binding source, even after
-        ' the grid has switched to all bookings.
-        MerkID = frmLager.BindingSourceLager.Current("ID")
+        ' The booking changed is the current row of the binding source the grid shows.
+        If DGVLager.DataSource Is BSAlle Then
+            MerkID = BSAlle.Current("ID")
+        Else
+            MerkID = frmLager.BindingSourceLager.Current("ID")
+        End If
 
-        ' Only the article number of the booking is replaced. CInt raises an exception if the
-        ' article number box is empty or holds no whole number.
+        ' Only the article number of the booking is replaced. Nothing is written if the
+        ' article number box is empty.
+        If txtArtNrFertigprodukt.Text.Trim = "" Then Exit Sub
         SQL = "UPDATE Lager SET Artikelnummer= " & _
-               "'" & CInt(txtArtNrFertigprodukt.Text) & "'" & _
+               "'" & Replace(txtArtNrFertigprodukt.Text, "'", "''") & "'" & _
                 " WHERE ID = " & MerkID
 
         execNQuery(SQL)
