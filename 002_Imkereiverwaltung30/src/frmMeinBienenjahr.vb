@@ -326,8 +326,8 @@ Public Class frmMeinBienenjahr
                 txtDatum.Text & "', '" & txtJahr.Text & "', '" & _
                 Hochkomma(txtMenge.Text) & "', '" & Hochkomma(txtAktion.Text) & "')"
             execNQuery(SQL)
-            ClickID = TabControl1.SelectedTab.Text
-            Historie_laden("", ClickID)
+            If TabControl1.SelectedTab.Text <> "Alle" Then ClickID = TabControl1.SelectedTab.Text
+            If TabControl1.SelectedTab.Text = "Alle" Then Historie_laden("Alle", 0) Else Historie_laden("", ClickID)
             'Neu anzeigen
             mCm.Position = BSHistorie.Count
             NEU = False
@@ -346,13 +346,13 @@ Public Class frmMeinBienenjahr
         execNQuery(SQL)
         NEU = False
         Try
-            ClickID = TabControl1.SelectedTab.Text
+            If TabControl1.SelectedTab.Text <> "Alle" Then ClickID = TabControl1.SelectedTab.Text
         Catch ex As Exception
             Exit Sub
         End Try
 
 
-        Historie_laden("", ClickID)
+        If TabControl1.SelectedTab.Text = "Alle" Then Historie_laden("Alle", 0) Else Historie_laden("", ClickID)
         mCm.Position = Ma
     End Sub
     Private Sub Löschen_Aktion()
@@ -381,8 +381,8 @@ Public Class frmMeinBienenjahr
                 Exit Sub
             End If
             'Neu laden
-            ClickID = TabControl1.SelectedTab.Text
-            Historie_laden("", ClickID)
+            If TabControl1.SelectedTab.Text <> "Alle" Then ClickID = TabControl1.SelectedTab.Text
+            If TabControl1.SelectedTab.Text = "Alle" Then Historie_laden("Alle", 0) Else Historie_laden("", ClickID)
             mCm.Position = Ma
         End If
     End Sub
