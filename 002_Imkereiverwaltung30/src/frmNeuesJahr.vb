@@ -42,7 +42,7 @@ Public Class frmNeuesJahr
     Private Sub btnSave_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim gjj As Short
 
-        EingabeJahr = Val(JahrTextBox.Text)
+        EingabeJahr = Math.Max(Short.MinValue, Math.Min(Short.MaxValue, Val(JahrTextBox.Text)))
 
         ' Together these two checks accept only EingabeJahr = TestJahr. Non-numeric text reads as
         ' 0 through Val and is rejected here.
