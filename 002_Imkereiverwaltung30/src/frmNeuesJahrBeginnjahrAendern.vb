@@ -40,7 +40,7 @@ Public Class frmNeuesJahrBeginnjahrAendern
         If Val(JahrTextBox.Text) = 0 Then
             MessageBox.Show(GetMessage("msgneuesvolk"), GetTerm("Achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            GJahrBeginn = JahrTextBox.Text
+            GJahrBeginn = CInt(Val(JahrTextBox.Text))
             Dim gjahrdat As Date = DateTimePicker1.Value
             gjahrEnde = CInt(Val(JahrTextBoxEnde.Text))
             ' Val gives 0 for empty or non-numeric text, so the end year then falls back to the
@@ -48,13 +48,17 @@ Public Class frmNeuesJahrBeginnjahrAendern
             If gjahrEnde = 0 Then gjahrEnde = Date.Today.Year
             ' End years in the future are capped at the current year.
             If gjahrEnde > Date.Today.Year Then gjahrEnde = Date.Today.Year
+            If GJahrBeginn > gjahrEnde Then
+                MessageBox.Show(GetMessage("msgneuesvolk"), GetTerm("Achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
 
 
             ' The table is emptied first, so afterwards it holds only the years written by the
             ' loop below.
             Tabelle_Geschäftsjahr_leeren()
-            ' Writes one row per year, both ends included, so 2018 to 2021 gives four rows. If the
-            ' start year is later than the end year, no row is written and the table stays empty.
+            ' Writes one row per year, both ends included, so 2018 to 2021 gives four rows. A
+            ' start year later than the end year is rejected above before the table is emptied.
             For jahr As Integer = GJahrBeginn To gjahrEnde
                 Make_My_New_Id()
                 SQL = "INSERT INTO Geschaeftsjahr(ID,Jahr)VALUES ('" & MyNewID & "', '" & jahr & "')"
