@@ -254,6 +254,8 @@ Partial Public Class frmStandMain
             ' With no landlord row, or a field that cannot be converted, the tooltip shows a
             ' question mark instead.
             Toolmsg = Toolmsg & " ?" & Chr(10) & Chr(10)
+        Finally
+            mCnn.Close()
         End Try
 
         ToolTip1.SetToolTip(btnAdressen, Toolmsg)
