@@ -113,9 +113,9 @@ Partial Public Class frmStandMain
                         ja = False
                     End If
                 Catch ex As Exception
-                    ' Any error while reading is treated as "not present", which lets the insert
-                    ' go ahead.
-                    Return False
+                    ' A row that cannot be compared is skipped and the search goes on with the
+                    ' next one.
+                    ja = False
                 End Try
                 .MoveNext()
             Next
@@ -338,14 +338,17 @@ Partial Public Class frmStandMain
         End Try
 
         Try
-            txtBildpfad.Text = BSStand.Current("Bild").ToString
-            ' Assigning the path also fires txtBildpfad_TextChanged, which loads the picture a
-            ' second time and sets ChangeStand, so just selecting a row marks the site as changed.
+            Dim NeuerPfad As String = BSStand.Current("Bild").ToString
+            ' The path is assigned without txtBildpfad_TextChanged, so selecting a row neither
+            ' loads the picture twice nor marks the site as changed.
+            RemoveHandler txtBildpfad.TextChanged, AddressOf txtBildpfad_TextChanged
+            txtBildpfad.Text = NeuerPfad
+            AddHandler txtBildpfad.TextChanged, AddressOf txtBildpfad_TextChanged
             If txtBildpfad.Text > "" Then
                 ' Image.FromFile keeps the file locked until the image is disposed. Load errors
                 ' are swallowed, so a missing file leaves the picture box as it was.
-                PictureBox1.Image = Image.FromFile(txtBildpfad.Text)
-            Else : PictureBox1.Image = Nothing
+                PictureBox1_Bild_Setzen(Image.FromFile(txtBildpfad.Text))
+            Else : PictureBox1_Bild_Setzen(Nothing)
             End If
         Catch ex As Exception
         End Try
@@ -418,9 +421,9 @@ Partial Public Class frmStandMain
         ' changed.
         On Error Resume Next
         If txtBildpfad.Text > "" Then
-            PictureBox1.Image = Image.FromFile(txtBildpfad.Text)
+            PictureBox1_Bild_Setzen(Image.FromFile(txtBildpfad.Text))
             PictureBox1.Visible = True
-        Else : PictureBox1.Image = Nothing
+        Else : PictureBox1_Bild_Setzen(Nothing)
         End If
         Text_Stand_geändert()
         On Error GoTo 0
@@ -520,6 +523,7 @@ Partial Public Class frmStandMain
             Dim MyButton As Button
             For Each MyButton In mButtonList
                 Controls.Remove(MyButton)
+                MyButton.Dispose()
             Next
         Catch ex As Exception
             Exit Sub
@@ -536,6 +540,12 @@ Partial Public Class frmStandMain
 #End Region
 
 #Region "Bild"
+    Private Sub PictureBox1_Bild_Setzen(neu As Image)
+        Dim alt As Image = PictureBox1.Image
+        PictureBox1.Image = neu
+        If alt IsNot Nothing AndAlso alt IsNot neu Then alt.Dispose()
+    End Sub
+
     Private Sub Bild_Einfügen()
         PictureBox1.Visible = True
         Dim OFD As New OpenFileDialog
