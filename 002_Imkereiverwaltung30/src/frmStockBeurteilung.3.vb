@@ -287,7 +287,7 @@ Partial Public Class frmStockBeurteilung
             lblWabensitz.Enabled = False
             lblSummeWabensitz.Hide()
             txtWabensitz.Hide()
-            SummeWabensitzP = CStr(0) & CStr(1)
+            SummeWabensitzP = 0.0
 
         End If
 
@@ -711,12 +711,13 @@ Partial Public Class frmStockBeurteilung
             ' Rounds to one decimal through a text round trip, for example 45.678 becomes 45.7.
             ' The value is written into the statement as quoted text with the current culture's
             ' decimal separator.
-            Ergebnis = Format(Ergebnis, "###.#")
+            Ergebnis = Format(Ergebnis, "##0.#")
             SQL = "UPDATE Stockkarten SET Verhalten= '" & Ergebnis & "' WHERE VolkID = " & VolkID
-            ' Any error in reading the hive record or in the update is swallowed, and the form
-            ' goes on without a message.
+            ' Any error in reading the hive record or in the update is shown to the user in a
+            ' message, and the form goes on.
             execNQuery(SQL)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         End Try
