@@ -201,7 +201,7 @@ Partial Public Class frmStockFutter
             Exit Sub
         End If
 
-        If NEU = False Then Updaten_Futter() : Exit Sub
+        If NEU = False AndAlso DGVFutter.CurrentRow IsNot Nothing Then Updaten_Futter() : Exit Sub
         Try
             VolkID = Terms.BSStock.Current("VolkID")
         Catch
@@ -214,7 +214,7 @@ Partial Public Class frmStockFutter
         If ChkFest.CheckState = CheckState.Checked Then ChkFlüssig.CheckState = CheckState.Unchecked
         If txtPrice.Text = "" Then txtPrice.Text = "0"
         Dim sSorte As String = Hochkomma(txtSorte.Text)
-        SQL = "INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Sorte,Preis,Flüssig,Fest) VALUES ('" & MyNewID & "', '" & VolkID & "', '" & txtDatum.Text & "', '" & txtJahr.Text & "', '" & txtMenge.Text & "', '" & sSorte & "', '" & txtPrice.Text & "', '" & ChkFlüssig.CheckState & "', '" & ChkFest.CheckState & "')"
+        SQL = "INSERT INTO Futter (ID,VolkID,Datum,Jahr,Menge,Sorte,Preis,Flüssig,Fest) VALUES ('" & MyNewID & "', '" & VolkID & "', '" & txtDatum.Text & "', '" & Hochkomma(txtJahr.Text) & "', '" & txtMenge.Text & "', '" & sSorte & "', '" & Hochkomma(txtPrice.Text) & "', '" & ChkFlüssig.CheckState & "', '" & ChkFest.CheckState & "')"
         execNQuery(SQL)
         If chkFutterbuchung.Checked = True Then Futter_Lagerabbuchung()
         Dim msfutterhistorie As String = "" ' für Ausgabe in die Historie
@@ -235,12 +235,12 @@ Partial Public Class frmStockFutter
         MerkID = DGVFutter.CurrentRow.Cells.Item("ID").Value.ToString
         SQL = "UPDATE Futter SET " & _
         "Datum= '" & txtDatum.Text & "', " & _
-        "Jahr= '" & txtJahr.Text & "'," & _
+        "Jahr= '" & Hochkomma(txtJahr.Text) & "'," & _
         "Menge= '" & txtMenge.Text & "'," & _
         "Sorte= '" & sSorte & "'," & _
         "Fest= '" & ChkFest.CheckState & "'," & _
         "Flüssig= '" & ChkFlüssig.CheckState & "'," & _
-        "Preis= '" & txtPrice.Text & "' " & _
+        "Preis= '" & Hochkomma(txtPrice.Text) & "' " & _
         "WHERE ID = " & MerkID
 
         Debug.Print(SQL)
