@@ -214,6 +214,10 @@ Public Class frmStockGewichte
 		BindingSourceGewichte.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
 		FillDGV("Stockgewichte", "VolkID", ClickID.ToString, True)
 		BindingSourceGewichte.MoveNext()
+		If BindingSourceGewichte.Count = 0 Then
+			Control_Delete_Button(False)
+			Control_Save_Button(False)
+		End If
 	End Sub
     Private Sub Hilfe_aufrufen()
         Call HTMLHelp_ShowTopic("stockgewichte.htm")
