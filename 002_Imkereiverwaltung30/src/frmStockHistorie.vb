@@ -300,6 +300,10 @@ Public Class frmStockHistorie
         Dim rowIndex As Integer = mCm.Position
         msgTopp = Terms.GetMessage("msgpositioncancel")
         msg = Terms.GetMessage("msgposistionwaehlen")
+        If DGV1.CurrentRow Is Nothing Then
+            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         MerkID = DGV1.CurrentRow.Cells("ID").Value.ToString
         If Val(MerkID) = 0 Then
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
