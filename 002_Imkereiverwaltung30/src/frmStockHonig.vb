@@ -63,8 +63,11 @@ Public Class frmStockHonig
         Terms.mCnn.Open()
 
         Dim DS = New DataSet()
-        la.Fill(DS, "Honig")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(DS, "Honig")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         Dim data As DataTable = DS.Tables("Honig")
         BSHonig.DataSource = data
 
@@ -161,13 +164,19 @@ Public Class frmStockHonig
             Select Case mDV.Sort
                 ' mDV.Find searches by the sort column. Each case therefore looks up the
                 ' remembered value of that same column: index 0 is ID, index 1 is SorteID, in mDT
-                ' column order. Any other sort keeps the current position.
+                ' column order. Any other sort looks up the remembered ID row by row.
                 Case "[" & mDT.Columns(0).ColumnName & "]"
                     pos = mDV.Find(mCurrentRow(0))
                 Case "[" & mDT.Columns(1).ColumnName & "]"
                     pos = mDV.Find(mCurrentRow(1))
                 Case Else
                     pos = mCM.Position
+                    For i As Integer = 0 To mDV.Count - 1
+                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
+                            pos = i
+                            Exit For
+                        End If
+                    Next
             End Select
             mCM.Position = pos
         Catch ex As Exception
