@@ -148,7 +148,7 @@ Partial Class frmTermine
         Me.MonthCalendar1.FirstDayOfWeek = System.Windows.Forms.Day.Monday
         Me.MonthCalendar1.Font = New System.Drawing.Font("Verdana", 9.5!) ' Mono: in Verdana 9,75 (Formularschrift) ist die Zeile höher als Monos Tageszellen, es zeichnet dann keine Tage
         Me.MonthCalendar1.Location = New System.Drawing.Point(395, 74)
-        Me.MonthCalendar1.MaxDate = New Date(2025, 12, 31, 0, 0, 0, 0)
+        Me.MonthCalendar1.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.MonthCalendar1.MaxSelectionCount = 60
         Me.MonthCalendar1.MinDate = New Date(2000, 1, 1, 0, 0, 0, 0)
         Me.MonthCalendar1.Name = "MonthCalendar1"
