@@ -12,6 +12,8 @@ Public Class frmUpdateProgramm
     Private WithEvents httpClient As WebClient = New WebClient
     Private WithEvents httpClient1 As WebClient = New WebClient
     Private Pfad As String = Nothing
+    Private iOffeneDownloads As Integer = 0
+    Private sDownloadFehler As String = Nothing
     Private sNewVersion As String
 
     Private Sub frmUpdateProgramm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -60,6 +62,9 @@ Public Class frmUpdateProgramm
     End Sub
 
     Private Sub Do_Download()
+        Coolbar_Button_Download(False)
+        iOffeneDownloads = 2
+        sDownloadFehler = Nothing
         ProgressBar1.Visible = True
 
         Download_Help_File()
@@ -80,6 +85,7 @@ Public Class frmUpdateProgramm
 
         ProgressBar1.Visible = True
 
+        If httpClient IsNot Nothing Then httpClient.Dispose()
         httpClient = New WebClient()
         httpClient.Proxy = Nothing
         httpClient.DownloadFileAsync(New Uri(DownloadAdress), DownloadPath)
@@ -95,16 +101,31 @@ Public Class frmUpdateProgramm
 
         ProgressBar2.Visible = True
 
+        If httpClient1 IsNot Nothing Then httpClient1.Dispose()
         httpClient1 = New WebClient()
         httpClient1.Proxy = Nothing
         httpClient1.DownloadFileAsync(New Uri(DownloadAdress), DownloadPath)
         My.Application.DoEvents()
     End Sub
 
-    Private Sub httpClient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpClient.DownloadFileCompleted
+    Private Sub httpClient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpClient.DownloadFileCompleted, httpClient1.DownloadFileCompleted
+
+        If e.Cancelled OrElse e.Error IsNot Nothing Then
+            sDownloadFehler = If(e.Error IsNot Nothing, e.Error.Message, "Download abgebrochen")
+            ' Eine leere oder halbe Datei spielte das Updateprogramm beim Beenden ein.
+            Dim Datei As String = sDownloadDirectory & If(sender Is httpClient, sMainVersion, sHelpVersion)
+            If My.Computer.FileSystem.FileExists(Datei) Then My.Computer.FileSystem.DeleteFile(Datei)
+        End If
+        iOffeneDownloads -= 1
+        If iOffeneDownloads > 0 OrElse IsDisposed Then Exit Sub
 
         ProgressBar1.Visible = False
         ProgressBar2.Visible = False
+        If sDownloadFehler IsNot Nothing Then
+            MsgBox(sDownloadFehler, MsgBoxStyle.Critical, "Update")
+            Coolbar_Button_Download(True)
+            Exit Sub
+        End If
         MsgBox(GetMessage("msgdownloadready") & vbLf & GetMessage("msgupdateexestartet"))
 
         System.Threading.Thread.Sleep(500)
@@ -190,6 +211,14 @@ Public Class frmUpdateProgramm
     Private Sub frmUpdateProgramm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         e.Cancel = False
+    End Sub
+
+    Private Sub frmUpdateProgramm_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+        ' Ein laufender Download wird abgebrochen; seine Datei löscht DownloadFileCompleted.
+        httpClient.CancelAsync()
+        httpClient.Dispose()
+        httpClient1.CancelAsync()
+        httpClient1.Dispose()
     End Sub
 
 End Class
