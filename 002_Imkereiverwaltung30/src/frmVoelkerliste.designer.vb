@@ -517,7 +517,7 @@ Partial Class frmVoelkerliste
         Me.TSReaktivieren.Size = New System.Drawing.Size(36, 36)
         Me.TSReaktivieren.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.TSReaktivieren.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.TSReaktivieren.ToolTipText = "vblf & Reaktivieren"
+        Me.TSReaktivieren.ToolTipText = vbLf & "Reaktivieren"
         '
         'TSVereinen
         '
