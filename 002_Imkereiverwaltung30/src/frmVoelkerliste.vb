@@ -45,9 +45,14 @@ Public Class frmVoelkerliste
         GroupVereinigung.Visible = False
         btnUebernahme.Text = GetTerm("Bienenvolk") & " " & GetTerm("uebernehmen")
         ControlTexte_setzen()
-        ' Moves the display cursor to the colony currently selected in BSStock. Find returns -1
-        ' when that colony is not in the loaded list.
-        BSStockanzeige.Position = BSStock.Find("VolkID", VolkID)
+        ' Selects the grid row of the colony in VolkID. When that colony is not in the loaded
+        ' list, the first row stays current.
+        For Each r As System.Windows.Forms.DataGridViewRow In DGV.Rows
+            If r.Cells("VolkID").Value.ToString() = CStr(VolkID) Then
+                DGV.CurrentCell = r.Cells("Beutenkennung")
+                Exit For
+            End If
+        Next
         Grid_einrichten()
     End Sub
 
@@ -198,6 +203,7 @@ Public Class frmVoelkerliste
 
             inaktivCheck = True
             Stock_laden1(GetRadioSQL(SQL, 22))
+            chkInaktiv.Checked = True
             ' Stock_laden1 has just run Buttons_pruefen, which turns merging on and reactivation
             ' off. These lines reverse that for the inactive list, where only reactivation is
             ' offered.
@@ -344,7 +350,7 @@ Public Class frmVoelkerliste
                 ' to 5). For example, "3" gives index 3, "ic_koe_yellow.png", and text that is not
                 ' a number gives 0, "ic_koe_ohne.png". Images.Images(IX) throws for an index
                 ' outside 0 to 5.
-                Dim IX As Integer = Val(BSStockanzeige.Current("zeichenfarbe"))
+                Dim IX As Integer = Val(BSStockanzeige.Current("zeichenfarbe").ToString())
                 Dim i1 As Image = Images.Images(IX)
                 mDR("ZeichenfarbeI") = i1
                 .Rows.Add(mDR)
@@ -389,9 +395,9 @@ Public Class frmVoelkerliste
 
             Coolbar_Vereinen_Button_AN()
             btnBasis.Enabled = True
-            btnUebernahme.Enabled = True
-            btnVereinigen.Enabled = True
-            btnVereinigenmit.Enabled = True
+            btnUebernahme.Enabled = False
+            btnVereinigen.Enabled = False
+            btnVereinigenmit.Enabled = False
             TSPrint.Enabled = True
         Else
 
@@ -436,9 +442,9 @@ Public Class frmVoelkerliste
 
             execNQuery(SQL)
 
-            Stock_laden1(GetRadioSQL(SQL, 22))
+            chkInaktiv_Click(chkInaktiv, EventArgs.Empty)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMessage("msgError"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
 
     End Sub
