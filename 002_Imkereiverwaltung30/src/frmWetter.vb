@@ -342,8 +342,8 @@ Public Class frmWetter
         ' After the placeholder goes, month tab index equals month number minus one.
         TabWetterMonate.TabPages.RemoveAt(0)
         ' der letzte aktive Monatstab wird aus der MDB eingelesen
-        AktivTabulatorMonatWetter = CInt(BindingSourceEinstellungen.Current("ActiveTabWetterMonat")) - 1
-        TabWetterMonate.SelectedIndex = AktivTabulatorMonatWetter
+        AktivTabulatorMonatWetter = CInt(BindingSourceEinstellungen.Current("ActiveTabWetterMonat"))
+        TabWetterMonate.SelectedIndex = AktivTabulatorMonatWetter - 1
 
         ' wird einmal bei programmstart gelesen 
         AktuellerMonatWetter = AktivTabulatorMonatWetter
@@ -404,10 +404,11 @@ Public Class frmWetter
 
             execNQuery(SQLStr)
             Label2.Text = CStr(AktuellesJahrWetter)
-            Label3.Text = CStr(AktuellerMonatWetter)
+            Label3.Text = CStr(AktivTabulatorMonatWetter)
 
             Daten_Anzeigen()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -429,7 +430,7 @@ Public Class frmWetter
             execNQuery(SQLStr)
 
             Label2.Text = CStr(AktuellesJahrWetter)
-            Label3.Text = CStr(AktuellerMonatWetter)
+            Label3.Text = CStr(AktivTabulatorMonatWetter)
             Daten_Anzeigen()
         Catch ex As Exception
 
@@ -446,6 +447,7 @@ Public Class frmWetter
         msg = Terms.GetMessage("msgposistionwaehlen")
 
         ' Cell 0 is the hidden ID column. CurrentRow is Nothing on an empty grid.
+        If DGVWetter.CurrentRow Is Nothing Then Exit Sub
         ClickID = DGVWetter.CurrentRow.Cells(0).Value.ToString
         SQL = "DELETE FROM Wetter WHERE ID = " & ClickID
 
@@ -490,7 +492,7 @@ Public Class frmWetter
 #Region "Documentation"
 
     ''' <summary>
-    ''' Only these three exact culture names set the labels. Any other name leaves the var_ values
+    ''' Only these exact culture names set the labels. Any other name leaves the var_ values
     ''' as they were.
     ''' </summary>
     Private Sub Get_Wetterbezeichnung(ByVal LAngu As String)
@@ -508,7 +510,7 @@ Public Class frmWetter
                 var_Temperatur = "Temperatur"
                 var_TemperaturVon = "Temperatur von "
                 var_TemperaturBis = "Temperatur bis "
-            Case "en-EN"
+            Case "en-EN", "en-US", "en-GB"
                 var_Wind = "Wind"
                 var_Windrichtung = "Wind direction"
                 var_Windstaerke = "Wind strength"
@@ -522,7 +524,7 @@ Public Class frmWetter
                 var_TemperaturVon = "temperature of "
                 var_TemperaturBis = "temperature to "
 
-            Case "cz-CZ"
+            Case "cz-CZ", "cs-CZ"
                 var_Wind = "Wind"
                 var_Windrichtung = "směr větru"
                 var_Windstaerke = "Síla větru"
