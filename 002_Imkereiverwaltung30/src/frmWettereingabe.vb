@@ -660,11 +660,9 @@ Public Class frmWettereingabe
         Dim tmp As String = ""
         Make_My_New_Id()
         Datum = DateTimePicker1.Text
-        ' These fixed positions assume the short date text has the layout dd.MM.yyyy. Month is
-        ' then characters 4 to 5 and year characters 7 to 10. Another culture's short date format
-        ' would break CInt here.
-        Jahr = CInt(Mid(DateTimePicker1.Text, 7, 4))
-        Monat = CInt(Mid(DateTimePicker1.Text, 4, 2))
+        ' Year and month are taken from the picker's date value, independent of the text layout.
+        Jahr = DateTimePicker1.Value.Year
+        Monat = DateTimePicker1.Value.Month
 
         Datum = DateTimePicker1.Text
 
@@ -716,7 +714,9 @@ Public Class frmWettereingabe
     Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
         ' This overwrites the year filter value that Load put into ClickID, so after binding
         ' ClickID holds a row ID.
-        ClickID = Me.BindingSourceWetter.Current("ID")
+        If Me.BindingSourceWetter.Current IsNot Nothing Then
+            ClickID = Me.BindingSourceWetter.Current("ID")
+        End If
     End Sub
     ''' <summary>
     ''' The sum of the four counters is at most 4, matching ProgressBar1.Maximum, so Value stays in
