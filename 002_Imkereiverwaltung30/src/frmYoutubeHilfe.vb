@@ -1,6 +1,6 @@
 Public Class frmYoutubeHilfe
 
-    Private Sub WebBrowser1_Navigated(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
+    Private Sub WebBrowser1_Navigated(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
         Me.txtBoxURL.Text = Me.WebBrowser1.Url.ToString()
 
     End Sub
@@ -15,7 +15,7 @@ Public Class frmYoutubeHilfe
         ' A malformed address makes New Uri throw, so Load stops before navigating.
         uri = New System.Uri(addressOfDocument)
 
-        Me.WebBrowser1.Navigate("http://www.partnerseite.example/partner/umleitungen/partner_49.php")
+        Me.WebBrowser1.Navigate(uri)
 
     End Sub
 
@@ -29,9 +29,8 @@ Public Class frmYoutubeHilfe
     End Sub
 
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
-        ' GoHome opens the home page set in the Internet Explorer options, not the partner page
-        ' loaded at start.
-        Me.WebBrowser1.GoHome()
+        ' Navigate opens the address entered in the URL box.
+        Me.WebBrowser1.Navigate(Me.txtBoxURL.Text)
     End Sub
 
 
