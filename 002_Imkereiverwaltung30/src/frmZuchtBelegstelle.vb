@@ -424,14 +424,14 @@ Public Class frmZuchtBelegstelle
 
 #Region "Positionen verändern - Bzw Keyclick"
   Private Sub BSAdressBelegstelle_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSAdressBelegstelle.PositionChanged
+    NEU = False
     Try
+      Call Belegstellentyp_einlesen()
 
       ' Formatting is redone on every move, because binding writes the raw value back into the
       ' boxes.
       txtEKW.Text = CDec(txtEKW.Text).ToString("C")
       txtMWK.Text = CDec(txtMWK.Text).ToString("C")
-
-      Call Belegstellentyp_einlesen()
 
 
     Catch ex As Exception
@@ -649,9 +649,16 @@ Public Class frmZuchtBelegstelle
     If txtMWK.Text = "" Then
       txtMWK.Text = "0,00"
     End If
-    ' Convert.ToInt16 throws on empty or non-numeric text, and on values above 32767. The box
-    ' allows five digits, so "99999" overflows.
-    Dim SchutzKreisKm As Int16 = Convert.ToInt16(txtSchutzkreis.Text)
+    ' Empty text is read as 0. Non-numeric text, or a value above 32767, stops saving. The box
+    ' allows five digits, so "99999" does not fit.
+    If txtSchutzkreis.Text = "" Then
+      txtSchutzkreis.Text = "0"
+    End If
+    Dim SchutzKreisKm As Int16
+    If Not Int16.TryParse(txtSchutzkreis.Text, SchutzKreisKm) Then
+      MessageBox.Show(lblSchutzkreis.Text, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+      Exit Sub
+    End If
 
     '//// Eine neuen Datensatz anlegen
     Make_My_New_Id()
@@ -677,6 +684,9 @@ Public Class frmZuchtBelegstelle
   Private Sub Belegstelle_Updaten()
 
     ' Needs a current row, as on delete.
+    If BSAdressBelegstelle.Current Is Nothing Then
+      Exit Sub
+    End If
     MerkID = CInt(BSAdressBelegstelle.Current("ID"))
 
     '//// Wos wenn die sortenitentät so bleiben soll
@@ -760,7 +770,13 @@ Public Class frmZuchtBelegstelle
 
     '///// weiterhin SQL zusammenstellen
     Dim SchutzKreisKm As Int16
-    SchutzKreisKm = Convert.ToInt16(txtSchutzkreis.Text)
+    If txtSchutzkreis.Text = "" Then
+      txtSchutzkreis.Text = "0"
+    End If
+    If Not Int16.TryParse(txtSchutzkreis.Text, SchutzKreisKm) Then
+      MessageBox.Show(lblSchutzkreis.Text, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+      Exit Sub
+    End If
 
     ' MerkID is the ID of the current row, taken at the start of this method. Only that one row is
     ' changed.
@@ -809,7 +825,10 @@ Public Class frmZuchtBelegstelle
 
   Private Sub Belegstelle_löschen()
 
-    ' Needs a current row. With an empty list, Current is Nothing and this line throws.
+    ' Needs a current row. With an empty list, Current is Nothing and nothing is deleted.
+    If BSAdressBelegstelle.Current Is Nothing Then
+      Exit Sub
+    End If
     MerkID = CInt(BSAdressBelegstelle.Current("ID"))
 
     msgTopp = GetMessage("msgpositioncancel")
