@@ -420,10 +420,6 @@ Public Class frmZuchtBelegstellenDrohnen
         If txtZuechterID.Text = "" Then
             txtZuechterID.Text = "0"
         End If
-        ' Non-numeric text makes Convert.ToInt64 throw FormatException, and a value beyond Int32
-        ' range throws OverflowException on assignment. Both happen before the Try.
-        Dim ZID As Integer = Convert.ToInt64(txtZuechterID.Text)
-
         Dim Rssu As String = Rasse
 
         Dim _TöchterderZuchtbuchNr As String = Me.txtTöchterderZuchtbuchNr.Text
@@ -447,6 +443,9 @@ Public Class frmZuchtBelegstellenDrohnen
         Dim _Rasse1 As String = Me.txtRasse1.Text
         Dim _Rasse2 As String = Me.txtRasse2.Text
         Try
+            ' Non-numeric text makes Convert.ToInt64 throw FormatException, and a value beyond Int32
+            ' range throws OverflowException on assignment. Both are reported by the Catch below.
+            Dim ZID As Integer = Convert.ToInt64(txtZuechterID.Text)
             ' Only the current row of BindingSourceDrohnen is updated.
             ClickID = BindingSourceDrohnen.Current("ID")
 
@@ -491,7 +490,7 @@ Public Class frmZuchtBelegstellenDrohnen
                 _Rasse1, _Rasse2, ClickID})
             NEU = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -544,11 +543,12 @@ Public Class frmZuchtBelegstellenDrohnen
 
         la = New OleDbDataAdapter(SQL, Terms.mCnn)
         Terms.mCnn.Open()
-
-        ds = New DataSet
-        la.Fill(ds, "Zuchtdrohnen")
-
-        Terms.mCnn.Close()
+        Try
+            ds = New DataSet
+            la.Fill(ds, "Zuchtdrohnen")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         DT = ds.Tables("Zuchtdrohnen")
         ' A new DataSource moves every box bound in TextFelder_anbinden onto this table. With no
         ' matching row, the boxes show no record.
