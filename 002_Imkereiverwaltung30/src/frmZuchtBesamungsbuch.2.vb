@@ -113,7 +113,7 @@ Partial Public Class frmZuchtBesamungsbuch
 
     Private Sub Eintrag_suchen(ByVal such As String)
 
-        Dim anz As Short = CShort(frmZuchtbuch.BSAnpaarung.Count())
+        Dim anz As Short = CShort(BSBesamung.Count())
         Dim i As Short
         Dim kritAlt As String
 
@@ -123,7 +123,7 @@ Partial Public Class frmZuchtBesamungsbuch
         ' last record, because MoveNext does not pass the end.
         BSBesamung.MoveFirst()
 
-        ' The bound is taken from the breeding record count, and the loop runs anz + 1 times.
+        ' The bound is taken from the insemination log count, and the loop runs anz + 1 times.
         For i = 0 To anz
 
             Try
@@ -293,9 +293,11 @@ Partial Public Class frmZuchtBesamungsbuch
         mCnn.Open()
 
         Dim mDst As New DataSet
-        mDatAdapter.Fill(mDst, "ZuchtBesamungsbuch")
-
-        mCnn.Close()
+        Try
+            mDatAdapter.Fill(mDst, "ZuchtBesamungsbuch")
+        Finally
+            mCnn.Close()
+        End Try
         Dim mTbl As DataTable = mDst.Tables("ZuchtBesamungsbuch")
 
         BSBesamung.DataSource = mTbl
