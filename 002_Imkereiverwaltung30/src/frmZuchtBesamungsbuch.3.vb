@@ -40,9 +40,9 @@ Partial Public Class frmZuchtBesamungsbuch
         mPageCounter += 1
         Dim strSeite As String = ("Page  : ") & mPageCounter.ToString
 
-        ' von is moved forward by 17 before any row is drawn, then clamped to one below the row
+        ' von is moved forward by 18 before any row is drawn, then clamped to one below the row
         ' total.
-        von += 17
+        von += 18
         If von > mNumRowsToPrint Then von = mNumRowsToPrint - 1
         g.DrawString(GetMenuCaption("mnuzuchtbesamungsbuch") & " " & GetTerm("jahr") & "  : " & TabControl1.SelectedTab.Text, Fonti14, Brushes.Black, 50, Höhe)
         Höhe += 30
@@ -134,7 +134,7 @@ Partial Public Class frmZuchtBesamungsbuch
         Next y
 
         If mPageCounter < mNumPagesToPrint Then
-          e.HasMorePages = True
+          e.HasMorePages = mZeilenzähler < mNumRowsToPrint - 1
         Else
           e.HasMorePages = False
           e.Cancel = True
