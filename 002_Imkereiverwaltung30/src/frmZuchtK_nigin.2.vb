@@ -85,8 +85,11 @@ Partial Public Class frmZuchtKönigin
         LA = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim DS As New DataSet
-        LA.Fill(DS, "Stockkarten")
-        mCnn.Close()
+        Try
+            LA.Fill(DS, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim DT As DataTable = DS.Tables("Stockkarten")
         Me.BSKoenigin.DataSource = DT
 
