@@ -131,7 +131,9 @@ Partial Public Class frmZuchtKönigin
 
         Using g2A = Graphics.FromImage(pic2A)
             ' Stamps the pedigree position onto the picture so the box shows which ancestor it is.
-            g2A.DrawString("2a", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g2A.DrawString("2a", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
 
         picnew2A = pic2A
@@ -159,7 +161,9 @@ Partial Public Class frmZuchtKönigin
         pic6A = frmImage.Königinnen_PNG.Images(Bildnummer)
 
         Using g6A = Graphics.FromImage(pic6A)
-            g6A.DrawString("6a", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g6A.DrawString("6a", fnt, Black, New PointF(50, 100))
+            End Using
 
         End Using
         picnew6A = pic6A
@@ -191,7 +195,9 @@ Partial Public Class frmZuchtKönigin
         g4A = Graphics.FromImage(pic4A)
 
         Using g4A
-            g4A.DrawString("4a", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g4A.DrawString("4a", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
         picnew4A = pic4A
 
@@ -211,10 +217,13 @@ Partial Public Class frmZuchtKönigin
             Jahr2A = "0"
         End Try
 
+        If Jahr2A = "" Then Jahr2A = "0"
         pic7A = frmImage.Königinnen_PNG.Images(ImageNo(CShort(Jahr2A)))
 
         Using g7A = Graphics.FromImage(pic7A)
-            g7A.DrawString("7a", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g7A.DrawString("7a", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
 
         picnew7A = pic7A
@@ -234,10 +243,13 @@ Partial Public Class frmZuchtKönigin
         Catch ex As Exception
             Jahr4A = "0"
         End Try
+        If Jahr4A = "" Then Jahr4A = "0"
         pic12A = frmImage.Königinnen_PNG.Images(ImageNo(CShort(Jahr4A)))
 
         Using g12A = Graphics.FromImage(pic12A)
-            g12A.DrawString("12a", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g12A.DrawString("12a", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
         picnew12A = pic12A
         Me.Pic12a.Image = picnew12A
@@ -260,7 +272,9 @@ Partial Public Class frmZuchtKönigin
             g3A = Graphics.FromImage(pic3A)
 
             Using g3A
-                g3A.DrawString("3a", New Font("Calibri", 45), Black, New PointF(50, 100))
+                Using fnt As New Font("Calibri", 45)
+                    g3A.DrawString("3a", fnt, Black, New PointF(50, 100))
+                End Using
             End Using
 
             Me.Pic3a.Image = pic3A
@@ -271,7 +285,9 @@ Partial Public Class frmZuchtKönigin
             g3A = Graphics.FromImage(pic3A)
 
             Using g3A
-                g3A.DrawString("3a", New Font("Calibri", 45), Black, New PointF(50, 100))
+                Using fnt As New Font("Calibri", 45)
+                    g3A.DrawString("3a", fnt, Black, New PointF(50, 100))
+                End Using
             End Using
             Me.Pic3a.Image = pic3A
         End Try
@@ -280,7 +296,9 @@ Partial Public Class frmZuchtKönigin
         g2B = Graphics.FromImage(pic1B)
 
         Using g2B
-            g2B.DrawString("1b", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g2B.DrawString("1b", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
         Me.Pic1b.Image = pic1B
 
@@ -288,7 +306,9 @@ Partial Public Class frmZuchtKönigin
         g4B = Graphics.FromImage(pic2B)
 
         Using g4B
-            g4B.DrawString("2b", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g4B.DrawString("2b", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
         Me.Pic2b.Image = pic2B
 
@@ -296,13 +316,17 @@ Partial Public Class frmZuchtKönigin
         g4A = Graphics.FromImage(pic4B)
 
         Using g4A
-            g4A.DrawString("4b", New Font("Calibri", 45), Black, New PointF(50, 100))
+            Using fnt As New Font("Calibri", 45)
+                g4A.DrawString("4b", fnt, Black, New PointF(50, 100))
+            End Using
         End Using
         Me.Pic4b.Image = pic4B
 
 
         ' Replaces any label still holding the placeholder with "?-?-?-?". 2b and 4b are never
         ' filled above, so they always end up as "?-?-?-?".
+        If lblZB2a.Text = "00-000-00000-0000" Then lblZB2a.Text = "?-?-?-?"
+        If lblZB4a.Text = "00-000-00000-0000" Then lblZB4a.Text = "?-?-?-?"
         If lblZB3a.Text = "00-000-00000-0000" Then lblZB3a.Text = "?-?-?-?"
         If lblZB6a.Text = "00-000-00000-0000" Then lblZB6a.Text = "?-?-?-?"
         If lblZB7a.Text = "00-000-00000-0000" Then lblZB7a.Text = "?-?-?-?"
