@@ -275,9 +275,11 @@ Public Class frmZuchtParameter
     ''' <summary>
     ''' This assumes at least ten rows. At the last row MoveNext keeps the position, so with fewer
     ''' rows the remaining fields repeat the last row. With no rows, or when FillTable was cancelled
-    ''' and no data source was set, Current is Nothing and the first read fails.
+    ''' and no data source was set, Current is Nothing and no field is filled.
     ''' </summary>
     Private Sub Daten_Anbinden_Textfelder()
+
+        If BSZuchtParameter.Current Is Nothing Then Exit Sub
 
         txtTage1.Text = BSZuchtParameter.Current("Tage")
         txtVZ1.Text = BSZuchtParameter.Current("Vorzeichen")
