@@ -28,7 +28,7 @@ Public Class frmZuchtPruefgruppen
             SQL = "select * from Pruefgruppen"
             la = New OleDb.OleDbDataAdapter(SQL, mCnn)
             ' mCnn must be closed on entry, because Open on an open connection throws and the
-            ' empty Catch then skips the reload.
+            ' Catch then skips the reload.
             mCnn.Open()
             Dim DS As New DataSet
             la.Fill(DS, "Pruefgruppen")
@@ -46,6 +46,7 @@ Public Class frmZuchtPruefgruppen
             End With
             myDGVSettings.ReadDGVSettings(myDGVSettings.GetBaseDirectory & "tablePruefgruppe.xml")
         Catch ex As Exception
+            Call Zentrale_Fehlerbehandlung("Pruefgruppen_holen", ErrorToString(), SQL)
         End Try
     End Sub
 
