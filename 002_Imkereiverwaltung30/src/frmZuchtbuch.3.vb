@@ -141,7 +141,7 @@ Partial Public Class frmZuchtbuch
             BSAnpaarung.CurrencyManager.Refresh()
             Label1.Text = TabControl1.SelectedTab.Text
             ' "Alle" is never saved as the active tab, and only year tabs reach CShort. Any error
-            ' in loading is swallowed, and the grid keeps its old contents.
+            ' in loading is reported, and the grid keeps its old contents.
             If TabControl1.SelectedTab.Text = "Alle" Then
                 Daten_für_Grid_holen(TabControl1.SelectedTab.Text)
             Else
@@ -153,7 +153,7 @@ Partial Public Class frmZuchtbuch
                 Daten_für_Grid_holen(TabControl1.SelectedTab.Text)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -184,9 +184,11 @@ Partial Public Class frmZuchtbuch
         mCnn.Open()
 
         mds = New DataSet
-        la.Fill(mds, "ZuchtBuch")
-
-        mCnn.Close()
+        Try
+            la.Fill(mds, "ZuchtBuch")
+        Finally
+            mCnn.Close()
+        End Try
 
         mdt = mds.Tables("ZuchtBuch")
 
@@ -432,6 +434,7 @@ Partial Public Class frmZuchtbuch
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 BSAnpaarung.MoveFirst()
                 mPageCounter = 0
+                mZeilenzähler = 0
                 von = 0
                 PrintDocument1.Print()
             End If
@@ -450,6 +453,7 @@ Partial Public Class frmZuchtbuch
                 BSAnpaarung.MoveFirst()
                 mPageCounter = 0
                 von = 0
+                mZeilenzähler = 0
                 .Document = Me.PrintDocument2
                 .Document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4 quer", 1169, 827)
                 PrintDocument2.Print()
