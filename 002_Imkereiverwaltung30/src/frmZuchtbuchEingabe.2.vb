@@ -379,7 +379,7 @@ Partial Public Class frmZuchtbuchEingabe
 
     ''' <summary>
     ''' Writes the colour straight to the database. The ID is read again from Tag. If the update
-    ''' throws, the display is not redrawn either, because the error is swallowed before
+    ''' throws, the display is not redrawn either, because the error is caught and shown before
     ''' KöniginFarbeAnzeigen runs.
     ''' </summary>
     Private Sub Königin_Farbe_ändern()
@@ -394,7 +394,7 @@ Partial Public Class frmZuchtbuchEingabe
             KöniginFarbeAnzeigen(Zeichenfarbe)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -435,7 +435,8 @@ Partial Public Class frmZuchtbuchEingabe
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         KöniginFarbeAnzeigen(Zeichenfarbe)
