@@ -169,6 +169,7 @@ Partial Public Class frmZuchtbuchEingabe
             If txtWirrbau.Text = "" Then txtWirrbau.Text = "0"
             If txtPropolis.Text = "" Then txtPropolis.Text = "0"
             If txtVarroaBefall.Text = "" Then txtVarroaBefall.Text = "0"
+            If txtGF.Text = "" Then txtGF.Text = "0"
 
             ' The new lineage is built from the unbound overlay boxes, not from the bound NR4A,
             ' J4A and Z4A fields. The arguments are passed in the order number, year, sign.
@@ -177,7 +178,7 @@ Partial Public Class frmZuchtbuchEingabe
             MerkID = BindingSourceKoenigin.Current("ID")
             ' Every value, numbers included, is written as a quoted literal. CInt and CSng parse
             ' with the current culture. A non-numeric entry in GF or a rating field throws before
-            ' execNQuery runs, and the Catch below only prints the statement. For example,
+            ' execNQuery runs, and the Catch below reports it and leaves the record unsaved. For example,
             ' RasseKurz for "Carnica" is "C", and for an empty Rasse it is "".
             SQL = "UPDATE Zuchtbuch SET " & _
                   "Rasse= '" & SqlText(txtRasse.Text) & "'," & _
@@ -228,6 +229,8 @@ Partial Public Class frmZuchtbuchEingabe
             execNQuery(SQL)
         Catch ex As Exception
             Debug.Print(SQL)
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         Changed = False
 
