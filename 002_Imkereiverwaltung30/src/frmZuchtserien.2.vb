@@ -19,8 +19,10 @@ Partial Public Class frmZuchtserien
         Dim errechneterProzentsatz As Single = 0
 
         ' VB's / yields a Double, so the ratio is fractional before scaling: 18 of 24 gives 0.75,
-        ' stored as 75. With Menge 0 the quotient is not finite and CDec throws.
-        errechneterProzentsatz = Convert.ToSingle(CDec(Erfolgsmenge / AnfangsMenge) * 100)
+        ' stored as 75. With Menge 0 the percentage stays 0.
+        If AnfangsMenge <> 0 Then
+            errechneterProzentsatz = Convert.ToSingle(CDec(Erfolgsmenge / AnfangsMenge) * 100)
+        End If
 
         ' Update des Records 
 
@@ -95,10 +97,10 @@ Partial Public Class frmZuchtserien
         Catch
             ' Fehlerrot färben
             Me.ErrorProvider1.SetError(mycontrol, Terms.GetTerm("keingültigeZahl"))
+            btnSave.Enabled = False
         Finally
 
         End Try
-        btnSave.Enabled = True
     End Sub
 #End Region
 
@@ -208,38 +210,37 @@ Partial Public Class frmZuchtserien
         ' Every step is calculated from the start date, not from the step before it. CDate and the
         ' text written by the calendar both use the current culture's date format.
         txtPflegevolk.Text = NextDay(CDate(txtBeginntag.Text), rechnen(0))
-        ' Weekday counts from Monday here (Monday = 1). WeekdayName maps that number using the
-        ' system's first day of the week, so the name agrees only when the system week also begins
-        ' on Monday.
-        lblPflegevolk1.Text = rechnen(0) & "  " & WeekdayName(Weekday(txtPflegevolk.Text, FirstDayOfWeek.Monday))
+        ' Weekday counts from Monday here (Monday = 1). WeekdayName is given the same first day
+        ' of the week, so the name agrees with the date on any system.
+        lblPflegevolk1.Text = rechnen(0) & "  " & WeekdayName(Weekday(txtPflegevolk.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtUmlarven.Text = NextDay(CDate(txtBeginntag.Text), rechnen(1))
-        lblUmlarven1.Text = rechnen(1) & "  " & WeekdayName(Weekday(txtUmlarven.Text, FirstDayOfWeek.Monday))
+        lblUmlarven1.Text = rechnen(1) & "  " & WeekdayName(Weekday(txtUmlarven.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtAnnahmekontrolle.Text = NextDay(CDate(txtBeginntag.Text), rechnen(2))
-        lblAnnahmekontrolle1.Text = rechnen(2) & "  " & WeekdayName(Weekday(txtAnnahmekontrolle.Text, FirstDayOfWeek.Monday))
+        lblAnnahmekontrolle1.Text = rechnen(2) & "  " & WeekdayName(Weekday(txtAnnahmekontrolle.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtUmhängen.Text = NextDay(CDate(txtBeginntag.Text), rechnen(3))
-        lblUmhängen1.Text = rechnen(3) & "  " & WeekdayName(Weekday(txtUmhängen.Text, FirstDayOfWeek.Monday))
+        lblUmhängen1.Text = rechnen(3) & "  " & WeekdayName(Weekday(txtUmhängen.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtKäfigen6.Text = NextDay(CDate(txtBeginntag.Text), rechnen(4))
-        lblKäfigen61.Text = rechnen(4) & "  " & WeekdayName(Weekday(txtKäfigen6.Text, FirstDayOfWeek.Monday))
+        lblKäfigen61.Text = rechnen(4) & "  " & WeekdayName(Weekday(txtKäfigen6.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtKäfigen12.Text = NextDay(CDate(txtBeginntag.Text), rechnen(5))
-        lblKäfigen121.Text = rechnen(5) & "  " & WeekdayName(Weekday(txtKäfigen12.Text, FirstDayOfWeek.Monday))
+        lblKäfigen121.Text = rechnen(5) & "  " & WeekdayName(Weekday(txtKäfigen12.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
 
         txtSchlupf.Text = NextDay(CDate(txtBeginntag.Text), rechnen(6))
-        lblSchlupf1.Text = rechnen(6) & "  " & WeekdayName(Weekday(txtSchlupf.Text, FirstDayOfWeek.Monday))
+        lblSchlupf1.Text = rechnen(6) & "  " & WeekdayName(Weekday(txtSchlupf.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtVölkchen.Text = NextDay(CDate(txtBeginntag.Text), rechnen(7))
-        lblVölkchen1.Text = rechnen(7) & "  " & WeekdayName(Weekday(txtVölkchen.Text, FirstDayOfWeek.Monday))
+        lblVölkchen1.Text = rechnen(7) & "  " & WeekdayName(Weekday(txtVölkchen.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtZurBelegstelle.Text = NextDay(CDate(txtBeginntag.Text), rechnen(8))
-        lblZurBelegstelle1.Text = rechnen(8) & "  " & WeekdayName(Weekday(txtZurBelegstelle.Text, FirstDayOfWeek.Monday))
+        lblZurBelegstelle1.Text = rechnen(8) & "  " & WeekdayName(Weekday(txtZurBelegstelle.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
         txtVonBelegstelle.Text = NextDay(CDate(txtBeginntag.Text), rechnen(9))
-        lblVonBelegstelle1.Text = rechnen(9) & "  " & WeekdayName(Weekday(txtVonBelegstelle.Text, FirstDayOfWeek.Monday))
+        lblVonBelegstelle1.Text = rechnen(9) & "  " & WeekdayName(Weekday(txtVonBelegstelle.Text, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday)
 
 
     End Sub
@@ -249,7 +250,7 @@ Partial Public Class frmZuchtserien
 
         BindingSourceParameter.MoveFirst()
         Menge = BindingSourceParameter.Count
-        For i As Int16 = 0 To Menge
+        For i As Int16 = 0 To Menge - 1
             ' Sign and day count are joined as text, so Vorzeichen "-" and Tage 3 give "-3". The
             ' row order of Zuchtparameter decides which offset reaches which step: rows 0 to 9
             ' feed rechnen(0) to rechnen(9), which Datum_setzen reads as Pflegevolk through
