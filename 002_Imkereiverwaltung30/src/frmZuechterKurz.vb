@@ -108,8 +108,11 @@ Public Class frmZuechterKurz
 
         Terms.mCnn.Open()
         Dim ds1 As DataSet = New DataSet     'fülle in DGV 'Zuechter' die Tabelle 'ZuchtZuechterKurz' ein
-        la.Fill(ds1, "ZuchtZuechterKurz")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds1, "ZuchtZuechterKurz")
+        Finally
+            Terms.mCnn.Close()
+        End Try
 
         Dim tblZuechter As DataTable = ds1.Tables("ZuchtZuechterKurz")
         ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste (die neue Zeile steht zuletzt), wirft das Neubinden nach dem Löschen; erst auf die erste Zeile.
@@ -249,7 +252,7 @@ Public Class frmZuechterKurz
 
         msgTopp = Terms.GetMessage("msgpositioncancel")     'Achtung: Position löschen!
         msg = Terms.GetMessage("msgposistionwaehlen")       'Bitte wählen Positon/Datensatz
-        MerkID = CInt(BSZuechter.Current("ID"))     'welche Position soll gelöscht werden?
+        If BSZuechter.Current Is Nothing Then MerkID = 0 Else MerkID = CInt(BSZuechter.Current("ID")) 'welche Position soll gelöscht werden?
         ' An ID of 0 counts as no record chosen, and nothing is deleted.
         If Val(MerkID) = 0 Then
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -310,6 +313,10 @@ Public Class frmZuechterKurz
         Landesverband = Hochkomma(txtLandesverband.Text)
         LandesverbandNr = Hochkomma(txtLandesverbandNr.Text)
 
+        If BSZuechter.Current Is Nothing Then
+            MessageBox.Show(Terms.GetMessage("msgposistionwaehlen"), Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         MerkID = CInt(BSZuechter.Current("ID"))                     'vorher holen
         ' MerkID comes from CInt, so only an integer goes into the WHERE text. The six "?" take
         ' Name through Buckfast in the order passed below.
