@@ -22,15 +22,16 @@ Public Class frmZuruecksetzen
         intBesam = "0"
         intZucht = "0"
 
-        ' Each box's visibility mirrors its tick, so an unticked counter keeps "0", and the update
-        ' still writes it. All three columns of row ID 1 are always set.
+        ' Each box's visibility mirrors its tick. An unticked counter keeps its stored value, because
+        ' the update assigns that column to itself.
         If Me.txtKö.Visible = True Then intKö = Me.txtKö.Text
         If Me.txtBesamung.Visible = True Then intBesam = Me.txtBesamung.Text
         If Me.txtSerie.Visible = True Then intZucht = Me.txtSerie.Text
 
         ' Update selektierte Spalte
-        SQL = "UPDATE GetCounter SET KöniginNr = '" & intKö.Replace("'", "''") & "',Zuchtserie= '" & intZucht.Replace("'", "''") & "',BesamungNr=  '" & _
-            intBesam.Replace("'", "''") & "' WHERE ID = 1"
+        SQL = "UPDATE GetCounter SET KöniginNr = " & If(Me.txtKö.Visible, "'" & intKö.Replace("'", "''") & "'", "KöniginNr") & _
+            ",Zuchtserie= " & If(Me.txtSerie.Visible, "'" & intZucht.Replace("'", "''") & "'", "Zuchtserie") & _
+            ",BesamungNr=  " & If(Me.txtBesamung.Visible, "'" & intBesam.Replace("'", "''") & "'", "BesamungNr") & " WHERE ID = 1"
         ' Doubling single quotes keeps typed text inside its string literal. Values are sent as
         ' text and are not checked as numbers.
         execNQuery(SQL)
