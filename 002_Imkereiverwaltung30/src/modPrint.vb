@@ -20,6 +20,8 @@ Module modPrint
         If FI.Exists Then System.IO.File.Delete(PrintMDB)
         ADOXCat = CreateObject("ADOX.Catalog")
         ADOXCat.Create("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PrintMDB)
+        ADOXCat.ActiveConnection.Close()
+        ADOXCat = Nothing
         ' conno must be closed on entry, or Open throws.
         conno.Open() 'connection opened
 
