@@ -97,7 +97,7 @@ Module modSubModule
 
         Call Make_My_New_Id()
 
-        SQL = "INSERT INTO Historie (ID,VolkID,Datum,Jahr,Menge,Ereignis) VALUES ('" & MyNewID & "', '" & CStr(VolkID) & "', '" & Datum & "', '" & Jahr & "', '" & Menge & "', '" & Ereignis & "')"
+        SQL = "INSERT INTO Historie (ID,VolkID,Datum,Jahr,Menge,Ereignis) VALUES ('" & MyNewID & "', '" & CStr(VolkID) & "', '" & Datum & "', '" & Jahr & "', '" & Menge & "', '" & Hochkomma(Ereignis) & "')"
 
         execNQuery(SQL)
 
@@ -359,6 +359,9 @@ Module modSubModule
 
             Case "2020"
                 ImageNummer = 1
+
+            Case Else
+                If JetzJahr > 2020 Then ImageNummer = ((JetzJahr - 1985) Mod 5) + 1
 
         End Select
 
@@ -843,7 +846,7 @@ Module modSubModule
         If Züchter = "" Then Züchter = "0"
         If IsNumericExt(Züchter) Then
             nnn = CShort(Züchter)
-            If nnn > 999 Then Züchter = "999"
+            If nnn > 999 Then nnn = 999
             If nnn >= 100 Then
                 i = 3 : e = 4
             End If
@@ -859,7 +862,7 @@ Module modSubModule
         i = 5 : e = 8
         '00001 - 99999
         nnn = CInt(Königin)
-        If nnn > 99999 Then Königin = "99999"
+        If nnn > 99999 Then nnn = 99999
         If nnn <= 99999 Then
             i = 5 : e = 8
         End If
@@ -1037,6 +1040,10 @@ Module modSubModule
             Call Zentrale_Fehlerbehandlung("Function Check_Liste", ErrorToString(), "")
 
             Exit Function
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+            If TesDaten IsNot Nothing Then TesDaten.Close()
+            httpClient.Dispose()
         End Try
     End Function
     Function Hochkomma(ByVal SuchString As String) As String
@@ -1207,8 +1214,8 @@ Module modSubModule
         Call Make_My_New_Id()
         Call Get_Neue_VolkID()
         'Stockkarten anlegen
-        SQL = "INSERT INTO Stockkarten (StockID,VolkID,StandID,Stand,Typ,Beutenkennung,Beutenfarbe,Beutentyp,Wabenmass,Brutwaben, Honigwaben,Rasse,Schlupftag,Zeichenfarbe,Zeichennummer,ErsteEilage,Zuechter,ZuechterNr,Belegstelle,BelegstellenNr,BelegstelleID,ZuchtbuchNr,Verhalten,Paarung,Datum,Jahr,WertX,WertY,Notizen,inaktiv) VALUES ('" & MyNewID & "', '" & VolkIDMerk & "', '" & StandID & "', '" & Standname & "', " &
-             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Beutenkennung & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Besamungszeit & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Rasse & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & ZuchrNr & "', '" & _
+        SQL = "INSERT INTO Stockkarten (StockID,VolkID,StandID,Stand,Typ,Beutenkennung,Beutenfarbe,Beutentyp,Wabenmass,Brutwaben, Honigwaben,Rasse,Schlupftag,Zeichenfarbe,Zeichennummer,ErsteEilage,Zuechter,ZuechterNr,Belegstelle,BelegstellenNr,BelegstelleID,ZuchtbuchNr,Verhalten,Paarung,Datum,Jahr,WertX,WertY,Notizen,inaktiv) VALUES ('" & MyNewID & "', '" & VolkIDMerk & "', '" & StandID & "', '" & Hochkomma(Standname) & "', " &
+             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Hochkomma(Beutenkennung) & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Besamungszeit & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Hochkomma(Rasse) & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & ZuchrNr & "', '" & _
              "0', '" & Belegstelle & "', '" & "0" & "', '" & "0" & "', '" & "00-000-00000-0000" & "', '" & "0" & "', '" & Paarung & "', '" & Datum & "', '" & Jahr & "', '" & x & "', '" & y & "', '" & "-" & "', '" & "0" & "')"
 
         execNQuery(SQL)
@@ -1252,10 +1259,10 @@ Module modSubModule
         Select Case Modus
 
             Case False
-                SQL = "INSERT INTO StandBestandsBewegungen(ID,StandID,Stand,Jahr,Datum,Abgang ,Anzahl,Ziel,Zielstand,Beutentyp,Grund,Ursache) VALUES ('" & MyNewID & " ', '" & StandID & "', '" & Stand & "', '" & Jahr & "', '" & BuchDatum & "', '" & ZuAbEreignis & "', '" & Anzahl & "', '" & HerkunftZiel & "', '" & Zielstand & "', '" & Actio & "', '" & Grund & "', '" & Ursache & "')"
+                SQL = "INSERT INTO StandBestandsBewegungen(ID,StandID,Stand,Jahr,Datum,Abgang ,Anzahl,Ziel,Zielstand,Beutentyp,Grund,Ursache) VALUES ('" & MyNewID & " ', '" & StandID & "', '" & Hochkomma(Stand) & "', '" & Jahr & "', '" & BuchDatum & "', '" & Hochkomma(ZuAbEreignis) & "', '" & Anzahl & "', '" & Hochkomma(HerkunftZiel) & "', '" & Hochkomma(Zielstand) & "', '" & Hochkomma(Actio) & "', '" & Hochkomma(Grund) & "', '" & Hochkomma(Ursache) & "')"
 
             Case True
-                SQL = "INSERT INTO StandBestandsBewegungen(ID,StandID,Stand,Jahr,Datum,Zugang,Anzahl,Herkunft,Beutentyp,Grund,Ursache) VALUES ('" & MyNewID & "', '" & StandID & "', '" & Stand & "', '" & Jahr & "', '" & BuchDatum & "', '" & ZuAbEreignis & "', '" & Anzahl & "', '" & HerkunftZiel & "', '" & Actio & "', '" & Grund & "', '" & Ursache & "')"
+                SQL = "INSERT INTO StandBestandsBewegungen(ID,StandID,Stand,Jahr,Datum,Zugang,Anzahl,Herkunft,Beutentyp,Grund,Ursache) VALUES ('" & MyNewID & "', '" & StandID & "', '" & Hochkomma(Stand) & "', '" & Jahr & "', '" & BuchDatum & "', '" & Hochkomma(ZuAbEreignis) & "', '" & Anzahl & "', '" & Hochkomma(HerkunftZiel) & "', '" & Hochkomma(Actio) & "', '" & Hochkomma(Grund) & "', '" & Hochkomma(Ursache) & "')"
         End Select
 
 
