@@ -61,7 +61,7 @@ Public Class frmMain
         BevorzugteDarstellung = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"))
         strProgLanguage = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Language", "German"))
 
-        ' Only de-DE and en-GB are mapped; any other culture leaves strProgLanguage empty.
+        ' Only de-DE and en-GB are stored; any other culture reads English, as in Get_ProgLanguage.
         If strProgLanguage = "" Then
             CulturInfo = System.Globalization.CultureInfo.CurrentCulture.ToString
             If CulturInfo = "de-DE" Then
@@ -72,6 +72,7 @@ Public Class frmMain
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Language", "English")
                 strProgLanguage = "English"
             End If
+            If strProgLanguage = "" Then strProgLanguage = "English"
         End If
 
         ' Loads the settings before the rest of start-up. It replaces mTA, which FillDGV later
