@@ -306,6 +306,10 @@ Partial Public Class frmStockFutter
     Private Sub Futter_löschen()
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetMessage("msgposistionwaehlen")
+        If DGVFutter.CurrentRow Is Nothing Then
+            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
         MerkID = DGVFutter.CurrentRow.Cells.Item("ID").Value.ToString
 
