@@ -271,6 +271,19 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Beutenfarbe_Abbrechen_behaelt_die_gespeicherte_Farbe()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               SQL_ausfuehren("UPDATE Stockkarten SET Beutenfarbe = -8372224 WHERE VolkID = " & ID)
+               ' Der Farbdialog der Beute wird ohne Wahl geschlossen (Abbrechen).
+               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Karte.PicBeutenfarbe, {EventArgs.Empty})
+               Assert.Equal(-8372224L, CLng(Wert("SELECT Beutenfarbe FROM Stockkarten WHERE VolkID = " & ID)))
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Behandlung_von_der_Karte_mit_Stand_und_Bemerkung_des_Volks()
         FrischeDatenbank()
         SQL_ausfuehren("INSERT INTO Stand (StandID,Adresse1) VALUES (54,'Waldstand')")
