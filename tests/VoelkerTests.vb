@@ -284,6 +284,23 @@ Public Class VoelkerTests
     End Sub
 
     <Fact>
+    Public Sub Erstes_Futter_ohne_Neu_wird_gespeichert()
+        FrischeDatenbank()
+        UI(Sub()
+               Dim ID = Neues_Volk()
+               ' Das Volk hat noch kein Futter: Sorte und Menge eingeben und gleich speichern, ohne Neu.
+               Dim f = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockFutter
+               f.Show()
+               f.txtSorte.Text = "Zuckerteig"
+               f.txtMenge.Text = "3"
+               f.TSSave.PerformClick()
+               Assert.Equal(3.0, CDbl(Wert("SELECT Menge FROM Futter WHERE VolkID = " & ID)))
+               f.Close()
+               Karte.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Behandlung_von_der_Karte_mit_Stand_und_Bemerkung_des_Volks()
         FrischeDatenbank()
         SQL_ausfuehren("INSERT INTO Stand (StandID,Adresse1) VALUES (54,'Waldstand')")
