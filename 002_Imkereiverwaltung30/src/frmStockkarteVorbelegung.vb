@@ -123,9 +123,10 @@ Public Class frmStockkarteVorbelegung
         ColorDialog1.FullOpen = True
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             e_color = ColorDialog1.Color
+        Else
+            Exit Sub
         End If
-        ' On cancel, e_color still holds the last colour picked in this window, and that colour is
-        ' applied again.
+        ' On cancel, the colour shown and saved stays as it was.
         Beutenfarbe = e_color.ToArgb()
         Beutenfarbe_einlesen(Color.FromArgb(Beutenfarbe))
     End Sub
