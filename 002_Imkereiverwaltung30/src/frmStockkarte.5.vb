@@ -480,7 +480,7 @@ Partial Public Class frmStockkarte
 
     Private Sub btnArbeitszeitSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnArbeitszeitSave.Click
         If VolkID = 0 Or Not IsNumeric(txtArbeitszeit.Text) Then txtArbeitszeit.BackColor = Color.Orange : Exit Sub
-        Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, txtArbeitszeit.Text, Hochkomma(lblArbeitszeit.Text & ": " & txtTätigkeit.Text))
+        Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, txtArbeitszeit.Text, lblArbeitszeit.Text & ": " & txtTätigkeit.Text)
         btnArbeitszeitSave.Enabled = False
     End Sub
 
