@@ -110,7 +110,7 @@ Public Class frmMain
 
         Timer1.Start()
 
-        HistorieONOFF = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Historie", "True"))
+        HistorieONOFF = CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Historie", "True"), "True"))
 
         ToolStripStatusLabel1.Text = ""
 
