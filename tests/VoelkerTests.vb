@@ -56,6 +56,19 @@ Public Class VoelkerTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Neues_Volk_auf_einem_Stand_mit_Apostroph_im_Namen()
+        FrischeDatenbank()
+        SQL_ausfuehren("UPDATE Stand SET Adresse1 = 'Peter''s Wiese' WHERE StandID = 53")
+        SQL_ausfuehren("UPDATE Stockkarten SET Stand = 'Peter''s Wiese' WHERE StandID = 53")
+        UI(Sub()
+               Neues_Volk()
+               Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM Stockkarten WHERE Stand = 'Peter''s Wiese'")))
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM StandBestandsBewegungen WHERE Stand = 'Peter''s Wiese'")))
+               Karte.Close()
+           End Sub)
+    End Sub
+
     ' Neues Volk auf der Karte anlegen; gibt seine VolkID.
     Private Shared Function Neues_Volk() As Integer
         Karte_oeffnen()
