@@ -295,6 +295,21 @@ Public Class StaendeTests
     End Sub
 
     <Fact>
+    Public Sub Wetterbuch_oeffnet_im_zuletzt_gewaehlten_Januar_mit_seinen_Tagen()
+        FrischeDatenbank()
+        UI(Sub()
+               Menue(Nothing, Nothing)
+               ' Zuletzt gewählt: erster Jahrestab und Januar (gespeichert als Monatszahl 1)
+               modSubModule.execNQuery("UPDATE Einstellungen SET ActiveTabWetterJahr = '0', ActiveTabWetterMonat = '1'")
+               modSubModule.execNQuery("INSERT INTO Wetter (ID,Jahr,Monat,Datum,Wetter,Temperatur,TemperaturBis,Windrichtung,Wind,Hygrometer,Barometer,Niederschlag,Elemente,Mondphase,Sternzeichen) VALUES ('951', '" & GJBeginn & "', '1', '15.01." & GJBeginn & "', '1', '2', '6', '3', '2', '60', '1010', '0', '1', '14', '10')")
+               F.frmWetter.Show()
+               Assert.Equal("Januar", F.frmWetter.TabWetterMonate.SelectedTab.Text)
+               Assert.Equal(1, F.frmWetter.DGVWetter.Rows.Count)
+               F.frmWetter.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Wettertag_mit_Sternzeichen_Element_und_Mondphase()
         FrischeDatenbank()
         UI(Sub()
