@@ -27,7 +27,7 @@ Public Class frmStandVisualisierung
             Knopf.Name = "Volk"
             Knopf.Text = Volk("Beutenkennung").ToString & vbLf & "Kö : " & Volk("Zeichennummer").ToString
             Knopf.Size = New Size(80, 70)
-            Knopf.Image = frmImage.Königinnen_48_2.Images.Item(CInt(Volk("Zeichenfarbe")))
+            Knopf.Image = frmImage.Königinnen_48_2.Images.Item(CInt(Val(Volk("Zeichenfarbe") & "")))
             Knopf.TextAlign = ContentAlignment.BottomCenter
             Knopf.ImageAlign = ContentAlignment.TopCenter
             ' Ohne gespeicherte Lage stehen die Völker nebeneinander
