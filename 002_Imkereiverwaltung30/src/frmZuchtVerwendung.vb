@@ -657,9 +657,9 @@ Public Class frmZuchtVerwendung
     ' JedesJahr wechselt die Farbe der Königin, um die Millbend so einzubauen muss man den Jahren ein Bild zuordnen 
     ' Zuordnung nach modulo 5. Die Farben wechseln sich so ab : 1=Blau ; 2=Weiss ; 3=Gelb ; 4=Rot ; 5=Grün   
     Private Sub Jahre_zuordnen_zum_Image_Königin()
-        ' Only the years 2006 to 2020 are mapped; for any other year ImageNummer keeps whatever
-        ' value it had before. Example: 2018 is 12 years after 2006, and 12 mod 5 = 2, so it gets
-        ' the same colour as 2008 (4, red).
+        ' The years 2006 to 2020 are listed, and later years continue the five-year cycle; for an
+        ' earlier year ImageNummer keeps whatever value it had before. Example: 2018 is 12 years
+        ' after 2006, and 12 mod 5 = 2, so it gets the same colour as 2008 (4, red).
         Select Case CStr(JetzJahr)
             Case "2006"
                 ' Weiss
@@ -706,6 +706,8 @@ Public Class frmZuchtVerwendung
             Case "2020"
                 ' Blau
                 ImageNummer = 1
+            Case Else
+                If JetzJahr > 2020 Then ImageNummer = ((JetzJahr - 1985) Mod 5) + 1
         End Select
     End Sub
 
