@@ -165,6 +165,27 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Stammbaum_mit_Drohnenmutter_ohne_bekannte_Mutter()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               ' Drohnenmutter (4a) der Tochter ist die Königin von 2020, deren Mutter leer eingetragen ist
+               modSubModule.execNQuery("UPDATE Zuchtbuch SET LV4A = '1', Z4A = '12', Nr4A = '1', J4A = '2020' WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               Dim b = F.frmZuchtbuch
+               b.Show()
+               b.TabControl1.SelectedTab = b.TabControl1.TabPages.Cast(Of TabPage).First(Function(t) t.Text = "2026")
+               Dim s = F.frmZuchtStammbaumZwerg
+               s.Show()
+               Dim Nummer = Function(p As String) s.Controls.OfType(Of Label).First(Function(l) l.Text.StartsWith(p & ":")).Text
+               Assert.Equal("2a: 01-012-00002-2025", Nummer("2a"))
+               Assert.Equal("4a: 01-012-00001-2020", Nummer("4a"))
+               Assert.Equal("12a: ?-?-?-?", Nummer("12a"))
+               s.Close()
+               b.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Zuchtbuch_letzte_Zeile_loeschen_und_weiter_waehlen()
         UI(Sub()
                Start()
@@ -310,6 +331,24 @@ Public Class ZuchtTests
                s.Close()
            End Sub)
         Assert.Null(Wert("SELECT ID FROM ZuchtBelegstelle WHERE Name = 'Meine Belegstelle'"))
+    End Sub
+
+    <Fact>
+    Public Sub Belegstelle_nach_Neu_weiterblaettern_und_die_mitgelieferte_aendern()
+        UI(Sub()
+               Start()
+               Dim s = F.frmZuchtBelegstelle
+               s.Show()
+               ' Neu, dann doch zu Torfhaus blättern (ohne Schutzkreis) und dort ändern: das ist ein Update, keine neue Zeile
+               s.TSNeu.PerformClick()
+               s.TSLast.PerformClick()
+               Assert.Equal("Gebirgsbelegstelle Torfhaus", s.txtName.Text)
+               s.txtBetreiber1.Text = "Verein"
+               s.TSSave.PerformClick()
+               s.Close()
+           End Sub)
+        Assert.Equal(2L, CLng(Wert("SELECT COUNT(*) FROM ZuchtBelegstelle")))
+        Assert.Equal("Verein", Wert("SELECT Betreiber1 FROM ZuchtBelegstelle WHERE ID = 88"))
     End Sub
 
     <Fact>
