@@ -355,8 +355,11 @@ Partial Public Class frmZuchtKönigin
         mCnn.Open()
 
         Dim dsZuchtbuch As New DataSet
-        la.Fill(dsZuchtbuch, "Zuchtbuch")
-        mCnn.Close()
+        Try
+            la.Fill(dsZuchtbuch, "Zuchtbuch")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim tabZuchtbuch As DataTable
         tabZuchtbuch = dsZuchtbuch.Tables("Zuchtbuch")
