@@ -266,9 +266,11 @@ Public Class frmZuchtVerwendung
 
         Dim DS1 As New DataSet
 
-        Adapter1.Fill(DS1, "ZuchtDrohnen")
-
-        mCnn.Close()
+        Try
+            Adapter1.Fill(DS1, "ZuchtDrohnen")
+        Finally
+            mCnn.Close()
+        End Try
 
         Tabelle1 = DS1.Tables("ZuchtDrohnen")
         ' Replacing the data source moves every BSDrohnen binding to the drone rows of the chosen
