@@ -31,8 +31,11 @@ Public Class frmZuchtPruefgruppen
             ' Catch then skips the reload.
             mCnn.Open()
             Dim DS As New DataSet
-            la.Fill(DS, "Pruefgruppen")
-            mCnn.Close()
+            Try
+                la.Fill(DS, "Pruefgruppen")
+            Finally
+                mCnn.Close()
+            End Try
 
             dt = DS.Tables("Pruefgruppen")
 
