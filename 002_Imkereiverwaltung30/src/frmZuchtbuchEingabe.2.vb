@@ -632,9 +632,11 @@ Partial Public Class frmZuchtbuchEingabe
 
         Dim ds As DataSet = New DataSet
 
-        myAdapter.Fill(ds, "ZuchtDrohnen")
-
-        mCnn.Close()
+        Try
+            myAdapter.Fill(ds, "ZuchtDrohnen")
+        Finally
+            mCnn.Close()
+        End Try
         table1 = ds.Tables("ZuchtDrohnen")
 
 
