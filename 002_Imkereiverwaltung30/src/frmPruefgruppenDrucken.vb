@@ -132,8 +132,11 @@ TSExit.Click
     la = New OleDbDataAdapter(SQL, mCnn)
     mCnn.Open()
     Dim ds As New DataSet
-    la.Fill(ds, "PruefErgebnisse")
-    mCnn.Close()
+    Try
+      la.Fill(ds, "PruefErgebnisse")
+    Finally
+      mCnn.Close()
+    End Try
 
     Dim DT As DataTable = ds.Tables("PruefErgebnisse")
     BSErgebnis.DataSource = DT
@@ -866,8 +869,11 @@ TSExit.Click
     la = New OleDbDataAdapter(SQL, mCnn)
     mCnn.Open()
     Dim ds As New DataSet
-    la.Fill(ds, "PruefErgebnisse")
-    mCnn.Close()
+    Try
+      la.Fill(ds, "PruefErgebnisse")
+    Finally
+      mCnn.Close()
+    End Try
 
     Dim DT As DataTable = ds.Tables("PruefErgebnisse")
     BSErgebnis.DataSource = DT
@@ -883,8 +889,11 @@ TSExit.Click
     la = New OleDbDataAdapter(SQL, mCnn)
     mCnn.Open()
     Dim ds As New DataSet
-    la.Fill(ds, "PruefWichtungen")
-    mCnn.Close()
+    Try
+      la.Fill(ds, "PruefWichtungen")
+    Finally
+      mCnn.Close()
+    End Try
 
     Dim DT As DataTable = ds.Tables("PruefWichtungen")
     BSWichtung.DataSource = DT
@@ -918,8 +927,11 @@ TSExit.Click
       la = New OleDbDataAdapter(SQL, mCnn)
       mCnn.Open()
       Dim ds As New DataSet
-      la.Fill(ds, "Stockkarten")
-      mCnn.Close()
+      Try
+        la.Fill(ds, "Stockkarten")
+      Finally
+        mCnn.Close()
+      End Try
       Dim DT As DataTable = ds.Tables("Stockkarten")
       BSVolkdaten.DataSource = DT
       Dim numberOfRows As Integer = BSVolkdaten.Count
@@ -1111,8 +1123,11 @@ TSExit.Click
       la = New OleDbDataAdapter("select * from Stockbeurteilung WHERE VOLKID=" & BSVolkdaten.Current("VolkID"), mCnnStr)
       mCnn.Open()
       Dim ds3 As New DataSet
-      la.Fill(ds3, "Stockbeurteilung")
-      mCnn.Close()
+      Try
+        la.Fill(ds3, "Stockbeurteilung")
+      Finally
+        mCnn.Close()
+      End Try
 
       Dim DT3 As DataTable = ds3.Tables("Stockbeurteilung")
       BSBeurteilung.DataSource = DT3
@@ -1121,8 +1136,11 @@ TSExit.Click
       la = New OleDbDataAdapter("select * from Pruefergebnisse WHERE VOLKID=" & BSVolkdaten.Current("VolkID"), mCnnStr)
       mCnn.Open()
       Dim ds2 As New DataSet
-      la.Fill(ds2, "Pruefergebnisse")
-      mCnn.Close()
+      Try
+        la.Fill(ds2, "Pruefergebnisse")
+      Finally
+        mCnn.Close()
+      End Try
 
       Dim DT2 As DataTable = ds2.Tables("Pruefergebnisse")
       ' While the sheet is drawn, BSErgebnis holds only this colony's PruefErgebnisse rows;
