@@ -68,6 +68,23 @@ Public Class ZuchtTests
     End Sub
 
     <Fact>
+    Public Sub Zuchtserie_planen_ohne_Zuchtparameter()
+        UI(Sub()
+               Start()
+               ' wie nach dem Löschen der Zuchtdaten (frmDatenbankLoeschen)
+               modSubModule.execNQuery("DELETE FROM Zuchtparameter")
+               Dim z = F.frmZuchtserien
+               z.Show()
+               z.TSNeu.PerformClick()
+               z.MonthCalendar1.SetDate(New Date(2026, 5, 10))
+               Assert.Equal("10.05.2026", z.txtSchlupf.Text)
+               z.TSSave.PerformClick()
+               Assert.Equal(1, z.BindingSourceZucht.Count)
+               z.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Zuchtserien_waehlen_zeigt_ihre_Termine_auch_nach_Jahreswechsel()
         UI(Sub()
                Start()
@@ -283,6 +300,23 @@ Public Class ZuchtTests
            End Sub)
         ' Paarung 0 hat keine Zeile in ZuchtPaarungstyp und wird wie vorgesehen Standbegattung (5), nicht Besamung (1)
         Assert.Equal("5|?|?|0|0", Wert("SELECT Paartyp || '|' || Belegstelle || '|' || BelegstelleKurz || '|' || BelegstellenNr || '|' || BelegstelleID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
+    End Sub
+
+    <Fact>
+    Public Sub Zuchtbucheintrag_mit_leerem_GF_speichert_die_Aenderungen()
+        UI(Sub()
+               Start()
+               Drei_Generationen()
+               Dim e = F.frmZuchtbuchEingabe
+               e.Tag = Wert("SELECT ID FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'")
+               e.Show()
+               e.txtGF.Text = ""
+               e.txtVerbleib.Text = "Stand Nord"
+               e.TSSave.PerformClick()
+               e.Close()
+               F.frmZuchtbuch = Nothing ' vom Speichern neu geladen, aber nie gezeigt
+           End Sub)
+        Assert.Equal("Stand Nord|0", Wert("SELECT Verbleib || '|' || GF FROM Zuchtbuch WHERE ZuchtbuchNr = '01-012-00003-2026'"))
     End Sub
 
     <Fact>
