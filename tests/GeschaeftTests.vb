@@ -148,6 +148,9 @@ Public Class GeschaeftTests
                Dim Sorte As String = Wert("SELECT Sorte FROM Schleuderung").ToString
                Assert.Equal(4L, CLng(Wert("SELECT COUNT(*) FROM Abfuellnachweis WHERE Sorte='" & Sorte & "' AND LoosNr='B7 - " & Date.Today.Year & "'")))
                Assert.Equal(75L, CLng(Wert("SELECT SUM(MengeAb) FROM Etiketten WHERE Sorte='" & Sorte & "'")))
+               ' Je Glas ein Etikett: die Nummern der vier Abfüllungen laufen von 1 bis 75 (20 Gläser: 1 bis 20)
+               Assert.Equal(20L, CLng(Wert("SELECT NrBis FROM Etiketten WHERE NrVon=1 AND Sorte='" & Sorte & "'")))
+               Assert.Equal(75L, CLng(Wert("SELECT MAX(NrBis) FROM Etiketten WHERE Sorte='" & Sorte & "'")))
                Schliessen()
            End Sub)
     End Sub
