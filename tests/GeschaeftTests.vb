@@ -290,6 +290,24 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
+    ' Eine Adresse nur mit Vor- und Nachnamen (die übrigen Felder leer, wie der Auslieferzustand den Veterinär anlegt) in den Auftrag holen
+    <Fact>
+    Public Sub Adresse_mit_leeren_Feldern_in_den_Auftrag_holen()
+        Start()
+        modSubModule.execNQuery("INSERT INTO Adressen (ID,Vorname,Name1) VALUES (70,'Anna','Huber')")
+        UI(Sub()
+               Dim o = F.Forms.frmAuftrag
+               o.Show()
+               Dim h = F.Forms.frmAdresseHolen
+               h.Show()
+               h.BindingSourceAdressen.Position = h.BindingSourceAdressen.Find("Name1", "Huber")
+               h.btnuebernhemen.PerformClick()
+               Assert.Equal("Huber", o.txtName.Text)
+               Assert.Equal("", o.txtName2.Text)
+               Schliessen()
+           End Sub)
+    End Sub
+
     ' Züchter und Verband landen in ihren Zuchttabellen; "übernehmen" im modalen Adressdialog füllt den Verpächter
     <Fact>
     Public Sub Zuechter_und_Verband_anlegen_und_als_Verpaechter_holen()
