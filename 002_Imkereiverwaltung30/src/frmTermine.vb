@@ -528,7 +528,7 @@ Public Class frmTermine
     Private Sub Termin_löschen()
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetMessage("msgposistionwaehlen")
-        MerkID = CInt(DGVTermine.CurrentRow.Cells("ID").Value.ToString)
+        If DGVTermine.CurrentRow Is Nothing Then MerkID = 0 Else MerkID = CInt(DGVTermine.CurrentRow.Cells("ID").Value.ToString)
         ' An ID of 0 is treated as no selection, and nothing is deleted.
         If Val(MerkID) = 0 Then
 
