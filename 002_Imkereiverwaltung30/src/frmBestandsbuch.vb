@@ -685,7 +685,7 @@ Public Class frmBestandsbuch
         MsgTopp = GetMessage("msgpositioncancel") 'Achtung Neue Position löschen ")
         msg = GetMessage("msgposistionwaehlen") 'Keine Position zum Löschen gewählt")
 
-        MerkID = DGVBestandsbuch.CurrentRow.Cells("ID").Value.ToString
+        If DGVBestandsbuch.CurrentRow Is Nothing Then MerkID = 0 Else MerkID = DGVBestandsbuch.CurrentRow.Cells("ID").Value.ToString
 
         ' Val of an empty or non-numeric ID is 0, so such rows are refused with a message.
         If Val(MerkID) = 0 Then
