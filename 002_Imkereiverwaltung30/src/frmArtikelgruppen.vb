@@ -81,8 +81,11 @@ Public Class frmArtikelgruppen
         mCnn.Open()
 
         Dim dtSet As New DataSet
-        la.Fill(dtSet, "Artikelgruppe")
-        mCnn.Close()
+        Try
+            la.Fill(dtSet, "Artikelgruppe")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtTable As DataTable = dtSet.Tables("Artikelgruppe")
 
