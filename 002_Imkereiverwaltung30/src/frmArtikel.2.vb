@@ -95,9 +95,11 @@ Partial Public Class frmArtikel
         Dim ds As New System.Data.DataSet
         Dim dt As System.Data.DataTable
 
-        la.Fill(ds, "Artikelgruppe")
-
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikelgruppe")
+        Finally
+            mCnn.Close()
+        End Try
 
         dt = ds.Tables("Artikelgruppe")
         Me.BindingSourceArtikelgruppe.DataSource = dt
