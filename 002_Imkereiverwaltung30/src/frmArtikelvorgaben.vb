@@ -39,9 +39,12 @@ Public Class frmArtikelvorgaben
         SQL = "ALTER TABLE ArtikelVorgabenFertigprodukte ALTER COLUMN [ArtikelBezFertig]" & " " & " Varchar(50)"
         da = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
-        ds = New DataSet
-        da.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            ds = New DataSet
+            da.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
     End Sub
 
 #End Region
