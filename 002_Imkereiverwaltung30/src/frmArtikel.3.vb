@@ -728,6 +728,7 @@ Partial Public Class frmArtikel
         Loop
         e.HasMorePages = DruckZeile < Liste.Count
         If Not e.HasMorePages Then DruckZeile = 0
+        f.Dispose() : fb.Dispose()
     End Sub
 
     Private Function Lagerbestand(ByVal Nummer As String) As String
