@@ -194,6 +194,7 @@ Partial Public Class frmBestandskontrolle
             End If
             Get_Jahreswerte_Bewegung_Abgang(TabControl1.SelectedTab.Text, StandID)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
