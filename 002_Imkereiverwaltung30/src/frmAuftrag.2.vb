@@ -38,15 +38,14 @@ Partial Public Class frmAuftrag
         txtArtikelgruppe.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "AuftragsPos\Artikelgruppe", txtArtikelgruppe.Text)
         txtPosArtikel.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "AuftragsPos\Artikel", txtPosArtikel.Text)
 
-        ' With no stored value the default True checks the box. If the whole key is absent,
-        ' Nothing compares as False and the box stays unchecked.
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Auftrags\JahrAnzeige", True) = True Then
+        ' With no stored value, or no key yet, the default True checks the box.
+        If If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Auftrags\JahrAnzeige", True), True) = True Then
             chkundJahr.Checked = True
         Else
             chkundJahr.Checked = False
         End If
 
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", True) Then
+        If If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", True), True) Then
             chkKontoBuchung.CheckState = CheckState.Checked
         Else
             chkKontoBuchung.CheckState = CheckState.Unchecked
