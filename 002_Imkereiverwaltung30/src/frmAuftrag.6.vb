@@ -213,44 +213,44 @@ Partial Public Class frmAuftrag
     Private Sub Druck_Optionen_abfragen()
         ' Each option is read back as text and converted to Boolean; the Click handlers store the
         ' "True"/"False" strings. A missing value name yields the default "True", so on first use
-        ' every option starts checked, overriding the field initializers. If the whole key is
-        ' missing, GetValue returns Nothing, which converts to False instead.
-        PrintKunu = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintKundennummer", "True")
+        ' every option starts checked, overriding the field initializers, also while the key is
+        ' still missing.
+        PrintKunu = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintKundennummer", "True"), "True")
         ' Setting Checked in code does not raise Click, so loading never writes the values back to
         ' the registry and never triggers the VAT coupling or recalculation.
         If PrintKunu = True Then chkKundennummer.Checked = True Else chkKundennummer.Checked = False
-        PrintLinu = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintLieferantenNummer", "True")
+        PrintLinu = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintLieferantenNummer", "True"), "True")
         If PrintLinu = True Then chkLieferantennummer.Checked = True Else chkLieferantennummer.Checked = False
-        PrintZusatz = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintZusatz", "True")
+        PrintZusatz = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintZusatz", "True"), "True")
         If PrintZusatz = True Then chkZusatz.Checked = True Else chkZusatz.Checked = False
-        PrintName2 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintName2", "True")
+        PrintName2 = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintName2", "True"), "True")
         If PrintName2 = True Then chkName2.Checked = True Else chkName2.Checked = False
-        PrintBestnu = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintBestellNr", "True")
+        PrintBestnu = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintBestellNr", "True"), "True")
         If PrintBestnu = True Then chkBestellNr.Checked = True Else chkBestellNr.Checked = False
-        PrintLiefdat = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintLieferDatum", "True")
+        PrintLiefdat = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintLieferDatum", "True"), "True")
         If PrintLiefdat = True Then chkDatumLieferung.Checked = True Else chkDatumLieferung.Checked = False
 
-        PrintTextTop = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextTop", "True")
+        PrintTextTop = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextTop", "True"), "True")
         If PrintTextTop = True Then chkTexttop.Checked = True Else chkTexttop.Checked = False
-        PrintTextBottom = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextBottom", "True")
+        PrintTextBottom = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextBottom", "True"), "True")
         If PrintTextBottom = True Then chkTextBottom.Checked = True Else chkTextBottom.Checked = False
-        PrintTextLieferung = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextLieferung", "True")
+        PrintTextLieferung = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextLieferung", "True"), "True")
         If PrintTextLieferung = True Then chkTextLieferung.Checked = True Else chkTextLieferung.Checked = False
-        PrintTextRabatt = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextRabatt", "True")
+        PrintTextRabatt = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextRabatt", "True"), "True")
         If PrintTextRabatt = True Then chkTextRabatt.Checked = True Else chkTextRabatt.Checked = False
-        PrintTextSkonto = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextSkonto", "True")
+        PrintTextSkonto = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextSkonto", "True"), "True")
         If PrintTextSkonto = True Then chkTextSkonto.Checked = True Else chkTextSkonto.Checked = False
-        PrintTextWerbung = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextWerbung", "True")
+        PrintTextWerbung = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextWerbung", "True"), "True")
         If PrintTextWerbung = True Then chkTextWerbung.Checked = True Else chkTextWerbung.Checked = False
-        PrintTextMWST = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextMWST", "True")
+        PrintTextMWST = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextMWST", "True"), "True")
         ' The VAT note and small-business option are restored independently, so a saved state with
         ' the note on and small-business off comes back as is.
         If PrintTextMWST = True Then chkTextMWSt.Checked = True Else chkTextMWSt.Checked = False
-        PrintTextKleinunternehmer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextKleinunternehmer", "True")
+        PrintTextKleinunternehmer = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextKleinunternehmer", "True"), "True")
         If PrintTextKleinunternehmer = True Then chkKleinunternehmer.Checked = True Else chkKleinunternehmer.Checked = False
-        PrintKopfZeile = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintKopfZeile", "True")
+        PrintKopfZeile = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintKopfZeile", "True"), "True")
         If PrintKopfZeile = True Then chkKopfzeile.Checked = True Else chkKopfzeile.Checked = False
-        PrintFussZeile = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintFussZeile", "True")
+        PrintFussZeile = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintFussZeile", "True"), "True")
         If PrintFussZeile = True Then chkFussZeile.Checked = True Else chkFussZeile.Checked = False
     End Sub
 
