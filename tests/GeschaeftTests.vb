@@ -61,6 +61,14 @@ Public Class GeschaeftTests
                k.txtArtikelFertigprodukt.SelectedValue = "Rapshonig im DIB-Glas"
                k.TSSave.PerformClick()
                Assert.Equal("910", Wert("SELECT Artikelnummer FROM Lager WHERE ID=" & F.Forms.frmLager.BindingSourceLager.Current("ID")))
+               ' Alle Buchungen zeigen, die letzte im Grid wählen und löschen: gelöscht wird die gewählte, nicht die erste
+               k.TSAlle.PerformClick()
+               Dim Gewaehlt As Object = k.DGVLager.Rows(k.DGVLager.RowCount - 1).Cells("ID").Value
+               k.DGVLager.CurrentCell = k.DGVLager.Rows(k.DGVLager.RowCount - 1).Cells("Buchtext")
+               Ja_sagen()
+               k.TSCancel.PerformClick()
+               Assert.Equal(0L, CLng(Wert("SELECT COUNT(*) FROM Lager WHERE ID=" & Gewaehlt)))
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Lager WHERE Artikelgruppe='3'")))
                Schliessen()
            End Sub)
     End Sub
