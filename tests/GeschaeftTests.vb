@@ -183,6 +183,11 @@ Public Class GeschaeftTests
                Assert.Equal(1.4, CDbl(Wert("SELECT MWSt FROM Auftrag")), 2)
                Assert.Equal(21.4, CDbl(Wert("SELECT Endsumme FROM Auftrag")), 2)
                Assert.Equal(1, o.BSAuftragsPosititionen.Count)
+               ' Jahr an der Nummer aus- und wieder eingeschaltet, am gespeicherten Auftrag: die gespeicherte Nummer bleibt
+               Klick(o.chkundJahr)
+               Klick(o.chkundJahr)
+               o.TSSave.PerformClick()
+               Assert.Equal(Nummer, Wert("SELECT Auftragsnummer FROM Auftrag").ToString)
                ' Erledigt: Status E, Abgang der Position und Einnahme in der Kasse
                o.chkLagerbuchung.Checked = True
                o.chkKontoBuchung.Checked = True
