@@ -422,6 +422,7 @@ Partial Public Class frmAppPro
 
             Catch ex As Exception
                 Debug.Print(ex.ToString)
+                MessageBox.Show(ex.Message, Terms.GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
         Next
 
