@@ -215,6 +215,7 @@ Partial Public Class frmAppPro
                 mDTStand.AcceptChanges()
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
             ' z is always a multiple of 4, so z / 4 is the exact record index. It must not exceed
@@ -375,6 +376,7 @@ Partial Public Class frmAppPro
                 mDTMed.AcceptChanges()
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
         Next
@@ -504,6 +506,7 @@ Partial Public Class frmAppPro
                 mDTFood.AcceptChanges()
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
         Next
@@ -639,6 +642,7 @@ Partial Public Class frmAppPro
                 mDTHoney.AcceptChanges()
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
         Next
