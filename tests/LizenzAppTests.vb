@@ -104,6 +104,38 @@ Public Class LizenzAppTests
     End Sub
 
     <Fact>
+    Public Sub Update_ohne_Programmdatei_auf_dem_Server_laesst_keine_Datei_fuer_das_Updateprogramm()
+        Dim Ziel As String = modVariablen.sDownloadDirectory
+        Directory.CreateDirectory(Ziel)
+        File.WriteAllText(Path.Combine(UpdateQuelle, "Version.txt"), "30600")
+        File.WriteAllText(Path.Combine(UpdateQuelle, "Beekeeper3.chm"), "Hilfe 3.0.6")
+        File.Delete(Path.Combine(UpdateQuelle, "Imkereiverwaltung 3.0.exe"))
+        FrischeDatenbank()
+        Try
+            UI(Sub()
+                   Hauptfenster_zeigen()
+                   Dim f As New frmUpdateProgramm
+                   f.Show()
+                   Dim Vorher As Integer = Dialoge.Count
+                   f.TSDownload.PerformClick()
+                   Dim Ende As Date = Now.AddSeconds(30)
+                   Do Until f.IsDisposed OrElse (Dialoge.Count > Vorher AndAlso f.TSDownload.Enabled) OrElse Now > Ende
+                       Application.DoEvents()
+                       Threading.Thread.Sleep(20)
+                   Loop
+                   ' Was im Update-Ordner liegt, spielt das Updateprogramm beim Beenden ein.
+                   Assert.False(File.Exists(Ziel & "Imkereiverwaltung 3.0.exe"))
+                   Assert.False(f.IsDisposed)
+                   f.Close()
+               End Sub)
+        Finally
+            For Each d In Directory.GetFiles(Ziel)
+                File.Delete(d)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Bestellung_sendet_Bestellung_und_Bestaetigung_und_druckt_das_Formular()
         FrischeDatenbank()
         Dim Mails As String = Path.Combine(Daten, "mail")
