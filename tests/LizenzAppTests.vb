@@ -317,6 +317,22 @@ Public Class LizenzAppTests
     End Sub
 
     <Fact>
+    Public Sub App_Futter_in_ml_kostet_den_Literpreis_je_1000_ml()
+        FrischeDatenbank()
+        modSubModule.execNQuery("UPDATE Artikel SET Einkaufspreis=2, Mengeneinheit='ml' WHERE Artikelbezeichnung1='Futter-Flüssig'")
+        File.WriteAllText(Path.Combine(Daten, "userdaten.txt"), Schluessel & "|53|Heimstand| | | | | | | |14.12.2026|500|1|Futter-Flüssig|l| | | | | ")
+        UI(Sub()
+               Dim f = App_oeffnen()
+               f.TSUser.Enabled = True    ' Lizenzsperre einer Testversion: dahinter geprüft
+               f.TSUser.PerformClick()
+               f.chkFutter.Checked = True
+               f.BtnFutter.PerformClick()
+               f.Close()
+           End Sub)
+        Assert.Equal(1, Anzahl("Futter WHERE VolkID=1 AND Menge=500 AND Preis=1"))
+    End Sub
+
+    <Fact>
     Public Sub App_Userdaten_Leerfeld_gilt_als_0_und_kurzer_letzter_Satz_faellt_weg()
         Dim Ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "app")).FullName
         File.WriteAllText(Path.Combine(Ordner, "get_userdaten_me.php"), "53|Heimstand| |Blütenhonig|25|14.12.2026|1|Blütenhonig|20|14.12.2026|10|1|Zucker|s|14.12.2026|Oxalsäure|1|30|Träufeln~54|Waldrand|3")
