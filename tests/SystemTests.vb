@@ -211,8 +211,18 @@ Public Class SystemTests
                    Assert.Equal(Datei.Replace("/", "\"), d.Label2.Text.Replace("/", "\"))
                    modSubModule.execNQuery("INSERT INTO Geschaeftsjahr (ID, Jahr) VALUES ('78', '1998')")
                    Assert.NotNull(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1998"))
-                   ' Der Dateidialog wird geschlossen; die Datei steht schon im Feld.
-                   d.TextBox1.Text = Datei
+                   ' Im Dateidialog die Sicherung wählen, sobald er wartet (der Schließer der Dialoge ruht bis dahin).
+                   Dim Schliesser As Timer = GetType(Umgebung).GetProperty("Schliesser", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+                   Dim Waehlen As EventHandler = Nothing
+                   Waehlen = Sub()
+                                 RemoveHandler Application.Idle, Waehlen
+                                 Schliesser.Start()
+                                 Dim Dialog As Form = Application.OpenForms.Cast(Of Form).Last(Function(f) f.Modal)
+                                 Dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = IO.Path.GetFileName(Datei)
+                                 CType(Dialog.AcceptButton, Button).PerformClick()
+                             End Sub
+                   AddHandler Application.Idle, Waehlen
+                   Schliesser.Stop()
                    d.TSZurueck.PerformClick()
                    d.Close()
                End Sub)
