@@ -224,9 +224,13 @@ Public Class SystemTests
                    AddHandler Application.Idle, Waehlen
                    Schliesser.Stop()
                    d.TSZurueck.PerformClick()
+                   ' Eine zweite Rücksicherung, deren Dateidialog abgebrochen wird, lässt die Datenbank, wie sie ist.
+                   modSubModule.execNQuery("INSERT INTO Geschaeftsjahr (ID, Jahr) VALUES ('79', '1997')")
+                   d.TSZurueck.PerformClick()
                    d.Close()
                End Sub)
             Assert.Null(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1998"))
+            Assert.NotNull(Wert("SELECT Jahr FROM Geschaeftsjahr WHERE Jahr = 1997"))
             Assert.Equal(Today.Year, CInt(Wert("SELECT MAX(Jahr) FROM Geschaeftsjahr")))
         Finally
             My.Computer.Registry.SetValue(Schluessel, "BackupPath", "")
