@@ -277,6 +277,11 @@ Public Class SystemTests
                ' Beginnjahr: die Liste wird ab 2020 bis heute neu angelegt.
                Dim b As frmNeuesJahrBeginnjahrAendern = Forms.frmNeuesJahrBeginnjahrAendern
                b.Show()
+               ' Ein Beginnjahr nach dem Endjahr wird abgewiesen; die Liste bleibt, wie sie ist.
+               Dim Vorher As Integer = CInt(Wert("SELECT COUNT(*) FROM Geschaeftsjahr"))
+               b.JahrTextBox.Text = CStr(Jahr + 1)
+               b.btnSave.PerformClick()
+               Assert.Equal(Vorher, CInt(Wert("SELECT COUNT(*) FROM Geschaeftsjahr")))
                b.JahrTextBox.Text = "2020"
                b.btnSave.PerformClick()
                Assert.Equal(Jahr - 2019, CInt(Wert("SELECT COUNT(*) FROM Geschaeftsjahr")))
