@@ -119,7 +119,7 @@ INSERT INTO Konten (ID,Konto,Bezeichnung,Belegart) VALUES
 (31, '2300', 'Gläser/Deckel/Etiketten', 'A'),
 (32, '2400', 'Mittelwände', 'A'),
 (33, '2500', 'Kerzenformen', 'A'),
-(34, '1000', 'Einkauf Wachs für Kerzen', 'A'),
+(34, '2600', 'Einkauf Wachs für Kerzen', 'A'),
 (35, '3000', 'Honigherstellung', 'A'),
 (36, '3100', 'Einkauf Honig', 'A'),
 (37, '3400', 'Einkauf MET', 'A'),
