@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Ausgabe an Excel, Word, den Berichtsbetrachter frmDrucken und den Drucker (Issue "Stand-ins ... printing").</summary>
+''' <summary>Ausgabe an Excel, Word, den Berichtsbetrachter frmDrucken und den Drucker.</summary>
 Public Class AusgabeTests
 
     ''' <summary>Öffnet ein Formular aus dem Menü des Hauptfensters und führt den Schritt aus, sobald es zu sehen ist.</summary>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Kasse, Konten, Inventar und AfA, Gewinnermittlung, Fahrzeuge, Bestandsbuch und Bestandskontrolle (Issue 9).</summary>
+''' <summary>Kasse, Konten, Inventar und AfA, Gewinnermittlung, Fahrzeuge, Bestandsbuch und Bestandskontrolle.</summary>
 Public Class BusinessTests
 
     Private Shared ReadOnly Property F As Imkereiverwaltung_3._0.My.MyProject.MyForms
@@ -284,7 +284,7 @@ Public Class BusinessTests
            End Sub)
     End Sub
 
-    ' Issue 36 (J31): ein Fahrzeug mit drei Kostenbuchungen, dann eines mit zwei (das Öffnen lädt das letzte)
+    ' Ein Fahrzeug mit drei Kostenbuchungen, dann eines mit zwei (das Öffnen lädt das letzte)
     <Fact>
     Public Sub Fahrzeug_mit_weniger_Kosten_nach_einem_mit_mehr()
         FrischeDatenbank()

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 Imports F = Imkereiverwaltung_3._0.My.MyProject
 
-''' <summary>Adressen, Artikel und Lager, Schleuderung und Abfüllung, Aufträge (Issue 8).</summary>
+''' <summary>Adressen, Artikel und Lager, Schleuderung und Abfüllung, Aufträge.</summary>
 Public Class GeschaeftTests
 
     Private Shared Sub Klick(ByVal c As Control)
@@ -73,7 +73,7 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
-    ' Issue 36 (J7): der dritte Artikel eines Tabs gewählt, dann ein Tab mit zwei Artikeln
+    ' Der dritte Artikel eines Tabs gewählt, dann ein Tab mit zwei Artikeln
     <Fact>
     Public Sub Tabwechsel_vom_dritten_Artikel_zu_einem_Tab_mit_zwei_Artikeln()
         Start()

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
 ''' <summary>
-''' Lizenz, Bestellung und Programm-Update (Issue 11), Abgleich mit der Imker-App (Issue 12), gegen den Stand-in des
+''' Lizenz, Bestellung und Programm-Update, Abgleich mit der Imker-App, gegen den Stand-in des
 ''' Herstellerservers, in dem .ci/run die Tests startet (stubs/server/start.sh; MAKER_DATA, MAKER_UPDATE).
 ''' </summary>
 Public Class LizenzAppTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Stände, Standbesuch, Termine, Wetter und Bienenjahr (Issue 6).</summary>
+''' <summary>Stände, Standbesuch, Termine, Wetter und Bienenjahr.</summary>
 Public Class StaendeTests
 
     Private Shared ReadOnly Property F As Imkereiverwaltung_3._0.My.MyProject.MyForms

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Start des Programms, Testzeit, F1-Hilfe und der Updater (Issue "Start").</summary>
+''' <summary>Start des Programms, Testzeit, F1-Hilfe und der Updater.</summary>
 Public Class StartTests
 
     Private Shared ReadOnly Property Hauptfenster As frmMain
@@ -83,7 +83,7 @@ Public Class StartTests
                        Try
                            Hauptfenster.OutBar1.RaiseItemClick(g.Key, m.Key)
                        Catch ex As Exception
-                           ' Ein Formular, das ein späteres Issue füllt, nennt seinen Platzhalter.
+                           ' Ein Formular, das noch nicht geschrieben ist, nennt seinen Platzhalter.
                            Dim Grund As Exception = ex.GetBaseException()
                            Assert.True(TypeOf Grund Is NotImplementedException, g.Key & "/" & m.Key & ": " & Grund.ToString())
                            Assert.Matches("^\w+: .+", Grund.Message)

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
 ''' <summary>
-''' Datenbank (Issue 3: Schema, Grunddaten, Übersetzung des Jet-SQL) und System (Issue 10: Sprache,
+''' Datenbank (Schema, Grunddaten, Übersetzung des Jet-SQL) und System (Sprache,
 ''' Meine Daten, Sicherung, Rücksicherung, Werkszustand, Geschäftsjahr, Einstellungen, Druckränder).
 ''' </summary>
 Public Class SystemTests
@@ -29,7 +29,7 @@ Public Class SystemTests
         Forms.frmMain.Enabled = True
     End Sub
 
-    ' ---------- Issue 3: Datenbank ----------
+    ' ---------- Datenbank ----------
 
     <Fact>
     Public Sub Werkszustand_ueber_F2_F6_F9_leert_und_befuellt_die_Datenbank()
@@ -122,7 +122,7 @@ Public Class SystemTests
         Assert.True(ModuleTabellenexist.dbFieldExists("Historie", "Beutenkennung"))
     End Sub
 
-    ' ---------- Issue 10: System ----------
+    ' ---------- System ----------
 
     <Fact>
     Public Sub Sprache_wechseln_beschriftet_Hauptmenue_und_spaetere_Formulare()

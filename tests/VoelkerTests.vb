@@ -1,6 +1,6 @@
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Stockkarte und die Formulare, die sie öffnet (Issue "Colonies").</summary>
+''' <summary>Stockkarte und die Formulare, die sie öffnet.</summary>
 Public Class VoelkerTests
 
     Private Shared ReadOnly Property Karte As frmStockkarte

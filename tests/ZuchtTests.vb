@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Imkereiverwaltung_3._0
 
-''' <summary>Zucht: Serien, Zuchtbuch, Besamungsbuch, Königin, Belegstellen (Issue "Breeding").</summary>
+''' <summary>Zucht: Serien, Zuchtbuch, Besamungsbuch, Königin, Belegstellen.</summary>
 Public Class ZuchtTests
 
     Private Shared ReadOnly Property F As Imkereiverwaltung_3._0.My.MyProject.MyForms
