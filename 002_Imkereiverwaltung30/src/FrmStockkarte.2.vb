@@ -63,8 +63,11 @@ Partial Public Class frmStockkarte
 
         Terms.mCnn.Open()
         ds1 = New DataSet()
-        la.Fill(ds1, "Stocktermine")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds1, "Stocktermine")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         tbl1 = ds1.Tables("Stocktermine")
         ' The table replaces whatever the binding source showed before.
         BSStocktermine.DataSource = tbl1
@@ -85,8 +88,11 @@ Partial Public Class frmStockkarte
 
         Terms.mCnn.Open()
         ds1 = New DataSet()
-        la.Fill(ds1, "Stocktermine")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds1, "Stocktermine")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         tbl1 = ds1.Tables("Stocktermine")
         BSStocktermine1.DataSource = tbl1
 
@@ -106,8 +112,11 @@ Partial Public Class frmStockkarte
 
         Terms.mCnn.Open()
         ds1 = New DataSet()
-        la.Fill(ds1, "Stocktermine")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds1, "Stocktermine")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         tbl1 = ds1.Tables("Stocktermine")
         BSStocktermine2.DataSource = tbl1
 
@@ -382,8 +391,11 @@ Partial Public Class frmStockkarte
 
         mCnn.Open()
         Dim DataSetstock As DataSet = New DataSet()
-        la.Fill(DataSetstock, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(DataSetstock, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim tblStock As DataTable = DataSetstock.Tables("Stockkarten")
         ' Pics_An reads its flags from BSA, so BSA must be filled before it runs. Calls from the
         ' type change use whatever BSA last held.
