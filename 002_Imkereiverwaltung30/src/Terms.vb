@@ -67,8 +67,11 @@ Module Terms
         la = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "SprachMenuItems") 'Füllt die DataSet mit Daten.
-        mCnn.Close()
+        Try
+            la.Fill(ds, "SprachMenuItems") 'Füllt die DataSet mit Daten.
+        Finally
+            mCnn.Close()
+        End Try
         Dim DT As DataTable
         DT = ds.Tables("SprachMenuItems")
 
@@ -87,8 +90,11 @@ Module Terms
         la = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "SprachBegriffe") 'Füllt die DataSet mit Daten.
-        mCnn.Close()
+        Try
+            la.Fill(ds, "SprachBegriffe") 'Füllt die DataSet mit Daten.
+        Finally
+            mCnn.Close()
+        End Try
         Dim DT As DataTable
         DT = ds.Tables("SprachBegriffe")
 
@@ -107,8 +113,11 @@ Module Terms
         la = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "SprachMessages") 'Füllt die DataSet mit Daten.
-        mCnn.Close()
+        Try
+            la.Fill(ds, "SprachMessages") 'Füllt die DataSet mit Daten.
+        Finally
+            mCnn.Close()
+        End Try
         Dim DT As DataTable
         DT = ds.Tables("SprachMessages")
 
