@@ -55,8 +55,11 @@ Partial Public Class frmStandMain
         Dim ds As New DataSet
         ' The table name given to Fill must match the name used in the lookup below, or dt is
         ' Nothing.
-        la.Fill(ds, "MyAdress")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "MyAdress")
+        Finally
+            mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("MyAdress")
         BSMyAdress.DataSource = dt
     End Sub
