@@ -22,8 +22,11 @@ Partial Public Class frmStandMain
         la = New OleDb.OleDbDataAdapter("select * from Pflanzen", mCnnStr)
         Terms.mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Pflanzen")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds, "Pflanzen")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("Pflanzen")
         ComboBoxPflanzen.DataSource = Nothing ' Mono: die sichtbare Combo liest die neue Tabelle sonst mit den Spalten der alten
         BSPflanzenSorten.DataSource = dt
@@ -46,8 +49,11 @@ Partial Public Class frmStandMain
         la = New OleDb.OleDbDataAdapter("select * from StandPflanzen Where StandID= " & ID, mCnnStr)
         Terms.mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "StandPflanzen")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds, "StandPflanzen")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("StandPflanzen")
         BSStandPflanzen.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
         BSStandPflanzen.DataSource = dt
@@ -282,8 +288,11 @@ Partial Public Class frmStandMain
         la = New OleDb.OleDbDataAdapter("select * from Adressen WHERE Bieneninspektor=True", mCnnStr)
         Terms.mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Bieneninspektor")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds, "Bieneninspektor")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("Bieneninspektor")
         BSInspektor.DataSource = dt
     End Sub
@@ -307,8 +316,11 @@ Partial Public Class frmStandMain
         la = New OleDb.OleDbDataAdapter("select * from Adressen WHERE Veterinär=True", mCnnStr)
         Terms.mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Veterinär")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds, "Veterinär")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("Veterinär")
         BindingSourceVeterinär.DataSource = dt
     End Sub
@@ -453,6 +465,8 @@ Partial Public Class frmStandMain
             ToolStripStatusLabel1.Text = CStr(MaxVölker) & " " & Terms.GetTerm("bienenvölker")
         Catch ex As Exception
             Exit Sub
+        Finally
+            Terms.mCnn.Close()
         End Try
     End Sub
 
