@@ -44,8 +44,11 @@ Partial Public Class frmStockFutter
         mCnn.Open()
 
         Dim ds As New DataSet, dt As DataTable, dr As DataRow, i, max_i As Integer
-        la.Fill(ds, "Futter")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Futter")
+        Finally
+            mCnn.Close()
+        End Try
 
         dt = ds.Tables("Futter")
         BSFutter.DataSource = dt
