@@ -111,8 +111,11 @@ Public Class frmStockHistorie
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Historie")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Historie")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Historie")
 
