@@ -311,8 +311,11 @@ Public Class frmVoelkerliste
         SQLStr = SQL
         mCnn.Open()
         dDataSet = New DataSet()
-        la.Fill(dDataSet, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(dDataSet, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim dTable As DataTable = dDataSet.Tables("Stockkarten")
         ' Buttons_pruefen reads BSStockanzeige.Count, and at this point the binding source still
         ' holds the previous table.
