@@ -373,8 +373,11 @@ Public Class frmWetter
 
 
         ds = New DataSet
-        la.Fill(ds, "Wetter")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Wetter")
+        Finally
+            mCnn.Close()
+        End Try
 
         daTable = ds.Tables("Wetter")
         ' CreateData_Wetter reads from BindingSourceWetter, so GetWetter must run before it.
