@@ -164,8 +164,11 @@ Public Class frmMeinBienenjahr
         SQLStr = SQL
         mCnn.Open()
         Dim lads As New DataSet
-        la.Fill(lads, "Historie")
-        mCnn.Close()
+        Try
+            la.Fill(lads, "Historie")
+        Finally
+            mCnn.Close()
+        End Try
         Dim all As DataTable = lads.Tables("Historie")
         BSHistorie.DataSource = all
         BSHistorie.MoveFirst()
