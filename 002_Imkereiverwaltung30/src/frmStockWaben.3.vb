@@ -223,6 +223,8 @@ Partial Public Class frmStockWaben
 
         Catch ex As Exception
             txtZargenzahl.Value = 1
+        Finally
+            mCnn.Close()
         End Try
     End Sub
 
