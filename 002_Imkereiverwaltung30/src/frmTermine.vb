@@ -172,8 +172,11 @@ Public Class frmTermine
         mCnn.Open()
         Dim dt As DataTable
         Dim ds As New DataSet
-        la.Fill(ds, "Termine")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Termine")
+        Finally
+            mCnn.Close()
+        End Try
         dt = ds.Tables("Termine")
         BSTermine.Position = 0 ' Mono: hinter dem Ende der neuen, kürzeren Liste wirft das Neubinden
         BSTermine.DataSource = dt
