@@ -45,8 +45,11 @@ Partial Public Class frmStandBesuch
         la = New OleDbDataAdapter("select * from Einstellungen", mCnnStr)
         mCnn.Open()
         Dim mydata As New DataSet
-        la.Fill(mydata, "Einstellungen")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Einstellungen")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Einstellungen")
@@ -155,8 +158,11 @@ Partial Public Class frmStandBesuch
         la = New OleDbDataAdapter("select * from StandBesuch Where StandID= " & Stand, mCnnStr)
         mCnn.Open()
         Dim mydata As New DataSet
-        la.Fill(mydata, "StandBesuch")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "StandBesuch")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("StandBesuch")
@@ -209,8 +215,11 @@ Partial Public Class frmStandBesuch
         la = New OleDbDataAdapter("select * from MyAdress", mCnnStr)
         mCnn.Open()
         Dim mydata As New DataSet
-        la.Fill(mydata, "MyAdress")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "MyAdress")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("MyAdress")
 
@@ -251,8 +260,11 @@ Partial Public Class frmStandBesuch
         mCnn.Open()
 
         Dim mydata As New DataSet
-        la.Fill(mydata, "Stand")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Stand")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Stand")
 
@@ -284,8 +296,11 @@ Partial Public Class frmStandBesuch
         mCnn.Open()
 
         Dim mydata As New DataSet
-        la.Fill(mydata, "Fahrzeuge")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Fahrzeuge")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Fahrzeuge")
         BSFahrzeuge.DataSource = Tabelle
@@ -308,8 +323,11 @@ Partial Public Class frmStandBesuch
         mCnn.Open()
 
         Dim mydata As New DataSet
-        la.Fill(mydata, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Artikel")
 
@@ -340,8 +358,11 @@ Partial Public Class frmStandBesuch
         mCnn.Open()
 
         Dim mydata As New DataSet
-        la.Fill(mydata, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Artikel")
 
@@ -372,8 +393,11 @@ Partial Public Class frmStandBesuch
         mCnn.Open()
 
         Dim mydata As New DataSet
-        la.Fill(mydata, "Krankheitsbehandlung")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Krankheitsbehandlung")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Krankheitsbehandlung")
         BSKrankheiten.DataSource = Tabelle
@@ -513,8 +537,11 @@ Partial Public Class frmStandBesuch
         la = New OleDbDataAdapter(STRBefehl, mCnnStr)
         mCnn.Open()
         Dim mydata As New DataSet
-        la.Fill(mydata, "Stocktermine")
-        mCnn.Close()
+        Try
+            la.Fill(mydata, "Stocktermine")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim Tabelle As DataTable
         Tabelle = mydata.Tables("Stocktermine")
