@@ -50,8 +50,11 @@ Public Class frmStandVerpaechter
         la = New OleDbDataAdapter(SQL, Terms.mCnn)
         Terms.mCnn.Open()
         Dim mDs As DataSet = New DataSet
-        la.Fill(mDs, "StandVerPaechter")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(mDs, "StandVerPaechter")
+        Finally
+            Terms.mCnn.Close()
+        End Try
 
         Dim myTable As DataTable = mDs.Tables("StandVerPaechter")
 
