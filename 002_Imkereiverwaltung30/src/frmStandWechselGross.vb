@@ -168,8 +168,11 @@ Public Class frmStandWechselGross
         la = New OleDbDataAdapter("select * from Stockkarten WHERE inaktiv = False AND STANDID =" & StandID & " Order by VolkID", mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim mTable As DataTable
         mTable = ds.Tables("Stockkarten")
         BSVölker.DataSource = mTable
@@ -719,8 +722,11 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
         mCnn.Open()
         Dim dsStand As New DataSet
         Dim mTable As DataTable
-        la.Fill(dsStand, "Stand")
-        mCnn.Close()
+        Try
+            la.Fill(dsStand, "Stand")
+        Finally
+            mCnn.Close()
+        End Try
         mTable = dsStand.Tables("Stand")
         'Die ERgebnisse in die BS übertragen ACHTUNG Kunden ist keine möglich als Bezeichnung!!!
         BSStand0.DataSource = mTable
