@@ -61,8 +61,11 @@ Public Class frmStandwechsel
         la = New OleDbDataAdapter("select * from Stockkarten WHERE inaktiv = " & "False" & " AND STANDID =" & StandID & " Order by VolkID", mCnnStr)
         mCnn.Open()
         Dim dsVölker As New DataSet
-        la.Fill(dsVölker, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(dsVölker, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim VölkerTable As DataTable = dsVölker.Tables("Stockkarten")
         BindingSourceVölker.DataSource = VölkerTable
         Dim vollCount As Integer = Me.BindingSourceVölker.Count
