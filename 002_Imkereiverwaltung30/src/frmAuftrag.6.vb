@@ -487,6 +487,7 @@ Partial Public Class frmAuftrag
             g.DrawString(M("Bank") & "  IBAN " & M("IBAN") & "  BIC " & M("Bic") & "  " & M("UID") & "   - " & mPageCounter & " -", fk, Brushes.Black, links, e.MarginBounds.Bottom)
         End If
         If Not e.HasMorePages Then mPageCounter = 0
+        f.Dispose() : fk.Dispose() : fb.Dispose()
     End Sub
 
     ' Liste der Aufträge des Tabs: 0 unerledigt, 1 erledigt, 2 alle
@@ -519,12 +520,13 @@ Partial Public Class frmAuftrag
             mZeilenzähler += 1
         Loop
         e.HasMorePages = mZeilenzähler < Liste.Count
-        If e.HasMorePages Then Exit Sub
+        If e.HasMorePages Then f.Dispose() : fb.Dispose() : Exit Sub
         Dim Gesamt As Single = 0
         For Each A As DataRowView In Liste : Gesamt += CDbl(A("Endsumme")) : Next
         g.DrawLine(Pens.Black, links, y, rechts, y)
         g.DrawString(Liste.Count & "   " & Format(Gesamt, "c"), f, Brushes.Black, rechts, y + 4, sf)
         mZeilenzähler = 0
+        f.Dispose() : fb.Dispose()
     End Sub
 
     ' Der Auftrag als Word-Dokument aus der gewählten Vorlage (Textmarken), gespeichert im Ausgabeordner
