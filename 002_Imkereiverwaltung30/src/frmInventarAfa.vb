@@ -433,7 +433,7 @@ Partial Public Class frmInventarAfa
     Private Sub PrintDocumentAfa_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentAfa.PrintPage
         ' Rows are laid out 20 units apart from y=200 on a single page; HasMorePages is never set.
         Dim c As Short = BSInventarAfa.Count
-        Dim myFont As New Font("Arial", 12, FontStyle.Bold)
+        Dim myFont As New Font("Arial", 12, FontStyle.Bold), fnt As New Font("Arial", 12)
         Dim I As Short
         '###################### Drucken Seite von Oben nach Unten, von links nach rechts
         Dim yPos As Single
@@ -456,18 +456,18 @@ Partial Public Class frmInventarAfa
                     g.DrawString((GetMenuCaption("mnuinventar")) & " " & (GetTerm("Bezeichnung")) & "  : " & Me.lblBez.Text, myFont, Brushes.Black, 60, vPos)
                     vPos = 110
                     g.DrawString((GetMenuCaption("mnuinventar")) & " " & (GetTerm("kennzeichnung")) & " : " & Me.lblKenn.Text & vbNewLine, myFont, Brushes.Black, 60, vPos)
-                    g.DrawString(New String("_"c, 110), New Font("Arial", 12), Brushes.Black, 40, 130)
+                    g.DrawString(New String("_"c, 110), fnt, Brushes.Black, 40, 130)
                     '----------------------------------------------------------------------------------------------------                                                        
 
                     vPos = 150
                     ' ------ Aufbau Kopfzeilen (Anhand Kleinschrift in Datagridtext definieren)----------
 
-                    g.DrawString(GetTerm("Jahr"), New Font("Arial", 12), Brushes.Black, 60, vPos)
-                    g.DrawString(GetTerm("Afa"), New Font("Arial", 12), Brushes.Black, 150, vPos)
-                    g.DrawString(GetTerm("restbuchwert"), New Font("Arial", 12), Brushes.Black, 470, vPos)
+                    g.DrawString(GetTerm("Jahr"), fnt, Brushes.Black, 60, vPos)
+                    g.DrawString(GetTerm("Afa"), fnt, Brushes.Black, 150, vPos)
+                    g.DrawString(GetTerm("restbuchwert"), fnt, Brushes.Black, 470, vPos)
 
                     vPos = vPos + 20
-                    g.DrawString(New String("_"c, 110), New Font("Arial", 12), Brushes.Black, 40, vPos)
+                    g.DrawString(New String("_"c, 110), fnt, Brushes.Black, 40, vPos)
 
                     ' Rewinds the shared binding source for each rendering; afterwards the grid is
                     ' left on the last row.
@@ -476,7 +476,7 @@ Partial Public Class frmInventarAfa
                     For I = 1 To CShort(c)
                         Try
                             '-- Druck Jahr-----------------------------------------
-                            g.DrawString(BSInventarAfa.Current("Jahr"), New Font("Arial", 12), Brushes.Black, 60, vPos)
+                            g.DrawString(BSInventarAfa.Current("Jahr"), fnt, Brushes.Black, 60, vPos)
                             '-- Druck Afa-----------------------------------------
                             If Not IsDBNull(BSInventarAfa.Current("Afa")) Then
                                 Zahl = BSInventarAfa.Current("Afa")
@@ -497,12 +497,13 @@ Partial Public Class frmInventarAfa
                         BSInventarAfa.MoveNext()
                         vPos = vPos + 20
                     Next I
-                    g.DrawString(New String("_"c, 110), New Font("Arial", 12), Brushes.Black, 40, vPos)
+                    g.DrawString(New String("_"c, 110), fnt, Brushes.Black, 40, vPos)
 
                 End With
                 ' ----------------------------------------------------------------------------------
             Finally
                 If g IsNot Nothing Then CType(g, IDisposable).Dispose()
+                myFont.Dispose() : fnt.Dispose()
             End Try
 
         End With
