@@ -149,9 +149,9 @@ Public Class frmSchleuderung
 
     ' Liste der Chargen des Tabs mit Summe
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim f As New Font("Arial", 10), x As Single = e.MarginBounds.Left, y As Single = e.MarginBounds.Top
+        Dim f As New Font("Arial", 10), fb As New Font("Arial", 12, FontStyle.Bold), x As Single = e.MarginBounds.Left, y As Single = e.MarginBounds.Top
         Dim Spalten() As Single = {0, 90, 200, 420, 600}
-        e.Graphics.DrawString(Me.Text & " " & TabControl1.SelectedTab.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, x, y)
+        e.Graphics.DrawString(Me.Text & " " & TabControl1.SelectedTab.Text, fb, Brushes.Black, x, y)
         y += 30
         For i = 0 To 4 : e.Graphics.DrawString({lblDatum.Text, lblCharge.Text, lblSorte.Text, lblStand.Text, lblKg.Text}(i), f, Brushes.Black, x + Spalten(i), y) : Next
         y += 20
@@ -163,6 +163,7 @@ Public Class frmSchleuderung
         Loop
         e.HasMorePages = Zeile < BSSchleuderung.Count
         If Not e.HasMorePages Then e.Graphics.DrawString(Summe_Kg() & " kg", f, Brushes.Black, x + Spalten(4), y + 5) : Zeile = 0
+        f.Dispose() : fb.Dispose()
     End Sub
 
     Private Sub frmSchleuderung_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
