@@ -987,7 +987,6 @@ TSExit.Click
     Dim Rassenbuchtext1 As String = ""
     Dim i As Integer
     Dim y_höhe As Single = 20         'Start Höhe in der Seite für Datum und Kopfdaten
-    Dim Font_i_fett As New Font("Arial", 12, FontStyle.Bold)
     Dim Datum As String = CStr(Date.Today)
 
     Dim Page As Integer                               'PrintPage Übergabe
