@@ -40,6 +40,7 @@ Partial Public Class frmZuchtserien
 
         Dim myX As Single
         Dim myY As Single
+        Dim f As New Font("Arial", 12), fb As New Font("Arial", 12, FontStyle.Bold), fv As New Font("Verdana", 12, FontStyle.Bold)
 
         Using g As Graphics = e.Graphics
 
@@ -49,17 +50,17 @@ Partial Public Class frmZuchtserien
             ' Coordinates are fixed page positions measured from the top-left of the page, not
             ' offsets from MarginBounds. Columns are at 50 for the step, 250 for the date, 400 for
             ' the weekday and 600 for the done mark.
-            g.DrawString("Zuchtserie " & txtSerie.Text & " - >> " & txtJahrSerie.Text & " <<", New Font("Verdana", 12, FontStyle.Bold), Brushes.Black, 40, 20)
+            g.DrawString("Zuchtserie " & txtSerie.Text & " - >> " & txtJahrSerie.Text & " <<", fv, Brushes.Black, 40, 20)
 
             ' A row of 80 underscores forms the horizontal rule. Its printed length depends on the
             ' font width, not on the page width.
-            g.DrawString(New String("_", 80), New Font("Arial", 12), Brushes.Black, 40, 50)
+            g.DrawString(New String("_", 80), f, Brushes.Black, 40, 50)
 
-            g.DrawString("Tätigkeit", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, 80)
-            g.DrawString("Datum", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, 80)
-            g.DrawString("Wochentag", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, 80)
+            g.DrawString("Tätigkeit", fb, Brushes.Black, 50, 80)
+            g.DrawString("Datum", fb, Brushes.Black, 250, 80)
+            g.DrawString("Wochentag", fb, Brushes.Black, 400, 80)
 
-            g.DrawString(New String("_", 80), New Font("Arial", 12), Brushes.Black, 40, 95)
+            g.DrawString(New String("_", 80), f, Brushes.Black, 40, 95)
 
 
             ' Each step row sits 30 units below the previous one. The nine rows start at 120, so
@@ -68,81 +69,82 @@ Partial Public Class frmZuchtserien
 
             ' Rows print in the order written here, not in tab or layout order. Each row pairs a
             ' label, its date box and the matching label ending in 1 for the weekday.
-            g.DrawString(lblPflegevolk.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtPflegevolk.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblPflegevolk1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
+            g.DrawString(lblPflegevolk.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtPflegevolk.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblPflegevolk1.Text, fb, Brushes.Black, 400, j)
             ' The done column is literal text, so the printout never shows whether a step was
             ' actually done. It is a mark to tick by hand.
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblUmlarven.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtUmlarven.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblUmlarven1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblUmlarven.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtUmlarven.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblUmlarven1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblAnnahmekontrolle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtAnnahmekontrolle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblAnnahmekontrolle1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblAnnahmekontrolle.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtAnnahmekontrolle.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblAnnahmekontrolle1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblUmhängen.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtUmhängen.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblUmhängen1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblUmhängen.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtUmhängen.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblUmhängen1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblKäfigen6.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtKäfigen6.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblKäfigen61.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblKäfigen6.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtKäfigen6.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblKäfigen61.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblKäfigen12.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtKäfigen12.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblKäfigen121.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblKäfigen12.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtKäfigen12.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblKäfigen121.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblSchlupf.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtSchlupf.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblSchlupf1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblSchlupf.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtSchlupf.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblSchlupf1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblVölkchen.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtVölkchen.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblVölkchen1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblVölkchen.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtVölkchen.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblVölkchen1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblZurBelegstelle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtZurBelegstelle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblZurBelegstelle1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblZurBelegstelle.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtZurBelegstelle.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblZurBelegstelle1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(lblVonBelegstelle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 50, j)
-            g.DrawString(txtVonBelegstelle.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 250, j)
-            g.DrawString(lblVonBelegstelle1.Text, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 400, j)
-            g.DrawString("erledigt    0", New Font("Arial", 12, FontStyle.Bold), Brushes.Black, 600, j)
+            g.DrawString(lblVonBelegstelle.Text, fb, Brushes.Black, 50, j)
+            g.DrawString(txtVonBelegstelle.Text, fb, Brushes.Black, 250, j)
+            g.DrawString(lblVonBelegstelle1.Text, fb, Brushes.Black, 400, j)
+            g.DrawString("erledigt    0", fb, Brushes.Black, 600, j)
 
             j += 30
 
-            g.DrawString(New String("_", 80), New Font("Arial", 12), Brushes.Black, 40, j)
+            g.DrawString(New String("_", 80), f, Brushes.Black, 40, j)
 
         End Using
+        f.Dispose() : fb.Dispose() : fv.Dispose()
 
     End Sub
 
