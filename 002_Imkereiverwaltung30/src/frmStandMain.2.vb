@@ -511,6 +511,7 @@ Partial Public Class frmStandMain
             mZeilenzähler += 1
         Loop
         e.HasMorePages = mZeilenzähler < tbAusgabe.Lines.Length
+        Schrift.Dispose()
     End Sub
 
     Private Sub PrintDocument_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument.EndPrint
