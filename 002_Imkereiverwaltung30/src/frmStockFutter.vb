@@ -272,6 +272,12 @@ Partial Public Class frmStockFutter
                     rowix = mDV.Find(mCurrentRow(1))
                 Case Else
                     rowix = mCM.Position
+                    For i As Integer = 0 To mDV.Count - 1
+                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
+                            rowix = i
+                            Exit For
+                        End If
+                    Next
             End Select
             'Neue Position setzen
             mCM.Position = rowix
