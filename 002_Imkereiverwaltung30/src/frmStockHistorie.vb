@@ -178,6 +178,12 @@ Public Class frmStockHistorie
                     rowIndex = mDV.Find(mCurrentRow(1))
                 Case Else
                     rowIndex = mCm.Position
+                    For i As Integer = 0 To mDV.Count - 1
+                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
+                            rowIndex = i
+                            Exit For
+                        End If
+                    Next
             End Select
             mCm.Position = rowIndex
         Catch ex As Exception
