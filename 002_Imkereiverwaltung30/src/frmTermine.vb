@@ -300,6 +300,12 @@ Public Class frmTermine
                     foundIndex = mDV.Find(mCurrentRow(1))
                 Case Else
                     foundIndex = mCM.Position
+                    For i As Integer = 0 To mDV.Count - 1
+                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
+                            foundIndex = i
+                            Exit For
+                        End If
+                    Next
             End Select
             mCM.Position = foundIndex
         Catch ex As Exception
