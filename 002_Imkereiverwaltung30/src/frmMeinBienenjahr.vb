@@ -238,6 +238,12 @@ Public Class frmMeinBienenjahr
                     index = mDV.Find(mCurrentRow(1))
                 Case Else
                     index = mCm.Position
+                    For i As Integer = 0 To mDV.Count - 1
+                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
+                            index = i
+                            Exit For
+                        End If
+                    Next
             End Select
             ' Gleichzeitig bewegen wir den Cursor zur letzten selektierten Zeile.
             mCm.Position = index
