@@ -97,7 +97,7 @@ Partial Public Class frmAppPro
                       Year & "', '" & Hochkomma(Futtermenge) & "', '" & Hochkomma(Futtersorte) & "', '" & vh2 & "', '" & vh1 & "')"
                 execNQuery(SQL)
                 If BSEinstellungen.Current("HistorieFuttergabe") = True Then
-                    Historien_Eintrag(CInt(VolkID), Futterdatum, Year, Futtermenge, Terms.GetTerm("futtergaben") & " : " & Hochkomma(Futtersorte))
+                    Historien_Eintrag(CInt(VolkID), Futterdatum, Year, Futtermenge, Terms.GetTerm("futtergaben") & " : " & Futtersorte)
                 End If
             End If
         End If
@@ -113,7 +113,7 @@ Partial Public Class frmAppPro
                 SQL = "INSERT INTO Honig (ID,SorteID,VolkID,Datum,Jahr,Menge,Trachtsorte) VALUES ('" & MyNewID & "', '0', '" & Hochkomma(VolkID) & "', '" & Hochkomma(Honigdatum) & "', '" & Year & "', '" & Hochkomma(Honigmenge) & "', '" & Hochkomma(Honigsorte) & "')"
                 execNQuery(SQL)
                 If BSEinstellungen.Current("HistorieHonigernte") = True Then
-                    Historien_Eintrag(CInt(VolkID), Honigdatum, Year, Honigmenge, Terms.GetTerm("honigernte") & " : " & Hochkomma(Honigsorte))
+                    Historien_Eintrag(CInt(VolkID), Honigdatum, Year, Honigmenge, Terms.GetTerm("honigernte") & " : " & Honigsorte)
                 End If
             End If
         End If
@@ -137,7 +137,7 @@ Partial Public Class frmAppPro
                 execNQuery(SQL)
 
                 If BSEinstellungen.Current("HistorieKrankheitsbehandlung") = True Then
-                    Historien_Eintrag(CInt(VolkID), Varroadatum, Year, Varroamengeml & " ml", Terms.GetTerm("varroa") & "," & Hochkomma(Varroamedikament) & "," & Hochkomma(Varroabehandlung))
+                    Historien_Eintrag(CInt(VolkID), Varroadatum, Year, Varroamengeml & " ml", Terms.GetTerm("varroa") & "," & Varroamedikament & "," & Varroabehandlung)
                 End If
             End If
         End If
