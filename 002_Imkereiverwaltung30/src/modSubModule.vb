@@ -641,8 +641,11 @@ Module modSubModule
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         ds = New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
         Dim dt As DataTable = ds.Tables("Artikel")
         bsArtikel.DataSource = dt
         bsArtikel.MoveFirst()
@@ -727,8 +730,11 @@ Module modSubModule
         Dim bs As BindingSource = New BindingSource
 
         mCnn.Open()
-        daten.Fill(ds, "Geschaeftsjahr")
-        mCnn.Close()
+        Try
+            daten.Fill(ds, "Geschaeftsjahr")
+        Finally
+            mCnn.Close()
+        End Try
         bs.DataSource = ds
         bs.DataMember = "Geschaeftsjahr"
         bs.MoveFirst()
@@ -745,8 +751,11 @@ Module modSubModule
         Dim bs As BindingSource = New BindingSource
 
         mCnn.Open()
-        daten.Fill(ds, "Geschaeftsjahr")
-        mCnn.Close()
+        Try
+            daten.Fill(ds, "Geschaeftsjahr")
+        Finally
+            mCnn.Close()
+        End Try
         bs.DataSource = ds
         bs.DataMember = "Geschaeftsjahr"
         bs.MoveLast()     'letzter Eintrag
