@@ -79,8 +79,11 @@ Partial Public Class frmAppPro
         Dim DS As New DataSet()
         Dim DT As DataTable
 
-        la.Fill(DS, "Einstellungen")
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Einstellungen")
+        Finally
+            mCnn.Close()
+        End Try
 
         DT = DS.Tables("Einstellungen")
 
