@@ -186,8 +186,11 @@ Partial Public Class frmAppPro
         la = New OleDb.OleDbDataAdapter(SQL, mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet()
-        la.Fill(ds, "Konten")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Konten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim t As DataTable = ds.Tables("Konten")
         BSKonten.DataSource = t
         With ComboBoxKonto
