@@ -21,8 +21,11 @@ Partial Public Class frmAppPro
         mCnn.Open()
 
         Dim DS As New DataSet
-        la.Fill(DS, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = DS.Tables("Stockkarten")   ' Tabellenobjekt dt erzeugen 
         BSVoelker.DataSource = dt
@@ -51,9 +54,11 @@ Partial Public Class frmAppPro
 
         Dim DS As New DataSet
 
-        la.Fill(DS, "Stocktermine")
-
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Stocktermine")
+        Finally
+            mCnn.Close()
+        End Try
 
 
         Dim dt As DataTable = DS.Tables("Stocktermine")   ' Tabellenobjekt dt erzeugen 
@@ -70,9 +75,11 @@ Partial Public Class frmAppPro
 
         Dim DS As New DataSet
 
-        la.Fill(DS, "Stockkarten")
-
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = DS.Tables("Stockkarten")   ' Tabellenobjekt dt erzeugen 
         BSVOLKID.DataSource = dt
@@ -90,9 +97,11 @@ Partial Public Class frmAppPro
         Dim DS As New DataSet
 
 
-        la.Fill(DS, "Krankheitsbehandlung")
-
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Krankheitsbehandlung")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = DS.Tables("Krankheitsbehandlung")   ' Tabellenobjekt dt erzeugen 
         BSArtikel.DataSource = dt
@@ -105,9 +114,11 @@ Partial Public Class frmAppPro
         mCnn.Open()
 
         Dim DS As New DataSet
-        la.Fill(DS, "Artikel")
-
-        mCnn.Close()
+        Try
+            la.Fill(DS, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
         Dim dt As DataTable = DS.Tables("Artikel")   ' Tabellenobjekt dt erzeugen 
         BSArtikel.DataSource = dt
     End Sub
@@ -302,8 +313,11 @@ Partial Public Class frmAppPro
             la.SelectCommand.Parameters.AddWithValue("@Jahr", CStr(GJahr))
             mCnn.Open()
             Dim DS As New DataSet
-            la.Fill(DS, "Stocktermine")
-            mCnn.Close()
+            Try
+                la.Fill(DS, "Stocktermine")
+            Finally
+                mCnn.Close()
+            End Try
             Dim DT As DataTable = DS.Tables("Stocktermine")
             BSStocktermine.DataSource = DT
 
@@ -356,8 +370,11 @@ Partial Public Class frmAppPro
             la = New OleDbDataAdapter(SQL, mCnn)
             mCnn.Open()
             Dim DS2 As New DataSet
-            la.Fill(DS2, "Stockgewichte")
-            mCnn.Close()
+            Try
+                la.Fill(DS2, "Stockgewichte")
+            Finally
+                mCnn.Close()
+            End Try
             Dim DT1 As DataTable = DS2.Tables("Stockgewichte")
             BSStockgewicht.DataSource = DT1
             ' The row that comes last in fill order is taken as the latest weight; on an empty
@@ -376,8 +393,11 @@ Partial Public Class frmAppPro
             la = New OleDbDataAdapter(SQL, mCnn)
             mCnn.Open()
             Dim DS1 As New DataSet
-            la.Fill(DS1, "Stockbeurteilung")
-            mCnn.Close()
+            Try
+                la.Fill(DS1, "Stockbeurteilung")
+            Finally
+                mCnn.Close()
+            End Try
             Dim DT2 As DataTable = DS1.Tables("Stockbeurteilung")
             BSBeurteilung.DataSource = DT2
             ' As with the weights, the assessment row that comes last in fill order is the one
