@@ -118,8 +118,11 @@ Partial Public Class frmAppPro
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Stand")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Stand")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtStand As DataTable = ds.Tables("Stand")
         ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
@@ -147,8 +150,11 @@ Partial Public Class frmAppPro
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Stand")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Stand")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtStand As DataTable = ds.Tables("Stand")
         ' On Mono the combo that Combo_Stand_einlesen bound to BSStand throws when the source changes, so it is let go
@@ -316,8 +322,11 @@ Partial Public Class frmAppPro
         la = New OleDbDataAdapter(SQL, modConnect.mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Krankheitsbehandlung")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Krankheitsbehandlung")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtMedi As DataTable = ds.Tables("Krankheitsbehandlung")
         ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
@@ -440,8 +449,11 @@ Partial Public Class frmAppPro
         la = New OleDbDataAdapter(SQL, modConnect.mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtFutter As DataTable = ds.Tables("Artikel")
         ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
@@ -579,8 +591,11 @@ Partial Public Class frmAppPro
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dtHonig As DataTable = ds.Tables("Artikel")
         ' On Mono the combo's list binding to the old table throws when the source changes, so it is let go first.
