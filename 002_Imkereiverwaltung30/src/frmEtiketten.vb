@@ -52,8 +52,11 @@ Public Class frmEtiketten
         da = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet()
-        da.Fill(ds, "Artikelsorte")
-        mCnn.Close()
+        Try
+            da.Fill(ds, "Artikelsorte")
+        Finally
+            mCnn.Close()
+        End Try
 
     End Sub
 
@@ -161,8 +164,11 @@ Public Class frmEtiketten
 
             mCnn.Open()
             Dim ds As New DataSet()
-            la.Fill(ds, "Etikett")
-            mCnn.Close()
+            Try
+                la.Fill(ds, "Etikett")
+            Finally
+                mCnn.Close()
+            End Try
             Dim Tabelle As DataTable
             Tabelle = ds.Tables("Etikett")
 
@@ -220,8 +226,11 @@ Public Class frmEtiketten
 
         mCnn.Open()
         Dim ds As New DataSet()
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
         Dim Tabelle As DataTable
         Tabelle = ds.Tables("Artikel")
 
