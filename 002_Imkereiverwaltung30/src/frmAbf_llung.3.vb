@@ -268,8 +268,11 @@ Partial Public Class frmAbfüllung
                 la = New OleDbDataAdapter(SQL, mCnnStr)
                 mCnn.Open()
                 findeMeinGlas = New DataSet()
-                la.Fill(findeMeinGlas, "Etiketten")
-                mCnn.Close()
+                Try
+                    la.Fill(findeMeinGlas, "Etiketten")
+                Finally
+                    mCnn.Close()
+                End Try
                 irgendwas = findeMeinGlas.Tables("Etiketten")
                 BSDIB.DataSource = irgendwas
                 ' The rows are ordered by ID, so the last row is the most recently stored label
@@ -312,8 +315,11 @@ Partial Public Class frmAbfüllung
             la = New OleDbDataAdapter(SQL, mCnnStr)
             mCnn.Open()
             fa = New DataSet()
-            la.Fill(fa, "Artikel")
-            mCnn.Close()
+            Try
+                la.Fill(fa, "Artikel")
+            Finally
+                mCnn.Close()
+            End Try
             lt = fa.Tables("Artikel")
             BSAnzeige.DataSource = lt
             ' Shows only the first matching Artikel row.
