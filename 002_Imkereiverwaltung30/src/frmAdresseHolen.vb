@@ -129,8 +129,11 @@ Public Class frmAdresseHolen
         ' is closed again right after the fill.
         Terms.mCnn.Open()
         ds = New DataSet
-        la.Fill(ds, "Adressen")
-        Terms.mCnn.Close()
+        Try
+            la.Fill(ds, "Adressen")
+        Finally
+            Terms.mCnn.Close()
+        End Try
         dt = ds.Tables("Adressen")
         Me.BindingSourceAdressen.DataSource = dt
         Me.DGV1.DataSource = Me.BindingSourceAdressen
