@@ -87,9 +87,11 @@ Public Class frmkasseBuchen
 
         Dim dt As DataTable
         Dim ds As New DataSet
-        la.Fill(ds, "Kasse")
-
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Kasse")
+        Finally
+            mCnn.Close()
+        End Try
 
         dt = ds.Tables("Kasse")
         BindingSourceKasse.DataSource = dt
