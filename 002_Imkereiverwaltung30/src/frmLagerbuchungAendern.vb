@@ -78,8 +78,11 @@ Public Class frmLagerbuchungAendern
 
         mCnn.Open()
         ds_Artikel = New DataSet
-        la.Fill(ds_Artikel, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds_Artikel, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         DT_Artikel = ds_Artikel.Tables("Artikel")
         BSArtikel_Fertigprodukt.DataSource = DT_Artikel
@@ -106,8 +109,11 @@ Public Class frmLagerbuchungAendern
             mCnn.Open()
 
             ds_Artikel = New DataSet
-            la.Fill(ds_Artikel, "Lager")
-            mCnn.Close()
+            Try
+                la.Fill(ds_Artikel, "Lager")
+            Finally
+                mCnn.Close()
+            End Try
 
             Dim DT_Artikel As DataTable
             DT_Artikel = ds_Artikel.Tables("Lager")
