@@ -119,8 +119,11 @@ Public Class frmBestandsbuch
         Dim RECordsetM As New DataSet
 
         mCnn.Open()
-        la.Fill(RECordsetM, "MyAdress")
-        mCnn.Close()
+        Try
+            la.Fill(RECordsetM, "MyAdress")
+        Finally
+            mCnn.Close()
+        End Try
 
         tabMyAdress = RECordsetM.Tables("MyAdress")
 
@@ -162,8 +165,11 @@ Public Class frmBestandsbuch
         Dim RECordsetM As New DataSet
 
         mCnn.Open()
-        la.Fill(RECordsetM, "StockKrankheiten")
-        mCnn.Close()
+        Try
+            la.Fill(RECordsetM, "StockKrankheiten")
+        Finally
+            mCnn.Close()
+        End Try
 
         tabBestandsbuch = RECordsetM.Tables("StockKrankheiten")
 
