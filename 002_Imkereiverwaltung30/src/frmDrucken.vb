@@ -37,8 +37,11 @@ Public Class frmDrucken
         ' CloseMyConnect runs first because opening an OleDbConnection that is already open
         ' throws.
         Terms.mCnn.Open()
-        da.Fill(ds, Tabelle)
-        Terms.mCnn.Close()
+        Try
+            da.Fill(ds, Tabelle)
+        Finally
+            Terms.mCnn.Close()
+        End Try
 
        
         BindingSource.DataSource = ds
