@@ -173,8 +173,11 @@ Partial Public Class frmFahrzeuge
         la = New OleDb.OleDbDataAdapter("select * from Fahrzeuge", mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Fahrzeuge")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Fahrzeuge")
+        Finally
+            mCnn.Close()
+        End Try
         Dim tablekaufvertrag As DataTable = ds.Tables("Fahrzeuge")
         BSFahrzeuge.DataSource = tablekaufvertrag
         If BSFahrzeuge.Count < 1 Then
@@ -216,8 +219,11 @@ Partial Public Class frmFahrzeuge
         la = New OleDb.OleDbDataAdapter("select * from Fahrzeugkosten Where Kennzeichen= " & Kennzeichen, mCnnStr)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Fahrzeugkosten")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Fahrzeugkosten")
+        Finally
+            mCnn.Close()
+        End Try
         Dim tablekaufvertrag As DataTable = ds.Tables("Fahrzeugkosten")
         BSFahrzeugKosten.Position = 0   ' Mono: hinter dem Ende der kürzeren Liste wirft das Neubinden; erst auf die erste Zeile
         BSFahrzeugKosten.DataSource = tablekaufvertrag
