@@ -339,8 +339,11 @@ Public Class frmGewinn_Verlust
         mCnn.Open()
         'Adapter leeren und mit Daten füllen
         Dim dsd As New DataSet
-        la.Fill(dsd, "Stockkarten")
-        mCnn.Close()
+        Try
+            la.Fill(dsd, "Stockkarten")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim tb As DataTable = dsd.Tables("Stockkarten")
         BSVölker.DataSource = tb
@@ -359,8 +362,11 @@ Public Class frmGewinn_Verlust
         da = New OleDb.OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         dst = New DataSet
-        da.Fill(dst, "Gewinnermittlung")
-        mCnn.Close()
+        Try
+            da.Fill(dst, "Gewinnermittlung")
+        Finally
+            mCnn.Close()
+        End Try
         tbl = dst.Tables("Gewinnermittlung")
         BSGewinn.DataSource = tbl
 
