@@ -75,8 +75,11 @@ Public Class frmArtikelvorgaben
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Artikel")
         BSArtikel_Fertigprodukt.DataSource = dt
@@ -101,8 +104,11 @@ Public Class frmArtikelvorgaben
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Artikel")
         BSBehaelter.DataSource = dt
@@ -123,8 +129,11 @@ Public Class frmArtikelvorgaben
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Artikel")
         BSSorte.DataSource = dt
@@ -202,8 +211,11 @@ Public Class frmArtikelvorgaben
         la.SelectCommand.Parameters.AddWithValue("@ArtikelNrFertig", txtArtNrFertigprodukt.Text)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Artikel")
         ' This also replaces the grid's source, so the grid shows only the matching rows until
@@ -226,8 +238,11 @@ Public Class frmArtikelvorgaben
         la = New OleDbDataAdapter(SQL, mCnn)
         mCnn.Open()
         Dim ds As New DataSet
-        la.Fill(ds, "Artikel")
-        mCnn.Close()
+        Try
+            la.Fill(ds, "Artikel")
+        Finally
+            mCnn.Close()
+        End Try
 
         Dim dt As DataTable = ds.Tables("Artikel")
         ' Mono: steht die Zeile des Grids hinter dem Ende der neuen Liste, wirft das Neubinden; erst auf die erste Zeile.
