@@ -178,10 +178,10 @@ Public Class frmDropbox
         Dim actSeconds As Date
         Dim actHour As Date
         timestring = CStr(DateTime.Now)
-        ' Mid offsets 12, 15 and 18 assume Now formats as "dd.MM.yyyy HH:mm:ss", so "… 09:05:07"
-        ' gives "09.05.07"; dots are used because colons are not allowed in file names.
-        timestring = Mid(actHour.Now.ToString, 12, 2) & "." & (Mid(actMinute.Now.ToString, 15, 2)) & "." & (Mid(actSeconds.Now.ToString, 18, 2)) 'Uhrzeit als String
-        BackupFileName = MYAppPath & "_" & Date.Today.ToLocalTime & "_" & timestring & "_vor_Cloudanbindung.mdb"
+        ' Hour, minute and second of the current time, e.g. "09.05.07"; dots are used because colons
+        ' are not allowed in file names.
+        timestring = Now.ToString("HH.mm.ss") 'Uhrzeit als String
+        BackupFileName = MYAppPath & "_" & Date.Today.ToLocalTime.ToString("dd.MM.yyyy") & "_" & timestring & "_vor_Cloudanbindung.mdb"
         Try
             My.Computer.FileSystem.CopyFile(MYAppPath, BackupFileName)
         Catch ex As Exception
