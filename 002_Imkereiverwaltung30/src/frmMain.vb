@@ -57,8 +57,8 @@ Public Class frmMain
         lblNewVersion.Visible = False
 
         ' Registry.GetValue returns the default only when the key exists but the value is missing.
-        ' Without the key it returns Nothing, which CStr turns into "" and CBool into False.
-        BevorzugteDarstellung = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"))
+        ' Without the key it returns Nothing, which CStr turns into ""; Darstellung takes "True" then.
+        BevorzugteDarstellung = CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"), "True"))
         strProgLanguage = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Language", "German"))
 
         ' Only de-DE and en-GB are stored; any other culture reads English, as in Get_ProgLanguage.
