@@ -144,7 +144,7 @@ Partial Public Class frmArtikel
                 chkkassenbuchung.Visible = True
                 ' If the registry value is missing, the default True applies, so the account box
                 ' is shown.
-                If CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", True)) Then
+                If CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Lagerbuchung\Kasse", True), True)) Then
                     boxKontoangaben.Visible = True
                 End If
             Else
