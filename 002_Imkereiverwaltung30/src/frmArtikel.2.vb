@@ -51,7 +51,7 @@ Partial Public Class frmArtikel
         LagerBuchung_ausschalten()
 
         ' Kontrollkästchen Automatische Artikelnummern festlegen
-        AutomaticCheck = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "ArtikelnummerAuto", "True")
+        AutomaticCheck = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "ArtikelnummerAuto", "True"), "True")
 
         If AutomaticCheck = True Then
            ' Changing Checked here raises CheckedChanged, which writes the value back to the
