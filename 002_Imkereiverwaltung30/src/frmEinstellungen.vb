@@ -46,9 +46,9 @@ Public Class frmEinstellungen
         Main_Menue_Outbar_Items_zuweisen()
 
         ' Registry.SetValue stores a Boolean as the string "True" or "False", and the comparison
-        ' below converts it back. The default "True" applies only when the value name is absent
-        ' from an existing key.
-        BevorzugteDarstellung = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True")
+        ' below converts it back. The default "True" applies when the value name or the whole key
+        ' is absent.
+        BevorzugteDarstellung = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"), "True")
         If BevorzugteDarstellung = True Then
             radioNormal.Checked = True
             radioBuckfast.Checked = False
@@ -61,7 +61,7 @@ Public Class frmEinstellungen
 
         ' This uses the same storage as Darstellung. The value is written as a string by
         ' chkUpdateCheck_Click and defaults to "True".
-        AutoUpdateCheck = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "AutoUpdateCheck", "True")
+        AutoUpdateCheck = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "AutoUpdateCheck", "True"), "True")
         If AutoUpdateCheck = True Then
             chkUpdateCheck.Checked = True
         Else
