@@ -285,7 +285,7 @@ Partial Public Class frmZuchtbuchEingabe
         ' The registry holds the choice as text, and CBool parses it. When the value is missing
         ' the default "True" applies, so the other-breeds view is the default and False means the
         ' Buckfast view.
-        BevorzugteDarstellung = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"))
+        BevorzugteDarstellung = CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"), "True"))
 
 
         If BevorzugteDarstellung = True Then
