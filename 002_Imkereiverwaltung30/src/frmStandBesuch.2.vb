@@ -57,10 +57,10 @@ Partial Public Class frmStandBesuch
     Private Sub Checkboxen_abfragen()
         ' The value name contains a backslash, but it names a single value under the program key,
         ' not a subkey. The default "True" applies only when the key exists and the value is
-        ' missing. If the whole key is absent, GetValue returns Nothing.
-        VerteilenHonig = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
+        ' missing. If the whole key is absent, GetValue returns Nothing, and "True" is used then as well.
+        VerteilenHonig = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
                                                        "Standbesuch\verteilenHonig", _
-                                                       "True")
+                                                       "True"), "True")
         ' The registry holds the string "True" or "False", so this test relies on implicit
         ' conversion to Boolean.
         If VerteilenHonig Then
@@ -68,14 +68,14 @@ Partial Public Class frmStandBesuch
         Else
             chkverteilenHonig.CheckState = CheckState.Unchecked
         End If
-        VerteilenFutter = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
+        VerteilenFutter = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
                                                         "Standbesuch\verteilenFutter", _
-                                                        "True")
+                                                        "True"), "True")
         ' This follows the same rule as the honey option: a missing value means sharing is on.
         If VerteilenFutter Then chkverteilenFutter.CheckState = CheckState.Checked Else chkverteilenFutter.CheckState = CheckState.Unchecked
-        VerteilenVarroa = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
+        VerteilenVarroa = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", _
                                                         "Standbesuch\verteilenVarroa", _
-                                                        "True")
+                                                        "True"), "True")
         If VerteilenVarroa Then chkverteilenVarroa.CheckState = CheckState.Checked Else chkverteilenVarroa.CheckState = CheckState.Unchecked
     End Sub
 
