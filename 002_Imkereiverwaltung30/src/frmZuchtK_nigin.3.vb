@@ -98,7 +98,7 @@ Partial Public Class frmZuchtKönigin
     Private Sub BuckfastModus_Check()
         ' The registry value holds True for the non-Buckfast view and False for Buckfast. When it
         ' is missing the default "True" applies, so the pedigree fields start hidden.
-        BevorzugteDarstellung = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"))
+        BevorzugteDarstellung = CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung", "True"), "True"))
         If BevorzugteDarstellung = True Then
             GroupBoxBuckis.Visible = False
             radioOther.Checked = True
