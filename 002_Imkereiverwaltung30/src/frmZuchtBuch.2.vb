@@ -622,11 +622,11 @@ Partial Public Class frmZuchtbuch
     Private Sub Modus_Buckis_Normal_anzeigen()
 
         ' When the registry key itself is absent, GetValue returns Nothing rather than the "True"
-        ' default, and CBool(Nothing) is False, so a first run without the key starts in Buckfast
-        ' mode. The "True" default only applies when the key exists but the value does not.
-        BevorzugteDarstellung = CBool(My.Computer.Registry.GetValue(
+        ' default, and "True" is used then as well, so a first run without the key starts in
+        ' normal mode.
+        BevorzugteDarstellung = CBool(If(My.Computer.Registry.GetValue(
            "HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\",
-            "Darstellung", "True"))
+            "Darstellung", "True"), "True"))
         ' The stored flag is the reverse of BuckiModus: True means normal display and False means
         ' Buckfast. The writes in the two radio click handlers must keep this mapping.
         If BevorzugteDarstellung Then
