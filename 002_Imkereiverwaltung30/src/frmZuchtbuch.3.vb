@@ -249,7 +249,7 @@ Partial Public Class frmZuchtbuch
 
         ' A missing value defaults to "True", so colouring is on until the user switches it off.
         ' CBool parses the text stored by chkcolored_Click.
-        Colories = CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung\Zuchtgrid", "True"))
+        Colories = CBool(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "Darstellung\Zuchtgrid", "True"), "True"))
         If Colories = True Then
             chkcolored.CheckState = Windows.Forms.CheckState.Checked
 
@@ -280,7 +280,7 @@ Partial Public Class frmZuchtbuch
             Dim index As Short
             Dim rowCount As Short
 
-            ' Any failure here, such as a DBNull Paartyp or Zeichenfarbe, or more than 32767 rows
+            ' Any failure here, such as a DBNull Paartyp, or more than 32767 rows
             ' overflowing the Short counter, ends the loop. Later rows keep their old colours, and
             ' the position restore below still runs.
             Try
@@ -315,7 +315,7 @@ Partial Public Class frmZuchtbuch
                         Case 6
                             DGVZA.Rows(zeilcounter).DefaultCellStyle.BackColor = Color.Cyan
                     End Select
-                    Dim MerkFarbe As Short = CShort(BSAnpaarung.Current("Zeichenfarbe"))
+                    Dim MerkFarbe As Short = CShort(Val(BSAnpaarung.Current("Zeichenfarbe") & ""))
                     With DGVZA.Rows(zeilcounter)
 
                         With .Cells("Zeichenfarbe")
