@@ -425,6 +425,10 @@ Public Class frmEtiketten
 
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetMessage("msgposistionwaehlen")
+        If DGV1.CurrentRow Is Nothing Then
+            MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
         MerkID = DGV1.CurrentRow.Cells("ID").Value
 
@@ -461,10 +465,10 @@ Public Class frmEtiketten
         Try
             nrZu = txtMengeZu.Text
             nrvon = txtNrvon.Text
-            ' The end number is the start number plus the incoming amount. For example, 1001 plus
-            ' 500 gives 1501. Non-numeric text in either field makes the conversion fail, and the
-            ' catch sets the end number to "0".
-            txtNrbis.Text = nrvon + nrZu
+            ' The end number is the start number plus the incoming amount minus one. For example,
+            ' 1001 plus 500 gives 1500. Non-numeric text in either field makes the conversion fail,
+            ' and the catch sets the end number to "0".
+            If nrZu > 0 Then txtNrbis.Text = nrvon + nrZu - 1 Else txtNrbis.Text = nrvon + nrZu
             If txtBemerkung.Text = "" Then txtBemerkung.Text = GetTerm("zugangsmenge")
         Catch ex As Exception
             txtNrbis.Text = "0"
