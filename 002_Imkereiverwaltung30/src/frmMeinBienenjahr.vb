@@ -369,7 +369,7 @@ Public Class frmMeinBienenjahr
         msgTopp = GetMessage("msgpositioncancel")
         msg = GetMessage("msgposistionwaehlen")
         'Checken ob auf Stacksatz geklickt wurde
-        MerkID = DGVHistorie.CurrentRow.Cells("ID").Value.ToString
+        If DGVHistorie.CurrentRow Is Nothing Then MerkID = 0 Else MerkID = DGVHistorie.CurrentRow.Cells("ID").Value.ToString
         If Val(MerkID) = 0 Then
             'Auf der historietabelle steht noch nichts drin. Dah kann nicht gelöscht werden
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Information)
