@@ -334,6 +334,7 @@ Partial Public Class frmStandMain
     End Sub
 
     Private Sub DGVStand_SelectionChanged(sender As Object, e As EventArgs) Handles DGVStand.SelectionChanged
+        If BSStand.Current Is Nothing Then Exit Sub
         ClickID = (BSStand.Current("StandID"))
         LbLID.Text = ClickID
         Try
@@ -506,7 +507,7 @@ Partial Public Class frmStandMain
             MyButton.Location = New Point(XP, YP)
             XP = XP + XWidth
             If txtHelpVolkID.Text > "" Then VolkID = txtHelpVolkID.Text.ToString()
-            Könignummer = BindingSourceVölker.Current("Zeichenfarbe")
+            Könignummer = Val(BindingSourceVölker.Current("Zeichenfarbe") & "")
             ' Zeichenfarbe is used directly as an index into the image list. A value outside the
             ' list throws here and stops building the buttons.
             MyButton.Image = frmImage.Königinnen_48_2.Images.Item(Könignummer)
