@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft Excel (COM, ProgId "Excel.Application", Microsoft.Office.Interop.Excel;
-' modVariablen.vb xlApp/xlBook/xlSheet, frmAdressen.5.vb, frmInventar.vb, frmPruefgruppenDrucken.vb):
+' modVariablen.vb xlApp/xlBook/xlSheet, frmAdressen.Ausgabe.vb, frmInventar.vb, frmPruefgruppenDrucken.vb):
 ' keeps the cells the code writes; SaveAs writes them to the named file as CSV (";" between cells, UTF-8).
 Imports System.Runtime.InteropServices
 
