@@ -174,10 +174,6 @@ Public Class frmDropbox
     Private Sub Datenbank_sichern()
         Dim BackupFileName As String
         Dim timestring As String
-        Dim actMinute As Date
-        Dim actSeconds As Date
-        Dim actHour As Date
-        timestring = CStr(DateTime.Now)
         ' Hour, minute and second of the current time, e.g. "09.05.07"; dots are used because colons
         ' are not allowed in file names.
         timestring = Now.ToString("HH.mm.ss") 'Uhrzeit als String
