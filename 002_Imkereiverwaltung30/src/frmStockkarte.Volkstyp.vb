@@ -285,7 +285,7 @@ Partial Public Class frmStockkarte
         btnÜbernehmen.Visible = True
     End Sub
     Private mVolkstypGespeichert As Boolean
-    Private Sub Updaten_Beutendaten_Volkstyp_Änderung(ByVal Volsktyp As String, ByVal modi As Boolean)
+    Private Sub Updaten_Beutendaten_Volkstyp_Änderung(ByVal Volkstyp As String, ByVal modi As Boolean)
         Dim Änderung As Integer = 0
         mVolkstypGespeichert = False
         Dim ex As Exception
@@ -296,7 +296,7 @@ Partial Public Class frmStockkarte
         Try
             VolkID = BSStock.Current("VolkID")
             ' Only these three names are handled; the callers pass exactly these strings.
-            Select Case Volsktyp
+            Select Case Volkstyp
 
                 Case "Zuchtvolk"
                     SQL = "UPDATE Stockkarten SET Zuchtvolk= " & Änderung & " WHERE VolkID = " & VolkID
@@ -311,7 +311,7 @@ Partial Public Class frmStockkarte
             ' A history entry is written only when the setting allows it. Errors here are
             ' reported, and the display below is refreshed either way.
             If BSEinstellungen.Current("HistorieÄnderungBeute") = True Then
-                Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, 1, GetTerm("change") & Volsktyp)
+                Historien_Eintrag(VolkID, Date.Today, Date.Today.Year, 1, GetTerm("change") & Volkstyp)
                 NEU = False
             End If
         Catch ex

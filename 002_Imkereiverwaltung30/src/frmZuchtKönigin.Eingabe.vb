@@ -6,7 +6,7 @@ Imports Imkereiverwaltung_3._0.Terms
 Partial Public Class frmZuchtKönigin
     Inherits System.Windows.Forms.Form
 
-    Private Sub Updaten_Volkstyp_Änderung(Volsktyp As String)
+    Private Sub Updaten_Volkstyp_Änderung(Volkstyp As String)
         VolkID = BSKoenigin.Current("VolkID")
         ' CType of a CheckState to String gives its number, so each role is stored as '0'
         ' unchecked, '1' checked or '2' indeterminate.
@@ -22,7 +22,7 @@ Partial Public Class frmZuchtKönigin
         ' switched on. It is dated today with today's year and type "1", and the text is the
         ' changed role prefixed with "= ".
         If BindingSourceEinstellungen.Current("HistorieÄnderungKönigin") = True Then
-            Call Historien_Eintrag(VolkID, Today, Today.Year, "1", "= " & Volsktyp)
+            Call Historien_Eintrag(VolkID, Today, Today.Year, "1", "= " & Volkstyp)
         End If
     End Sub
 
