@@ -1162,7 +1162,7 @@ Module modSubModule
         Dim Datum, Jahr, Belegstelle As String
         Dim BelegstellenNr, BelegungNr As Short
         Dim BelegstellenID As String
-        Dim ZuchrNr As String = ""
+        Dim Zuechter As String = ""
         Dim Brutwaben As String = "0"
         Dim Honigwaben As String = "0"
         Dim Besamungszeit, Typ_ As String
@@ -1181,7 +1181,7 @@ Module modSubModule
             My.Settings.Reload()
             Rasse = My.Settings.Vorbelegung_Rasse
             cl_Merk = Convert.ToInt16(My.Settings.Vorbelegung_Zeichenfarbe)
-            ZuchrNr = My.Settings.Vorbelegung_Züchter
+            Zuechter = My.Settings.Vorbelegung_Züchter
             Belegstelle = My.Settings.Vorbelegung_Belegstelle
             Beutenfarbe = My.Settings.Vorbelegung_Beutenfarbe
             Beutentyp = My.Settings.Vorbelegung_Beutentyp
@@ -1202,7 +1202,7 @@ Module modSubModule
             Belegstelle = "?"
             Beutentyp = "?"
             Besamungszeit = "?"
-            ZuchrNr = "?"
+            Zuechter = "?"
             cl_Merk = 0
             If Rasse = "" Then Rasse = "?"
             Beutenfarbe = -8372224
@@ -1224,7 +1224,7 @@ Module modSubModule
         Call Get_Neue_VolkID()
         'Stockkarten anlegen
         SQL = "INSERT INTO Stockkarten (StockID,VolkID,StandID,Stand,Typ,Beutenkennung,Beutenfarbe,Beutentyp,Wabenmass,Brutwaben, Honigwaben,Rasse,Schlupftag,Zeichenfarbe,Zeichennummer,ErsteEilage,Zuechter,ZuechterNr,Belegstelle,BelegstellenNr,BelegstelleID,ZuchtbuchNr,Verhalten,Paarung,Datum,Jahr,WertX,WertY,Notizen,inaktiv) VALUES ('" & MyNewID & "', '" & VolkIDMerk & "', '" & StandID & "', '" & Hochkomma(Standname) & "', " &
-             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Hochkomma(Beutenkennung) & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Besamungszeit & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Hochkomma(Rasse) & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & ZuchrNr & "', '" & _
+             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Hochkomma(Beutenkennung) & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Besamungszeit & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Hochkomma(Rasse) & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & Zuechter & "', '" & _
              "0', '" & Belegstelle & "', '" & "0" & "', '" & "0" & "', '" & "00-000-00000-0000" & "', '" & "0" & "', '" & Paarung & "', '" & Datum & "', '" & Jahr & "', '" & x & "', '" & y & "', '" & "-" & "', '" & "0" & "')"
 
         execNQuery(SQL)
