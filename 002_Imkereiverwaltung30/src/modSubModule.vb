@@ -1165,7 +1165,7 @@ Module modSubModule
         Dim Zuechter As String = ""
         Dim Brutwaben As String = "0"
         Dim Honigwaben As String = "0"
-        Dim Besamungszeit, Typ_ As String
+        Dim Wabenmass, Typ_ As String
         Dim Beutenfarbe As Integer = -8372224
         Dim Beutentyp As String = "?"
         Dim Paarung As Short = 0
@@ -1185,7 +1185,7 @@ Module modSubModule
             Belegstelle = My.Settings.Vorbelegung_Belegstelle
             Beutenfarbe = My.Settings.Vorbelegung_Beutenfarbe
             Beutentyp = My.Settings.Vorbelegung_Beutentyp
-            Besamungszeit = My.Settings.Vorbelegung_Wabenmass
+            Wabenmass = My.Settings.Vorbelegung_Wabenmass
             Typ_ = My.Settings.Vorbelegung_Beute_Volkstyp
             If Typ_ = "" Then Typ_ = "4"
 
@@ -1201,7 +1201,7 @@ Module modSubModule
             Paarung = 5
             Belegstelle = "?"
             Beutentyp = "?"
-            Besamungszeit = "?"
+            Wabenmass = "?"
             Zuechter = "?"
             cl_Merk = 0
             If Rasse = "" Then Rasse = "?"
@@ -1224,7 +1224,7 @@ Module modSubModule
         Call Get_Neue_VolkID()
         'Stockkarten anlegen
         SQL = "INSERT INTO Stockkarten (StockID,VolkID,StandID,Stand,Typ,Beutenkennung,Beutenfarbe,Beutentyp,Wabenmass,Brutwaben, Honigwaben,Rasse,Schlupftag,Zeichenfarbe,Zeichennummer,ErsteEilage,Zuechter,ZuechterNr,Belegstelle,BelegstellenNr,BelegstelleID,ZuchtbuchNr,Verhalten,Paarung,Datum,Jahr,WertX,WertY,Notizen,inaktiv) VALUES ('" & MyNewID & "', '" & VolkIDMerk & "', '" & StandID & "', '" & Hochkomma(Standname) & "', " &
-             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Hochkomma(Beutenkennung) & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Besamungszeit & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Hochkomma(Rasse) & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & Zuechter & "', '" & _
+             "'" & CStr(Convert.ToInt16(Typ_)) & "', '" & Hochkomma(Beutenkennung) & "', '" & Beutenfarbe & "', '" & Beutentyp & "', '" & Wabenmass & "', '" & Brutwaben & "', '" & Honigwaben & "', '" & Hochkomma(Rasse) & "', '" & Beuten & "', '" & cl_Merk & "', '" & Merk_voll & "', '" & Merk2_voll & "', '" & Zuechter & "', '" & _
              "0', '" & Belegstelle & "', '" & "0" & "', '" & "0" & "', '" & "00-000-00000-0000" & "', '" & "0" & "', '" & Paarung & "', '" & Datum & "', '" & Jahr & "', '" & x & "', '" & y & "', '" & "-" & "', '" & "0" & "')"
 
         execNQuery(SQL)
