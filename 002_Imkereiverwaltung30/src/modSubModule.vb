@@ -1237,7 +1237,7 @@ Module modSubModule
 
 
     Public Sub Stand_StandBestandskontrolleBewegung_Speichern(ByVal Modus As Boolean,
-    ByVal StandID As Integer, ByVal Stand As String, ByVal Jahr As Integer, ByVal BuchDatum As String, ByVal Anzahl As Integer, ByVal ZuAbEreignis As String, ByVal HerkunftZiel As String, ByVal Zielstand As String, ByVal Beutentp As String, ByVal Grund As String, ByVal Ursache As String)
+    ByVal StandID As Integer, ByVal Stand As String, ByVal Jahr As Integer, ByVal BuchDatum As String, ByVal Anzahl As Integer, ByVal ZuAbEreignis As String, ByVal HerkunftZiel As String, ByVal Zielstand As String, ByVal Beutentyp As String, ByVal Grund As String, ByVal Ursache As String)
         'Modus
         ' True = Zugang
         ' False = Abgang
@@ -1257,7 +1257,7 @@ Module modSubModule
         Call Make_My_New_Id()
 
 
-        Aktp = CInt(Beutentp)
+        Aktp = CInt(Beutentyp)
         Actio = ""
         Select Case Aktp
             Case 1 : Actio = GetTerm("ewk")
