@@ -37,7 +37,7 @@ Public Class frmStandWechselGross
     Dim SnapZähler2 As Int16 = 0
     Dim SnapZähler3 As Int16 = 0
     Dim SnapZähler4 As Int16 = 0
-    Dim StrandwechselErfolgt As Boolean = False
+    Dim StandwechselErfolgt As Boolean = False
 
     Private Sub frmStandWechselGross_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -464,7 +464,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
         SQLStr = "UPDATE Standwechsel SET StandID= '" & WechselID & "',Standname= '" & Replace(Standname, "'", "''") & "',StandIDAlt= '" & txtBox1.Text & "',StandNameAlt= '" & Replace(ComboBox1.Text, "'", "''") & "' WHERE VolkID = " & Volki
         Call execNQuery(SQLStr)
 
-        StrandwechselErfolgt = True
+        StandwechselErfolgt = True
         Call Control_SaveButton(True)
     End Sub
     Private Sub Standwechsel_Übertragen()
@@ -544,7 +544,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
 
         'Wenn Felder für Stand-ID löschen
 
-        StrandwechselErfolgt = False
+        StandwechselErfolgt = False
         ' Saving rebuilds the buttons and clears the staging table, so nothing is left staged
         ' afterwards.
         Call Control_SaveButton(False)
@@ -813,7 +813,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
     ''' Staged moves can still be saved here on Yes, and errors are ignored. The form always closes.
     ''' </summary>
     Private Sub frmStandWechselGross_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If StrandwechselErfolgt Then
+        If StandwechselErfolgt Then
             msg = GetTerm("standwechsel") & " " & GetTerm("uebernehmen") & "  ?"
             msgTopp = GetTerm("achtung")
             If MessageBox.Show((msg), msgTopp, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then       'Öffnet Meßagebox Frage
