@@ -559,9 +559,9 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
     ''' Moves the current row of BSVölker as a side effect. On a null Typ or any error, the function
     ''' returns its implicit value, Nothing.
     ''' </summary>
-    Public Function GetVolkTyp(ByVal volikd As String) As String
+    Public Function GetVolkTyp(ByVal volkid As String) As String
         Try
-            BSVölker.Position = BSVölker.Find("Volkid", volikd)
+            BSVölker.Position = BSVölker.Find("Volkid", volkid)
             If Not IsDBNull(BSVölker.Current("Typ")) Then
                 Return BSVölker.Current("Typ")
             Else : Return GetVolkTyp
@@ -570,9 +570,9 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
             'Msg wenn Verbindung fehlgeschlagen.
         End Try
     End Function
-    Public Function GetBeukenn(ByVal volikd As String) As String
+    Public Function GetBeukenn(ByVal volkid As String) As String
         Try
-            BSVölker.Position = BSVölker.Find("Volkid", volikd)
+            BSVölker.Position = BSVölker.Find("Volkid", volkid)
             If Not IsDBNull(BSVölker.Current("Beutenkennung")) Then
                 Return BSVölker.Current("Beutenkennung")
             Else : Return GetBeukenn
