@@ -20,7 +20,7 @@ Partial Public Class frmAppPro
         StandID = BSStandsuche.Current("StandID")
         Stand = BSStandsuche.Current("Adresse1")
 
-        Beutenkennnung = BSVolk.Current("Beutenkennung")
+        Beutenkennung = BSVolk.Current("Beutenkennung")
         Beutentyp = BSVolk.Current("Beutentyp")
         Zargen = BSVolk.Current("Zargen")
         Brutwaben = BSVolk.Current("Brutwaben")
@@ -133,7 +133,7 @@ Partial Public Class frmAppPro
                 Make_My_New_Id()
                 SQL = "INSERT INTO StockKrankheiten (ID,VolkID,Stand,Datum,Jahr,WartezeitTage,Krankheit,Medikament,Behandlung,Menge,Mengeneinheit,Beutenkennung) " &
                       "VALUES ('" & MyNewID & "', '" & Hochkomma(VolkID) & "', '" & Hochkomma(Apiari) & "', '" & Hochkomma(Varroadatum) & "', '" & Year & "', '30', 'Varroa', '" &
-                       Hochkomma(Varroamedikament) & "', '" & Hochkomma(Varroabehandlung) & "', '" & Hochkomma(Varroamengeml) & "', 'ml', '" & Hochkomma(Beutenkennnung) & "')"
+                       Hochkomma(Varroamedikament) & "', '" & Hochkomma(Varroabehandlung) & "', '" & Hochkomma(Varroamengeml) & "', 'ml', '" & Hochkomma(Beutenkennung) & "')"
                 execNQuery(SQL)
 
                 If BSEinstellungen.Current("HistorieKrankheitsbehandlung") = True Then

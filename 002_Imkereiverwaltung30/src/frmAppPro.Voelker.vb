@@ -149,9 +149,9 @@ Partial Public Class frmAppPro
                 If Stand = "" Or Stand = " " Or Stand = "null" Then Stand = "0"
                 DR("Stand") = Stand
 
-                Beutenkennnung = CheckLeer(stringArray(t + 4))
-                If Beutenkennnung = "" Or Beutenkennnung = " " Or Beutenkennnung = "null" Then Beutenkennnung = "0"
-                DR("Beutenkennung") = Beutenkennnung
+                Beutenkennung = CheckLeer(stringArray(t + 4))
+                If Beutenkennung = "" Or Beutenkennung = " " Or Beutenkennung = "null" Then Beutenkennung = "0"
+                DR("Beutenkennung") = Beutenkennung
 
                 Beutentyp = stringArray(t + 5)
                 If Beutentyp = "" Or Beutentyp = " " Or Beutentyp = "null" Then Beutentyp = "0"

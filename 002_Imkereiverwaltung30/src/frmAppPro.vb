@@ -149,7 +149,7 @@ Partial Public Class frmAppPro
     Dim Apiari As String = ""
     Dim Stand As String = ""
     Dim Standidi As String = ""
-    Dim Beutenkennnung As String = ""
+    Dim Beutenkennung As String = ""
     Dim Zargen As String = ""
     Dim Beutentyp As String = ""
     Dim Brutwaben As String = ""
