@@ -406,14 +406,14 @@ Public Class frmKrankheiten
 
         MerkID = CurInventarView("ID")
 
-        Dim bechreibung, datum, krankheit, medikament, menge, menegeneinheit, wartezeit, kostenje1000 As String
+        Dim bemerkung, datum, krankheit, medikament, menge, menegeneinheit, wartezeit, kostenje1000 As String
 
 
         krankheit = Hochkomma(txtKrankheit.Text)
         medikament = Hochkomma(txtMedikament.Text)
         menge = Hochkomma(txtMenge.Text)
         menegeneinheit = Hochkomma(txtMengeneinheit.Text)
-        bechreibung = Hochkomma(txtBemerkung.Text)
+        bemerkung = Hochkomma(txtBemerkung.Text)
         wartezeit = Hochkomma(txtWartezeit.Text)
         kostenje1000 = Hochkomma(txtKostenJe1000.Text)
         datum = Hochkomma(txtDatum.Text)
@@ -423,7 +423,7 @@ Public Class frmKrankheiten
                                               & "Medikament= '" & medikament & "'," _
                                               & "Menge= '" & menge & "'," _
                                               & "Mengeneinheit= '" & menegeneinheit & "'," _
-                                              & "Bemerkung= '" & bechreibung & "'," _
+                                              & "Bemerkung= '" & bemerkung & "'," _
                                               & "WartezeitTage= '" & wartezeit & "'," _
                                               & "KostenJe1000= '" & kostenje1000 & "'," _
                                               & "Datum= '" & datum & "'" _
