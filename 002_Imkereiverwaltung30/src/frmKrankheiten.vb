@@ -406,13 +406,13 @@ Public Class frmKrankheiten
 
         MerkID = CurInventarView("ID")
 
-        Dim bemerkung, datum, krankheit, medikament, menge, menegeneinheit, wartezeit, kostenje1000 As String
+        Dim bemerkung, datum, krankheit, medikament, menge, mengeneinheit, wartezeit, kostenje1000 As String
 
 
         krankheit = Hochkomma(txtKrankheit.Text)
         medikament = Hochkomma(txtMedikament.Text)
         menge = Hochkomma(txtMenge.Text)
-        menegeneinheit = Hochkomma(txtMengeneinheit.Text)
+        mengeneinheit = Hochkomma(txtMengeneinheit.Text)
         bemerkung = Hochkomma(txtBemerkung.Text)
         wartezeit = Hochkomma(txtWartezeit.Text)
         kostenje1000 = Hochkomma(txtKostenJe1000.Text)
@@ -422,7 +422,7 @@ Public Class frmKrankheiten
         SQL = "UPDATE Krankheitsbehandlung SET Krankheit= '" & krankheit & "', " _
                                               & "Medikament= '" & medikament & "'," _
                                               & "Menge= '" & menge & "'," _
-                                              & "Mengeneinheit= '" & menegeneinheit & "'," _
+                                              & "Mengeneinheit= '" & mengeneinheit & "'," _
                                               & "Bemerkung= '" & bemerkung & "'," _
                                               & "WartezeitTage= '" & wartezeit & "'," _
                                               & "KostenJe1000= '" & kostenje1000 & "'," _
