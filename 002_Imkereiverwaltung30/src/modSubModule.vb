@@ -80,14 +80,14 @@ Module modSubModule
     End Sub
 
 
-    Function CurrencySymbol(ByVal Währunssymbol As String) As String
+    Function CurrencySymbol(ByVal Währungssymbol As String) As String
 
         Dim kultur As CultureInfo = Thread.CurrentThread.CurrentCulture
 
 
-        Währunssymbol = kultur.NumberFormat.CurrencySymbol
+        Währungssymbol = kultur.NumberFormat.CurrencySymbol
 
-        Return Währunssymbol
+        Return Währungssymbol
 
     End Function
 
