@@ -79,7 +79,7 @@ Public Class frmVölkerErstellen
 #End Region
 
 #Region " Beenden "
-    Private Sub bntCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         CloseMyConnect()
         Close()   ' Mono: Dispose im offenen Dialog lässt den Aufrufer gesperrt; FormClosing gibt das Formular frei
     End Sub
