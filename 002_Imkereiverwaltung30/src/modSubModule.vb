@@ -710,17 +710,13 @@ Module modSubModule
 
     Function MehrwertSt(Betrag As Single, MwstSatza As Single) As Single
 
-        MehrwertSt = (Betrag / 100) * MwstSatza
-
-        Return MehrwertSt
+        Return (Betrag / 100) * MwstSatza
 
     End Function
     Function MyString(MyStringMy As String) As String
 
         If MyStringMy > "" Then MyStringMy = "'" & MyStringMy & "'"
-        MyString = MyStringMy
-
-        Return MyString
+        Return MyStringMy
 
     End Function
     Function Geschäftsjahrbeginn_lesen(beginn As Short) As Integer
@@ -1002,8 +998,7 @@ Module modSubModule
 
         End If
         SuchString = Trim(SuchString)
-        CheckLeer = SuchString
-        Return CheckLeer
+        Return SuchString
 
     End Function
     Function CheckZahl(ByVal SuchString As String) As String
@@ -1016,8 +1011,7 @@ Module modSubModule
         iNummer = Val(SuchString)
         If Len(iNummer) > 0 Then SuchString = CStr(iNummer)
         SuchString = Trim(SuchString)
-        CheckZahl = SuchString
-        Return CheckZahl
+        Return SuchString
 
     End Function
     Function isValidString(ByVal txt As String, ByVal validChars As String) As Boolean
@@ -1061,8 +1055,7 @@ Module modSubModule
         If InStr(1, SuchString, "'") Then
             SuchString = Replace(SuchString, "'", "''")
         End If
-        Hochkomma = SuchString
-        Return Hochkomma
+        Return SuchString
     End Function
 
     Public Sub Check_Version_am_Server()
@@ -1676,8 +1669,7 @@ Module modSubModule
     Public Function Translate(ByVal stext As String, ByVal language As String) As String
 
         Dim client = New WebClient
-        Dim request As String = client.DownloadString("http://translate.google.de/translate_a/t?client=t&text=" & Uri.EscapeDataString(If(stext, "")) & "&sl=de&tl=" & language)
-        Return request
+        Return client.DownloadString("http://translate.google.de/translate_a/t?client=t&text=" & Uri.EscapeDataString(If(stext, "")) & "&sl=de&tl=" & language)
 
     End Function
 #Region "Verschlüsseln"
