@@ -318,8 +318,7 @@ Partial Public Class frmAdressen
 
     Private Function CreateMenuItem(ByVal text As String, Optional ByVal name As String = "") As ToolStripMenuItem
         Dim handler As EventHandler = AddressOf ContextMenu_Click
-        Dim item As ToolStripMenuItem = New ToolStripMenuItem(text, Nothing, handler, name)
-        Return item
+        Return New ToolStripMenuItem(text, Nothing, handler, name)
     End Function
 
     ''' <summary>
