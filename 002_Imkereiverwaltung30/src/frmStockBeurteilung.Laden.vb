@@ -116,8 +116,7 @@ Partial Public Class frmStockBeurteilung
     ''' </summary>
     Private Function CreateMenuItem(ByVal text As String, Optional ByVal name As String = "") As ToolStripMenuItem
         Dim handler As EventHandler = AddressOf ContextMenu_Click
-        Dim MenuItem = New ToolStripMenuItem(text, Nothing, handler, name)
-        Return MenuItem
+        Return New ToolStripMenuItem(text, Nothing, handler, name)
     End Function
 
     Private Sub AddSubItem(ByVal owner As ToolStripMenuItem, ByVal item As ToolStripMenuItem)
