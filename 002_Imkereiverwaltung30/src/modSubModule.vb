@@ -803,7 +803,7 @@ Module modSubModule
         If CShort(Numm) < 10 Then
             i = 1 : e = 4
         End If
-        Mid(ændNummer, e, i) = CStr(Numm)
+        Mid(ændNummer, e, i) = Numm
         MyNummer4 = ændNummer
     End Function
     Function MyNummer5(ByVal Numm As String) As String
@@ -829,7 +829,7 @@ Module modSubModule
         If CInt(Numm) < 10 Then
             i = 1 : e = 5
         End If
-        Mid(ændNummer, e, i) = CStr(Numm)
+        Mid(ændNummer, e, i) = Numm
         MyNummer5 = ændNummer
     End Function
     Function MyZuchtbuchnummer(ByVal LV As String, ByVal Züchter As String, ByVal Königin As String, ByVal jahr As String, ByVal Bucki As Boolean) As String
