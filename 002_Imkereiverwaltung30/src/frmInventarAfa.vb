@@ -473,7 +473,7 @@ Partial Public Class frmInventarAfa
                     ' left on the last row.
                     BSInventarAfa.MoveFirst()
                     vPos = 200
-                    For I = 1 To CShort(c)
+                    For I = 1 To c
                         Try
                             '-- Druck Jahr-----------------------------------------
                             g.DrawString(BSInventarAfa.Current("Jahr"), fnt, Brushes.Black, 60, vPos)
