@@ -73,7 +73,7 @@ Public Class frmStandVerpaechter
             Case "TSVertrag"
                 Vertrag_einfügen()
             Case "TSAdresseSuchen"
-                KommeVonVariable = 83
+                KommeVonVariable = enumFormName.frmStandVerpaechter
                 frmAdresseHolen.ShowDialog()
             Case "TSHelp"
                 Hilfe_aufrufen()
