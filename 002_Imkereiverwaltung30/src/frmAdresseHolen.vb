@@ -171,7 +171,7 @@ Public Class frmAdresseHolen
 
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' 112 is the F1 key code; KeyPreview lets the form see it before the grid does.
-        If KeyCode = 112 Then
+        If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             HTMLHelp_ShowTopic("adressenholen.htm")
         End If

@@ -436,7 +436,7 @@ Public Class frmArtikelvorgaben
 
         ' Key code 112 is F1; it reaches the form before the focused control because KeyPreview is
         ' True.
-        If KeyCode = 112 Then
+        If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             HTMLHelp_ShowTopic("artikeleinstellungen.htm")
         End If

@@ -541,7 +541,7 @@ Public Class frmStockHonig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         ' 112 is the F1 key. KeyPreview lets the form see it before the focused control.
-        If KeyCode = 112 Then
+        If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             HTMLHelp_ShowTopic("stockhonig.htm")
         End If

@@ -189,7 +189,7 @@ Public Class frmUpdateProgramm
     Private Sub frmUpdateProgramm_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 112 Then
+        If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             Call HTMLHelp_ShowTopic("update.htm")
         End If

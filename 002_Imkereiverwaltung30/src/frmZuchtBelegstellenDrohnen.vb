@@ -649,7 +649,7 @@ Public Class frmZuchtBelegstellenDrohnen
         ' Ctrl as 2 and Alt as 4, so Ctrl+Shift+F1 gives 3.
         Dim shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = 112 Then 'F1-Taste
+        If KeyCode = System.Windows.Forms.Keys.F1 Then 'F1-Taste
             KeyCode = 0
             HTMLHelp_ShowTopic("zuchtbelegstellendrohnen.htm")
         End If

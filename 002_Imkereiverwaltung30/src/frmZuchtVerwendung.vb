@@ -725,7 +725,7 @@ Public Class frmZuchtVerwendung
         Dim KeyCode As Short = CShort(eventArgs.KeyCode)
         Dim Shift As Short = CShort(eventArgs.KeyData \ &H10000)
         ' 112 is the key code of F1; KeyPreview lets the form see it whichever control has focus.
-        If KeyCode = 112 Then
+        If KeyCode = System.Windows.Forms.Keys.F1 Then
 
             ' Wert für 'Code' löschen.
             KeyCode = 0
