@@ -1,4 +1,4 @@
-' Stand-in for the maker's web server and mail server (GUIDE "Stand-ins", map/system.md §2 "Web endpoints").
+' Stand-in for the maker's web server and mail server.
 ' HTTP on port 80 for any host name; a path is matched on its tail, so the program's hidden base URLs stay as they are:
 '   .../download/<x>/<file>        a file from the update folder (Version.txt, Imkereiverwaltung 3.0.exe, Beekeeper3.chm,
 '                                  zxing.dll: start.sh puts it there)
