@@ -506,7 +506,7 @@ Partial Public Class frmStandMain
             If XP > Me.Width - 210 Then XP = 10 : YP = YP + YWidth
             MyButton.Location = New Point(XP, YP)
             XP = XP + XWidth
-            If txtHelpVolkID.Text > "" Then VolkID = txtHelpVolkID.Text.ToString()
+            If txtHelpVolkID.Text > "" Then VolkID = txtHelpVolkID.Text
             Könignummer = Val(BindingSourceVölker.Current("Zeichenfarbe") & "")
             ' Zeichenfarbe is used directly as an index into the image list. A value outside the
             ' list throws here and stops building the buttons.
