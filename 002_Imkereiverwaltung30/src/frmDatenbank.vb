@@ -205,12 +205,10 @@ Public Class frmDatenbank
             MessageBox.Show(msg, msgTopp, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        Dim sNow As String = Now()
-        Dim sTima As String
+        Dim sNow As String
         ' Takes hour, minute and second of the current time. Dots replace the colons, which are
         ' not allowed in file names.
-        sTima = Now.ToString("HH.mm.ss")
-        sNow = sTima
+        sNow = Now.ToString("HH.mm.ss")
         MySaveFile = sBackupDirectory & "\ImkerDB_" & Date.Today.ToLocalTime.ToString("dd.MM.yyyy") & "_" & sNow & ".mdb"
         'Allenfalls bereits vorhandene Sicherungsdatenbank löschen
 
