@@ -170,7 +170,7 @@ Public Class frmAdresseHolen
         Dim KeyCode As Short = eventArgs.KeyCode
 
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' 112 is the F1 key code; KeyPreview lets the form see it before the grid does.
+        ' KeyPreview lets the form see F1 before the grid does.
         If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             HTMLHelp_ShowTopic("adressenholen.htm")

@@ -540,7 +540,7 @@ Public Class frmStockHonig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        ' 112 is the F1 key. KeyPreview lets the form see it before the focused control.
+        ' KeyPreview lets the form see F1 before the focused control.
         If KeyCode = System.Windows.Forms.Keys.F1 Then
             KeyCode = 0
             HTMLHelp_ShowTopic("stockhonig.htm")
