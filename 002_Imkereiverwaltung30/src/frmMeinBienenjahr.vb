@@ -237,13 +237,7 @@ Public Class frmMeinBienenjahr
                 Case "[" & mDT.Columns(1).ColumnName & "]"
                     index = mDV.Find(mCurrentRow(1))
                 Case Else
-                    index = mCm.Position
-                    For i As Integer = 0 To mDV.Count - 1
-                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
-                            index = i
-                            Exit For
-                        End If
-                    Next
+                    index = Zeile_mit_ID(mDV, mCurrentRow(0), mCm.Position)
             End Select
             ' Gleichzeitig bewegen wir den Cursor zur letzten selektierten Zeile.
             mCm.Position = index

@@ -271,13 +271,7 @@ Partial Public Class frmStockFutter
                 Case "[" & mDT.Columns(1).ColumnName & "]"
                     rowix = mDV.Find(mCurrentRow(1))
                 Case Else
-                    rowix = mCM.Position
-                    For i As Integer = 0 To mDV.Count - 1
-                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
-                            rowix = i
-                            Exit For
-                        End If
-                    Next
+                    rowix = Zeile_mit_ID(mDV, mCurrentRow(0), mCM.Position)
             End Select
             'Neue Position setzen
             mCM.Position = rowix

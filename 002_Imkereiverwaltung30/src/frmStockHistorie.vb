@@ -177,13 +177,7 @@ Public Class frmStockHistorie
                 Case "[" & mDT.Columns(1).ColumnName & "]"
                     rowIndex = mDV.Find(mCurrentRow(1))
                 Case Else
-                    rowIndex = mCm.Position
-                    For i As Integer = 0 To mDV.Count - 1
-                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
-                            rowIndex = i
-                            Exit For
-                        End If
-                    Next
+                    rowIndex = Zeile_mit_ID(mDV, mCurrentRow(0), mCm.Position)
             End Select
             mCm.Position = rowIndex
         Catch ex As Exception

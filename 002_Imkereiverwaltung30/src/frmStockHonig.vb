@@ -170,13 +170,7 @@ Public Class frmStockHonig
                 Case "[" & mDT.Columns(1).ColumnName & "]"
                     pos = mDV.Find(mCurrentRow(1))
                 Case Else
-                    pos = mCM.Position
-                    For i As Integer = 0 To mDV.Count - 1
-                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
-                            pos = i
-                            Exit For
-                        End If
-                    Next
+                    pos = Zeile_mit_ID(mDV, mCurrentRow(0), mCM.Position)
             End Select
             mCM.Position = pos
         Catch ex As Exception

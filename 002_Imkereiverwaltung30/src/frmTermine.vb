@@ -299,13 +299,7 @@ Public Class frmTermine
                 Case String.Concat("[", mDT.Columns(1).ColumnName, "]")
                     foundIndex = mDV.Find(mCurrentRow(1))
                 Case Else
-                    foundIndex = mCM.Position
-                    For i As Integer = 0 To mDV.Count - 1
-                        If mDV(i)("ID").Equals(mCurrentRow(0)) Then
-                            foundIndex = i
-                            Exit For
-                        End If
-                    Next
+                    foundIndex = Zeile_mit_ID(mDV, mCurrentRow(0), mCM.Position)
             End Select
             mCM.Position = foundIndex
         Catch ex As Exception

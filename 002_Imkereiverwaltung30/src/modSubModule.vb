@@ -1049,6 +1049,13 @@ Module modSubModule
             httpClient.Dispose()
         End Try
     End Function
+    ''' <summary>Index der Zeile in Ansicht, deren ID gleich ID ist; Vorgabe, wenn keine passt (nach einer Sortierung der Grids).</summary>
+    Function Zeile_mit_ID(ByVal Ansicht As DataView, ByVal ID As Object, ByVal Vorgabe As Integer) As Integer
+        For i As Integer = 0 To Ansicht.Count - 1
+            If Ansicht(i)("ID").Equals(ID) Then Return i
+        Next
+        Return Vorgabe
+    End Function
     Function Hochkomma(ByVal SuchString As String) As String
 
         'erst mal das Hochkomma im String finden
