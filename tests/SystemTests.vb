@@ -151,6 +151,8 @@ Public Class SystemTests
             My.Computer.Registry.SetValue(Schluessel, "Language", "German")
             Terms.strProgLanguage = "German"
             UI(Sub() Forms.frmMain.Set_Controls_Main_Menue())
+            ' Wie nach einem neuen Start: ein später neu erzeugtes Hauptfenster baut sein Menü wieder selbst auf.
+            modVariablen.bLanguageHasChanged = False
         End Try
     End Sub
 
