@@ -93,6 +93,29 @@ Public Class GeschaeftTests
            End Sub)
     End Sub
 
+    ' Zwei Fertigprodukte mit Vorgabe, das zweite gewählt, dann ein drittes ohne Vorgabe: es bekommt eine eigene, die des ersten bleibt
+    <Fact>
+    Public Sub Artikelvorgabe_fuer_ein_Fertigprodukt_ohne_Vorgabe()
+        Start()
+        modSubModule.execNQuery("INSERT INTO Artikel (ID,Artikelnummer,Artikelgruppe,Artikelbezeichnung1) VALUES (90,'920','3','Waldhonig im Neutralglas')")
+        UI(Sub()
+               Dim v = F.Forms.frmArtikelvorgaben
+               v.Show()
+               For Each i In {0, 1, 2}
+                   ' Vor dem dritten (ohne Vorgabe) steht das zweite
+                   If i = 2 Then v.txtArtikelFertigprodukt.SelectedIndex = 1
+                   v.txtArtikelFertigprodukt.SelectedIndex = i
+                   v.txtSorte.SelectedIndex = i Mod 2
+                   v.txtArtikelBehaelter.SelectedIndex = i \ 2
+                   v.TSSave.PerformClick()
+               Next
+               Assert.Equal(3L, CLng(Wert("SELECT COUNT(*) FROM ArtikelVorgabenFertigprodukte")))
+               Assert.Equal("Honigglas neutral", Wert("SELECT ArtikelBezBehaelter FROM ArtikelVorgabenFertigprodukte WHERE ArtikelNrFertig='900'"))
+               Assert.Equal("Honigglas DIB", Wert("SELECT ArtikelBezBehaelter FROM ArtikelVorgabenFertigprodukte WHERE ArtikelNrFertig='920'"))
+               Schliessen()
+           End Sub)
+    End Sub
+
     <Fact>
     Public Sub Schleudern_und_Abfuellen_buchen_Lager_und_Etiketten()
         Start()

@@ -389,9 +389,11 @@ Public Class frmArtikelvorgaben
     Private Sub txtArtNrFertigprodukt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtArtNrFertigprodukt.TextChanged
         Try
             Dim mStr As String = txtArtNrFertigprodukt.Text
-            ' Find returns -1 when no link row matches; the binding clamps that to the first row,
-            ' and any error (such as an unset data source during loading) is swallowed.
-            BSVorgabe.Position = BSVorgabe.Find("ArtikelNrFertig", mStr)
+            ' Find returns -1 when no link row matches; the position then stays, as the binding would
+            ' clamp it to the first row and fill the boxes with another product's link. Any error (such
+            ' as an unset data source during loading) is swallowed.
+            Dim Zeile As Integer = BSVorgabe.Find("ArtikelNrFertig", mStr)
+            If Zeile >= 0 Then BSVorgabe.Position = Zeile
         Catch ex As Exception
 
         End Try
