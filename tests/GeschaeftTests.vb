@@ -275,6 +275,13 @@ Public Class GeschaeftTests
                o.txtVorname.Text = "Max"
                o.txtName.Text = "Klein"
                o.TSSave.PerformClick()
+               ' Bei 19 % und beiden Kästchen aus: der Hinweis MwSt. schaltet den Kleinunternehmer (0 %) mit ein, der Kleinunternehmer den Hinweis
+               o.chkTextMWSt.Checked = False
+               o.chkKleinunternehmer.Checked = False
+               Klick(o.radioMWSTNormal)
+               Klick(o.chkTextMWSt)
+               Assert.True(o.radioMWS0.Checked)
+               Klick(o.chkTextMWSt)
                o.chkKleinunternehmer.Checked = False
                Klick(o.chkKleinunternehmer)
                o.txtPosEinzelpreis.Text = "10"

@@ -154,9 +154,9 @@ Partial Public Class frmAuftrag
     Private Sub chkTextMWSt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkTextMWSt.Click
         If chkTextMWSt.Checked = True Then
             ' Turning on the VAT note also checks the small-business option. Assigning Checked
-            ' does not raise that box's Click, so its field, registry value and VAT recalculation
-            ' are not updated here. Unchecking the note leaves the small-business box unchanged.
-            chkKleinunternehmer.Checked = True
+            ' does not raise that box's Click, so its handler is called for the field, registry
+            ' value and VAT recalculation. Unchecking the note leaves the small-business box unchanged.
+            If Not chkKleinunternehmer.Checked Then chkKleinunternehmer.Checked = True : chkKleinunternehmer_Click(chkKleinunternehmer, eventArgs)
             PrintTextMWST = True
         Else
             PrintTextMWST = False
