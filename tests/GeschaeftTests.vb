@@ -284,6 +284,7 @@ Public Class GeschaeftTests
                Klick(o.chkTextMWSt)
                o.chkKleinunternehmer.Checked = False
                Klick(o.chkKleinunternehmer)
+               Assert.True(CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextMWST", "")))
                o.txtPosEinzelpreis.Text = "10"
                o.txtPosMenge.Value = 3
                o.TSSaveP.PerformClick()

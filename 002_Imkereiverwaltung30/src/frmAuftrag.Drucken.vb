@@ -175,15 +175,17 @@ Partial Public Class frmAuftrag
 
     Private Sub chkKleinunternehmer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkKleinunternehmer.Click
         ' Small-business mode forces zero VAT: the zero-rate radio button, the MWSt0 flag and the
-        ' VAT note are all switched on. Unchecking clears only this option; the rate, flag and
-        ' note stay as they were.
+        ' VAT note with its print flag and registry value are all switched on. Unchecking clears
+        ' only this option; the rate, flag and note stay as they were.
         If chkKleinunternehmer.Checked = True Then
             PrintTextKleinunternehmer = True
             radioMWS0.Checked = True
             MWSt0 = True
             ' Setting CheckState in code skips the VAT note's Click handler, so PrintTextMWST and
-            ' its registry value keep their previous state.
+            ' its registry value are set here.
             chkTextMWSt.CheckState = CheckState.Checked
+            PrintTextMWST = True
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\BelneNex\Imkereiverwaltung 3.0\", "PrintTextMWST", PrintTextMWST)
         Else
             PrintTextKleinunternehmer = False
         End If
