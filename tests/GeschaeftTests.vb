@@ -308,14 +308,18 @@ Public Class GeschaeftTests
     <Fact>
     Public Sub Adressbuch_Kunde_anlegen_filtern_und_in_den_Auftrag_holen()
         Start()
+        modSubModule.execNQuery("INSERT INTO Adressen (ID,Name1,Veterinär,VITNr,Bieneninspektor) VALUES (71,'Amt',-1,'VIT-7',-1)")
         UI(Sub()
                Dim ad = F.Forms.frmAdressen
                ad.Show()
+               ' Neu, während eine Adresse mit VIT-Nr. und Inspektor angezeigt wird
+               ad.BindingSourceAdressen.Position = ad.BindingSourceAdressen.Find("Name1", "Amt")
                ad.TSNeu.PerformClick()
                ad.txtVorname.Text = "Eva"
                ad.txtName1.Text = "Kundin"
                ad.chkKunde.Checked = True
                ad.TSSave.PerformClick()
+               Assert.Equal({"", "False"}, {CStr(Wert("SELECT VITNr FROM Adressen WHERE Name1='Kundin'")), CStr(Wert("SELECT Bieneninspektor FROM Adressen WHERE Name1='Kundin'"))})
                CType(ad.TSListen.DropDownItems("Click4"), ToolStripMenuItem).PerformClick()
                Assert.True(ad.BindingSourceAdressen.Find("Name1", "Kundin") >= 0)
                Assert.Equal(CLng(Wert("SELECT COUNT(*) FROM Adressen WHERE Kunde<>0")), CLng(ad.BindingSourceAdressen.Count))

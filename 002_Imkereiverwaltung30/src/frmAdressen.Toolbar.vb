@@ -199,6 +199,7 @@ Partial Public Class frmAdressen
         chkVeterinär.Checked = False
         chkZüchter.Checked = False
         chkAndere.Checked = False
+        chkInspektor.Checked = False
         ' NEU marks the form as holding a new, unsaved entry. It must be set before Text_Check
         ' receives it.
         NEU = True
