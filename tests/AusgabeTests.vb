@@ -43,6 +43,8 @@ Public Class AusgabeTests
         Dim Datei As String = modVariablen.MyExcelPath.Replace("\", "/") & "Adressen.xls"
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Datei))
         IO.File.Delete(Datei)
+        ' Eine Adresse, deren übrige Felder leer (NULL) sind, wie der Werkszustand den Veterinär anlegt.
+        modSubModule.execNQuery("INSERT INTO Adressen (ID,Vorname,Name1) VALUES (70,'Anna','Huber')")
         Aus_dem_Menue("verwaltung", "adressen", Function() Imkereiverwaltung_3._0.My.MyProject.Forms.frmAdressen,
                       Sub(f As frmAdressen)
                           Adresse_eingeben(f, "Anna", "Honig", True)
@@ -50,7 +52,7 @@ Public Class AusgabeTests
                           f.TSExcel.PerformClick()
                       End Sub)
         Dim Zeilen As String() = IO.File.ReadAllLines(Datei)
-        ' Kopfzeile, dann je Adresse eine Zeile: der Veterinär des ersten Starts und die beiden neuen.
+        ' Kopfzeile, dann je Adresse eine Zeile: der Veterinär des ersten Starts, die ohne Felder und die beiden neuen.
         Assert.Equal(1 + CInt(Wert("SELECT COUNT(*) FROM Adressen")), Zeilen.Length)
         Assert.StartsWith("Pos.;Anrede;Titel;Vorname;Name;", Zeilen(0))
         Assert.Contains(Zeilen, Function(z) z Like "#;;;Bernd;Wabe;;;;;Celle;*")
