@@ -118,15 +118,22 @@ Public Class BusinessTests
         FrischeDatenbank()
         UI(Sub()
                Hauptfenster_zeigen()
+               Dim Vorher = Wert("SELECT group_concat(Konto || Bezeichnung || Belegart) FROM Konten")
                Dim ko = F.frmKasseKonten
                ko.Show()
+               ' Neu, während das dritte Konto gewählt ist; danach Ändern und Speichern
+               ko.BindingSourceKonten.Position = 2
                ko.TSNeu.PerformClick()
                ko.txtKonto.Text = "5800"
                ko.txtBezeichnung.Text = "Pollenverkauf"
+               ko.txtArt.Focus()
                ko.txtArt.Text = "E"
                ko.btnSave.PerformClick()
                Assert.Equal("5800E", Wert("SELECT Konto || Belegart FROM Konten WHERE Bezeichnung = 'Pollenverkauf'"))
                Assert.Equal(28, ko.BindingSourceKonten.Count)
+               ko.TSChange.PerformClick()
+               ko.TSSave.PerformClick()
+               Assert.Equal(Vorher, Wert("SELECT group_concat(Konto || Bezeichnung || Belegart) FROM Konten WHERE Bezeichnung <> 'Pollenverkauf'"))
                ko.TSPrint.PerformClick()
                Assert.Equal("Report_Konten.rdlc:28", Druck())
                F.frmDrucken.Close()

@@ -139,9 +139,10 @@ Public Class frmKasseKonten
 
     Private Sub Daten_Anbinden_Textfelder()
 
-        Me.txtKonto.DataBindings.Add("Text", Me.BindingSourceKonten, "Konto")
-        Me.txtBezeichnung.DataBindings.Add("Text", Me.BindingSourceKonten, "Bezeichnung")
-        Me.txtArt.DataBindings.Add("Text", Me.BindingSourceKonten, "Belegart")
+        ' Never: after Neue_Eingabe the boxes hold a new account, which must not be written into the selected row.
+        Me.txtKonto.DataBindings.Add("Text", Me.BindingSourceKonten, "Konto", False, DataSourceUpdateMode.Never)
+        Me.txtBezeichnung.DataBindings.Add("Text", Me.BindingSourceKonten, "Bezeichnung", False, DataSourceUpdateMode.Never)
+        Me.txtArt.DataBindings.Add("Text", Me.BindingSourceKonten, "Belegart", False, DataSourceUpdateMode.Never)
 
     End Sub
 
@@ -301,7 +302,7 @@ Public Class frmKasseKonten
     End Sub
     Private Sub Updaten_Position()
 
-        ' The bound text boxes have already changed the current row in memory; the UPDATE writes
+        ' The bound text boxes only show the current row and never write to it; the UPDATE writes
         ' their contents for this ID.
         MerkID = BindingSourceKonten.Current("ID")
 
