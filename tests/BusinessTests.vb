@@ -217,9 +217,9 @@ Public Class BusinessTests
         FrischeDatenbank()
         UI(Sub()
                Hauptfenster_zeigen()
-               ' Wirtschaftsjahr 2025 (01.07.2025-30.06.2026): 50 + 100 + 30 Einnahmen, 20 Ausgaben; 777 und 999 liegen davor und danach.
+               ' Wirtschaftsjahr 2025 (01.07.2025-30.06.2026): 50 + 100 + 30 Einnahmen, 20 Ausgaben, eine Buchung ohne Beträge; 777 und 999 liegen davor und danach.
                ' Wirtschaftsjahr 2023 hat nur eine Buchung im Folgejahr (15.05.2024: 15).
-               For Each z In {"1|30.06.2025|777|0", "2|01.07.2025|50|0", "3|15.10.2025|100|0", "4|15.03.2026|0|20", "5|30.06.2026|30|0", "6|01.07.2026|999|0", "7|15.05.2024|15|0"}
+               For Each z In {"1|30.06.2025|777|0", "2|01.07.2025|50|0", "3|15.10.2025|100|0", "4|15.03.2026|0|20", "5|30.06.2026|30|0", "6|01.07.2026|999|0", "7|15.05.2024|15|0", "8|15.08.2025|NULL|NULL"}
                    Dim t = z.Split("|"c)
                    modSubModule.execNQuery("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (" & t(0) & "," & Mid(t(1), 7) & ",'" & t(1) & "','5000','Honigverkauf','x','-'," & t(2) & "," & t(3) & ",0)")
                Next

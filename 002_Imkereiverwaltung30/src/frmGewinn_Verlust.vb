@@ -543,9 +543,9 @@ Public Class frmGewinn_Verlust
                 DateSelect = "01.07." & Jahr
             End Try
 
-            Einnahmebetrag = BSKasse.Current("Einnahmebetrag")
-            Ausgabebetrag = BSKasse.Current("Ausgabebetrag")
-            mwst = BSKasse.Current("mwst")
+            Einnahmebetrag = If(IsDBNull(BSKasse.Current("Einnahmebetrag")), 0, BSKasse.Current("Einnahmebetrag"))
+            Ausgabebetrag = If(IsDBNull(BSKasse.Current("Ausgabebetrag")), 0, BSKasse.Current("Ausgabebetrag"))
+            mwst = If(IsDBNull(BSKasse.Current("mwst")), 0, BSKasse.Current("mwst"))
             ' wenn Datensätze vor dem selektierten gefunden, ignorieren
             If DateSelect >= SelektDatumZuerst Then
 
@@ -633,9 +633,9 @@ Public Class frmGewinn_Verlust
                 DateSelect = "01.01." & Jahr
             End Try
 
-            Einnahmebetrag = BSKasse.Current("Einnahmebetrag")
-            Ausgabebetrag = BSKasse.Current("Ausgabebetrag")
-            mwst = BSKasse.Current("mwst")
+            Einnahmebetrag = If(IsDBNull(BSKasse.Current("Einnahmebetrag")), 0, BSKasse.Current("Einnahmebetrag"))
+            Ausgabebetrag = If(IsDBNull(BSKasse.Current("Ausgabebetrag")), 0, BSKasse.Current("Ausgabebetrag"))
+            mwst = If(IsDBNull(BSKasse.Current("mwst")), 0, BSKasse.Current("mwst"))
             ' wenn Datensätze nach dem selektierten gefunden, ignorieren
             If DateSelect <= SelektDatum2Jahr Then
 
