@@ -359,6 +359,11 @@ Public Class LizenzAppTests
                f.TSStand.PerformClick()
                ' Die Rückfrage "Standdifferenz" schließt der Test; angelegt wird wie nach "Ja".
                Aufruf(f, "Neue_Stände_anlegen", 1)
+               ' Ein dritter lokaler Stand ohne App-Stand überschreibt keinen; mehr als elf App-Stände lädt der Abgleich nach dem Export.
+               modSubModule.execNQuery("INSERT INTO Stand (Nummer,Adresse1) VALUES (3,'Feldrand')")
+               f.TSStand.PerformClick()
+               f.btnStaendeExportieren.PerformClick()
+               Assert.DoesNotContain("Feldrand", File.ReadAllText(Path.Combine(Daten, "stand.txt")))
                f.btnStaendeExportieren.PerformClick()
                ' Die Sortenlisten gleicht die Benutzer-Ansicht ab.
                f.TSUser.Enabled = True

@@ -251,9 +251,9 @@ Partial Public Class frmAppPro
     End Sub
 
     ''' <summary>
-    ''' The local and remote lists are walked in parallel by position. Local row i overwrites remote
-    ''' record i, keyed by the remote id. Any exception ends the loop, and rows already sent stay
-    ''' changed.
+    ''' The local and remote lists are walked in parallel by position, as far as both reach. Local row i
+    ''' overwrites remote record i, keyed by the remote id. Any exception ends the loop, and rows already
+    ''' sent stay changed.
     ''' </summary>
     Private Sub Staende_exportieren_in_die_MYSQL()
 
@@ -262,7 +262,7 @@ Partial Public Class frmAppPro
         Dim btES As String
         Dim StandID As String
 
-        AnzDS = BSStand.Count
+        AnzDS = Math.Min(BSStand.Count, BSGetStand.Count)
 
         'Datenpositionen des NK herstellen
         BSGetStand.MoveFirst()
