@@ -364,7 +364,9 @@ Public Class LizenzAppTests
                f.TSStand.PerformClick()
                f.btnStaendeExportieren.PerformClick()
                Assert.DoesNotContain("Feldrand", File.ReadAllText(Path.Combine(Daten, "stand.txt")))
+               For n As Integer = 3 To 12 : Server("create_stand.php?id=" & n & "&standid=" & n & "&standname=App" & n) : Next
                f.btnStaendeExportieren.PerformClick()
+               Assert.Equal(12, f.BSGetStand.Count)
                ' Die Sortenlisten gleicht die Benutzer-Ansicht ab.
                f.TSUser.Enabled = True
                f.TSUser.PerformClick()

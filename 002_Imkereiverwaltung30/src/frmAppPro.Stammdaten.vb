@@ -198,6 +198,7 @@ Partial Public Class frmAppPro
         ' AnzDS is the last index, not a count. For example, 8 fields give AnzDS = 7, so z takes
         ' the values 0 and 4 and two stands are built.
         AnzDS = Werte.Length - 1
+        Me.ProgressBar1.Maximum = AnzDS \ 4
 
         mDTStand = New DataTable
         mDTStand.Columns.Add("id", GetType(System.String))
@@ -224,8 +225,7 @@ Partial Public Class frmAppPro
                 MessageBox.Show(ex.Message, GetTerm("achtung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
 
-            ' z is always a multiple of 4, so z / 4 is the exact record index. It must not exceed
-            ' ProgressBar1.Maximum, or the setter throws outside the Try.
+            ' z is always a multiple of 4, so z / 4 is the exact record index, at most ProgressBar1.Maximum.
             Me.ProgressBar1.Value = z / 4
         Next
 
@@ -301,8 +301,7 @@ Partial Public Class frmAppPro
 
     Private Sub Standdaten_in_MySQL_exportieren()
         Me.ProgressBar1.Visible = True
-        ' The final Maximum is 10, which limits the progress value to ten records during the
-        ' following import.
+        ' The final Maximum is 10; the following import sets its own for the records it reads.
         Me.ProgressBar1.Maximum = 1
 
         Me.ProgressBar1.Maximum = 10
