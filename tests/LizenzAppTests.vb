@@ -353,6 +353,7 @@ Public Class LizenzAppTests
         Server("create_stand.php?id=1&standid=53&standname=Altname")
         Server("create_stand.php?id=2&standid=77&standname=Waldrand")
         Server("create_honey.php?id=1&sorte=Altsorte")
+        For n As Integer = 1 To 3 : Server("create_medikamente.php?id=" & n & "&medikament=Alt") : Next
         UI(Sub()
                Dim f = App_oeffnen()
                f.TSStand.Enabled = True   ' Lizenzsperre einer Testversion: dahinter geprüft
@@ -373,6 +374,7 @@ Public Class LizenzAppTests
                f.btnSortenÄndern.PerformClick()
                Assert.Equal("Altsorte", f.BSGetHoney.Current("sorte"))
                f.btnHonigsortenExport.PerformClick()
+               f.btnMedikamenteExport.PerformClick()
                f.Close()
            End Sub)
         Assert.Equal(1, Anzahl("Stand WHERE Adresse1='Waldrand'"))
@@ -381,6 +383,8 @@ Public Class LizenzAppTests
         Assert.Contains(Schluessel & "|53|Heimstand", Staende)
         Assert.Contains(Schluessel & "|" & Wert("SELECT StandID FROM Stand WHERE Adresse1='Waldrand'").ToString & "|Waldrand", Staende)
         Assert.DoesNotContain("Altsorte", File.ReadAllText(Path.Combine(Daten, "honey.txt")))
+        ' Je Position, die beide Listen haben, geht ein Satz: der dritte App-Satz bekommt das dritte Mittel, nicht das letzte.
+        Assert.Contains("3|" & Schluessel & "|Milchsäure", File.ReadAllText(Path.Combine(Daten, "medikamente.txt")))
     End Sub
 
     <Fact>

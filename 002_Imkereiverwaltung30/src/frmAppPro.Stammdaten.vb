@@ -420,8 +420,8 @@ Partial Public Class frmAppPro
         BSMedikament.MoveFirst()
         Threading.Thread.Sleep(1000)
         Try
-            ' Exactly ten positions are sent, whatever the size of either list.
-            For i1 As Integer = 1 To 10 Step 1
+            ' One position is sent for each row that both lists have.
+            For i1 As Integer = 1 To Math.Min(BSMedikament.Count, BSGetMedi.Count) Step 1
                 Dim Medikamente As String = BSMedikament.Current("medikament")
                 System.Threading.Thread.Sleep(500)
                 If Medikamente = "" Then
