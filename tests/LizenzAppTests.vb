@@ -384,6 +384,7 @@ Public Class LizenzAppTests
         Assert.Contains(Schluessel & "|" & Wert("SELECT StandID FROM Stand WHERE Adresse1='Waldrand'").ToString & "|Waldrand", Staende)
         Assert.DoesNotContain("Altsorte", File.ReadAllText(Path.Combine(Daten, "honey.txt")))
         ' Je Position, die beide Listen haben, geht ein Satz: der dritte App-Satz bekommt das dritte Mittel, nicht das letzte.
+        Assert.Contains(Schluessel & "|Blütenhonig", File.ReadAllText(Path.Combine(Daten, "honey.txt")))
         Assert.Contains("3|" & Schluessel & "|Milchsäure", File.ReadAllText(Path.Combine(Daten, "medikamente.txt")))
     End Sub
 

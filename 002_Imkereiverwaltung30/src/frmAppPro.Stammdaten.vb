@@ -558,7 +558,7 @@ Partial Public Class frmAppPro
         BSFutter.MoveFirst()
         Threading.Thread.Sleep(1000)
         Try
-            For i1 As Integer = 1 To 10 Step 1
+            For i1 As Integer = 1 To Math.Min(BSFutter.Count, BSGetFood.Count) Step 1
                 Dim Futtersorte As String = BSFutter.Current("artikelbezeichnung1")
                 System.Threading.Thread.Sleep(500)
                 If Futtersorte = "" Then
@@ -692,7 +692,7 @@ Partial Public Class frmAppPro
         BSHonig.MoveFirst()
         Threading.Thread.Sleep(1000)
         Try
-            For i1 As Integer = 1 To 10 Step 1
+            For i1 As Integer = 1 To Math.Min(BSHonig.Count, BSGetHoney.Count) Step 1
                 Dim Honigsorte As String = BSHonig.Current("artikelbezeichnung1")
                 System.Threading.Thread.Sleep(500)
                 If Honigsorte = "" Then
