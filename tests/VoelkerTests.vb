@@ -459,6 +459,9 @@ Public Class VoelkerTests
                s.Show()
                Dim v = Imkereiverwaltung_3._0.My.MyProject.Forms.frmVölkerErstellen
                AddHandler v.Shown, Sub()
+                                       ' Eine leere Anzahl legt nichts an und wirft nicht.
+                                       v.txtAnzahl.Text = ""
+                                       v.btnErstellen.PerformClick()
                                        v.txtAnzahl.Text = "2"
                                        v.btnErstellen.PerformClick()
                                        v.btnCancel.PerformClick()

@@ -111,9 +111,9 @@ Public Class frmVölkerErstellen
 #Region " Anzahl Völker "
     Private Sub btnErstellen_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnErstellen.Click
         Cursor = Cursors.WaitCursor
-        ' CInt runs before Völker_bilden's Try, so a count that is not a number throws here and is
-        ' not caught by that handler.
-        Völker_bilden(CInt(txtAnzahl.Text), StandID, Standname, Typ)
+        ' Val runs before Völker_bilden's Try: an empty or non-numeric count reads as 0 instead of
+        ' throwing here, so nothing is created and the cursor is reset.
+        Völker_bilden(Val(txtAnzahl.Text), StandID, Standname, Typ)
         Cursor = Cursors.Default
     End Sub
     Sub Völker_bilden(ByVal Anzahl As Integer, ByRef StandID As Integer, ByVal StandName As String, ByVal Typ As Short)
