@@ -391,6 +391,9 @@ Public Class GeschaeftTests
                Schliesser.Stop()
                v.TSAdresseSuchen.PerformClick()
                Assert.Equal("Hans Zuechter", v.txtName.Text)
+               ' Eine Pacht ohne Betrag, wie sie das Öffnen aus der Tabelle einträgt, bleibt stehen.
+               v.txtPacht.Text = "-"
+               Assert.Equal("-", v.txtPacht.Text)
                Schliessen()
            End Sub)
     End Sub

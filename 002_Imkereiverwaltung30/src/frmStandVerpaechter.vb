@@ -153,9 +153,10 @@ Public Class frmStandVerpaechter
     Private Sub txtPacht_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPacht.TextChanged
         ' Nicht während der Eingabe umformatieren, sonst wird der getippte Betrag verstümmelt
         If txtPacht.Focused Then Exit Sub
-        If txtPacht.Text > "" Then
+        ' Text ohne Betrag (ein einzelnes "-", Buchstaben) bleibt, wie er gespeichert wurde
+        If IsNumeric(txtPacht.Text) Then
             txtPacht.Text = CDec(txtPacht.Text).ToString("c")
-        Else
+        ElseIf txtPacht.Text = "" Then
             txtPacht.Text = "0"
         End If
     End Sub
