@@ -178,6 +178,10 @@ Public Class BusinessTests
                ' Degressiv: 30 % vom jeweiligen Restbuchwert.
                Assert.Equal("0:1000 300:700 210:490 147:343", Wert("SELECT group_concat(CAST(Afa AS INT) || ':' || CAST(Restbuchwert AS INT), ' ') FROM (SELECT * FROM InventarAfa ORDER BY Jahr)"))
                Assert.Equal("1|0|1|30", Wert("SELECT CAST(Afa AS INT) || '|' || AfaLinear || '|' || Afadegressiv || '|' || CAST(AfaProz AS INT) FROM Inventar"))
+               ' Ein Satz, der keine Zahl ist: der Plan entsteht nicht, Speichern bleibt aus.
+               afa.txtAfaProz.Text = "x"
+               afa.TSNeu.PerformClick()
+               Assert.False(afa.TSSave.Enabled)
                afa.Close()
                inv.Close()
            End Sub)

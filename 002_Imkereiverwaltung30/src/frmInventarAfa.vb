@@ -310,9 +310,13 @@ Partial Public Class frmInventarAfa
             Call GetInventarAfa("InventarAfa", "InventarID", Me.InventarID, True)
             Me.BSInventarAfa.MoveLast()
         Catch ex As Exception
+            ' A failed run shows its error and turns Save off, as no plan was generated.
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Call Control_Save_Button(False)
+            Exit Sub
         End Try
         Me.txtAfaJahr.Text = CDec(Me.txtAfaJahr.Text).ToString("c")
-        ' Save is enabled here even when the Try above ended in an exception.
+        ' Save is enabled only after the plan was generated.
         Call Control_Save_Button(True)
 
     End Sub
