@@ -355,6 +355,9 @@ Public Class BusinessTests
                Dim J As Integer = Today.Year - 1
                bb.TSNeu.PerformClick()
                bb.txtDatum.Value = New Date(J, 12, 20)
+               bb.txtMenge.Text = "2a"
+               bb.txtMenge.Text = "2,5"
+               Assert.Equal(0.02D.ToString("c"), bb.txtKostenAnwendung.Text)
                bb.txtMenge.Text = "250"
                Assert.Equal(1.7D.ToString("c"), bb.txtKostenAnwendung.Text)
                bb.TSSave.PerformClick()

@@ -833,23 +833,24 @@ Public Class frmBestandsbuch
     End Sub
     Private Sub txtMenge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMenge.TextChanged
 
-        Dim t As Short
+        Dim t As Double
         Dim e1 As Double
-        Dim s As Short
+        Dim s As Double
 
         ' Writing "0" into txtMenge re-enters this handler once before the calculation. Empty help
         ' fields count as 0.
         If txtMenge.Text = "" Then txtMenge.Text = "0"
         If txtKostenJe1000.Text = "" Then txtKostenJe1000.Text = "0"
         If txtMengeHelp.Text = "" Then txtMengeHelp.Text = "0"
+        ' Non-numeric text while typing (a lone minus, a letter) leaves the cost as it is.
+        If Not IsNumeric(txtMenge.Text) Then Exit Sub
 
-        ' CShort rounds fractional amounts to whole numbers and throws on non-numeric text or
-        ' values outside the Short range. The price keeps its cents (250 ml at 6,80 € = 1,70 €).
-        t = CShort(txtMenge.Text)
+        ' Amounts and the price keep their fractions (2,5 ml; 250 ml at 6,80 € = 1,70 €).
+        t = CDbl(txtMenge.Text)
         e1 = CDbl(txtKostenJe1000.Text)
         ' Cost = Menge × KostenJe1000 ÷ MengeHelp, e.g. 2 × 30 ÷ 10 = 6. "/" yields a Double, so a
         ' MengeHelp of 0 gives Infinity or NaN instead of an exception.
-        s = CShort(txtMengeHelp.Text)
+        s = CDbl(txtMengeHelp.Text)
 
         '1. Messung
         txtKostenAnwendung.Text = CStr((t * e1) / s)
