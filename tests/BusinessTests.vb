@@ -361,7 +361,7 @@ Public Class BusinessTests
                bb.txtMenge.Text = "250"
                Assert.Equal(1.7D.ToString("c"), bb.txtKostenAnwendung.Text)
                bb.TSSave.PerformClick()
-               Assert.Equal(J.ToString, Wert("SELECT Jahr FROM StockKrankheiten WHERE Menge = 250").ToString)
+               Assert.Equal(J & "|1.7", Wert("SELECT Jahr || '|' || KostenAnwendung FROM StockKrankheiten WHERE Menge = 250"))
                ' Unter "Alle" die ältere Zeile ändern: ihr Datum bleibt.
                bb.TabControl1.SelectedIndex = bb.TabControl1.TabCount - 1
                bb.DGVBestandsbuch.CurrentCell = bb.DGVBestandsbuch.Rows(1).Cells("Stand")

@@ -603,8 +603,8 @@ Public Class frmBestandsbuch
         SQL = "INSERT INTO StockKrankheiten (ID,VolkID,Beutenkennung,Anzahl,StandID,Stand,Datum,Jahr,WartezeitTage,Krankheit,Medikament,Behandlung,Menge,Mengeneinheit,KostenAnwendung,BelegNr,DatumAbgabe,Bemerkung,Anwender) VALUES ('"
         ' Every value is sent quoted as text. CInt on txtAnzahl, txtJahr and txtWartezeit, and
         ' CSng on txtMenge, throw on non-numeric text before the statement runs. txtWartezeit was
-        ' defaulted to "0" above.
-        SQL = SQL & MyNewID & "', '" & VolkID & "', '" & Hochkomma(ComboVolk.Text) & "', '" & CInt(txtAnzahl.Text) & "', '" & Hochkomma(txtStandID.Text) & "', '" & Hochkomma(txtStand.Text) & "', '" & Hochkomma(txtDatum.Text) & "', '" & CInt(txtJahr.Text) & "', '" & CInt(txtWartezeit.Text) & "', '" & Hochkomma(txtKrankheit.Text) & "', '" & Hochkomma(txtMedikament.Text) & "', '" & Hochkomma(txtBehandlungText.Text) & "', '" & CSng(txtMenge.Text) & "', '" & Hochkomma(txtMengeneinheitHelp.Text) & "', '" & Hochkomma(txtKostenAnwendung.Text) & "', '" & Hochkomma(txtBelegNr.Text) & "', '" & Hochkomma(txtDatumAbgabe.Text) & "', '" & Hochkomma(txtBemerkung.Text) & "', '" & Hochkomma(txtAnwenderName.Text) & "')"
+        ' defaulted to "0" above. CSng turns the currency text of the cost ("1,70 €") into its number.
+        SQL = SQL & MyNewID & "', '" & VolkID & "', '" & Hochkomma(ComboVolk.Text) & "', '" & CInt(txtAnzahl.Text) & "', '" & Hochkomma(txtStandID.Text) & "', '" & Hochkomma(txtStand.Text) & "', '" & Hochkomma(txtDatum.Text) & "', '" & CInt(txtJahr.Text) & "', '" & CInt(txtWartezeit.Text) & "', '" & Hochkomma(txtKrankheit.Text) & "', '" & Hochkomma(txtMedikament.Text) & "', '" & Hochkomma(txtBehandlungText.Text) & "', '" & CSng(txtMenge.Text) & "', '" & Hochkomma(txtMengeneinheitHelp.Text) & "', '" & CSng(txtKostenAnwendung.Text) & "', '" & Hochkomma(txtBelegNr.Text) & "', '" & Hochkomma(txtDatumAbgabe.Text) & "', '" & Hochkomma(txtBemerkung.Text) & "', '" & Hochkomma(txtAnwenderName.Text) & "')"
 
         'Die Sache mit dem ersten Anfang
         If VolkID = 0 Then VolkID = 1
