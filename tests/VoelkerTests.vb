@@ -372,15 +372,17 @@ Public Class VoelkerTests
         UI(Sub()
                h.Show()
                h.Enabled = True
-               ' Eine Behandlung anklicken (Kosten als "16,00 €"), dann Beenden.
+               ' Eine Behandlung anklicken (Kosten als "16,00 €"), speichern, dann Beenden.
                Dim k = Imkereiverwaltung_3._0.My.MyProject.Forms.frmKrankheiten
                AddHandler k.Shown, Sub() k.BeginInvoke(Sub()
                                                            k.DGVKrankheitsBehandlung.CurrentCell = k.DGVKrankheitsBehandlung.Rows(1).Cells(2)
+                                                           k.TSSaveB.PerformClick()
                                                            k.TSExit.PerformClick()
                                                        End Sub)
            End Sub)
         UI_ohne_Haengen(Sub() h.OutBar1.RaiseItemClick("extra", "krank"))
         UI(Sub() Assert.True(h.Enabled))
+        Assert.Equal("16.0", Wert("SELECT KostenJe1000 || '' FROM Krankheitsbehandlung WHERE Medikament = 'Oxalsäure'"))
     End Sub
 
     <Fact>

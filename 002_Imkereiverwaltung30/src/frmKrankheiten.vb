@@ -415,7 +415,8 @@ Public Class frmKrankheiten
         mengeneinheit = Hochkomma(txtMengeneinheit.Text)
         bemerkung = Hochkomma(txtBemerkung.Text)
         wartezeit = Hochkomma(txtWartezeit.Text)
-        kostenje1000 = Hochkomma(txtKostenJe1000.Text)
+        ' nach der Auswahl einer Zeile steht im Feld Währungstext ("16,00 €"), die Spalte bekommt die Zahl
+        kostenje1000 = If(IsNumeric(txtKostenJe1000.Text), CStr(CDec(txtKostenJe1000.Text)), Hochkomma(txtKostenJe1000.Text))
         datum = Hochkomma(txtDatum.Text)
 
 
