@@ -375,6 +375,11 @@ Public Class VoelkerTests
                ' Eine Behandlung anklicken (Kosten als "16,00 €"), speichern, dann Beenden.
                Dim k = Imkereiverwaltung_3._0.My.MyProject.Forms.frmKrankheiten
                AddHandler k.Shown, Sub() k.BeginInvoke(Sub()
+                                                           k.TSNeuB.PerformClick()
+                                                           k.txtMedikament.Text = "Thymol"
+                                                           k.txtMenge.Text = "2,5"
+                                                           k.txtMengeneinheit.Text = "kg"
+                                                           k.TSSaveB.PerformClick()
                                                            k.DGVKrankheitsBehandlung.CurrentCell = k.DGVKrankheitsBehandlung.Rows(1).Cells(2)
                                                            k.TSSaveB.PerformClick()
                                                            k.TSExit.PerformClick()
@@ -383,6 +388,7 @@ Public Class VoelkerTests
         UI_ohne_Haengen(Sub() h.OutBar1.RaiseItemClick("extra", "krank"))
         UI(Sub() Assert.True(h.Enabled))
         Assert.Equal("16.0", Wert("SELECT KostenJe1000 || '' FROM Krankheitsbehandlung WHERE Medikament = 'Oxalsäure'"))
+        Assert.Equal("2,5", Wert("SELECT Menge FROM Krankheitsbehandlung WHERE Medikament = 'Thymol'"))
     End Sub
 
     <Fact>

@@ -379,7 +379,7 @@ Public Class frmKrankheiten
                                                      & MyNewID & "', '" _
                                                      & Hochkomma(txtKrankheit.Text) & "', '" _
                                                      & Hochkomma(txtMedikament.Text) & "', '" _
-                                                     & Val(txtMenge.Text) & "', '" _
+                                                     & If(IsNumeric(txtMenge.Text), txtMenge.Text, CStr(Val(txtMenge.Text))) & "', '" _
                                                      & Hochkomma(txtMengeneinheit.Text) & "', '" _
                                                      & Hochkomma(txtBemerkung.Text) & "', '" _
                                                      & Val(txtWartezeit.Text) & "', '" _
