@@ -170,6 +170,12 @@ Public Class VoelkerTests
                Assert.Equal(8L, CLng(Wert("SELECT Wabenzahl FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
                Assert.True(CBool(Wert("SELECT Grossraum FROM StockkartenZargenwerte WHERE VolkID = " & ID & " AND Zargen = 1")))
                w.btnBeenden.PerformClick()
+               ' Ein Einwabenkästchen (Typ 1) zeigt seine eine Wabe, auch wenn 8 gespeichert sind.
+               SQL_ausfuehren("UPDATE Stockkarten SET Typ = 1 WHERE VolkID = " & ID)
+               w = Imkereiverwaltung_3._0.My.MyProject.Forms.frmStockWaben
+               w.Show()
+               Assert.Equal("1", w.txtBreite.Text)
+               w.btnBeenden.PerformClick()
                Karte.Close()
            End Sub)
     End Sub

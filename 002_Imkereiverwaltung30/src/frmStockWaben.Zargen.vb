@@ -25,10 +25,10 @@ Partial Public Class frmStockWaben
         ' The first row is the one whose Grossraum and Wabenzahl apply to the whole hive display.
         BSZargenwerte.MoveFirst()        ' auf den ersten Datensatz
 
-        ' Stock_laden sets Wabenzahl for types 1–3, but the next line overwrites it with the value
-        ' stored in the Zargenwerte row.
+        ' Stock_laden sets Wabenzahl for types 1–3. The value stored in the Zargenwerte row
+        ' overwrites it, except for type 1, which always shows its single comb.
         Stock_laden()
-        Wabenzahl = BSZargenwerte.Current("Wabenzahl")
+        If typ <> 1 Then Wabenzahl = BSZargenwerte.Current("Wabenzahl")
         ' Zargen_ermitteln reads the comb count back from txtBreite, so this must be set before it
         ' is called.
         txtBreite.Text = Wabenzahl
