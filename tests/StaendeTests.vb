@@ -269,6 +269,17 @@ Public Class StaendeTests
                Assert.Equal(5L, CLng(Wert("SELECT COUNT(*) FROM Termine WHERE Tätigkeit='Varroa zählen'")))
                Assert.Equal("29.08.2026", Wert("SELECT MAX(Termin) FROM Termine WHERE Tätigkeit='Varroa zählen'"))
                a.Close()
+               ' Die Häkchen eines neuen Termins ändern den gewählten nicht, sie kommen mit dem neuen in die Tabelle.
+               Dim t = F.frmTermine
+               t.Show()
+               t.TSNeu.PerformClick()
+               t.txtTätigkeit.Text = "Honig ernten"
+               Rufe(t.chkerinnern, "OnClick", EventArgs.Empty)
+               Rufe(t.chkerledigt, "OnClick", EventArgs.Empty)
+               t.TSSave.PerformClick()
+               Assert.Equal(5L, CLng(Wert("SELECT COUNT(*) FROM Termine WHERE Tätigkeit='Varroa zählen' AND erledigt=0")))
+               Assert.Equal(1L, CLng(Wert("SELECT COUNT(*) FROM Termine WHERE Tätigkeit='Honig ernten' AND erledigt=1")))
+               t.Close()
            End Sub)
     End Sub
 

@@ -473,10 +473,10 @@ Public Class frmTermine
     End Sub
     Private Sub chkerledigt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkerledigt.Click
         Priorität = 0
-        Call Update_Termine_erledigt()
+        If NEU = False Then Call Update_Termine_erledigt()
     End Sub
     Private Sub chkerinnern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkerinnern.Click
-        Call Update_Termine()
+        If NEU = False Then Call Update_Termine()
     End Sub
     Private Sub Update_Termine()
 
