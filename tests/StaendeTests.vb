@@ -253,6 +253,8 @@ Public Class StaendeTests
         UI(Sub()
                Menue(Nothing, Nothing)
                F.frmTermine.Show()
+               F.frmTermine.txtTätigkeit.Text = "Futter holen"
+               F.frmTermine.TSSave.PerformClick() ' die leere Liste hat keinen Termin zu ändern
                F.frmTermine.TSArbeitsplan.PerformClick()
                F.frmTermine.Close()
                Assert.Equal(23L, CLng(Wert("SELECT COUNT(*) FROM Arbeitsplan")))

@@ -479,6 +479,7 @@ Public Class frmTermine
         If NEU = False Then Call Update_Termine()
     End Sub
     Private Sub Update_Termine()
+        If DGVTermine.CurrentRow Is Nothing Then Exit Sub ' an empty list has no selected appointment to update
 
         ' Beim Bearbeiten ist die Combo verborgen; das Volk bleibt das des gewählten Termins
         Dim strVolkID As String = DGVTermine.CurrentRow.Cells("VolkID").Value.ToString
