@@ -87,6 +87,9 @@ Public Module Umgebung
         ' Die Geschäftsjahre, die frmMain beim Start liest.
         modVariablen.GJahr = modSubModule.Geschäftsjahr_lesen(modVariablen.GJahr)
         modVariablen.GJBeginn = modSubModule.Geschäftsjahrbeginn_lesen(modVariablen.GJBeginn)
+        ' Die neuen IDs beginnen wie beim Start von frmMain im nächsten Block des Zählers dieser Datenbank.
+        modVariablen.IDCounter = 0
+        modSubModule.Get_New_CounterID()
     End Sub
 
     ''' <summary>Eine Zeile der Datenbank als Text, über die OleDb-Schicht des Programms.</summary>
