@@ -340,6 +340,7 @@ Public Class BusinessTests
                Dim bb = F.frmBestandsbuch
                bb.Show()
                Assert.Equal({Today.Year.ToString, "Heimstand", "Varroa"}, {bb.TabControl1.SelectedTab.Text, bb.txtStand.Text, bb.txtKrankheit.Text})
+               bb.TSSave.PerformClick() ' das Jahr ohne Eintrag hat keine Zeile zu ändern
                bb.TSNeu.PerformClick()
                bb.txtMenge.Text = "2"
                bb.TSSave.PerformClick()

@@ -620,6 +620,7 @@ Public Class frmBestandsbuch
 
     End Sub
     Private Sub Updaten_Krankheit()
+        If DGVBestandsbuch.CurrentRow Is Nothing Then Exit Sub ' ein Jahr ohne Eintrag hat keine Zeile zu ändern
 
         Dim Position As Integer
         Dim Kostenanwendung As Single
