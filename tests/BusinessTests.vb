@@ -245,7 +245,7 @@ Public Class BusinessTests
         UI(Sub()
                Hauptfenster_zeigen()
                Dim J As Integer = Today.Year - 1
-               For Each z In {"1|15.03." & J & "|100|0", "2|15.08." & J & "|200|0", "3|15.02." & (J + 1) & "|0|50", "4|15.09." & (J + 1) & "|0|70"}
+               For Each z In {"1|15.03." & J & "|100|0", "2|15.08." & J & "|200|0", "3|15.02." & (J + 1) & "|0|50", "4|15.09." & (J + 1) & "|0|70", "5|15.04." & J & "|NULL|NULL"}
                    Dim t = z.Split("|"c)
                    modSubModule.execNQuery("INSERT INTO Kasse (ID,Jahr,Datum,Konto,Bezeichnung,Buchtext,Beleg,Einnahmebetrag,Ausgabebetrag,Mwst) VALUES (" & t(0) & "," & Mid(t(1), 7) & ",'" & t(1) & "','5000','Honigverkauf','x','-'," & t(2) & "," & t(3) & ",0)")
                Next
@@ -257,6 +257,10 @@ Public Class BusinessTests
                g.radioKalender.PerformClick()
                Assert.Equal({300D.ToString("c"), 0D.ToString("c"), 300D.ToString("c")}, {g.lblEinnahme.Text, g.lblAusgabe.Text, g.lblSumme.Text})
                Assert.Contains("01.01." & J & "-31.12." & J, g.lblGewinnermittlung.Text)
+               ' Der Druck des Kalenderjahres zählt die Buchung ohne Beträge als 0 und hat beide Seiten.
+               g.PrintDocument1.PrintController = New Drawing.Printing.PreviewPrintController
+               g.PrintDocument1.Print()
+               Assert.Equal(2, CType(g.PrintDocument1.PrintController, Drawing.Printing.PreviewPrintController).GetPreviewPageInfo().Length)
                ' Mit der Tastatur auf "Alle" (kein Click), dann Wirtschaftsjahr und ein Klick auf das Jahr.
                g.TabControl1.SelectedIndex = g.TabControl1.TabCount - 1
                g.radioWiJahr.PerformClick()

@@ -938,7 +938,7 @@ Public Class frmGewinn_Verlust
                     ' Einnahmedatensätze
                     For logik = 1 To anz
                         Dim einnahme As Single
-                        einnahme = CSng(BSGewinn.Current("Einnahmebetrag"))
+                        einnahme = If(IsDBNull(BSGewinn.Current("Einnahmebetrag")), 0, CSng(BSGewinn.Current("Einnahmebetrag")))
                         ' Only rows with a positive income amount are printed and added. Zero and
                         ' negative amounts are skipped.
                         If einnahme > 0 Then
@@ -1020,7 +1020,7 @@ Public Class frmGewinn_Verlust
 
                     For logik = 1 To anz
                         Dim ausgabe As Single
-                        ausgabe = BSGewinn.Current("Ausgabebetrag")
+                        ausgabe = If(IsDBNull(BSGewinn.Current("Ausgabebetrag")), 0, BSGewinn.Current("Ausgabebetrag"))
                         ' Only positive expense amounts are printed and added to Gesamtausgabe.
                         If ausgabe > 0 Then
                             .DrawString(BSGewinn.Current("Datum"), Fonti10, Brushes.Black, 50, linie)
