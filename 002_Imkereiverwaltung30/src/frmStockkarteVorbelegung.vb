@@ -71,11 +71,13 @@ Public Class frmStockkarteVorbelegung
         My.Settings.Vorbelegung_Zeichenfarbe = Zeichenfarbe
         My.Settings.Vorbelegung_Rasse = txtRasse.Text
         ' Paarung and Paarungstyp are taken from the current row of the pairing table, not from
-        ' the combo text, so both saved values come from the same row.
-        Paarung = BindingSourcePaarungstyp.Current("Paarung")
-        My.Settings.Vorbelegung_Paarung = Paarung
-        Paarungstyp = BindingSourcePaarungstyp.Current("Paarungstyp")
-        My.Settings.Vorbelegung_Paarungstyp = Paarungstyp
+        ' the combo text, so both saved values come from the same row; without a row both stay.
+        If BindingSourcePaarungstyp.Current IsNot Nothing Then
+            Paarung = BindingSourcePaarungstyp.Current("Paarung")
+            My.Settings.Vorbelegung_Paarung = Paarung
+            Paarungstyp = BindingSourcePaarungstyp.Current("Paarungstyp")
+            My.Settings.Vorbelegung_Paarungstyp = Paarungstyp
+        End If
         My.Settings.Vorbelegung_Züchter = txtZuechter.Text
         My.Settings.Vorbelegung_Belegstelle = txtBelegstelle.Text
         My.Settings.Vorbelegung_Beutenfarbe = Beutenfarbe
